@@ -1,0 +1,2 @@
+Namespace ACUSGutiResultDataSetTableAdapters
+End Namespace

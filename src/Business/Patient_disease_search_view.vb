@@ -1,0 +1,323 @@
+Option Explicit On
+Option Infer Off
+Option Strict On
+
+Namespace Business
+
+  ''' <summary>
+  ''' 患者病名検索View(患者病名検索View)
+  ''' </summary>
+  <BusinessObjectProperty(0, "患者病名", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
+  Public Class Patient_disease_search_view
+    Inherits FENDAZA.Models.Patient_disease_search_view
+
+#Region "Constructors"
+
+    ''' <summary>
+    ''' Only this empty constructor calls InitializeClass. Records built from values or from a row
+    ''' skip it.
+    ''' </summary>
+    Public Sub New()
+      InitializeClass()
+    End Sub
+
+    ''' <summary>
+    ''' This record carries display text where Patient carries ids. occupation_name, introduce_name,
+    ''' special_name1 to 3, infection_name1 to 3, allergy_name1 to 3 and the staff job and staff
+    ''' names stand in place of the matching id fields. A single patient_name and patient_name_kana
+    ''' replace the separate first and last names. The parameter order also differs from Patient,
+    ''' with the disease fields first and receipt_name and precautions moved. An argument list
+    ''' cannot be copied across, and because long runs share the String type, a misplaced argument
+    ''' still compiles.
+    ''' </summary>
+    Public Sub New(ByVal patient_disease_id As Integer, _
+                   ByVal patient_id As Integer, _
+                   ByVal medical_no As String, _
+                   ByVal patient_name As String, _
+                   ByVal patient_disease_name As String, _
+                   ByVal start_date As Date, _
+                   ByVal end_date As Date, _
+                   ByVal syu_flag As Boolean, _
+                   ByVal disease_code As String, _
+                   ByVal tokuteitaisyo_kbn As String, _
+                   ByVal tenki_kbn As String, _
+                   ByVal utagai_flag As Boolean, _
+                   ByVal kyuusei_flag As Boolean, _
+                   ByVal patient_name_kana As String, _
+                   ByVal marriage_flag As Boolean, _
+                   ByVal birth_name As String, _
+                   ByVal receipt_name As String, _
+                   ByVal sex_kbn As FENDAZA.Common.Enums.Sex, _
+                   ByVal birth_date As Date, _
+                   ByVal age As Integer, _
+                   ByVal home_phone As String, _
+                   ByVal contactable_home_phone_flag As Boolean, _
+                   ByVal mobile_phone As String, _
+                   ByVal contactable_mobile_phone_flag As Boolean, _
+                   ByVal fax As String, _
+                   ByVal contactable_fax_flag As Boolean, _
+                   ByVal call_by_kbn As FENDAZA.Common.Enums.CallBy, _
+                   ByVal call_by_memo As String, _
+                   ByVal mail_personal As String, _
+                   ByVal mail_personal_allowed_flag As Boolean, _
+                   ByVal mail_mobile As String, _
+                   ByVal mail_mobile_allowed_flag As Boolean, _
+                   ByVal zip_code_home As String, _
+                   ByVal address_home1 As String, _
+                   ByVal address_home2 As String, _
+                   ByVal dm_home_flag As Boolean, _
+                   ByVal other_name As String, _
+                   ByVal zip_code_other As String, _
+                   ByVal address_other1 As String, _
+                   ByVal address_other2 As String, _
+                   ByVal dm_other_flag As Boolean, _
+                   ByVal first_visit_date As Date, _
+                   ByVal precautions As String, _
+                   ByVal occupation_name As String, _
+                   ByVal death_flag As Boolean, _
+                   ByVal death_date As Date, _
+                   ByVal point_member_flag As Boolean, _
+                   ByVal introduce_name As String, _
+                   ByVal special_name1 As String, _
+                   ByVal special_name2 As String, _
+                   ByVal special_name3 As String, _
+                   ByVal height As Decimal, _
+                   ByVal weight As Decimal, _
+                   ByVal blood_rhway_kbn As FENDAZA.Common.Enums.BloodRhway, _
+                   ByVal blood_abway_kbn As FENDAZA.Common.Enums.BloodAbway, _
+                   ByVal smoking_flag As Boolean, _
+                   ByVal smoking_detail As String, _
+                   ByVal drinking_flag As Boolean, _
+                   ByVal drinking_detail As String, _
+                   ByVal infection_name1 As String, _
+                   ByVal infection_name2 As String, _
+                   ByVal infection_name3 As String, _
+                   ByVal allergy_name1 As String, _
+                   ByVal allergy_name2 As String, _
+                   ByVal allergy_name3 As String, _
+                   ByVal infection_remarks As String, _
+                   ByVal medical_history As String, _
+                   ByVal other_clinic_time_1 As String, _
+                   ByVal other_clinic_content_1 As String, _
+                   ByVal other_clinic_time_2 As String, _
+                   ByVal other_clinic_content_2 As String, _
+                   ByVal staff_job_name1 As String, _
+                   ByVal staff_name1 As String, _
+                   ByVal staff_job_name2 As String, _
+                   ByVal staff_name2 As String, _
+                   ByVal reception_date As Date, _
+                   ByVal patient_pconnect_id As Integer, _
+                   ByVal patient_pconnect_create_date As Date, _
+                   ByVal base_id As Integer, _
+                   ByVal create_date As Date, _
+                   ByVal create_user_id As Integer, _
+                   ByVal update_date As Date, _
+                   ByVal update_user_id As Integer, _
+                   ByVal data_state As FENDAZA.Common.Enums.DataState)
+
+      Me.Patient_disease_id = patient_disease_id
+      Me.Patient_id = patient_id
+      Me.Medical_no = medical_no
+      ' Patient_name is one string and is not built here from first and last names. Its format is
+      ' whatever the source supplies.
+      Me.Patient_name = patient_name
+      Me.Patient_disease_name = patient_disease_name
+      Me.Start_date = start_date
+      Me.End_date = end_date
+      Me.Syu_flag = syu_flag
+      Me.Disease_code = disease_code
+      Me.Tokuteitaisyo_kbn = tokuteitaisyo_kbn
+      Me.Tenki_kbn = tenki_kbn
+      Me.Utagai_flag = utagai_flag
+      Me.Kyuusei_flag = kyuusei_flag
+      Me.Patient_name_kana = patient_name_kana
+      Me.Marriage_flag = marriage_flag
+      Me.Birth_name = birth_name
+      Me.Receipt_name = receipt_name
+      Me.Sex_kbn = sex_kbn
+      Me.Birth_date = birth_date
+      ' Age is copied as given, not computed from Birth_date, so the two can disagree.
+      Me.Age = age
+      Me.Home_phone = home_phone
+      Me.Contactable_home_phone_flag = contactable_home_phone_flag
+      Me.Mobile_phone = mobile_phone
+      Me.Contactable_mobile_phone_flag = contactable_mobile_phone_flag
+      Me.Fax = fax
+      Me.Contactable_fax_flag = contactable_fax_flag
+      Me.Call_by_kbn = call_by_kbn
+      Me.Call_by_memo = call_by_memo
+      Me.Mail_personal = mail_personal
+      Me.Mail_personal_allowed_flag = mail_personal_allowed_flag
+      Me.Mail_mobile = mail_mobile
+      Me.Mail_mobile_allowed_flag = mail_mobile_allowed_flag
+      Me.Zip_code_home = zip_code_home
+      Me.Address_home1 = address_home1
+      Me.Address_home2 = address_home2
+      Me.Dm_home_flag = dm_home_flag
+      Me.Other_name = other_name
+      Me.Zip_code_other = zip_code_other
+      Me.Address_other1 = address_other1
+      Me.Address_other2 = address_other2
+      Me.Dm_other_flag = dm_other_flag
+      Me.First_visit_date = first_visit_date
+      Me.Precautions = precautions
+      Me.Occupation_name = occupation_name
+      Me.Death_flag = death_flag
+      ' Death_date, End_date, Reception_date and Patient_pconnect_create_date are Date values and
+      ' cannot be Nothing. When a source has no value for one of them, the caller must still pass
+      ' some Date, and this constructor gives it no meaning.
+      Me.Death_date = death_date
+      Me.Point_member_flag = point_member_flag
+      Me.Introduce_name = introduce_name
+      Me.Special_name1 = special_name1
+      Me.Special_name2 = special_name2
+      Me.Special_name3 = special_name3
+      Me.Height = height
+      Me.Weight = weight
+      Me.Blood_rhway_kbn = blood_rhway_kbn
+      Me.Blood_abway_kbn = blood_abway_kbn
+      Me.Smoking_flag = smoking_flag
+      Me.Smoking_detail = smoking_detail
+      Me.Drinking_flag = drinking_flag
+      Me.Drinking_detail = drinking_detail
+      Me.Infection_name1 = infection_name1
+      Me.Infection_name2 = infection_name2
+      Me.Infection_name3 = infection_name3
+      Me.Allergy_name1 = allergy_name1
+      Me.Allergy_name2 = allergy_name2
+      Me.Allergy_name3 = allergy_name3
+      Me.Infection_remarks = infection_remarks
+      Me.Medical_history = medical_history
+      Me.Other_clinic_time_1 = other_clinic_time_1
+      Me.Other_clinic_content_1 = other_clinic_content_1
+      Me.Other_clinic_time_2 = other_clinic_time_2
+      Me.Other_clinic_content_2 = other_clinic_content_2
+      Me.Staff_job_name1 = staff_job_name1
+      Me.Staff_name1 = staff_name1
+      Me.Staff_job_name2 = staff_job_name2
+      Me.Staff_name2 = staff_name2
+      Me.Reception_date = reception_date
+      ' Patient_pconnect_id is an Integer and cannot be Nothing. The constructor does not check it
+      ' against any other record.
+      Me.Patient_pconnect_id = patient_pconnect_id
+      Me.Patient_pconnect_create_date = patient_pconnect_create_date
+      Me.Base_id = base_id
+      Me.Create_date = create_date
+      Me.Create_user_id = create_user_id
+      Me.Update_date = update_date
+      Me.Update_user_id = update_user_id
+      ' Data_state is taken from the caller, so a search record carries whatever state the caller
+      ' passes.
+      Me.Data_state = data_state
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Copies the row column by column. Passing Nothing throws NullReferenceException on the first
+    ''' read. Any column holding DBNull throws StrongTypingException when read, unless the schema
+    ''' sets a null replacement. One empty name or date column therefore fails the whole
+    ''' construction.
+    ''' </summary>
+    Public Sub New(ByVal row As FENDAZA.Schema.Patient_disease_search_viewRow)
+      Me.Patient_disease_id = row.Patient_disease_id
+      Me.Patient_id = row.Patient_id
+      Me.Medical_no = row.Medical_no
+      Me.Patient_name = row.Patient_name
+      Me.Patient_disease_name = row.Patient_disease_name
+      Me.Start_date = row.Start_date
+      Me.End_date = row.End_date
+      Me.Syu_flag = row.Syu_flag
+      Me.Disease_code = row.Disease_code
+      Me.Tokuteitaisyo_kbn = row.Tokuteitaisyo_kbn
+      Me.Tenki_kbn = row.Tenki_kbn
+      Me.Utagai_flag = row.Utagai_flag
+      Me.Kyuusei_flag = row.Kyuusei_flag
+      Me.Patient_name_kana = row.Patient_name_kana
+      Me.Marriage_flag = row.Marriage_flag
+      Me.Birth_name = row.Birth_name
+      ' Receipt_name is stored separately from Patient_name, and neither is derived from the
+      ' other.
+      Me.Receipt_name = row.Receipt_name
+      Me.Sex_kbn = row.Sex_kbn
+      Me.Birth_date = row.Birth_date
+      Me.Age = row.Age
+      Me.Home_phone = row.Home_phone
+      Me.Contactable_home_phone_flag = row.Contactable_home_phone_flag
+      Me.Mobile_phone = row.Mobile_phone
+      Me.Contactable_mobile_phone_flag = row.Contactable_mobile_phone_flag
+      Me.Fax = row.Fax
+      Me.Contactable_fax_flag = row.Contactable_fax_flag
+      Me.Call_by_kbn = row.Call_by_kbn
+      Me.Call_by_memo = row.Call_by_memo
+      Me.Mail_personal = row.Mail_personal
+      Me.Mail_personal_allowed_flag = row.Mail_personal_allowed_flag
+      Me.Mail_mobile = row.Mail_mobile
+      Me.Mail_mobile_allowed_flag = row.Mail_mobile_allowed_flag
+      Me.Zip_code_home = row.Zip_code_home
+      Me.Address_home1 = row.Address_home1
+      Me.Address_home2 = row.Address_home2
+      Me.Dm_home_flag = row.Dm_home_flag
+      Me.Other_name = row.Other_name
+      Me.Zip_code_other = row.Zip_code_other
+      Me.Address_other1 = row.Address_other1
+      Me.Address_other2 = row.Address_other2
+      Me.Dm_other_flag = row.Dm_other_flag
+      Me.First_visit_date = row.First_visit_date
+      Me.Precautions = row.Precautions
+      Me.Occupation_name = row.Occupation_name
+      Me.Death_flag = row.Death_flag
+      Me.Death_date = row.Death_date
+      Me.Point_member_flag = row.Point_member_flag
+      Me.Introduce_name = row.Introduce_name
+      Me.Special_name1 = row.Special_name1
+      Me.Special_name2 = row.Special_name2
+      Me.Special_name3 = row.Special_name3
+      Me.Height = row.Height
+      Me.Weight = row.Weight
+      Me.Blood_rhway_kbn = row.Blood_rhway_kbn
+      Me.Blood_abway_kbn = row.Blood_abway_kbn
+      Me.Smoking_flag = row.Smoking_flag
+      Me.Smoking_detail = row.Smoking_detail
+      Me.Drinking_flag = row.Drinking_flag
+      Me.Drinking_detail = row.Drinking_detail
+      Me.Infection_name1 = row.Infection_name1
+      Me.Infection_name2 = row.Infection_name2
+      Me.Infection_name3 = row.Infection_name3
+      Me.Allergy_name1 = row.Allergy_name1
+      Me.Allergy_name2 = row.Allergy_name2
+      Me.Allergy_name3 = row.Allergy_name3
+      Me.Infection_remarks = row.Infection_remarks
+      Me.Medical_history = row.Medical_history
+      Me.Other_clinic_time_1 = row.Other_clinic_time_1
+      Me.Other_clinic_content_1 = row.Other_clinic_content_1
+      Me.Other_clinic_time_2 = row.Other_clinic_time_2
+      Me.Other_clinic_content_2 = row.Other_clinic_content_2
+      Me.Staff_job_name1 = row.Staff_job_name1
+      Me.Staff_name1 = row.Staff_name1
+      Me.Staff_job_name2 = row.Staff_job_name2
+      Me.Staff_name2 = row.Staff_name2
+      Me.Reception_date = row.Reception_date
+      Me.Patient_pconnect_id = row.Patient_pconnect_id
+      Me.Patient_pconnect_create_date = row.Patient_pconnect_create_date
+      Me.Base_id = row.Base_id
+      Me.Create_date = row.Create_date
+      Me.Create_user_id = row.Create_user_id
+      Me.Update_date = row.Update_date
+      Me.Update_user_id = row.Update_user_id
+      Me.Data_state = row.Data_state
+
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' This runs only from the parameterless constructor, never from the value or row constructors.
+    ''' </summary>
+    Private Sub InitializeClass()
+
+    End Sub
+
+  End Class
+
+End Namespace

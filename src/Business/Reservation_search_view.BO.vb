@@ -1,0 +1,296 @@
+Imports FENDAZA.Common
+Imports FENDAZA.Schema
+
+Namespace Business
+
+''' <summary>
+''' Business object for a whole reservation, labelled 予約, built on the inherited model class. Unlike
+''' Reservation_line_search_view, its constructors set no treatment, room, staff or cancel-flag
+''' fields. They set advertising, cancel reason and remarks instead.
+''' </summary>
+<BusinessObjectPropertyAttribute(0, "予約", BusinessObjectPropertyAttribute.VisibleEnum.Show)>
+Public Class Reservation_search_view
+    Inherits FENDAZA.Models.Reservation_search_view
+
+#Region "コンストラクタ"
+
+    ''' <summary>
+    ''' Only this constructor calls InitializeClass. The value and row constructors below skip it.
+    ''' </summary>
+    Public Sub New()
+        InitializeClass()
+    End Sub
+
+    ''' <summary>
+    ''' インスタンス生成(各フィールドをコンストラクタに渡す)
+    ''' </summary>
+    Public Sub New(ByVal reservation_id As Integer,
+                   ByVal patient_id As Integer,
+                   ByVal medical_no As String,
+                   ByVal patient_name As String,
+                   ByVal reservation_date As Date,
+                   ByVal advertise_id As Integer,
+                   ByVal advertise_name As String,
+                   ByVal cancel_reason As String,
+                   ByVal remarks As String,
+                   ByVal patient_name_kana As String,
+                   ByVal marriage_flag As Boolean,
+                   ByVal birth_name As String,
+                   ByVal receipt_name As String,
+                   ByVal sex_kbn As Enums.Sex,
+                   ByVal birth_date As Date,
+                   ByVal age As Integer,
+                   ByVal home_phone As String,
+                   ByVal contactable_home_phone_flag As Boolean,
+                   ByVal mobile_phone As String,
+                   ByVal contactable_mobile_phone_flag As Boolean,
+                   ByVal fax As String,
+                   ByVal contactable_fax_flag As Boolean,
+                   ByVal call_by_kbn As Enums.CallBy,
+                   ByVal call_by_memo As String,
+                   ByVal mail_personal As String,
+                   ByVal mail_personal_allowed_flag As Boolean,
+                   ByVal mail_mobile As String,
+                   ByVal mail_mobile_allowed_flag As Boolean,
+                   ByVal zip_code_home As String,
+                   ByVal address_home1 As String,
+                   ByVal address_home2 As String,
+                   ByVal dm_home_flag As Boolean,
+                   ByVal other_name As String,
+                   ByVal zip_code_other As String,
+                   ByVal address_other1 As String,
+                   ByVal address_other2 As String,
+                   ByVal dm_other_flag As Boolean,
+                   ByVal first_visit_date As Date,
+                   ByVal precautions As String,
+                   ByVal occupation_name As String,
+                   ByVal death_flag As Boolean,
+                   ByVal death_date As Date,
+                   ByVal point_member_flag As Boolean,
+                   ByVal introduce_name As String,
+                   ByVal special_name1 As String,
+                   ByVal special_name2 As String,
+                   ByVal special_name3 As String,
+                   ByVal height As Decimal,
+                   ByVal weight As Decimal,
+                   ByVal blood_rhway_kbn As Enums.BloodRhway,
+                   ByVal blood_abway_kbn As Enums.BloodAbway,
+                   ByVal smoking_flag As Boolean,
+                   ByVal smoking_detail As String,
+                   ByVal drinking_flag As Boolean,
+                   ByVal drinking_detail As String,
+                   ByVal infection_name1 As String,
+                   ByVal infection_name2 As String,
+                   ByVal infection_name3 As String,
+                   ByVal allergy_name1 As String,
+                   ByVal allergy_name2 As String,
+                   ByVal allergy_name3 As String,
+                   ByVal infection_remarks As String,
+                   ByVal medical_history As String,
+                   ByVal other_clinic_time_1 As String,
+                   ByVal other_clinic_content_1 As String,
+                   ByVal other_clinic_time_2 As String,
+                   ByVal other_clinic_content_2 As String,
+                   ByVal staff_job_name1 As String,
+                   ByVal staff_name1 As String,
+                   ByVal staff_job_name2 As String,
+                   ByVal staff_name2 As String,
+                   ByVal reception_date As Date,
+                   ByVal patient_pconnect_id As Integer,
+                   ByVal patient_pconnect_create_date As Date,
+                   ByVal base_id As Integer,
+                   ByVal create_date As Date,
+                   ByVal create_user_id As Integer,
+                   ByVal update_date As Date,
+                   ByVal update_user_id As Integer,
+                   ByVal data_state As Enums.DataState)
+        ' Copies 80 arguments in parameter order onto inherited properties, with no conversion or
+        ' checks. From patient_name_kana through data_state, the list and its order match
+        ' Reservation_line_search_view exactly. A patient or bookkeeping field that is added,
+        ' removed or renamed has to be changed in all five filling constructors of the two classes
+        ' to keep them in step.
+        Me.Reservation_id = reservation_id
+        Me.Patient_id = patient_id
+        Me.Medical_no = medical_no
+        Me.Patient_name = patient_name
+        Me.Reservation_date = reservation_date
+        Me.Advertise_id = advertise_id
+        Me.Advertise_name = advertise_name
+        ' Cancel_reason and Remarks are kept exactly as given. Nothing here ties the reason to a
+        ' cancelled state, so an empty or Nothing reason is stored as is.
+        Me.Cancel_reason = cancel_reason
+        Me.Remarks = remarks
+        Me.Patient_name_kana = patient_name_kana
+        Me.Marriage_flag = marriage_flag
+        Me.Birth_name = birth_name
+        Me.Receipt_name = receipt_name
+        Me.Sex_kbn = sex_kbn
+        Me.Birth_date = birth_date
+        ' Age is stored as passed and is not derived from Birth_date.
+        Me.Age = age
+        Me.Home_phone = home_phone
+        Me.Contactable_home_phone_flag = contactable_home_phone_flag
+        Me.Mobile_phone = mobile_phone
+        Me.Contactable_mobile_phone_flag = contactable_mobile_phone_flag
+        Me.Fax = fax
+        Me.Contactable_fax_flag = contactable_fax_flag
+        Me.Call_by_kbn = call_by_kbn
+        Me.Call_by_memo = call_by_memo
+        Me.Mail_personal = mail_personal
+        Me.Mail_personal_allowed_flag = mail_personal_allowed_flag
+        Me.Mail_mobile = mail_mobile
+        Me.Mail_mobile_allowed_flag = mail_mobile_allowed_flag
+        Me.Zip_code_home = zip_code_home
+        Me.Address_home1 = address_home1
+        Me.Address_home2 = address_home2
+        Me.Dm_home_flag = dm_home_flag
+        Me.Other_name = other_name
+        Me.Zip_code_other = zip_code_other
+        Me.Address_other1 = address_other1
+        Me.Address_other2 = address_other2
+        Me.Dm_other_flag = dm_other_flag
+        Me.First_visit_date = first_visit_date
+        Me.Precautions = precautions
+        Me.Occupation_name = occupation_name
+        Me.Death_flag = death_flag
+        Me.Death_date = death_date
+        Me.Point_member_flag = point_member_flag
+        Me.Introduce_name = introduce_name
+        Me.Special_name1 = special_name1
+        Me.Special_name2 = special_name2
+        Me.Special_name3 = special_name3
+        Me.Height = height
+        Me.Weight = weight
+        Me.Blood_rhway_kbn = blood_rhway_kbn
+        Me.Blood_abway_kbn = blood_abway_kbn
+        Me.Smoking_flag = smoking_flag
+        Me.Smoking_detail = smoking_detail
+        Me.Drinking_flag = drinking_flag
+        Me.Drinking_detail = drinking_detail
+        Me.Infection_name1 = infection_name1
+        Me.Infection_name2 = infection_name2
+        Me.Infection_name3 = infection_name3
+        Me.Allergy_name1 = allergy_name1
+        Me.Allergy_name2 = allergy_name2
+        Me.Allergy_name3 = allergy_name3
+        Me.Infection_remarks = infection_remarks
+        Me.Medical_history = medical_history
+        Me.Other_clinic_time_1 = other_clinic_time_1
+        Me.Other_clinic_content_1 = other_clinic_content_1
+        Me.Other_clinic_time_2 = other_clinic_time_2
+        Me.Other_clinic_content_2 = other_clinic_content_2
+        Me.Staff_job_name1 = staff_job_name1
+        Me.Staff_name1 = staff_name1
+        Me.Staff_job_name2 = staff_job_name2
+        Me.Staff_name2 = staff_name2
+        Me.Reception_date = reception_date
+        Me.Patient_pconnect_id = patient_pconnect_id
+        Me.Patient_pconnect_create_date = patient_pconnect_create_date
+        Me.Base_id = base_id
+        Me.Create_date = create_date
+        Me.Create_user_id = create_user_id
+        Me.Update_date = update_date
+        Me.Update_user_id = update_user_id
+        ' The caller's Data_state is kept. It is not reset here.
+        Me.Data_state = data_state
+    End Sub
+
+    ''' <summary>
+    ''' 予約を表す行からインスタンスを生成する
+    ''' </summary>
+    Public Sub New(ByVal row As Reservation_search_viewRow)
+        ' Reads the same 80 fields from the typed row. A Nothing row throws NullReferenceException
+        ' on the first read, before anything is assigned. Null handling for individual columns is
+        ' left to the row's properties.
+        Reservation_id = row.Reservation_id
+        Patient_id = row.Patient_id
+        Medical_no = row.Medical_no
+        Patient_name = row.Patient_name
+        Reservation_date = row.Reservation_date
+        Advertise_id = row.Advertise_id
+        Advertise_name = row.Advertise_name
+        Cancel_reason = row.Cancel_reason
+        Remarks = row.Remarks
+        Patient_name_kana = row.Patient_name_kana
+        Marriage_flag = row.Marriage_flag
+        Birth_name = row.Birth_name
+        Receipt_name = row.Receipt_name
+        Sex_kbn = row.Sex_kbn
+        Birth_date = row.Birth_date
+        Age = row.Age
+        Home_phone = row.Home_phone
+        Contactable_home_phone_flag = row.Contactable_home_phone_flag
+        Mobile_phone = row.Mobile_phone
+        Contactable_mobile_phone_flag = row.Contactable_mobile_phone_flag
+        Fax = row.Fax
+        Contactable_fax_flag = row.Contactable_fax_flag
+        Call_by_kbn = row.Call_by_kbn
+        Call_by_memo = row.Call_by_memo
+        Mail_personal = row.Mail_personal
+        Mail_personal_allowed_flag = row.Mail_personal_allowed_flag
+        Mail_mobile = row.Mail_mobile
+        Mail_mobile_allowed_flag = row.Mail_mobile_allowed_flag
+        Zip_code_home = row.Zip_code_home
+        Address_home1 = row.Address_home1
+        Address_home2 = row.Address_home2
+        Dm_home_flag = row.Dm_home_flag
+        Other_name = row.Other_name
+        Zip_code_other = row.Zip_code_other
+        Address_other1 = row.Address_other1
+        Address_other2 = row.Address_other2
+        Dm_other_flag = row.Dm_other_flag
+        First_visit_date = row.First_visit_date
+        Precautions = row.Precautions
+        Occupation_name = row.Occupation_name
+        Death_flag = row.Death_flag
+        Death_date = row.Death_date
+        Point_member_flag = row.Point_member_flag
+        Introduce_name = row.Introduce_name
+        Special_name1 = row.Special_name1
+        Special_name2 = row.Special_name2
+        Special_name3 = row.Special_name3
+        Height = row.Height
+        Weight = row.Weight
+        Blood_rhway_kbn = row.Blood_rhway_kbn
+        Blood_abway_kbn = row.Blood_abway_kbn
+        Smoking_flag = row.Smoking_flag
+        Smoking_detail = row.Smoking_detail
+        Drinking_flag = row.Drinking_flag
+        Drinking_detail = row.Drinking_detail
+        Infection_name1 = row.Infection_name1
+        Infection_name2 = row.Infection_name2
+        Infection_name3 = row.Infection_name3
+        Allergy_name1 = row.Allergy_name1
+        Allergy_name2 = row.Allergy_name2
+        Allergy_name3 = row.Allergy_name3
+        Infection_remarks = row.Infection_remarks
+        Medical_history = row.Medical_history
+        Other_clinic_time_1 = row.Other_clinic_time_1
+        Other_clinic_content_1 = row.Other_clinic_content_1
+        Other_clinic_time_2 = row.Other_clinic_time_2
+        Other_clinic_content_2 = row.Other_clinic_content_2
+        Staff_job_name1 = row.Staff_job_name1
+        Staff_name1 = row.Staff_name1
+        Staff_job_name2 = row.Staff_job_name2
+        Staff_name2 = row.Staff_name2
+        Reception_date = row.Reception_date
+        Patient_pconnect_id = row.Patient_pconnect_id
+        Patient_pconnect_create_date = row.Patient_pconnect_create_date
+        Base_id = row.Base_id
+        Create_date = row.Create_date
+        Create_user_id = row.Create_user_id
+        Update_date = row.Update_date
+        Update_user_id = row.Update_user_id
+        Data_state = row.Data_state
+    End Sub
+
+    ''' <summary>
+    ''' Empty, and reached only through the parameterless constructor.
+    ''' </summary>
+    Private Sub InitializeClass()
+    End Sub
+
+#End Region
+
+End Class
+End Namespace

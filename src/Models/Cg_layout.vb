@@ -1,0 +1,217 @@
+Option Strict On
+
+Imports System.ComponentModel
+
+Namespace Models
+
+    ''' <summary>
+    ''' Named grid layout. Cg_column, Cg_option and Cg_value each carry a Layout_id of the same
+    ''' type.
+    ''' </summary>
+    <Serializable(), DataObject()> _
+    Public Class Cg_layout
+        Inherits FENDAZA.Common.Model
+
+#Region "メンバー定数"
+#End Region
+
+#Region "メンバー変数"
+        ''' <summary>
+        ''' Key field, returned unchanged by PrimaryID. Rows that carry this Layout_id must be kept
+        ''' in step if it changes.
+        ''' </summary>
+        Private m_Layout_id As Integer
+        ''' <summary>
+        ''' Starts as Nothing until a name is set.
+        ''' </summary>
+        Private m_Layout_name As String
+        ''' <summary>
+        ''' Orders layouts for display. Duplicates are stored as given.
+        ''' </summary>
+        Private m_Seq As Integer
+        Private m_Base_id As Integer
+        Private m_Create_date As Date '作成年月日
+        Private m_Create_user_id As Integer '作成ユーザー
+        Private m_Update_date As Date '更新年月日
+        Private m_Update_user_id As Integer '更新ユーザー
+        Private m_Data_state As FENDAZA.Common.Enums.DataState
+#End Region
+
+#Region "コンストラクタ"
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal layout_id As Integer, ByVal layout_name As String, ByVal seq As Integer, _
+                    ByVal base_id As Integer, _
+                    ByVal create_date As Date, ByVal create_user_id As Integer, ByVal update_date As Date, _
+                    ByVal update_user_id As Integer, ByVal data_state As FENDAZA.Common.Enums.DataState)
+
+        End Sub
+#End Region
+
+#Region "プロパティー"
+        ''' <summary>
+        ''' カラム名表示ID
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        <DataObjectField(True, True, False)>
+        Public Property Layout_id() As Integer
+            Get
+                Return Me.m_Layout_id
+            End Get
+            Set(ByVal Value As Integer)
+                Me.m_Layout_id = Value
+            End Set
+        End Property
+
+
+        ''' <summary>
+        ''' レイアウト名称
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Layout_name() As String
+            Get
+                Return Me.m_Layout_name
+            End Get
+            Set(ByVal Value As String)
+                Me.m_Layout_name = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 表示順
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Seq() As Integer
+            Get
+                Return Me.m_Seq
+            End Get
+            Set(ByVal Value As Integer)
+                Me.m_Seq = Value
+            End Set
+        End Property
+
+
+        ''' <summary>
+        ''' 拠点ID
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Base_id() As Integer
+            Get
+                Return Me.m_Base_id
+            End Get
+            Set(ByVal Value As Integer)
+                Me.m_Base_id = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 作成年月日
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Create_date() As Date
+            Get
+                Return Me.m_Create_date
+            End Get
+            Set(ByVal Value As Date)
+                Me.m_Create_date = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 作成ユーザー
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Create_user_id() As Integer
+            Get
+                Return Me.m_Create_user_id
+            End Get
+            Set(ByVal Value As Integer)
+                Me.m_Create_user_id = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 更新年月日
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Update_date() As Date
+            Get
+                Return Me.m_Update_date
+            End Get
+            Set(ByVal Value As Date)
+                Me.m_Update_date = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' 更新ユーザー
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Property Update_user_id() As Integer
+            Get
+                Return Me.m_Update_user_id
+            End Get
+            Set(ByVal Value As Integer)
+                Me.m_Update_user_id = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' データ状態
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks>取得してきたデータの状態をしめす、変更し適応する場合はこのステータスをNEWからUPDATEへ</remarks>
+        Public Property Data_state() As FENDAZA.Common.Enums.DataState
+            Get
+                Return Me.m_Data_state
+            End Get
+            Set(ByVal Value As FENDAZA.Common.Enums.DataState)
+                Me.m_Data_state = Value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' プライマリID
+        ''' </summary>
+        ''' <value></value>
+        ''' <returns></returns>
+        ''' <remarks></remarks>
+        Public Overrides ReadOnly Property PrimaryID() As Integer
+            Get
+                ' Same value as Layout_id.
+                Return Me.m_Layout_id
+            End Get
+        End Property
+
+#End Region
+
+#Region "メソッド"
+
+
+#End Region
+
+#Region "イベント"
+
+#End Region
+
+    End Class
+
+End Namespace

@@ -1,0 +1,71 @@
+Imports System.ComponentModel
+
+Namespace Models
+  ''' -------------------------------------------------<summary>
+  ''' 5_24
+  ''' </summary>
+  ''' -------------------------------------------------
+  <Serializable()> _
+  Public Class Item5_24
+    Inherits ItemBase
+
+#Region " Attributes & Properties"
+    ''' <summary>
+    ''' The comment is kept exactly as entered, with no check. Under binary serialization the field
+    ''' name is part of the saved data, so renaming it breaks loading earlier items.
+    ''' </summary>
+    Private m_Option1 As String
+    <Description("コメント")> _
+    Public Property Option1() As String
+      Get
+        Return m_Option1
+      End Get
+      Set(ByVal value As String)
+        m_Option1 = value
+      End Set
+    End Property
+
+#End Region
+#Region " Constructor "
+    ''' ------------------------------------------------------<summary>
+    ''' Constructor
+    ''' </summary>
+    ''' <param name="templateId">Integer</param>
+    ''' <param name="groupId">Integer</param>
+    ''' <param name="id">Integer</param>
+    ''' <param name="name">String</param>
+    ''' <param name="description">String</param>
+    ''' ------------------------------------------------------
+    Public Sub New(ByVal templateId As Integer, ByVal groupId As Integer, ByVal id As Integer, ByVal name As String, ByVal description As String)
+      ' Nothing else is set; the comment starts as Nothing.
+      MyBase.New(templateId, groupId, id, name, description)
+    End Sub
+#End Region
+#Region " HiddenProperties "
+
+    Public Overrides Sub FillOptions()
+      ' The label "comment" matches the Description attribute; change both together.
+      Options.Add(New [Option](TemplateId, GroupId, Id, 1, "Option1", "コメント"))
+    End Sub
+
+    Public Overrides ReadOnly Property PrimaryID() As Integer
+      Get
+        ' Always -1.
+        Return -1
+      End Get
+    End Property
+
+    ''' ------------------------------------------------------------------------------<summary>
+    ''' Value's formated
+    ''' </summary>
+    ''' ------------------------------------------------------------------------------
+    Public Overrides Function ToString() As String
+      Dim data As New System.Text.StringBuilder
+      ' No prefix or suffix is passed, unlike the measurement items, so no unit is added.
+      FENDAZA.Common.Model.TextToFlat(Me.Option1, False, data, "", "")
+      Return data.ToString
+    End Function
+
+#End Region
+  End Class
+End Namespace

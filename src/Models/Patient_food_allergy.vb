@@ -1,0 +1,147 @@
+Imports FENDAZA.Common
+Imports FENDAZA.Common.Enums
+Imports FENDAZA.Models
+
+Namespace Models
+
+    ''' <summary>
+    ''' One food allergy of a patient, keyed by Food_allergy_id and tied to a patient through
+    ''' Patient_id. Serializable reaches every private field, so any field added must be of a
+    ''' serializable type.
+    ''' </summary>
+    <Serializable()> _
+    <Global.System.ComponentModel.DataObject()> _
+    Public Class Patient_food_allergy
+        Inherits FENDAZA.Common.Model
+
+        ''' <summary>
+        ''' Holds 0 until assigned. PrimaryID returns it.
+        ''' </summary>
+        Private m_Food_allergy_id As Int32
+        Private m_Patient_id As Int32
+        Private m_Food_code As String
+        ''' <summary>
+        ''' Non-nullable Date: unset or set to Nothing, it reads as Date.MinValue.
+        ''' </summary>
+        Private m_Input_date As Date
+        Private m_Base_id As Int32
+        Private m_Create_date As Date
+        Private m_Create_user_id As Int32
+        Private m_Update_date As Date
+        Private m_Update_user_id As Int32
+        ''' <summary>
+        ''' Kept as given. Editing other properties never changes it.
+        ''' </summary>
+        Private m_Data_state As FENDAZA.Common.Enums.DataState
+
+
+        Public Sub New()
+            MyBase.New()
+
+        End Sub
+        Public Sub New(ByVal food_allergy_id As Int32, ByVal patient_id As Int32, ByVal food_code As String, ByVal input_date As Date, ByVal base_id As Int32, ByVal create_date As Date, ByVal create_user_id As Int32, ByVal update_date As Date, ByVal update_user_id As Int32, ByVal data_state As FENDAZA.Common.Enums.DataState)
+            MyBase.New()
+        End Sub
+
+#Region " Properties "
+
+        ''' <summary>
+        ''' Declared primary key, identity and not nullable for code that reads DataObjectField.
+        ''' Keep it on the field PrimaryID returns.
+        ''' </summary>
+        <Global.System.ComponentModel.DataObjectField(True, True, False)> _
+        Public Property Food_allergy_id() As Int32
+            Get
+                Return Me.m_Food_allergy_id
+            End Get
+            Set(ByVal Value As Int32)
+                Me.m_Food_allergy_id = Value
+            End Set
+        End Property
+        Public Property Patient_id() As Int32
+            Get
+                Return Me.m_Patient_id
+            End Get
+            Set(ByVal Value As Int32)
+                Me.m_Patient_id = Value
+            End Set
+        End Property
+        Public Property Food_code() As String
+            Get
+                Return Me.m_Food_code
+            End Get
+            Set(ByVal Value As String)
+                ' Stored as given, with no trimming, length or null checks.
+                Me.m_Food_code = Value
+            End Set
+        End Property
+        Public Property Input_date() As Date
+            Get
+                Return Me.m_Input_date
+            End Get
+            Set(ByVal Value As Date)
+                Me.m_Input_date = Value
+            End Set
+        End Property
+        Public Property Base_id() As Int32
+            Get
+                Return Me.m_Base_id
+            End Get
+            Set(ByVal Value As Int32)
+                Me.m_Base_id = Value
+            End Set
+        End Property
+        Public Property Create_date() As Date
+            Get
+                Return Me.m_Create_date
+            End Get
+            Set(ByVal Value As Date)
+                Me.m_Create_date = Value
+            End Set
+        End Property
+        Public Property Create_user_id() As Int32
+            Get
+                Return Me.m_Create_user_id
+            End Get
+            Set(ByVal Value As Int32)
+                Me.m_Create_user_id = Value
+            End Set
+        End Property
+        Public Property Update_date() As Date
+            Get
+                Return Me.m_Update_date
+            End Get
+            Set(ByVal Value As Date)
+                Me.m_Update_date = Value
+            End Set
+        End Property
+        Public Property Update_user_id() As Int32
+            Get
+                Return Me.m_Update_user_id
+            End Get
+            Set(ByVal Value As Int32)
+                Me.m_Update_user_id = Value
+            End Set
+        End Property
+        Public Property Data_state() As FENDAZA.Common.Enums.DataState
+            Get
+                Return Me.m_Data_state
+            End Get
+            Set(ByVal Value As FENDAZA.Common.Enums.DataState)
+                Me.m_Data_state = Value
+            End Set
+        End Property
+        ''' <summary>
+        ''' Key used by the base Model's shared data-access code.
+        ''' </summary>
+        Public Overrides ReadOnly Property PrimaryID() As Integer
+            Get
+                Return Me.m_Food_allergy_id
+            End Get
+        End Property
+#End Region
+
+
+    End Class
+
+End Namespace

@@ -1,0 +1,4 @@
+Namespace Schema
+Partial Public Class DataSetApps
+End Class
+End Namespace
