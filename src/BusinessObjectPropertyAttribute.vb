@@ -54,4 +54,10 @@ Imports System.ComponentModel
         <Description("")> PatientBasic
         <Description("")> PatientDetail
     End Enum
+    ''' <summary>
+    ''' Sequence value for an attribute that stands for the whole object rather than one property.
+    ''' </summary>
+    Public Enum OrderNumber
+        All
+    End Enum
 End Class

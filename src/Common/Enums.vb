@@ -44,7 +44,7 @@ Public Module Enums
 #Region "一般コード"
 
     ''' <summary>
-    ''' The numbers 5 and 7 are unused. These values identify categories, so existing numbers must
+    ''' The number 7 is unused. These values identify categories, so existing numbers must
     ''' not be reused for a different category.
     ''' </summary>
     Public Enum GPCodeCategory
@@ -52,6 +52,7 @@ Public Module Enums
         <Description("広告媒体")> Advertisement = 2
         <Description("職業")> Occupation = 3
         <Description("支払種別")> CardCategory = 4
+        <Description("保険")> 保険 = 5
         <Description("メーカー")> Maker = 6
         <Description("権限")> Power = 8
         <Description("支払方法")> PaymentType = 9
@@ -131,6 +132,9 @@ Public Module Enums
         <Description("使用開始から")> Start = 2
         <Description("最終発行から")> Last = 3
         <Description("最終来院から")> LastVisit = 4
+        <Description("最終ポイント経過月数")> LastPointMonth = 5
+        <Description("最終来院月数")> FinalVisitMonth = 6
+        <Description("会計日数")> AccountDateMonth = 7
     End Enum
 
     ''' <summary>

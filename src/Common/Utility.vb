@@ -275,13 +275,13 @@ Public Class Utility
             Case Domains.gpcode
                 Return "gpcode"
 
-            Case Domains.exinfo_items
+            Case Domains.ExInfoItems
                 Return "exinfo_items"
 
-            Case Domains.exinfo_options
+            Case Domains.ExInfoOptions
                 Return "exinfo_options"
 
-            Case Domains.exinfo_values
+            Case Domains.ExInfoValues
                 Return "exinfo_values"
 
             Case Domains.treatment_user

@@ -291,12 +291,12 @@ Public Class UtilityReceipt
     Public Shared Function ToHalfAdjust(ByVal dValue As Double, ByVal iDigits As Integer) As Double
         ' Rounds half away from zero at iDigits decimal places, so 2.5 gives 3 and -2.5 gives -3
         ' with 0 digits.
-        Dim iRound As Double = Math.Pow(10, CDouble(iDigits))
+        Dim iRound As Double = Math.Pow(10, CDbl(iDigits))
 
         If dValue > 0 Then
-            Return Math.Floor(dValue * iRound + CDouble(0.5)) / iRound
+            Return Math.Floor(dValue * iRound + CDbl(0.5)) / iRound
         Else
-            Return Math.Ceiling(dValue * iRound - CDouble(0.5)) / iRound
+            Return Math.Ceiling(dValue * iRound - CDbl(0.5)) / iRound
         End If
     End Function
 
@@ -457,7 +457,7 @@ Public Class UtilityReceipt
     Public Shared Function ToRoundUp(ByVal dValue As Double, ByVal iDigits As Integer) As Double
         ' Rounds away from zero at iDigits decimal places: 1.21 with 1 digit gives 1.3, and -1.21
         ' gives -1.3. Zero stays zero.
-        Dim iRound As Double = Math.Pow(10, CDouble(iDigits))
+        Dim iRound As Double = Math.Pow(10, CDbl(iDigits))
 
         If dValue > 0 Then
             Return Math.Ceiling(dValue * iRound) / iRound

@@ -6,7 +6,6 @@ Imports System.Text
 Imports FENDAZA.Common
 Imports FENDAZA.Common.Enums
 Imports FENDAZA.Business
-Imports FENDAZA.Models
 Imports FENDAZA.Schema
 
 Namespace Managers

@@ -191,20 +191,20 @@ Public Class Item4_14
     ''' Description attributes by hand.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
     End Sub
 
     ''' <summary>
@@ -447,20 +447,20 @@ Public Class Item4_14
     ''' the index to be told apart.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -541,7 +541,7 @@ Public Class Item4_14
 
 
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "コメント"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "コメント"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -611,8 +611,8 @@ Public Class Item4_14
     ''' Index 1 is the check box and index 2 the product name, matching the property suffixes.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "選択"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "商品名"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "選択"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "商品名"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -811,20 +811,20 @@ Public Class Item4_14
     ''' The second block's labels restart at 入力1, so only the index separates Option10 from Option2.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -1049,20 +1049,20 @@ Public Class Item4_14
     ''' Description.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "トライアル"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 3, NameOf(Option3), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 4, NameOf(Option4), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 5, NameOf(Option5), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 6, NameOf(Option6), "入力5"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 7, NameOf(Option7), "入力6"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 8, NameOf(Option8), "入力7"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 9, NameOf(Option9), "追加補正"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 10, NameOf(Option10), "入力1"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 11, NameOf(Option11), "入力2"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 12, NameOf(Option12), "入力3"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 13, NameOf(Option13), "入力4"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 14, NameOf(Option14), "入力5"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -1143,7 +1143,7 @@ Public Class Item4_14
     End Property
 
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "コメント"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "コメント"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
@@ -1212,8 +1212,8 @@ Public Class Item4_14
     ''' Index 1 is the check box and index 2 the product name, matching the property suffixes.
     ''' </summary>
     Public Overrides Sub FillOptions()
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "選択"))
-      Options.Add(New FENDAZA.Common.Model.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "商品名"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 1, NameOf(Option1), "選択"))
+      Options.Add(New Models.Option(TemplateId, GroupId, Id, 2, NameOf(Option2), "商品名"))
     End Sub
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
