@@ -1,12 +1,10 @@
-Imports System.Runtime.CompilerServices
-
 Namespace Common
     ''' <summary>
     ''' Lets a Manager write value.ToSqlValue(); Utility.ToSqlValue is the logic.
     ''' </summary>
     Public Module SqlValueExtension
 
-        <Extension()> _
+        <System.Runtime.CompilerServices.Extension()> _
         Public Function ToSqlValue(Of T)(ByVal value As T) As String
             Return Utility.ToSqlValue(value)
         End Function
