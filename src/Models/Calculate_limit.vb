@@ -113,10 +113,8 @@ Namespace Models
         End Property
 
         ''' <summary>制限</summary>
-        Public Property v() As Integer
+        Public Property Calculate_limit() As Integer
             Get
-                ' The limit value is read and written only through the property v. No property
-                ' named Calculate_limit exists in this class.
                 Return m_Calculate_limit
             End Get
             Set(ByVal Value As Integer)

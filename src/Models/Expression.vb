@@ -59,9 +59,9 @@ Public Class Expression
     End Property
 
     ''' <summary>
-    ''' Reads and writes m_Expression. Binding by property name must use w.
+    ''' Reads and writes m_Expression.
     ''' </summary>
-    Public Property w() As System.String
+    Public Property Expression() As System.String
         Get
             Return m_Expression
         End Get

@@ -65,11 +65,7 @@ Inherits FENDAZA.Common.Model
         End Set
     End Property
 
-    ''' <summary>
-    ''' Renaming aa changes the name every data-bound control and property lookup uses. The stored
-    ''' field stays m_Short_code either way.
-    ''' </summary>
-    Public Property aa() As String
+    Public Property Short_code() As String
         Get
             Return m_Short_code
         End Get
