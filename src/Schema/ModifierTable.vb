@@ -8,6 +8,7 @@ Public Class ModifierTable
 	Inherits DataTable
 	Implements System.Collections.IEnumerable
 
+	Public Const TABLE_NAME As String = "modifier"
 
 #Region " Table Schema issues"
 
@@ -485,7 +486,7 @@ Public Class ModifierTable
 	''' <summary>
 	''' Creates a row, assigns it, adds it and returns it.
 	''' </summary>
-	Public Function AddModifierRow() As ModifierRow
+	Public Overloads Function AddModifierRow() As ModifierRow
 		Dim rowModifierRow As ModifierRow = CType(Me.NewRow, ModifierRow)
 		' The array has a single element, so only the first column, Henkou_kbn, receives a value.
 		' ItemArray leaves the remaining columns as they were.

@@ -8,6 +8,8 @@ Public Class MemoTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
+    Public Const TABLE_NAME As String = "memo"
+
     ''' <summary>
     ''' The column fields are Shared, so one set serves every MemoTable instance. InitClass and
     ''' InitVars overwrite them each time they run.

@@ -8,6 +8,8 @@ Public Class Mhlw_listTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
+    Public Const TABLE_NAME As String = "mhlw_list"
+
     ''' <summary>
     ''' Shared fields mean every Mhlw_listTable instance reads the same column references. InitClass
     ''' and InitVars replace them.
