@@ -486,7 +486,7 @@ Namespace Managers
         Public Shared Sub Delete()
 
             Dim sql As New StringBuilder
-            sql.Append("DELETE FROM yohoyoryo_all WHERE ")
+            sql.Append("DELETE FROM yohoyoryo_all")
 
             Common.DataHandler.Delete(sql.ToString)
         End Sub

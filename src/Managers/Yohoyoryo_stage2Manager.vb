@@ -288,7 +288,7 @@ Namespace Managers
 		Public Shared Sub Delete()
 			Dim sqlQuery As New StringBuilder
 
-			sqlQuery.Append("DELETE FROM yohoyoryo_stage2 WHERE ")
+			sqlQuery.Append("DELETE FROM yohoyoryo_stage2")
 
 			DataHandler.Delete(sqlQuery.ToString())
 		End Sub
