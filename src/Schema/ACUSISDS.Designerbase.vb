@@ -5,25 +5,25 @@ Public Class Account_cardTable
     Implements System.Collections.IEnumerable
 
     'パラメータID用フィールド
-    Private Shared m_Account_card_idColumn As DataColumn
+    Private m_Account_card_idColumn As DataColumn
     ''' <summary>
-    ''' These fields are Shared, so every instance's InitClass or InitVars reassigns them. The
-    ''' accessors below return the columns of whichever table was initialised last.
+    ''' These fields belong to this instance; its InitClass or InitVars assigns them. The
+    ''' accessors below return this table's columns.
     ''' </summary>
-    Private Shared m_Account_idColumn As DataColumn
-    Private Shared m_Pay_dateColumn As DataColumn
-    Private Shared m_Card_category_idColumn As DataColumn
-    Private Shared m_Payment_type_idColumn As DataColumn
-    Private Shared m_Amount_cardColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Account_idColumn As DataColumn
+    Private m_Pay_dateColumn As DataColumn
+    Private m_Card_category_idColumn As DataColumn
+    Private m_Payment_type_idColumn As DataColumn
+    Private m_Amount_cardColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
 
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     '上記パラメータのアクセッサ
 
@@ -170,8 +170,8 @@ Public Class Account_cardTable
     End Function
 
     Public Overrides Function Clone() As DataTable
-        ' MyBase.Clone creates the copy through CreateInstance. InitVars then points the Shared
-        ' fields at the clone's columns by name.
+        ' MyBase.Clone creates the copy through CreateInstance. InitVars then points the clone's
+        ' fields at its columns by name.
         Dim cln As Account_cardTable = CType(MyBase.Clone(), Account_cardTable)
         cln.InitVars()
         Return cln

@@ -4,169 +4,169 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Account_card_idColumn As Global.System.Data.DataColumn
+        Private m_Account_card_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Account_idColumn As Global.System.Data.DataColumn
+        Private m_Account_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Medical_noColumn As Global.System.Data.DataColumn
+        Private m_Medical_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_nameColumn As Global.System.Data.DataColumn
+        Private m_Patient_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Pay_dateColumn As Global.System.Data.DataColumn
+        Private m_Pay_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Card_category_idColumn As Global.System.Data.DataColumn
+        Private m_Card_category_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Card_category_nameColumn As Global.System.Data.DataColumn
+        Private m_Card_category_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Payment_type_idColumn As Global.System.Data.DataColumn
+        Private m_Payment_type_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Payment_type_nameColumn As Global.System.Data.DataColumn
+        Private m_Payment_type_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Amount_cardColumn As Global.System.Data.DataColumn
+        Private m_Amount_cardColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_name_kanaColumn As Global.System.Data.DataColumn
+        Private m_Patient_name_kanaColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Marriage_flagColumn As Global.System.Data.DataColumn
+        Private m_Marriage_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Birth_nameColumn As Global.System.Data.DataColumn
+        Private m_Birth_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Receipt_nameColumn As Global.System.Data.DataColumn
+        Private m_Receipt_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Sex_kbnColumn As Global.System.Data.DataColumn
+        Private m_Sex_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Birth_dateColumn As Global.System.Data.DataColumn
+        Private m_Birth_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_AgeColumn As Global.System.Data.DataColumn
+        Private m_AgeColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Home_phoneColumn As Global.System.Data.DataColumn
+        Private m_Home_phoneColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Contactable_home_phone_flagColumn As Global.System.Data.DataColumn
+        Private m_Contactable_home_phone_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mobile_phoneColumn As Global.System.Data.DataColumn
+        Private m_Mobile_phoneColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Contactable_mobile_phone_flagColumn As Global.System.Data.DataColumn
+        Private m_Contactable_mobile_phone_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_FaxColumn As Global.System.Data.DataColumn
+        Private m_FaxColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Contactable_fax_flagColumn As Global.System.Data.DataColumn
+        Private m_Contactable_fax_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Call_by_kbnColumn As Global.System.Data.DataColumn
+        Private m_Call_by_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Call_by_memoColumn As Global.System.Data.DataColumn
+        Private m_Call_by_memoColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_personalColumn As Global.System.Data.DataColumn
+        Private m_Mail_personalColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_personal_allowed_flagColumn As Global.System.Data.DataColumn
+        Private m_Mail_personal_allowed_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_mobileColumn As Global.System.Data.DataColumn
+        Private m_Mail_mobileColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_mobile_allowed_flagColumn As Global.System.Data.DataColumn
+        Private m_Mail_mobile_allowed_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Zip_code_homeColumn As Global.System.Data.DataColumn
+        Private m_Zip_code_homeColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Address_home1Column As Global.System.Data.DataColumn
+        Private m_Address_home1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Address_home2Column As Global.System.Data.DataColumn
+        Private m_Address_home2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_home_flagColumn As Global.System.Data.DataColumn
+        Private m_Dm_home_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Other_nameColumn As Global.System.Data.DataColumn
+        Private m_Other_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Zip_code_otherColumn As Global.System.Data.DataColumn
+        Private m_Zip_code_otherColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Address_other1Column As Global.System.Data.DataColumn
+        Private m_Address_other1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Address_other2Column As Global.System.Data.DataColumn
+        Private m_Address_other2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_other_flagColumn As Global.System.Data.DataColumn
+        Private m_Dm_other_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_First_visit_dateColumn As Global.System.Data.DataColumn
+        Private m_First_visit_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_PrecautionsColumn As Global.System.Data.DataColumn
+        Private m_PrecautionsColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Occupation_nameColumn As Global.System.Data.DataColumn
+        Private m_Occupation_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Death_flagColumn As Global.System.Data.DataColumn
+        Private m_Death_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Death_dateColumn As Global.System.Data.DataColumn
+        Private m_Death_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Point_member_flagColumn As Global.System.Data.DataColumn
+        Private m_Point_member_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Introduce_nameColumn As Global.System.Data.DataColumn
+        Private m_Introduce_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Special_name1Column As Global.System.Data.DataColumn
+        Private m_Special_name1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Special_name2Column As Global.System.Data.DataColumn
+        Private m_Special_name2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Special_name3Column As Global.System.Data.DataColumn
+        Private m_Special_name3Column As Global.System.Data.DataColumn
 
-        Private Shared m_HeightColumn As Global.System.Data.DataColumn
+        Private m_HeightColumn As Global.System.Data.DataColumn
 
-        Private Shared m_WeightColumn As Global.System.Data.DataColumn
+        Private m_WeightColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Blood_rhway_kbnColumn As Global.System.Data.DataColumn
+        Private m_Blood_rhway_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Blood_abway_kbnColumn As Global.System.Data.DataColumn
+        Private m_Blood_abway_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Smoking_flagColumn As Global.System.Data.DataColumn
+        Private m_Smoking_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Smoking_detailColumn As Global.System.Data.DataColumn
+        Private m_Smoking_detailColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Drinking_flagColumn As Global.System.Data.DataColumn
+        Private m_Drinking_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Drinking_detailColumn As Global.System.Data.DataColumn
+        Private m_Drinking_detailColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Infection_name1Column As Global.System.Data.DataColumn
+        Private m_Infection_name1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Infection_name2Column As Global.System.Data.DataColumn
+        Private m_Infection_name2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Infection_name3Column As Global.System.Data.DataColumn
+        Private m_Infection_name3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Allergy_name1Column As Global.System.Data.DataColumn
+        Private m_Allergy_name1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Allergy_name2Column As Global.System.Data.DataColumn
+        Private m_Allergy_name2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Allergy_name3Column As Global.System.Data.DataColumn
+        Private m_Allergy_name3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Infection_remarksColumn As Global.System.Data.DataColumn
+        Private m_Infection_remarksColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Medical_historyColumn As Global.System.Data.DataColumn
+        Private m_Medical_historyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Other_clinic_time_1Column As Global.System.Data.DataColumn
+        Private m_Other_clinic_time_1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Other_clinic_content_1Column As Global.System.Data.DataColumn
+        Private m_Other_clinic_content_1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Other_clinic_time_2Column As Global.System.Data.DataColumn
+        Private m_Other_clinic_time_2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Other_clinic_content_2Column As Global.System.Data.DataColumn
+        Private m_Other_clinic_content_2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Staff_job_name1Column As Global.System.Data.DataColumn
+        Private m_Staff_job_name1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Staff_name1Column As Global.System.Data.DataColumn
+        Private m_Staff_name1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Staff_job_name2Column As Global.System.Data.DataColumn
+        Private m_Staff_job_name2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Staff_name2Column As Global.System.Data.DataColumn
+        Private m_Staff_name2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Reception_dateColumn As Global.System.Data.DataColumn
+        Private m_Reception_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_pconnect_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_pconnect_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_pconnect_create_dateColumn As Global.System.Data.DataColumn
+        Private m_Patient_pconnect_create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Account_card_search_viewTable")
@@ -212,493 +212,493 @@ Namespace Schema
 
         Friend ReadOnly Property Account_card_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Account_card_idColumn
+                Return Me.m_Account_card_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Account_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Account_idColumn
+                Return Me.m_Account_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Patient_idColumn
+                Return Me.m_Patient_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Medical_noColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Medical_noColumn
+                Return Me.m_Medical_noColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Patient_nameColumn
+                Return Me.m_Patient_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Pay_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Pay_dateColumn
+                Return Me.m_Pay_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Card_category_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Card_category_idColumn
+                Return Me.m_Card_category_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Card_category_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Card_category_nameColumn
+                Return Me.m_Card_category_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Payment_type_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Payment_type_idColumn
+                Return Me.m_Payment_type_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Payment_type_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Payment_type_nameColumn
+                Return Me.m_Payment_type_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Amount_cardColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Amount_cardColumn
+                Return Me.m_Amount_cardColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_name_kanaColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Patient_name_kanaColumn
+                Return Me.m_Patient_name_kanaColumn
             End Get
         End Property
 
         Friend ReadOnly Property Marriage_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Marriage_flagColumn
+                Return Me.m_Marriage_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Birth_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Birth_nameColumn
+                Return Me.m_Birth_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Receipt_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Receipt_nameColumn
+                Return Me.m_Receipt_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Sex_kbnColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Sex_kbnColumn
+                Return Me.m_Sex_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Birth_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Birth_dateColumn
+                Return Me.m_Birth_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property AgeColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_AgeColumn
+                Return Me.m_AgeColumn
             End Get
         End Property
 
         Friend ReadOnly Property Home_phoneColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Home_phoneColumn
+                Return Me.m_Home_phoneColumn
             End Get
         End Property
 
         Friend ReadOnly Property Contactable_home_phone_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Contactable_home_phone_flagColumn
+                Return Me.m_Contactable_home_phone_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Mobile_phoneColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Mobile_phoneColumn
+                Return Me.m_Mobile_phoneColumn
             End Get
         End Property
 
         Friend ReadOnly Property Contactable_mobile_phone_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn
+                Return Me.m_Contactable_mobile_phone_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property FaxColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_FaxColumn
+                Return Me.m_FaxColumn
             End Get
         End Property
 
         Friend ReadOnly Property Contactable_fax_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Contactable_fax_flagColumn
+                Return Me.m_Contactable_fax_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Call_by_kbnColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Call_by_kbnColumn
+                Return Me.m_Call_by_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Call_by_memoColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Call_by_memoColumn
+                Return Me.m_Call_by_memoColumn
             End Get
         End Property
 
         Friend ReadOnly Property Mail_personalColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Mail_personalColumn
+                Return Me.m_Mail_personalColumn
             End Get
         End Property
 
         Friend ReadOnly Property Mail_personal_allowed_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn
+                Return Me.m_Mail_personal_allowed_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Mail_mobileColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Mail_mobileColumn
+                Return Me.m_Mail_mobileColumn
             End Get
         End Property
 
         Friend ReadOnly Property Mail_mobile_allowed_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn
+                Return Me.m_Mail_mobile_allowed_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Zip_code_homeColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Zip_code_homeColumn
+                Return Me.m_Zip_code_homeColumn
             End Get
         End Property
 
         Friend ReadOnly Property Address_home1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Address_home1Column
+                Return Me.m_Address_home1Column
             End Get
         End Property
 
         Friend ReadOnly Property Address_home2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Address_home2Column
+                Return Me.m_Address_home2Column
             End Get
         End Property
 
         Friend ReadOnly Property Dm_home_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Dm_home_flagColumn
+                Return Me.m_Dm_home_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Other_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Other_nameColumn
+                Return Me.m_Other_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Zip_code_otherColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Zip_code_otherColumn
+                Return Me.m_Zip_code_otherColumn
             End Get
         End Property
 
         Friend ReadOnly Property Address_other1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Address_other1Column
+                Return Me.m_Address_other1Column
             End Get
         End Property
 
         Friend ReadOnly Property Address_other2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Address_other2Column
+                Return Me.m_Address_other2Column
             End Get
         End Property
 
         Friend ReadOnly Property Dm_other_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Dm_other_flagColumn
+                Return Me.m_Dm_other_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property First_visit_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_First_visit_dateColumn
+                Return Me.m_First_visit_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property PrecautionsColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_PrecautionsColumn
+                Return Me.m_PrecautionsColumn
             End Get
         End Property
 
         Friend ReadOnly Property Occupation_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Occupation_nameColumn
+                Return Me.m_Occupation_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Death_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Death_flagColumn
+                Return Me.m_Death_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Death_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Death_dateColumn
+                Return Me.m_Death_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Point_member_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Point_member_flagColumn
+                Return Me.m_Point_member_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Introduce_nameColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Introduce_nameColumn
+                Return Me.m_Introduce_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Special_name1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Special_name1Column
+                Return Me.m_Special_name1Column
             End Get
         End Property
 
         Friend ReadOnly Property Special_name2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Special_name2Column
+                Return Me.m_Special_name2Column
             End Get
         End Property
 
         Friend ReadOnly Property Special_name3Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Special_name3Column
+                Return Me.m_Special_name3Column
             End Get
         End Property
 
         Friend ReadOnly Property HeightColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_HeightColumn
+                Return Me.m_HeightColumn
             End Get
         End Property
 
         Friend ReadOnly Property WeightColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_WeightColumn
+                Return Me.m_WeightColumn
             End Get
         End Property
 
         Friend ReadOnly Property Blood_rhway_kbnColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Blood_rhway_kbnColumn
+                Return Me.m_Blood_rhway_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Blood_abway_kbnColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Blood_abway_kbnColumn
+                Return Me.m_Blood_abway_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Smoking_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Smoking_flagColumn
+                Return Me.m_Smoking_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Smoking_detailColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Smoking_detailColumn
+                Return Me.m_Smoking_detailColumn
             End Get
         End Property
 
         Friend ReadOnly Property Drinking_flagColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Drinking_flagColumn
+                Return Me.m_Drinking_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Drinking_detailColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Drinking_detailColumn
+                Return Me.m_Drinking_detailColumn
             End Get
         End Property
 
         Friend ReadOnly Property Infection_name1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Infection_name1Column
+                Return Me.m_Infection_name1Column
             End Get
         End Property
 
         Friend ReadOnly Property Infection_name2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Infection_name2Column
+                Return Me.m_Infection_name2Column
             End Get
         End Property
 
         Friend ReadOnly Property Infection_name3Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Infection_name3Column
+                Return Me.m_Infection_name3Column
             End Get
         End Property
 
         Friend ReadOnly Property Allergy_name1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Allergy_name1Column
+                Return Me.m_Allergy_name1Column
             End Get
         End Property
 
         Friend ReadOnly Property Allergy_name2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Allergy_name2Column
+                Return Me.m_Allergy_name2Column
             End Get
         End Property
 
         Friend ReadOnly Property Allergy_name3Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Allergy_name3Column
+                Return Me.m_Allergy_name3Column
             End Get
         End Property
 
         Friend ReadOnly Property Infection_remarksColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Infection_remarksColumn
+                Return Me.m_Infection_remarksColumn
             End Get
         End Property
 
         Friend ReadOnly Property Medical_historyColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Medical_historyColumn
+                Return Me.m_Medical_historyColumn
             End Get
         End Property
 
         Friend ReadOnly Property Other_clinic_time_1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Other_clinic_time_1Column
+                Return Me.m_Other_clinic_time_1Column
             End Get
         End Property
 
         Friend ReadOnly Property Other_clinic_content_1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Other_clinic_content_1Column
+                Return Me.m_Other_clinic_content_1Column
             End Get
         End Property
 
         Friend ReadOnly Property Other_clinic_time_2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Other_clinic_time_2Column
+                Return Me.m_Other_clinic_time_2Column
             End Get
         End Property
 
         Friend ReadOnly Property Other_clinic_content_2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Other_clinic_content_2Column
+                Return Me.m_Other_clinic_content_2Column
             End Get
         End Property
 
         Friend ReadOnly Property Staff_job_name1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Staff_job_name1Column
+                Return Me.m_Staff_job_name1Column
             End Get
         End Property
 
         Friend ReadOnly Property Staff_name1Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Staff_name1Column
+                Return Me.m_Staff_name1Column
             End Get
         End Property
 
         Friend ReadOnly Property Staff_job_name2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Staff_job_name2Column
+                Return Me.m_Staff_job_name2Column
             End Get
         End Property
 
         Friend ReadOnly Property Staff_name2Column() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Staff_name2Column
+                Return Me.m_Staff_name2Column
             End Get
         End Property
 
         Friend ReadOnly Property Reception_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Reception_dateColumn
+                Return Me.m_Reception_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_pconnect_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Patient_pconnect_idColumn
+                Return Me.m_Patient_pconnect_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_pconnect_create_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn
+                Return Me.m_Patient_pconnect_create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Base_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Base_idColumn
+                Return Me.m_Base_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Create_dateColumn
+                Return Me.m_Create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_user_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Create_user_idColumn
+                Return Me.m_Create_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_dateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Update_dateColumn
+                Return Me.m_Update_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_user_idColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Update_user_idColumn
+                Return Me.m_Update_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Data_stateColumn() As Global.System.Data.DataColumn
             Get
-                Return Account_card_search_viewTable.m_Data_stateColumn
+                Return Me.m_Data_stateColumn
             End Get
         End Property
 
@@ -725,419 +725,419 @@ Namespace Schema
         End Function
 
         Friend Sub InitVars()
-            Account_card_search_viewTable.m_Account_card_idColumn = MyBase.Columns("Account_card_id")
-            Account_card_search_viewTable.m_Account_idColumn = MyBase.Columns("Account_id")
-            Account_card_search_viewTable.m_Patient_idColumn = MyBase.Columns("Patient_id")
-            Account_card_search_viewTable.m_Medical_noColumn = MyBase.Columns("Medical_no")
-            Account_card_search_viewTable.m_Patient_nameColumn = MyBase.Columns("Patient_name")
-            Account_card_search_viewTable.m_Pay_dateColumn = MyBase.Columns("Pay_date")
-            Account_card_search_viewTable.m_Card_category_idColumn = MyBase.Columns("Card_category_id")
-            Account_card_search_viewTable.m_Card_category_nameColumn = MyBase.Columns("Card_category_name")
-            Account_card_search_viewTable.m_Payment_type_idColumn = MyBase.Columns("Payment_type_id")
-            Account_card_search_viewTable.m_Payment_type_nameColumn = MyBase.Columns("Payment_type_name")
-            Account_card_search_viewTable.m_Amount_cardColumn = MyBase.Columns("Amount_card")
-            Account_card_search_viewTable.m_Patient_name_kanaColumn = MyBase.Columns("Patient_name_kana")
-            Account_card_search_viewTable.m_Marriage_flagColumn = MyBase.Columns("Marriage_flag")
-            Account_card_search_viewTable.m_Birth_nameColumn = MyBase.Columns("Birth_name")
-            Account_card_search_viewTable.m_Receipt_nameColumn = MyBase.Columns("Receipt_name")
-            Account_card_search_viewTable.m_Sex_kbnColumn = MyBase.Columns("Sex_kbn")
-            Account_card_search_viewTable.m_Birth_dateColumn = MyBase.Columns("Birth_date")
-            Account_card_search_viewTable.m_AgeColumn = MyBase.Columns("Age")
-            Account_card_search_viewTable.m_Home_phoneColumn = MyBase.Columns("Home_phone")
-            Account_card_search_viewTable.m_Contactable_home_phone_flagColumn = MyBase.Columns("Contactable_home_phone_flag")
-            Account_card_search_viewTable.m_Mobile_phoneColumn = MyBase.Columns("Mobile_phone")
-            Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn = MyBase.Columns("Contactable_mobile_phone_flag")
-            Account_card_search_viewTable.m_FaxColumn = MyBase.Columns("Fax")
-            Account_card_search_viewTable.m_Contactable_fax_flagColumn = MyBase.Columns("Contactable_fax_flag")
-            Account_card_search_viewTable.m_Call_by_kbnColumn = MyBase.Columns("Call_by_kbn")
-            Account_card_search_viewTable.m_Call_by_memoColumn = MyBase.Columns("Call_by_memo")
-            Account_card_search_viewTable.m_Mail_personalColumn = MyBase.Columns("Mail_personal")
-            Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn = MyBase.Columns("Mail_personal_allowed_flag")
-            Account_card_search_viewTable.m_Mail_mobileColumn = MyBase.Columns("Mail_mobile")
-            Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn = MyBase.Columns("Mail_mobile_allowed_flag")
-            Account_card_search_viewTable.m_Zip_code_homeColumn = MyBase.Columns("Zip_code_home")
-            Account_card_search_viewTable.m_Address_home1Column = MyBase.Columns("Address_home1")
-            Account_card_search_viewTable.m_Address_home2Column = MyBase.Columns("Address_home2")
-            Account_card_search_viewTable.m_Dm_home_flagColumn = MyBase.Columns("Dm_home_flag")
-            Account_card_search_viewTable.m_Other_nameColumn = MyBase.Columns("Other_name")
-            Account_card_search_viewTable.m_Zip_code_otherColumn = MyBase.Columns("Zip_code_other")
-            Account_card_search_viewTable.m_Address_other1Column = MyBase.Columns("Address_other1")
-            Account_card_search_viewTable.m_Address_other2Column = MyBase.Columns("Address_other2")
-            Account_card_search_viewTable.m_Dm_other_flagColumn = MyBase.Columns("Dm_other_flag")
-            Account_card_search_viewTable.m_First_visit_dateColumn = MyBase.Columns("First_visit_date")
-            Account_card_search_viewTable.m_PrecautionsColumn = MyBase.Columns("Precautions")
-            Account_card_search_viewTable.m_Occupation_nameColumn = MyBase.Columns("Occupation_name")
-            Account_card_search_viewTable.m_Death_flagColumn = MyBase.Columns("Death_flag")
-            Account_card_search_viewTable.m_Death_dateColumn = MyBase.Columns("Death_date")
-            Account_card_search_viewTable.m_Point_member_flagColumn = MyBase.Columns("Point_member_flag")
-            Account_card_search_viewTable.m_Introduce_nameColumn = MyBase.Columns("Introduce_name")
-            Account_card_search_viewTable.m_Special_name1Column = MyBase.Columns("Special_name1")
-            Account_card_search_viewTable.m_Special_name2Column = MyBase.Columns("Special_name2")
-            Account_card_search_viewTable.m_Special_name3Column = MyBase.Columns("Special_name3")
-            Account_card_search_viewTable.m_HeightColumn = MyBase.Columns("Height")
-            Account_card_search_viewTable.m_WeightColumn = MyBase.Columns("Weight")
-            Account_card_search_viewTable.m_Blood_rhway_kbnColumn = MyBase.Columns("Blood_rhway_kbn")
-            Account_card_search_viewTable.m_Blood_abway_kbnColumn = MyBase.Columns("Blood_abway_kbn")
-            Account_card_search_viewTable.m_Smoking_flagColumn = MyBase.Columns("Smoking_flag")
-            Account_card_search_viewTable.m_Smoking_detailColumn = MyBase.Columns("Smoking_detail")
-            Account_card_search_viewTable.m_Drinking_flagColumn = MyBase.Columns("Drinking_flag")
-            Account_card_search_viewTable.m_Drinking_detailColumn = MyBase.Columns("Drinking_detail")
-            Account_card_search_viewTable.m_Infection_name1Column = MyBase.Columns("Infection_name1")
-            Account_card_search_viewTable.m_Infection_name2Column = MyBase.Columns("Infection_name2")
-            Account_card_search_viewTable.m_Infection_name3Column = MyBase.Columns("Infection_name3")
-            Account_card_search_viewTable.m_Allergy_name1Column = MyBase.Columns("Allergy_name1")
-            Account_card_search_viewTable.m_Allergy_name2Column = MyBase.Columns("Allergy_name2")
-            Account_card_search_viewTable.m_Allergy_name3Column = MyBase.Columns("Allergy_name3")
-            Account_card_search_viewTable.m_Infection_remarksColumn = MyBase.Columns("Infection_remarks")
-            Account_card_search_viewTable.m_Medical_historyColumn = MyBase.Columns("Medical_history")
-            Account_card_search_viewTable.m_Other_clinic_time_1Column = MyBase.Columns("Other_clinic_time_1")
-            Account_card_search_viewTable.m_Other_clinic_content_1Column = MyBase.Columns("Other_clinic_content_1")
-            Account_card_search_viewTable.m_Other_clinic_time_2Column = MyBase.Columns("Other_clinic_time_2")
-            Account_card_search_viewTable.m_Other_clinic_content_2Column = MyBase.Columns("Other_clinic_content_2")
-            Account_card_search_viewTable.m_Staff_job_name1Column = MyBase.Columns("Staff_job_name1")
-            Account_card_search_viewTable.m_Staff_name1Column = MyBase.Columns("Staff_name1")
-            Account_card_search_viewTable.m_Staff_job_name2Column = MyBase.Columns("Staff_job_name2")
-            Account_card_search_viewTable.m_Staff_name2Column = MyBase.Columns("Staff_name2")
-            Account_card_search_viewTable.m_Reception_dateColumn = MyBase.Columns("Reception_date")
-            Account_card_search_viewTable.m_Patient_pconnect_idColumn = MyBase.Columns("Patient_pconnect_id")
-            Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn = MyBase.Columns("Patient_pconnect_create_date")
-            Account_card_search_viewTable.m_Base_idColumn = MyBase.Columns("Base_id")
-            Account_card_search_viewTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-            Account_card_search_viewTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-            Account_card_search_viewTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-            Account_card_search_viewTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-            Account_card_search_viewTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+            Me.m_Account_card_idColumn = MyBase.Columns("Account_card_id")
+            Me.m_Account_idColumn = MyBase.Columns("Account_id")
+            Me.m_Patient_idColumn = MyBase.Columns("Patient_id")
+            Me.m_Medical_noColumn = MyBase.Columns("Medical_no")
+            Me.m_Patient_nameColumn = MyBase.Columns("Patient_name")
+            Me.m_Pay_dateColumn = MyBase.Columns("Pay_date")
+            Me.m_Card_category_idColumn = MyBase.Columns("Card_category_id")
+            Me.m_Card_category_nameColumn = MyBase.Columns("Card_category_name")
+            Me.m_Payment_type_idColumn = MyBase.Columns("Payment_type_id")
+            Me.m_Payment_type_nameColumn = MyBase.Columns("Payment_type_name")
+            Me.m_Amount_cardColumn = MyBase.Columns("Amount_card")
+            Me.m_Patient_name_kanaColumn = MyBase.Columns("Patient_name_kana")
+            Me.m_Marriage_flagColumn = MyBase.Columns("Marriage_flag")
+            Me.m_Birth_nameColumn = MyBase.Columns("Birth_name")
+            Me.m_Receipt_nameColumn = MyBase.Columns("Receipt_name")
+            Me.m_Sex_kbnColumn = MyBase.Columns("Sex_kbn")
+            Me.m_Birth_dateColumn = MyBase.Columns("Birth_date")
+            Me.m_AgeColumn = MyBase.Columns("Age")
+            Me.m_Home_phoneColumn = MyBase.Columns("Home_phone")
+            Me.m_Contactable_home_phone_flagColumn = MyBase.Columns("Contactable_home_phone_flag")
+            Me.m_Mobile_phoneColumn = MyBase.Columns("Mobile_phone")
+            Me.m_Contactable_mobile_phone_flagColumn = MyBase.Columns("Contactable_mobile_phone_flag")
+            Me.m_FaxColumn = MyBase.Columns("Fax")
+            Me.m_Contactable_fax_flagColumn = MyBase.Columns("Contactable_fax_flag")
+            Me.m_Call_by_kbnColumn = MyBase.Columns("Call_by_kbn")
+            Me.m_Call_by_memoColumn = MyBase.Columns("Call_by_memo")
+            Me.m_Mail_personalColumn = MyBase.Columns("Mail_personal")
+            Me.m_Mail_personal_allowed_flagColumn = MyBase.Columns("Mail_personal_allowed_flag")
+            Me.m_Mail_mobileColumn = MyBase.Columns("Mail_mobile")
+            Me.m_Mail_mobile_allowed_flagColumn = MyBase.Columns("Mail_mobile_allowed_flag")
+            Me.m_Zip_code_homeColumn = MyBase.Columns("Zip_code_home")
+            Me.m_Address_home1Column = MyBase.Columns("Address_home1")
+            Me.m_Address_home2Column = MyBase.Columns("Address_home2")
+            Me.m_Dm_home_flagColumn = MyBase.Columns("Dm_home_flag")
+            Me.m_Other_nameColumn = MyBase.Columns("Other_name")
+            Me.m_Zip_code_otherColumn = MyBase.Columns("Zip_code_other")
+            Me.m_Address_other1Column = MyBase.Columns("Address_other1")
+            Me.m_Address_other2Column = MyBase.Columns("Address_other2")
+            Me.m_Dm_other_flagColumn = MyBase.Columns("Dm_other_flag")
+            Me.m_First_visit_dateColumn = MyBase.Columns("First_visit_date")
+            Me.m_PrecautionsColumn = MyBase.Columns("Precautions")
+            Me.m_Occupation_nameColumn = MyBase.Columns("Occupation_name")
+            Me.m_Death_flagColumn = MyBase.Columns("Death_flag")
+            Me.m_Death_dateColumn = MyBase.Columns("Death_date")
+            Me.m_Point_member_flagColumn = MyBase.Columns("Point_member_flag")
+            Me.m_Introduce_nameColumn = MyBase.Columns("Introduce_name")
+            Me.m_Special_name1Column = MyBase.Columns("Special_name1")
+            Me.m_Special_name2Column = MyBase.Columns("Special_name2")
+            Me.m_Special_name3Column = MyBase.Columns("Special_name3")
+            Me.m_HeightColumn = MyBase.Columns("Height")
+            Me.m_WeightColumn = MyBase.Columns("Weight")
+            Me.m_Blood_rhway_kbnColumn = MyBase.Columns("Blood_rhway_kbn")
+            Me.m_Blood_abway_kbnColumn = MyBase.Columns("Blood_abway_kbn")
+            Me.m_Smoking_flagColumn = MyBase.Columns("Smoking_flag")
+            Me.m_Smoking_detailColumn = MyBase.Columns("Smoking_detail")
+            Me.m_Drinking_flagColumn = MyBase.Columns("Drinking_flag")
+            Me.m_Drinking_detailColumn = MyBase.Columns("Drinking_detail")
+            Me.m_Infection_name1Column = MyBase.Columns("Infection_name1")
+            Me.m_Infection_name2Column = MyBase.Columns("Infection_name2")
+            Me.m_Infection_name3Column = MyBase.Columns("Infection_name3")
+            Me.m_Allergy_name1Column = MyBase.Columns("Allergy_name1")
+            Me.m_Allergy_name2Column = MyBase.Columns("Allergy_name2")
+            Me.m_Allergy_name3Column = MyBase.Columns("Allergy_name3")
+            Me.m_Infection_remarksColumn = MyBase.Columns("Infection_remarks")
+            Me.m_Medical_historyColumn = MyBase.Columns("Medical_history")
+            Me.m_Other_clinic_time_1Column = MyBase.Columns("Other_clinic_time_1")
+            Me.m_Other_clinic_content_1Column = MyBase.Columns("Other_clinic_content_1")
+            Me.m_Other_clinic_time_2Column = MyBase.Columns("Other_clinic_time_2")
+            Me.m_Other_clinic_content_2Column = MyBase.Columns("Other_clinic_content_2")
+            Me.m_Staff_job_name1Column = MyBase.Columns("Staff_job_name1")
+            Me.m_Staff_name1Column = MyBase.Columns("Staff_name1")
+            Me.m_Staff_job_name2Column = MyBase.Columns("Staff_job_name2")
+            Me.m_Staff_name2Column = MyBase.Columns("Staff_name2")
+            Me.m_Reception_dateColumn = MyBase.Columns("Reception_date")
+            Me.m_Patient_pconnect_idColumn = MyBase.Columns("Patient_pconnect_id")
+            Me.m_Patient_pconnect_create_dateColumn = MyBase.Columns("Patient_pconnect_create_date")
+            Me.m_Base_idColumn = MyBase.Columns("Base_id")
+            Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+            Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+            Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+            Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+            Me.m_Data_stateColumn = MyBase.Columns("Data_state")
         End Sub
 
         Friend Sub InitClass()
-            Account_card_search_viewTable.m_Account_card_idColumn = New Global.System.Data.DataColumn("Account_card_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Account_card_idColumn)
-            Account_card_search_viewTable.m_Account_card_idColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Account_card_idColumn.Caption = "Account_card_id"
-            Account_card_search_viewTable.m_Account_idColumn = New Global.System.Data.DataColumn("Account_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Account_idColumn)
-            Account_card_search_viewTable.m_Account_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Account_idColumn.Caption = "Account_id"
-            Account_card_search_viewTable.m_Patient_idColumn = New Global.System.Data.DataColumn("Patient_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Patient_idColumn)
-            Account_card_search_viewTable.m_Patient_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Patient_idColumn.Caption = "Patient_id"
-            Account_card_search_viewTable.m_Medical_noColumn = New Global.System.Data.DataColumn("Medical_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Medical_noColumn)
-            Account_card_search_viewTable.m_Medical_noColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Medical_noColumn.Caption = "Medical_no"
-            Account_card_search_viewTable.m_Patient_nameColumn = New Global.System.Data.DataColumn("Patient_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Patient_nameColumn)
-            Account_card_search_viewTable.m_Patient_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Patient_nameColumn.Caption = "Patient_name"
-            Account_card_search_viewTable.m_Pay_dateColumn = New Global.System.Data.DataColumn("Pay_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Pay_dateColumn)
-            Account_card_search_viewTable.m_Pay_dateColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Pay_dateColumn.Caption = "Pay_date"
-            Account_card_search_viewTable.m_Card_category_idColumn = New Global.System.Data.DataColumn("Card_category_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Card_category_idColumn)
-            Account_card_search_viewTable.m_Card_category_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Card_category_idColumn.Caption = "Card_category_id"
-            Account_card_search_viewTable.m_Card_category_nameColumn = New Global.System.Data.DataColumn("Card_category_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Card_category_nameColumn)
-            Account_card_search_viewTable.m_Card_category_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Card_category_nameColumn.Caption = "Card_category_name"
-            Account_card_search_viewTable.m_Payment_type_idColumn = New Global.System.Data.DataColumn("Payment_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Payment_type_idColumn)
-            Account_card_search_viewTable.m_Payment_type_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Payment_type_idColumn.Caption = "Payment_type_id"
-            Account_card_search_viewTable.m_Payment_type_nameColumn = New Global.System.Data.DataColumn("Payment_type_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Payment_type_nameColumn)
-            Account_card_search_viewTable.m_Payment_type_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Payment_type_nameColumn.Caption = "Payment_type_name"
-            Account_card_search_viewTable.m_Amount_cardColumn = New Global.System.Data.DataColumn("Amount_card", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Amount_cardColumn)
-            Account_card_search_viewTable.m_Amount_cardColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Amount_cardColumn.Caption = "Amount_card"
-            Account_card_search_viewTable.m_Patient_name_kanaColumn = New Global.System.Data.DataColumn("Patient_name_kana", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Patient_name_kanaColumn)
-            Account_card_search_viewTable.m_Patient_name_kanaColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Patient_name_kanaColumn.Caption = "Patient_name_kana"
-            Account_card_search_viewTable.m_Marriage_flagColumn = New Global.System.Data.DataColumn("Marriage_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Marriage_flagColumn)
-            Account_card_search_viewTable.m_Marriage_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Marriage_flagColumn.Caption = "Marriage_flag"
-            Account_card_search_viewTable.m_Birth_nameColumn = New Global.System.Data.DataColumn("Birth_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Birth_nameColumn)
-            Account_card_search_viewTable.m_Birth_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Birth_nameColumn.Caption = "Birth_name"
-            Account_card_search_viewTable.m_Receipt_nameColumn = New Global.System.Data.DataColumn("Receipt_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Receipt_nameColumn)
-            Account_card_search_viewTable.m_Receipt_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Receipt_nameColumn.Caption = "Receipt_name"
-            Account_card_search_viewTable.m_Sex_kbnColumn = New Global.System.Data.DataColumn("Sex_kbn", GetType(Global.FENDAZA.Common.Enums.Sex), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Sex_kbnColumn)
-            Account_card_search_viewTable.m_Sex_kbnColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Sex_kbnColumn.Caption = "Sex_kbn"
-            Account_card_search_viewTable.m_Birth_dateColumn = New Global.System.Data.DataColumn("Birth_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Birth_dateColumn)
-            Account_card_search_viewTable.m_Birth_dateColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Birth_dateColumn.Caption = "Birth_date"
-            Account_card_search_viewTable.m_AgeColumn = New Global.System.Data.DataColumn("Age", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_AgeColumn)
-            Account_card_search_viewTable.m_AgeColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_AgeColumn.Caption = "Age"
-            Account_card_search_viewTable.m_Home_phoneColumn = New Global.System.Data.DataColumn("Home_phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Home_phoneColumn)
-            Account_card_search_viewTable.m_Home_phoneColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Home_phoneColumn.Caption = "Home_phone"
-            Account_card_search_viewTable.m_Contactable_home_phone_flagColumn = New Global.System.Data.DataColumn("Contactable_home_phone_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Contactable_home_phone_flagColumn)
-            Account_card_search_viewTable.m_Contactable_home_phone_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Contactable_home_phone_flagColumn.Caption = "Contactable_home_phone_flag"
-            Account_card_search_viewTable.m_Mobile_phoneColumn = New Global.System.Data.DataColumn("Mobile_phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Mobile_phoneColumn)
-            Account_card_search_viewTable.m_Mobile_phoneColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Mobile_phoneColumn.Caption = "Mobile_phone"
-            Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn = New Global.System.Data.DataColumn("Contactable_mobile_phone_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn)
-            Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Contactable_mobile_phone_flagColumn.Caption = "Contactable_mobile_phone_flag"
-            Account_card_search_viewTable.m_FaxColumn = New Global.System.Data.DataColumn("Fax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_FaxColumn)
-            Account_card_search_viewTable.m_FaxColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_FaxColumn.Caption = "Fax"
-            Account_card_search_viewTable.m_Contactable_fax_flagColumn = New Global.System.Data.DataColumn("Contactable_fax_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Contactable_fax_flagColumn)
-            Account_card_search_viewTable.m_Contactable_fax_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Contactable_fax_flagColumn.Caption = "Contactable_fax_flag"
-            Account_card_search_viewTable.m_Call_by_kbnColumn = New Global.System.Data.DataColumn("Call_by_kbn", GetType(Global.FENDAZA.Common.Enums.CallBy), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Call_by_kbnColumn)
-            Account_card_search_viewTable.m_Call_by_kbnColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Call_by_kbnColumn.Caption = "Call_by_kbn"
-            Account_card_search_viewTable.m_Call_by_memoColumn = New Global.System.Data.DataColumn("Call_by_memo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Call_by_memoColumn)
-            Account_card_search_viewTable.m_Call_by_memoColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Call_by_memoColumn.Caption = "Call_by_memo"
-            Account_card_search_viewTable.m_Mail_personalColumn = New Global.System.Data.DataColumn("Mail_personal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Mail_personalColumn)
-            Account_card_search_viewTable.m_Mail_personalColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Mail_personalColumn.Caption = "Mail_personal"
-            Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn = New Global.System.Data.DataColumn("Mail_personal_allowed_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn)
-            Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Mail_personal_allowed_flagColumn.Caption = "Mail_personal_allowed_flag"
-            Account_card_search_viewTable.m_Mail_mobileColumn = New Global.System.Data.DataColumn("Mail_mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Mail_mobileColumn)
-            Account_card_search_viewTable.m_Mail_mobileColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Mail_mobileColumn.Caption = "Mail_mobile"
-            Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn = New Global.System.Data.DataColumn("Mail_mobile_allowed_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn)
-            Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Mail_mobile_allowed_flagColumn.Caption = "Mail_mobile_allowed_flag"
-            Account_card_search_viewTable.m_Zip_code_homeColumn = New Global.System.Data.DataColumn("Zip_code_home", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Zip_code_homeColumn)
-            Account_card_search_viewTable.m_Zip_code_homeColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Zip_code_homeColumn.Caption = "Zip_code_home"
-            Account_card_search_viewTable.m_Address_home1Column = New Global.System.Data.DataColumn("Address_home1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Address_home1Column)
-            Account_card_search_viewTable.m_Address_home1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Address_home1Column.Caption = "Address_home1"
-            Account_card_search_viewTable.m_Address_home2Column = New Global.System.Data.DataColumn("Address_home2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Address_home2Column)
-            Account_card_search_viewTable.m_Address_home2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Address_home2Column.Caption = "Address_home2"
-            Account_card_search_viewTable.m_Dm_home_flagColumn = New Global.System.Data.DataColumn("Dm_home_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Dm_home_flagColumn)
-            Account_card_search_viewTable.m_Dm_home_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Dm_home_flagColumn.Caption = "Dm_home_flag"
-            Account_card_search_viewTable.m_Other_nameColumn = New Global.System.Data.DataColumn("Other_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Other_nameColumn)
-            Account_card_search_viewTable.m_Other_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Other_nameColumn.Caption = "Other_name"
-            Account_card_search_viewTable.m_Zip_code_otherColumn = New Global.System.Data.DataColumn("Zip_code_other", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Zip_code_otherColumn)
-            Account_card_search_viewTable.m_Zip_code_otherColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Zip_code_otherColumn.Caption = "Zip_code_other"
-            Account_card_search_viewTable.m_Address_other1Column = New Global.System.Data.DataColumn("Address_other1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Address_other1Column)
-            Account_card_search_viewTable.m_Address_other1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Address_other1Column.Caption = "Address_other1"
-            Account_card_search_viewTable.m_Address_other2Column = New Global.System.Data.DataColumn("Address_other2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Address_other2Column)
-            Account_card_search_viewTable.m_Address_other2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Address_other2Column.Caption = "Address_other2"
-            Account_card_search_viewTable.m_Dm_other_flagColumn = New Global.System.Data.DataColumn("Dm_other_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Dm_other_flagColumn)
-            Account_card_search_viewTable.m_Dm_other_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Dm_other_flagColumn.Caption = "Dm_other_flag"
-            Account_card_search_viewTable.m_First_visit_dateColumn = New Global.System.Data.DataColumn("First_visit_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_First_visit_dateColumn)
-            Account_card_search_viewTable.m_First_visit_dateColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_First_visit_dateColumn.Caption = "First_visit_date"
-            Account_card_search_viewTable.m_PrecautionsColumn = New Global.System.Data.DataColumn("Precautions", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_PrecautionsColumn)
-            Account_card_search_viewTable.m_PrecautionsColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_PrecautionsColumn.Caption = "Precautions"
-            Account_card_search_viewTable.m_Occupation_nameColumn = New Global.System.Data.DataColumn("Occupation_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Occupation_nameColumn)
-            Account_card_search_viewTable.m_Occupation_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Occupation_nameColumn.Caption = "Occupation_name"
-            Account_card_search_viewTable.m_Death_flagColumn = New Global.System.Data.DataColumn("Death_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Death_flagColumn)
-            Account_card_search_viewTable.m_Death_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Death_flagColumn.Caption = "Death_flag"
-            Account_card_search_viewTable.m_Death_dateColumn = New Global.System.Data.DataColumn("Death_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Death_dateColumn)
-            Account_card_search_viewTable.m_Death_dateColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Death_dateColumn.Caption = "Death_date"
-            Account_card_search_viewTable.m_Point_member_flagColumn = New Global.System.Data.DataColumn("Point_member_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Point_member_flagColumn)
-            Account_card_search_viewTable.m_Point_member_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Point_member_flagColumn.Caption = "Point_member_flag"
-            Account_card_search_viewTable.m_Introduce_nameColumn = New Global.System.Data.DataColumn("Introduce_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Introduce_nameColumn)
-            Account_card_search_viewTable.m_Introduce_nameColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Introduce_nameColumn.Caption = "Introduce_name"
-            Account_card_search_viewTable.m_Special_name1Column = New Global.System.Data.DataColumn("Special_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Special_name1Column)
-            Account_card_search_viewTable.m_Special_name1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Special_name1Column.Caption = "Special_name1"
-            Account_card_search_viewTable.m_Special_name2Column = New Global.System.Data.DataColumn("Special_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Special_name2Column)
-            Account_card_search_viewTable.m_Special_name2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Special_name2Column.Caption = "Special_name2"
-            Account_card_search_viewTable.m_Special_name3Column = New Global.System.Data.DataColumn("Special_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Special_name3Column)
-            Account_card_search_viewTable.m_Special_name3Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Special_name3Column.Caption = "Special_name3"
-            Account_card_search_viewTable.m_HeightColumn = New Global.System.Data.DataColumn("Height", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_HeightColumn)
-            Account_card_search_viewTable.m_HeightColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_HeightColumn.Caption = "Height"
-            Account_card_search_viewTable.m_WeightColumn = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_WeightColumn)
-            Account_card_search_viewTable.m_WeightColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_WeightColumn.Caption = "Weight"
-            Account_card_search_viewTable.m_Blood_rhway_kbnColumn = New Global.System.Data.DataColumn("Blood_rhway_kbn", GetType(Global.FENDAZA.Common.Enums.BloodRhway), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Blood_rhway_kbnColumn)
-            Account_card_search_viewTable.m_Blood_rhway_kbnColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Blood_rhway_kbnColumn.Caption = "Blood_rhway_kbn"
-            Account_card_search_viewTable.m_Blood_abway_kbnColumn = New Global.System.Data.DataColumn("Blood_abway_kbn", GetType(Global.FENDAZA.Common.Enums.BloodAbway), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Blood_abway_kbnColumn)
-            Account_card_search_viewTable.m_Blood_abway_kbnColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Blood_abway_kbnColumn.Caption = "Blood_abway_kbn"
-            Account_card_search_viewTable.m_Smoking_flagColumn = New Global.System.Data.DataColumn("Smoking_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Smoking_flagColumn)
-            Account_card_search_viewTable.m_Smoking_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Smoking_flagColumn.Caption = "Smoking_flag"
-            Account_card_search_viewTable.m_Smoking_detailColumn = New Global.System.Data.DataColumn("Smoking_detail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Smoking_detailColumn)
-            Account_card_search_viewTable.m_Smoking_detailColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Smoking_detailColumn.Caption = "Smoking_detail"
-            Account_card_search_viewTable.m_Drinking_flagColumn = New Global.System.Data.DataColumn("Drinking_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Drinking_flagColumn)
-            Account_card_search_viewTable.m_Drinking_flagColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Drinking_flagColumn.Caption = "Drinking_flag"
-            Account_card_search_viewTable.m_Drinking_detailColumn = New Global.System.Data.DataColumn("Drinking_detail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Drinking_detailColumn)
-            Account_card_search_viewTable.m_Drinking_detailColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Drinking_detailColumn.Caption = "Drinking_detail"
-            Account_card_search_viewTable.m_Infection_name1Column = New Global.System.Data.DataColumn("Infection_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Infection_name1Column)
-            Account_card_search_viewTable.m_Infection_name1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Infection_name1Column.Caption = "Infection_name1"
-            Account_card_search_viewTable.m_Infection_name2Column = New Global.System.Data.DataColumn("Infection_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Infection_name2Column)
-            Account_card_search_viewTable.m_Infection_name2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Infection_name2Column.Caption = "Infection_name2"
-            Account_card_search_viewTable.m_Infection_name3Column = New Global.System.Data.DataColumn("Infection_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Infection_name3Column)
-            Account_card_search_viewTable.m_Infection_name3Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Infection_name3Column.Caption = "Infection_name3"
-            Account_card_search_viewTable.m_Allergy_name1Column = New Global.System.Data.DataColumn("Allergy_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Allergy_name1Column)
-            Account_card_search_viewTable.m_Allergy_name1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Allergy_name1Column.Caption = "Allergy_name1"
-            Account_card_search_viewTable.m_Allergy_name2Column = New Global.System.Data.DataColumn("Allergy_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Allergy_name2Column)
-            Account_card_search_viewTable.m_Allergy_name2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Allergy_name2Column.Caption = "Allergy_name2"
-            Account_card_search_viewTable.m_Allergy_name3Column = New Global.System.Data.DataColumn("Allergy_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Allergy_name3Column)
-            Account_card_search_viewTable.m_Allergy_name3Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Allergy_name3Column.Caption = "Allergy_name3"
-            Account_card_search_viewTable.m_Infection_remarksColumn = New Global.System.Data.DataColumn("Infection_remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Infection_remarksColumn)
-            Account_card_search_viewTable.m_Infection_remarksColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Infection_remarksColumn.Caption = "Infection_remarks"
-            Account_card_search_viewTable.m_Medical_historyColumn = New Global.System.Data.DataColumn("Medical_history", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Medical_historyColumn)
-            Account_card_search_viewTable.m_Medical_historyColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Medical_historyColumn.Caption = "Medical_history"
-            Account_card_search_viewTable.m_Other_clinic_time_1Column = New Global.System.Data.DataColumn("Other_clinic_time_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Other_clinic_time_1Column)
-            Account_card_search_viewTable.m_Other_clinic_time_1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Other_clinic_time_1Column.Caption = "Other_clinic_time_1"
-            Account_card_search_viewTable.m_Other_clinic_content_1Column = New Global.System.Data.DataColumn("Other_clinic_content_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Other_clinic_content_1Column)
-            Account_card_search_viewTable.m_Other_clinic_content_1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Other_clinic_content_1Column.Caption = "Other_clinic_content_1"
-            Account_card_search_viewTable.m_Other_clinic_time_2Column = New Global.System.Data.DataColumn("Other_clinic_time_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Other_clinic_time_2Column)
-            Account_card_search_viewTable.m_Other_clinic_time_2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Other_clinic_time_2Column.Caption = "Other_clinic_time_2"
-            Account_card_search_viewTable.m_Other_clinic_content_2Column = New Global.System.Data.DataColumn("Other_clinic_content_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Other_clinic_content_2Column)
-            Account_card_search_viewTable.m_Other_clinic_content_2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Other_clinic_content_2Column.Caption = "Other_clinic_content_2"
-            Account_card_search_viewTable.m_Staff_job_name1Column = New Global.System.Data.DataColumn("Staff_job_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Staff_job_name1Column)
-            Account_card_search_viewTable.m_Staff_job_name1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Staff_job_name1Column.Caption = "Staff_job_name1"
-            Account_card_search_viewTable.m_Staff_name1Column = New Global.System.Data.DataColumn("Staff_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Staff_name1Column)
-            Account_card_search_viewTable.m_Staff_name1Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Staff_name1Column.Caption = "Staff_name1"
-            Account_card_search_viewTable.m_Staff_job_name2Column = New Global.System.Data.DataColumn("Staff_job_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Staff_job_name2Column)
-            Account_card_search_viewTable.m_Staff_job_name2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Staff_job_name2Column.Caption = "Staff_job_name2"
-            Account_card_search_viewTable.m_Staff_name2Column = New Global.System.Data.DataColumn("Staff_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Staff_name2Column)
-            Account_card_search_viewTable.m_Staff_name2Column.AllowDBNull = True
-            Account_card_search_viewTable.m_Staff_name2Column.Caption = "Staff_name2"
-            Account_card_search_viewTable.m_Reception_dateColumn = New Global.System.Data.DataColumn("Reception_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Reception_dateColumn)
-            Account_card_search_viewTable.m_Reception_dateColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Reception_dateColumn.Caption = "Reception_date"
-            Account_card_search_viewTable.m_Patient_pconnect_idColumn = New Global.System.Data.DataColumn("Patient_pconnect_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Patient_pconnect_idColumn)
-            Account_card_search_viewTable.m_Patient_pconnect_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Patient_pconnect_idColumn.Caption = "Patient_pconnect_id"
-            Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn = New Global.System.Data.DataColumn("Patient_pconnect_create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn)
-            Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Patient_pconnect_create_dateColumn.Caption = "Patient_pconnect_create_date"
-            Account_card_search_viewTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Base_idColumn)
-            Account_card_search_viewTable.m_Base_idColumn.AllowDBNull = True
-            Account_card_search_viewTable.m_Base_idColumn.Caption = "Base_id"
-            Account_card_search_viewTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Create_dateColumn)
-            Account_card_search_viewTable.m_Create_dateColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Create_dateColumn.Caption = "Create_date"
-            Account_card_search_viewTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Create_user_idColumn)
-            Account_card_search_viewTable.m_Create_user_idColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Account_card_search_viewTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Update_dateColumn)
-            Account_card_search_viewTable.m_Update_dateColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Update_dateColumn.Caption = "Update_date"
-            Account_card_search_viewTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Update_user_idColumn)
-            Account_card_search_viewTable.m_Update_user_idColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Account_card_search_viewTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Account_card_search_viewTable.m_Data_stateColumn)
-            Account_card_search_viewTable.m_Data_stateColumn.AllowDBNull = False
-            Account_card_search_viewTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Account_card_idColumn = New Global.System.Data.DataColumn("Account_card_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Account_card_idColumn)
+            Me.m_Account_card_idColumn.AllowDBNull = False
+            Me.m_Account_card_idColumn.Caption = "Account_card_id"
+            Me.m_Account_idColumn = New Global.System.Data.DataColumn("Account_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Account_idColumn)
+            Me.m_Account_idColumn.AllowDBNull = True
+            Me.m_Account_idColumn.Caption = "Account_id"
+            Me.m_Patient_idColumn = New Global.System.Data.DataColumn("Patient_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_idColumn)
+            Me.m_Patient_idColumn.AllowDBNull = True
+            Me.m_Patient_idColumn.Caption = "Patient_id"
+            Me.m_Medical_noColumn = New Global.System.Data.DataColumn("Medical_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Medical_noColumn)
+            Me.m_Medical_noColumn.AllowDBNull = True
+            Me.m_Medical_noColumn.Caption = "Medical_no"
+            Me.m_Patient_nameColumn = New Global.System.Data.DataColumn("Patient_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_nameColumn)
+            Me.m_Patient_nameColumn.AllowDBNull = True
+            Me.m_Patient_nameColumn.Caption = "Patient_name"
+            Me.m_Pay_dateColumn = New Global.System.Data.DataColumn("Pay_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Pay_dateColumn)
+            Me.m_Pay_dateColumn.AllowDBNull = True
+            Me.m_Pay_dateColumn.Caption = "Pay_date"
+            Me.m_Card_category_idColumn = New Global.System.Data.DataColumn("Card_category_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Card_category_idColumn)
+            Me.m_Card_category_idColumn.AllowDBNull = True
+            Me.m_Card_category_idColumn.Caption = "Card_category_id"
+            Me.m_Card_category_nameColumn = New Global.System.Data.DataColumn("Card_category_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Card_category_nameColumn)
+            Me.m_Card_category_nameColumn.AllowDBNull = True
+            Me.m_Card_category_nameColumn.Caption = "Card_category_name"
+            Me.m_Payment_type_idColumn = New Global.System.Data.DataColumn("Payment_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Payment_type_idColumn)
+            Me.m_Payment_type_idColumn.AllowDBNull = True
+            Me.m_Payment_type_idColumn.Caption = "Payment_type_id"
+            Me.m_Payment_type_nameColumn = New Global.System.Data.DataColumn("Payment_type_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Payment_type_nameColumn)
+            Me.m_Payment_type_nameColumn.AllowDBNull = True
+            Me.m_Payment_type_nameColumn.Caption = "Payment_type_name"
+            Me.m_Amount_cardColumn = New Global.System.Data.DataColumn("Amount_card", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Amount_cardColumn)
+            Me.m_Amount_cardColumn.AllowDBNull = True
+            Me.m_Amount_cardColumn.Caption = "Amount_card"
+            Me.m_Patient_name_kanaColumn = New Global.System.Data.DataColumn("Patient_name_kana", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_name_kanaColumn)
+            Me.m_Patient_name_kanaColumn.AllowDBNull = True
+            Me.m_Patient_name_kanaColumn.Caption = "Patient_name_kana"
+            Me.m_Marriage_flagColumn = New Global.System.Data.DataColumn("Marriage_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Marriage_flagColumn)
+            Me.m_Marriage_flagColumn.AllowDBNull = True
+            Me.m_Marriage_flagColumn.Caption = "Marriage_flag"
+            Me.m_Birth_nameColumn = New Global.System.Data.DataColumn("Birth_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Birth_nameColumn)
+            Me.m_Birth_nameColumn.AllowDBNull = True
+            Me.m_Birth_nameColumn.Caption = "Birth_name"
+            Me.m_Receipt_nameColumn = New Global.System.Data.DataColumn("Receipt_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Receipt_nameColumn)
+            Me.m_Receipt_nameColumn.AllowDBNull = True
+            Me.m_Receipt_nameColumn.Caption = "Receipt_name"
+            Me.m_Sex_kbnColumn = New Global.System.Data.DataColumn("Sex_kbn", GetType(Global.FENDAZA.Common.Enums.Sex), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Sex_kbnColumn)
+            Me.m_Sex_kbnColumn.AllowDBNull = True
+            Me.m_Sex_kbnColumn.Caption = "Sex_kbn"
+            Me.m_Birth_dateColumn = New Global.System.Data.DataColumn("Birth_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Birth_dateColumn)
+            Me.m_Birth_dateColumn.AllowDBNull = True
+            Me.m_Birth_dateColumn.Caption = "Birth_date"
+            Me.m_AgeColumn = New Global.System.Data.DataColumn("Age", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_AgeColumn)
+            Me.m_AgeColumn.AllowDBNull = True
+            Me.m_AgeColumn.Caption = "Age"
+            Me.m_Home_phoneColumn = New Global.System.Data.DataColumn("Home_phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Home_phoneColumn)
+            Me.m_Home_phoneColumn.AllowDBNull = True
+            Me.m_Home_phoneColumn.Caption = "Home_phone"
+            Me.m_Contactable_home_phone_flagColumn = New Global.System.Data.DataColumn("Contactable_home_phone_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Contactable_home_phone_flagColumn)
+            Me.m_Contactable_home_phone_flagColumn.AllowDBNull = True
+            Me.m_Contactable_home_phone_flagColumn.Caption = "Contactable_home_phone_flag"
+            Me.m_Mobile_phoneColumn = New Global.System.Data.DataColumn("Mobile_phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Mobile_phoneColumn)
+            Me.m_Mobile_phoneColumn.AllowDBNull = True
+            Me.m_Mobile_phoneColumn.Caption = "Mobile_phone"
+            Me.m_Contactable_mobile_phone_flagColumn = New Global.System.Data.DataColumn("Contactable_mobile_phone_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Contactable_mobile_phone_flagColumn)
+            Me.m_Contactable_mobile_phone_flagColumn.AllowDBNull = True
+            Me.m_Contactable_mobile_phone_flagColumn.Caption = "Contactable_mobile_phone_flag"
+            Me.m_FaxColumn = New Global.System.Data.DataColumn("Fax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_FaxColumn)
+            Me.m_FaxColumn.AllowDBNull = True
+            Me.m_FaxColumn.Caption = "Fax"
+            Me.m_Contactable_fax_flagColumn = New Global.System.Data.DataColumn("Contactable_fax_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Contactable_fax_flagColumn)
+            Me.m_Contactable_fax_flagColumn.AllowDBNull = True
+            Me.m_Contactable_fax_flagColumn.Caption = "Contactable_fax_flag"
+            Me.m_Call_by_kbnColumn = New Global.System.Data.DataColumn("Call_by_kbn", GetType(Global.FENDAZA.Common.Enums.CallBy), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Call_by_kbnColumn)
+            Me.m_Call_by_kbnColumn.AllowDBNull = True
+            Me.m_Call_by_kbnColumn.Caption = "Call_by_kbn"
+            Me.m_Call_by_memoColumn = New Global.System.Data.DataColumn("Call_by_memo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Call_by_memoColumn)
+            Me.m_Call_by_memoColumn.AllowDBNull = True
+            Me.m_Call_by_memoColumn.Caption = "Call_by_memo"
+            Me.m_Mail_personalColumn = New Global.System.Data.DataColumn("Mail_personal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Mail_personalColumn)
+            Me.m_Mail_personalColumn.AllowDBNull = True
+            Me.m_Mail_personalColumn.Caption = "Mail_personal"
+            Me.m_Mail_personal_allowed_flagColumn = New Global.System.Data.DataColumn("Mail_personal_allowed_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Mail_personal_allowed_flagColumn)
+            Me.m_Mail_personal_allowed_flagColumn.AllowDBNull = True
+            Me.m_Mail_personal_allowed_flagColumn.Caption = "Mail_personal_allowed_flag"
+            Me.m_Mail_mobileColumn = New Global.System.Data.DataColumn("Mail_mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Mail_mobileColumn)
+            Me.m_Mail_mobileColumn.AllowDBNull = True
+            Me.m_Mail_mobileColumn.Caption = "Mail_mobile"
+            Me.m_Mail_mobile_allowed_flagColumn = New Global.System.Data.DataColumn("Mail_mobile_allowed_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Mail_mobile_allowed_flagColumn)
+            Me.m_Mail_mobile_allowed_flagColumn.AllowDBNull = True
+            Me.m_Mail_mobile_allowed_flagColumn.Caption = "Mail_mobile_allowed_flag"
+            Me.m_Zip_code_homeColumn = New Global.System.Data.DataColumn("Zip_code_home", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Zip_code_homeColumn)
+            Me.m_Zip_code_homeColumn.AllowDBNull = True
+            Me.m_Zip_code_homeColumn.Caption = "Zip_code_home"
+            Me.m_Address_home1Column = New Global.System.Data.DataColumn("Address_home1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Address_home1Column)
+            Me.m_Address_home1Column.AllowDBNull = True
+            Me.m_Address_home1Column.Caption = "Address_home1"
+            Me.m_Address_home2Column = New Global.System.Data.DataColumn("Address_home2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Address_home2Column)
+            Me.m_Address_home2Column.AllowDBNull = True
+            Me.m_Address_home2Column.Caption = "Address_home2"
+            Me.m_Dm_home_flagColumn = New Global.System.Data.DataColumn("Dm_home_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Dm_home_flagColumn)
+            Me.m_Dm_home_flagColumn.AllowDBNull = True
+            Me.m_Dm_home_flagColumn.Caption = "Dm_home_flag"
+            Me.m_Other_nameColumn = New Global.System.Data.DataColumn("Other_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Other_nameColumn)
+            Me.m_Other_nameColumn.AllowDBNull = True
+            Me.m_Other_nameColumn.Caption = "Other_name"
+            Me.m_Zip_code_otherColumn = New Global.System.Data.DataColumn("Zip_code_other", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Zip_code_otherColumn)
+            Me.m_Zip_code_otherColumn.AllowDBNull = True
+            Me.m_Zip_code_otherColumn.Caption = "Zip_code_other"
+            Me.m_Address_other1Column = New Global.System.Data.DataColumn("Address_other1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Address_other1Column)
+            Me.m_Address_other1Column.AllowDBNull = True
+            Me.m_Address_other1Column.Caption = "Address_other1"
+            Me.m_Address_other2Column = New Global.System.Data.DataColumn("Address_other2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Address_other2Column)
+            Me.m_Address_other2Column.AllowDBNull = True
+            Me.m_Address_other2Column.Caption = "Address_other2"
+            Me.m_Dm_other_flagColumn = New Global.System.Data.DataColumn("Dm_other_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Dm_other_flagColumn)
+            Me.m_Dm_other_flagColumn.AllowDBNull = True
+            Me.m_Dm_other_flagColumn.Caption = "Dm_other_flag"
+            Me.m_First_visit_dateColumn = New Global.System.Data.DataColumn("First_visit_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_First_visit_dateColumn)
+            Me.m_First_visit_dateColumn.AllowDBNull = True
+            Me.m_First_visit_dateColumn.Caption = "First_visit_date"
+            Me.m_PrecautionsColumn = New Global.System.Data.DataColumn("Precautions", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_PrecautionsColumn)
+            Me.m_PrecautionsColumn.AllowDBNull = True
+            Me.m_PrecautionsColumn.Caption = "Precautions"
+            Me.m_Occupation_nameColumn = New Global.System.Data.DataColumn("Occupation_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Occupation_nameColumn)
+            Me.m_Occupation_nameColumn.AllowDBNull = True
+            Me.m_Occupation_nameColumn.Caption = "Occupation_name"
+            Me.m_Death_flagColumn = New Global.System.Data.DataColumn("Death_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Death_flagColumn)
+            Me.m_Death_flagColumn.AllowDBNull = True
+            Me.m_Death_flagColumn.Caption = "Death_flag"
+            Me.m_Death_dateColumn = New Global.System.Data.DataColumn("Death_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Death_dateColumn)
+            Me.m_Death_dateColumn.AllowDBNull = True
+            Me.m_Death_dateColumn.Caption = "Death_date"
+            Me.m_Point_member_flagColumn = New Global.System.Data.DataColumn("Point_member_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Point_member_flagColumn)
+            Me.m_Point_member_flagColumn.AllowDBNull = True
+            Me.m_Point_member_flagColumn.Caption = "Point_member_flag"
+            Me.m_Introduce_nameColumn = New Global.System.Data.DataColumn("Introduce_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Introduce_nameColumn)
+            Me.m_Introduce_nameColumn.AllowDBNull = True
+            Me.m_Introduce_nameColumn.Caption = "Introduce_name"
+            Me.m_Special_name1Column = New Global.System.Data.DataColumn("Special_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Special_name1Column)
+            Me.m_Special_name1Column.AllowDBNull = True
+            Me.m_Special_name1Column.Caption = "Special_name1"
+            Me.m_Special_name2Column = New Global.System.Data.DataColumn("Special_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Special_name2Column)
+            Me.m_Special_name2Column.AllowDBNull = True
+            Me.m_Special_name2Column.Caption = "Special_name2"
+            Me.m_Special_name3Column = New Global.System.Data.DataColumn("Special_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Special_name3Column)
+            Me.m_Special_name3Column.AllowDBNull = True
+            Me.m_Special_name3Column.Caption = "Special_name3"
+            Me.m_HeightColumn = New Global.System.Data.DataColumn("Height", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_HeightColumn)
+            Me.m_HeightColumn.AllowDBNull = True
+            Me.m_HeightColumn.Caption = "Height"
+            Me.m_WeightColumn = New Global.System.Data.DataColumn("Weight", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_WeightColumn)
+            Me.m_WeightColumn.AllowDBNull = True
+            Me.m_WeightColumn.Caption = "Weight"
+            Me.m_Blood_rhway_kbnColumn = New Global.System.Data.DataColumn("Blood_rhway_kbn", GetType(Global.FENDAZA.Common.Enums.BloodRhway), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Blood_rhway_kbnColumn)
+            Me.m_Blood_rhway_kbnColumn.AllowDBNull = True
+            Me.m_Blood_rhway_kbnColumn.Caption = "Blood_rhway_kbn"
+            Me.m_Blood_abway_kbnColumn = New Global.System.Data.DataColumn("Blood_abway_kbn", GetType(Global.FENDAZA.Common.Enums.BloodAbway), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Blood_abway_kbnColumn)
+            Me.m_Blood_abway_kbnColumn.AllowDBNull = True
+            Me.m_Blood_abway_kbnColumn.Caption = "Blood_abway_kbn"
+            Me.m_Smoking_flagColumn = New Global.System.Data.DataColumn("Smoking_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Smoking_flagColumn)
+            Me.m_Smoking_flagColumn.AllowDBNull = True
+            Me.m_Smoking_flagColumn.Caption = "Smoking_flag"
+            Me.m_Smoking_detailColumn = New Global.System.Data.DataColumn("Smoking_detail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Smoking_detailColumn)
+            Me.m_Smoking_detailColumn.AllowDBNull = True
+            Me.m_Smoking_detailColumn.Caption = "Smoking_detail"
+            Me.m_Drinking_flagColumn = New Global.System.Data.DataColumn("Drinking_flag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Drinking_flagColumn)
+            Me.m_Drinking_flagColumn.AllowDBNull = True
+            Me.m_Drinking_flagColumn.Caption = "Drinking_flag"
+            Me.m_Drinking_detailColumn = New Global.System.Data.DataColumn("Drinking_detail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Drinking_detailColumn)
+            Me.m_Drinking_detailColumn.AllowDBNull = True
+            Me.m_Drinking_detailColumn.Caption = "Drinking_detail"
+            Me.m_Infection_name1Column = New Global.System.Data.DataColumn("Infection_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Infection_name1Column)
+            Me.m_Infection_name1Column.AllowDBNull = True
+            Me.m_Infection_name1Column.Caption = "Infection_name1"
+            Me.m_Infection_name2Column = New Global.System.Data.DataColumn("Infection_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Infection_name2Column)
+            Me.m_Infection_name2Column.AllowDBNull = True
+            Me.m_Infection_name2Column.Caption = "Infection_name2"
+            Me.m_Infection_name3Column = New Global.System.Data.DataColumn("Infection_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Infection_name3Column)
+            Me.m_Infection_name3Column.AllowDBNull = True
+            Me.m_Infection_name3Column.Caption = "Infection_name3"
+            Me.m_Allergy_name1Column = New Global.System.Data.DataColumn("Allergy_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Allergy_name1Column)
+            Me.m_Allergy_name1Column.AllowDBNull = True
+            Me.m_Allergy_name1Column.Caption = "Allergy_name1"
+            Me.m_Allergy_name2Column = New Global.System.Data.DataColumn("Allergy_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Allergy_name2Column)
+            Me.m_Allergy_name2Column.AllowDBNull = True
+            Me.m_Allergy_name2Column.Caption = "Allergy_name2"
+            Me.m_Allergy_name3Column = New Global.System.Data.DataColumn("Allergy_name3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Allergy_name3Column)
+            Me.m_Allergy_name3Column.AllowDBNull = True
+            Me.m_Allergy_name3Column.Caption = "Allergy_name3"
+            Me.m_Infection_remarksColumn = New Global.System.Data.DataColumn("Infection_remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Infection_remarksColumn)
+            Me.m_Infection_remarksColumn.AllowDBNull = True
+            Me.m_Infection_remarksColumn.Caption = "Infection_remarks"
+            Me.m_Medical_historyColumn = New Global.System.Data.DataColumn("Medical_history", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Medical_historyColumn)
+            Me.m_Medical_historyColumn.AllowDBNull = True
+            Me.m_Medical_historyColumn.Caption = "Medical_history"
+            Me.m_Other_clinic_time_1Column = New Global.System.Data.DataColumn("Other_clinic_time_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Other_clinic_time_1Column)
+            Me.m_Other_clinic_time_1Column.AllowDBNull = True
+            Me.m_Other_clinic_time_1Column.Caption = "Other_clinic_time_1"
+            Me.m_Other_clinic_content_1Column = New Global.System.Data.DataColumn("Other_clinic_content_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Other_clinic_content_1Column)
+            Me.m_Other_clinic_content_1Column.AllowDBNull = True
+            Me.m_Other_clinic_content_1Column.Caption = "Other_clinic_content_1"
+            Me.m_Other_clinic_time_2Column = New Global.System.Data.DataColumn("Other_clinic_time_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Other_clinic_time_2Column)
+            Me.m_Other_clinic_time_2Column.AllowDBNull = True
+            Me.m_Other_clinic_time_2Column.Caption = "Other_clinic_time_2"
+            Me.m_Other_clinic_content_2Column = New Global.System.Data.DataColumn("Other_clinic_content_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Other_clinic_content_2Column)
+            Me.m_Other_clinic_content_2Column.AllowDBNull = True
+            Me.m_Other_clinic_content_2Column.Caption = "Other_clinic_content_2"
+            Me.m_Staff_job_name1Column = New Global.System.Data.DataColumn("Staff_job_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Staff_job_name1Column)
+            Me.m_Staff_job_name1Column.AllowDBNull = True
+            Me.m_Staff_job_name1Column.Caption = "Staff_job_name1"
+            Me.m_Staff_name1Column = New Global.System.Data.DataColumn("Staff_name1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Staff_name1Column)
+            Me.m_Staff_name1Column.AllowDBNull = True
+            Me.m_Staff_name1Column.Caption = "Staff_name1"
+            Me.m_Staff_job_name2Column = New Global.System.Data.DataColumn("Staff_job_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Staff_job_name2Column)
+            Me.m_Staff_job_name2Column.AllowDBNull = True
+            Me.m_Staff_job_name2Column.Caption = "Staff_job_name2"
+            Me.m_Staff_name2Column = New Global.System.Data.DataColumn("Staff_name2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Staff_name2Column)
+            Me.m_Staff_name2Column.AllowDBNull = True
+            Me.m_Staff_name2Column.Caption = "Staff_name2"
+            Me.m_Reception_dateColumn = New Global.System.Data.DataColumn("Reception_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Reception_dateColumn)
+            Me.m_Reception_dateColumn.AllowDBNull = False
+            Me.m_Reception_dateColumn.Caption = "Reception_date"
+            Me.m_Patient_pconnect_idColumn = New Global.System.Data.DataColumn("Patient_pconnect_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_pconnect_idColumn)
+            Me.m_Patient_pconnect_idColumn.AllowDBNull = True
+            Me.m_Patient_pconnect_idColumn.Caption = "Patient_pconnect_id"
+            Me.m_Patient_pconnect_create_dateColumn = New Global.System.Data.DataColumn("Patient_pconnect_create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_pconnect_create_dateColumn)
+            Me.m_Patient_pconnect_create_dateColumn.AllowDBNull = True
+            Me.m_Patient_pconnect_create_dateColumn.Caption = "Patient_pconnect_create_date"
+            Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = True
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = False
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = False
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = False
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = False
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = False
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         Public Function NewAccount_card_search_viewRow() As Account_card_search_viewRow

@@ -13,18 +13,18 @@ Public Class Account_insurance_cardTable
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Account_insurance_card_idColumn As DataColumn
-        Private Shared m_Account_insurance_idColumn As DataColumn
-        Private Shared m_Pay_dateColumn As DataColumn
-        Private Shared m_Card_category_idColumn As DataColumn
-        Private Shared m_Payment_type_idColumn As DataColumn
-        Private Shared m_Amount_cardColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Account_insurance_card_idColumn As DataColumn
+        Private m_Account_insurance_idColumn As DataColumn
+        Private m_Pay_dateColumn As DataColumn
+        Private m_Card_category_idColumn As DataColumn
+        Private m_Payment_type_idColumn As DataColumn
+        Private m_Amount_cardColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Account_insurance_cardTable")

@@ -13,55 +13,55 @@ Public Class Accounting_unitTable
     Implements Global.System.Collections.IEnumerable
 
     ''' <summary>
-    ''' Shared field: it holds the column of whichever table last ran InitClass or InitVars.
+    ''' Instance field: it holds this table's column, set by InitClass or InitVars.
     ''' </summary>
-    Private Shared m_Accounting_unit_idColumn As Global.System.Data.DataColumn
+    Private m_Accounting_unit_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Accounting_unit_nameColumn As Global.System.Data.DataColumn
+    Private m_Accounting_unit_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Representative_positionColumn As Global.System.Data.DataColumn
+    Private m_Representative_positionColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Representative_nameColumn As Global.System.Data.DataColumn
+    Private m_Representative_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_ZipcodeColumn As Global.System.Data.DataColumn
+    Private m_ZipcodeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Address1Column As Global.System.Data.DataColumn
+    Private m_Address1Column As Global.System.Data.DataColumn
 
-    Private Shared m_Address2Column As Global.System.Data.DataColumn
+    Private m_Address2Column As Global.System.Data.DataColumn
 
-    Private Shared m_PhoneColumn As Global.System.Data.DataColumn
+    Private m_PhoneColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Bank_nameColumn As Global.System.Data.DataColumn
+    Private m_Bank_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Branch_nameColumn As Global.System.Data.DataColumn
+    Private m_Branch_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Account_kbnColumn As Global.System.Data.DataColumn
+    Private m_Account_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Account_numberColumn As Global.System.Data.DataColumn
+    Private m_Account_numberColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Account_nameColumn As Global.System.Data.DataColumn
+    Private m_Account_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_SeqColumn As Global.System.Data.DataColumn
+    Private m_SeqColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Expire_dateColumn As Global.System.Data.DataColumn
+    Private m_Expire_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Short_nameColumn As Global.System.Data.DataColumn
+    Private m_Short_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Medical_no_headerColumn As Global.System.Data.DataColumn
+    Private m_Medical_no_headerColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Sales_targetColumn As Global.System.Data.DataColumn
+    Private m_Sales_targetColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds the full schema. New instances and CreateInstance both come through here.
@@ -119,145 +119,145 @@ Public Class Accounting_unitTable
 
     Friend ReadOnly Property Accounting_unit_idColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Accounting_unit_idColumn
+            Return Me.m_Accounting_unit_idColumn
         End Get
     End Property
 
     Friend ReadOnly Property Accounting_unit_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Accounting_unit_nameColumn
+            Return Me.m_Accounting_unit_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property Representative_positionColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Representative_positionColumn
+            Return Me.m_Representative_positionColumn
         End Get
     End Property
 
     Friend ReadOnly Property Representative_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Representative_nameColumn
+            Return Me.m_Representative_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property ZipcodeColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_ZipcodeColumn
+            Return Me.m_ZipcodeColumn
         End Get
     End Property
 
     Friend ReadOnly Property Address1Column() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Address1Column
+            Return Me.m_Address1Column
         End Get
     End Property
 
     Friend ReadOnly Property Address2Column() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Address2Column
+            Return Me.m_Address2Column
         End Get
     End Property
 
     Friend ReadOnly Property PhoneColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_PhoneColumn
+            Return Me.m_PhoneColumn
         End Get
     End Property
 
     Friend ReadOnly Property Bank_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Bank_nameColumn
+            Return Me.m_Bank_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property Branch_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Branch_nameColumn
+            Return Me.m_Branch_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property Account_kbnColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Account_kbnColumn
+            Return Me.m_Account_kbnColumn
         End Get
     End Property
 
     Friend ReadOnly Property Account_numberColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Account_numberColumn
+            Return Me.m_Account_numberColumn
         End Get
     End Property
 
     Friend ReadOnly Property Account_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Account_nameColumn
+            Return Me.m_Account_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property SeqColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_SeqColumn
+            Return Me.m_SeqColumn
         End Get
     End Property
 
     Friend ReadOnly Property Expire_dateColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Expire_dateColumn
+            Return Me.m_Expire_dateColumn
         End Get
     End Property
 
     Friend ReadOnly Property Short_nameColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Short_nameColumn
+            Return Me.m_Short_nameColumn
         End Get
     End Property
 
     Friend ReadOnly Property Medical_no_headerColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Medical_no_headerColumn
+            Return Me.m_Medical_no_headerColumn
         End Get
     End Property
 
     Friend ReadOnly Property Sales_targetColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Sales_targetColumn
+            Return Me.m_Sales_targetColumn
         End Get
     End Property
 
     Friend ReadOnly Property Base_idColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Base_idColumn
+            Return Me.m_Base_idColumn
         End Get
     End Property
 
     Friend ReadOnly Property Create_dateColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Create_dateColumn
+            Return Me.m_Create_dateColumn
         End Get
     End Property
 
     Friend ReadOnly Property Create_user_idColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Create_user_idColumn
+            Return Me.m_Create_user_idColumn
         End Get
     End Property
 
     Friend ReadOnly Property Update_dateColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Update_dateColumn
+            Return Me.m_Update_dateColumn
         End Get
     End Property
 
     Friend ReadOnly Property Update_user_idColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Update_user_idColumn
+            Return Me.m_Update_user_idColumn
         End Get
     End Property
 
     Friend ReadOnly Property Data_stateColumn() As Global.System.Data.DataColumn
         Get
-            Return Accounting_unitTable.m_Data_stateColumn
+            Return Me.m_Data_stateColumn
         End Get
     End Property
 
@@ -282,8 +282,8 @@ Public Class Accounting_unitTable
     End Function
 
     ''' <summary>
-    ''' MyBase.Clone builds the copy through CreateInstance. InitVars then repoints the Shared
-    ''' column fields, by name, at the clone's columns, and every other instance sees that change.
+    ''' MyBase.Clone builds the copy through CreateInstance. InitVars then repoints the column
+    ''' fields, by name, at the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable
         Dim cln As Accounting_unitTable = CType(MyBase.Clone, Accounting_unitTable)
@@ -302,30 +302,30 @@ Public Class Accounting_unitTable
     ''' Looks each column up by name. Any name missing from Columns leaves its field as Nothing.
     ''' </summary>
     Friend Sub InitVars()
-        Accounting_unitTable.m_Accounting_unit_idColumn = MyBase.Columns("Accounting_unit_id")
-        Accounting_unitTable.m_Accounting_unit_nameColumn = MyBase.Columns("Accounting_unit_name")
-        Accounting_unitTable.m_Representative_positionColumn = MyBase.Columns("Representative_position")
-        Accounting_unitTable.m_Representative_nameColumn = MyBase.Columns("Representative_name")
-        Accounting_unitTable.m_ZipcodeColumn = MyBase.Columns("Zipcode")
-        Accounting_unitTable.m_Address1Column = MyBase.Columns("Address1")
-        Accounting_unitTable.m_Address2Column = MyBase.Columns("Address2")
-        Accounting_unitTable.m_PhoneColumn = MyBase.Columns("Phone")
-        Accounting_unitTable.m_Bank_nameColumn = MyBase.Columns("Bank_name")
-        Accounting_unitTable.m_Branch_nameColumn = MyBase.Columns("Branch_name")
-        Accounting_unitTable.m_Account_kbnColumn = MyBase.Columns("Account_kbn")
-        Accounting_unitTable.m_Account_numberColumn = MyBase.Columns("Account_number")
-        Accounting_unitTable.m_Account_nameColumn = MyBase.Columns("Account_name")
-        Accounting_unitTable.m_SeqColumn = MyBase.Columns("Seq")
-        Accounting_unitTable.m_Expire_dateColumn = MyBase.Columns("Expire_date")
-        Accounting_unitTable.m_Short_nameColumn = MyBase.Columns("Short_name")
-        Accounting_unitTable.m_Medical_no_headerColumn = MyBase.Columns("Medical_no_header")
-        Accounting_unitTable.m_Sales_targetColumn = MyBase.Columns("Sales_target")
-        Accounting_unitTable.m_Base_idColumn = MyBase.Columns("Base_id")
-        Accounting_unitTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-        Accounting_unitTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-        Accounting_unitTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-        Accounting_unitTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-        Accounting_unitTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+        Me.m_Accounting_unit_idColumn = MyBase.Columns("Accounting_unit_id")
+        Me.m_Accounting_unit_nameColumn = MyBase.Columns("Accounting_unit_name")
+        Me.m_Representative_positionColumn = MyBase.Columns("Representative_position")
+        Me.m_Representative_nameColumn = MyBase.Columns("Representative_name")
+        Me.m_ZipcodeColumn = MyBase.Columns("Zipcode")
+        Me.m_Address1Column = MyBase.Columns("Address1")
+        Me.m_Address2Column = MyBase.Columns("Address2")
+        Me.m_PhoneColumn = MyBase.Columns("Phone")
+        Me.m_Bank_nameColumn = MyBase.Columns("Bank_name")
+        Me.m_Branch_nameColumn = MyBase.Columns("Branch_name")
+        Me.m_Account_kbnColumn = MyBase.Columns("Account_kbn")
+        Me.m_Account_numberColumn = MyBase.Columns("Account_number")
+        Me.m_Account_nameColumn = MyBase.Columns("Account_name")
+        Me.m_SeqColumn = MyBase.Columns("Seq")
+        Me.m_Expire_dateColumn = MyBase.Columns("Expire_date")
+        Me.m_Short_nameColumn = MyBase.Columns("Short_name")
+        Me.m_Medical_no_headerColumn = MyBase.Columns("Medical_no_header")
+        Me.m_Sales_targetColumn = MyBase.Columns("Sales_target")
+        Me.m_Base_idColumn = MyBase.Columns("Base_id")
+        Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+        Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+        Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+        Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+        Me.m_Data_stateColumn = MyBase.Columns("Data_state")
     End Sub
 
     ''' <summary>
@@ -335,106 +335,104 @@ Public Class Accounting_unitTable
     Friend Sub InitClass()
         ' Accounting_unit_id, Accounting_unit_name, Seq, the four Create/Update fields and
         ' Data_state are the only columns with AllowDBNull False.
-        Accounting_unitTable.m_Accounting_unit_idColumn = New Global.System.Data.DataColumn("Accounting_unit_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Accounting_unit_idColumn)
-        ' Me.m_... reaches the same Shared field that the line above assigned through the class
-        ' name.
+        Me.m_Accounting_unit_idColumn = New Global.System.Data.DataColumn("Accounting_unit_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Accounting_unit_idColumn)
         Me.m_Accounting_unit_idColumn.AllowDBNull = False
         Me.m_Accounting_unit_idColumn.Caption = "Accounting_unit_id"
-        Accounting_unitTable.m_Accounting_unit_nameColumn = New Global.System.Data.DataColumn("Accounting_unit_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Accounting_unit_nameColumn)
+        Me.m_Accounting_unit_nameColumn = New Global.System.Data.DataColumn("Accounting_unit_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Accounting_unit_nameColumn)
         Me.m_Accounting_unit_nameColumn.AllowDBNull = False
         Me.m_Accounting_unit_nameColumn.Caption = "Accounting_unit_name"
-        Accounting_unitTable.m_Representative_positionColumn = New Global.System.Data.DataColumn("Representative_position", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Representative_positionColumn)
+        Me.m_Representative_positionColumn = New Global.System.Data.DataColumn("Representative_position", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Representative_positionColumn)
         Me.m_Representative_positionColumn.AllowDBNull = True
         Me.m_Representative_positionColumn.Caption = "Representative_position"
-        Accounting_unitTable.m_Representative_nameColumn = New Global.System.Data.DataColumn("Representative_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Representative_nameColumn)
+        Me.m_Representative_nameColumn = New Global.System.Data.DataColumn("Representative_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Representative_nameColumn)
         Me.m_Representative_nameColumn.AllowDBNull = True
         Me.m_Representative_nameColumn.Caption = "Representative_name"
-        Accounting_unitTable.m_ZipcodeColumn = New Global.System.Data.DataColumn("Zipcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_ZipcodeColumn)
+        Me.m_ZipcodeColumn = New Global.System.Data.DataColumn("Zipcode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_ZipcodeColumn)
         Me.m_ZipcodeColumn.AllowDBNull = True
         Me.m_ZipcodeColumn.Caption = "Zipcode"
-        Accounting_unitTable.m_Address1Column = New Global.System.Data.DataColumn("Address1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Address1Column)
+        Me.m_Address1Column = New Global.System.Data.DataColumn("Address1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Address1Column)
         Me.m_Address1Column.AllowDBNull = True
         Me.m_Address1Column.Caption = "Address1"
-        Accounting_unitTable.m_Address2Column = New Global.System.Data.DataColumn("Address2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Address2Column)
+        Me.m_Address2Column = New Global.System.Data.DataColumn("Address2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Address2Column)
         Me.m_Address2Column.AllowDBNull = True
         Me.m_Address2Column.Caption = "Address2"
-        Accounting_unitTable.m_PhoneColumn = New Global.System.Data.DataColumn("Phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_PhoneColumn)
+        Me.m_PhoneColumn = New Global.System.Data.DataColumn("Phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_PhoneColumn)
         Me.m_PhoneColumn.AllowDBNull = True
         Me.m_PhoneColumn.Caption = "Phone"
-        Accounting_unitTable.m_Bank_nameColumn = New Global.System.Data.DataColumn("Bank_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Bank_nameColumn)
+        Me.m_Bank_nameColumn = New Global.System.Data.DataColumn("Bank_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Bank_nameColumn)
         Me.m_Bank_nameColumn.AllowDBNull = True
         Me.m_Bank_nameColumn.Caption = "Bank_name"
-        Accounting_unitTable.m_Branch_nameColumn = New Global.System.Data.DataColumn("Branch_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Branch_nameColumn)
+        Me.m_Branch_nameColumn = New Global.System.Data.DataColumn("Branch_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Branch_nameColumn)
         Me.m_Branch_nameColumn.AllowDBNull = True
         Me.m_Branch_nameColumn.Caption = "Branch_name"
         ' Typed as the AccountKbn enum, so stored values must be of that type, or DBNull because
         ' the column allows it.
-        Accounting_unitTable.m_Account_kbnColumn = New Global.System.Data.DataColumn("Account_kbn", GetType(AccountKbn), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Account_kbnColumn)
+        Me.m_Account_kbnColumn = New Global.System.Data.DataColumn("Account_kbn", GetType(AccountKbn), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Account_kbnColumn)
         Me.m_Account_kbnColumn.AllowDBNull = True
         Me.m_Account_kbnColumn.Caption = "Account_kbn"
-        Accounting_unitTable.m_Account_numberColumn = New Global.System.Data.DataColumn("Account_number", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Account_numberColumn)
+        Me.m_Account_numberColumn = New Global.System.Data.DataColumn("Account_number", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Account_numberColumn)
         Me.m_Account_numberColumn.AllowDBNull = True
         Me.m_Account_numberColumn.Caption = "Account_number"
-        Accounting_unitTable.m_Account_nameColumn = New Global.System.Data.DataColumn("Account_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Account_nameColumn)
+        Me.m_Account_nameColumn = New Global.System.Data.DataColumn("Account_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Account_nameColumn)
         Me.m_Account_nameColumn.AllowDBNull = True
         Me.m_Account_nameColumn.Caption = "Account_name"
-        Accounting_unitTable.m_SeqColumn = New Global.System.Data.DataColumn("Seq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_SeqColumn)
+        Me.m_SeqColumn = New Global.System.Data.DataColumn("Seq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_SeqColumn)
         Me.m_SeqColumn.AllowDBNull = False
         Me.m_SeqColumn.Caption = "Seq"
-        Accounting_unitTable.m_Expire_dateColumn = New Global.System.Data.DataColumn("Expire_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Expire_dateColumn)
+        Me.m_Expire_dateColumn = New Global.System.Data.DataColumn("Expire_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Expire_dateColumn)
         Me.m_Expire_dateColumn.AllowDBNull = True
         Me.m_Expire_dateColumn.Caption = "Expire_date"
-        Accounting_unitTable.m_Short_nameColumn = New Global.System.Data.DataColumn("Short_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Short_nameColumn)
+        Me.m_Short_nameColumn = New Global.System.Data.DataColumn("Short_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Short_nameColumn)
         Me.m_Short_nameColumn.AllowDBNull = True
         Me.m_Short_nameColumn.Caption = "Short_name"
-        Accounting_unitTable.m_Medical_no_headerColumn = New Global.System.Data.DataColumn("Medical_no_header", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Medical_no_headerColumn)
+        Me.m_Medical_no_headerColumn = New Global.System.Data.DataColumn("Medical_no_header", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Medical_no_headerColumn)
         Me.m_Medical_no_headerColumn.AllowDBNull = True
         Me.m_Medical_no_headerColumn.Caption = "Medical_no_header"
         ' Decimal keeps the target free of binary rounding.
-        Accounting_unitTable.m_Sales_targetColumn = New Global.System.Data.DataColumn("Sales_target", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Sales_targetColumn)
+        Me.m_Sales_targetColumn = New Global.System.Data.DataColumn("Sales_target", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Sales_targetColumn)
         Me.m_Sales_targetColumn.AllowDBNull = True
         Me.m_Sales_targetColumn.Caption = "Sales_target"
-        Accounting_unitTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Base_idColumn)
+        Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Base_idColumn)
         Me.m_Base_idColumn.AllowDBNull = True
         Me.m_Base_idColumn.Caption = "Base_id"
-        Accounting_unitTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Create_dateColumn)
+        Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_dateColumn)
         Me.m_Create_dateColumn.AllowDBNull = False
         Me.m_Create_dateColumn.Caption = "Create_date"
-        Accounting_unitTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Create_user_idColumn)
+        Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_user_idColumn)
         Me.m_Create_user_idColumn.AllowDBNull = False
         Me.m_Create_user_idColumn.Caption = "Create_user_id"
-        Accounting_unitTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Update_dateColumn)
+        Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_dateColumn)
         Me.m_Update_dateColumn.AllowDBNull = False
         Me.m_Update_dateColumn.Caption = "Update_date"
-        Accounting_unitTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Update_user_idColumn)
+        Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_user_idColumn)
         Me.m_Update_user_idColumn.AllowDBNull = False
         Me.m_Update_user_idColumn.Caption = "Update_user_id"
         ' Typed as the DataState enum, and a value is required.
-        Accounting_unitTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(DataState), Nothing, Global.System.Data.MappingType.Element)
-        MyBase.Columns.Add(Accounting_unitTable.m_Data_stateColumn)
+        Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(DataState), Nothing, Global.System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Data_stateColumn)
         Me.m_Data_stateColumn.AllowDBNull = False
         Me.m_Data_stateColumn.Caption = "Data_state"
     End Sub

@@ -16,10 +16,10 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Reservation_idColumn As DataColumn
-        Private Shared m_Online_reservation_idColumn As DataColumn
-        Private Shared m_Reservation_start_dateColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Reservation_idColumn As DataColumn
+        Private m_Online_reservation_idColumn As DataColumn
+        Private m_Reservation_start_dateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Reservation_start_viewTable")
@@ -211,19 +211,19 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Reservation_status_idColumn As DataColumn
-        Private Shared m_Reservation_status_nameColumn As DataColumn
-        Private Shared m_Back_colorColumn As DataColumn
-        Private Shared m_Delete_flagColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Expire_dateColumn As DataColumn
-        Private Shared m_Status_changeColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Reservation_status_idColumn As DataColumn
+        Private m_Reservation_status_nameColumn As DataColumn
+        Private m_Back_colorColumn As DataColumn
+        Private m_Delete_flagColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Expire_dateColumn As DataColumn
+        Private m_Status_changeColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Reservation_statusTable")

@@ -9,28 +9,28 @@ Namespace Schema
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These fields are Shared like those in Calendar_memoTable, so the last InitClass or InitVars
-    ''' call on any instance decides what every instance's accessors return.
+    ''' These fields belong to this instance, like those in Calendar_memoTable, so only its own
+    ''' InitClass or InitVars call decides what its accessors return.
     ''' </summary>
-    Private Shared m_Memo_idColumn As DataColumn
-    Private Shared m_Memo_dateColumn As DataColumn
-    Private Shared m_Start_room_idColumn As DataColumn
-    Private Shared m_End_room_idColumn As DataColumn
-    Private Shared m_Start_timeColumn As DataColumn
-    Private Shared m_End_timeColumn As DataColumn
-    Private Shared m_Memo_textColumn As DataColumn
-    Private Shared m_Parent_memo_idColumn As DataColumn
+    Private m_Memo_idColumn As DataColumn
+    Private m_Memo_dateColumn As DataColumn
+    Private m_Start_room_idColumn As DataColumn
+    Private m_End_room_idColumn As DataColumn
+    Private m_Start_timeColumn As DataColumn
+    Private m_End_timeColumn As DataColumn
+    Private m_Memo_textColumn As DataColumn
+    Private m_Parent_memo_idColumn As DataColumn
 
     ''' <summary>
     ''' From Base_id onward the columns match the audit columns of Calendar_memoTable in name, type
     ''' and nullability.
     ''' </summary>
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("Calendar_line_memoTable")

@@ -9,20 +9,20 @@ Namespace Schema
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared, so every instance's accessors return whichever columns
-    ''' InitClass or InitVars last assigned, on any instance.
+    ''' These column fields belong to this instance, so its accessors return the columns its own
+    ''' InitClass or InitVars assigned.
     ''' </summary>
-    Private Shared m_Memo_idColumn As DataColumn
-    Private Shared m_Memo_dateColumn As DataColumn
-    Private Shared m_Memo_textColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Back_colorColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Memo_idColumn As DataColumn
+    Private m_Memo_dateColumn As DataColumn
+    Private m_Memo_textColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Back_colorColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("Calendar_memoTable")

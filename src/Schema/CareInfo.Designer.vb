@@ -8,34 +8,34 @@ Public Class Division_workTable
     Inherits System.Data.DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Division_work_idColumn As System.Data.DataColumn
-    Private Shared m_Division_work_sum_idColumn As System.Data.DataColumn
-    Private Shared m_RennumColumn As System.Data.DataColumn
-    Private Shared m_Syoho_kbnColumn As System.Data.DataColumn
-    Private Shared m_Division_codeColumn As System.Data.DataColumn
-    Private Shared m_Master_codeColumn As System.Data.DataColumn
-    Private Shared m_Master_kindColumn As System.Data.DataColumn
-    Private Shared m_SuryoColumn As System.Data.DataColumn
-    Private Shared m_QuantityColumn As System.Data.DataColumn
-    Private Shared m_TensuColumn As System.Data.DataColumn
-    Private Shared m_Input_commentColumn As System.Data.DataColumn
-    Private Shared m_Input_1Column As System.Data.DataColumn
-    Private Shared m_Input_2Column As System.Data.DataColumn
-    Private Shared m_Input_3Column As System.Data.DataColumn
-    Private Shared m_Input_4Column As System.Data.DataColumn
-    Private Shared m_Generic_flgColumn As System.Data.DataColumn
-    Private Shared m_Mix_flgColumn As System.Data.DataColumn
-    Private Shared m_Disp_suryoColumn As System.Data.DataColumn
-    Private Shared m_Disp_unit_codeColumn As System.Data.DataColumn
-    Private Shared m_Base_idColumn As System.Data.DataColumn
-    Private Shared m_Create_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As System.Data.DataColumn
-    Private Shared m_Update_dateColumn As System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As System.Data.DataColumn
-    Private Shared m_Data_stateColumn As System.Data.DataColumn
-    Private Shared m_Bunkatsu1Column As System.Data.DataColumn
-    Private Shared m_Bunkatsu2Column As System.Data.DataColumn
-    Private Shared m_Bunkatsu3Column As System.Data.DataColumn
+    Private m_Division_work_idColumn As System.Data.DataColumn
+    Private m_Division_work_sum_idColumn As System.Data.DataColumn
+    Private m_RennumColumn As System.Data.DataColumn
+    Private m_Syoho_kbnColumn As System.Data.DataColumn
+    Private m_Division_codeColumn As System.Data.DataColumn
+    Private m_Master_codeColumn As System.Data.DataColumn
+    Private m_Master_kindColumn As System.Data.DataColumn
+    Private m_SuryoColumn As System.Data.DataColumn
+    Private m_QuantityColumn As System.Data.DataColumn
+    Private m_TensuColumn As System.Data.DataColumn
+    Private m_Input_commentColumn As System.Data.DataColumn
+    Private m_Input_1Column As System.Data.DataColumn
+    Private m_Input_2Column As System.Data.DataColumn
+    Private m_Input_3Column As System.Data.DataColumn
+    Private m_Input_4Column As System.Data.DataColumn
+    Private m_Generic_flgColumn As System.Data.DataColumn
+    Private m_Mix_flgColumn As System.Data.DataColumn
+    Private m_Disp_suryoColumn As System.Data.DataColumn
+    Private m_Disp_unit_codeColumn As System.Data.DataColumn
+    Private m_Base_idColumn As System.Data.DataColumn
+    Private m_Create_dateColumn As System.Data.DataColumn
+    Private m_Create_user_idColumn As System.Data.DataColumn
+    Private m_Update_dateColumn As System.Data.DataColumn
+    Private m_Update_user_idColumn As System.Data.DataColumn
+    Private m_Data_stateColumn As System.Data.DataColumn
+    Private m_Bunkatsu1Column As System.Data.DataColumn
+    Private m_Bunkatsu2Column As System.Data.DataColumn
+    Private m_Bunkatsu3Column As System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Division_workTable")
@@ -447,15 +447,15 @@ Public Class Dm_controlTable
     Inherits System.Data.DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Dm_control_idColumn As System.Data.DataColumn
-    Private Shared m_Print_dateColumn As System.Data.DataColumn
-    Private Shared m_TitleColumn As System.Data.DataColumn
-    Private Shared m_Base_idColumn As System.Data.DataColumn
-    Private Shared m_Create_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As System.Data.DataColumn
-    Private Shared m_Update_dateColumn As System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As System.Data.DataColumn
-    Private Shared m_Data_stateColumn As System.Data.DataColumn
+    Private m_Dm_control_idColumn As System.Data.DataColumn
+    Private m_Print_dateColumn As System.Data.DataColumn
+    Private m_TitleColumn As System.Data.DataColumn
+    Private m_Base_idColumn As System.Data.DataColumn
+    Private m_Create_dateColumn As System.Data.DataColumn
+    Private m_Create_user_idColumn As System.Data.DataColumn
+    Private m_Update_dateColumn As System.Data.DataColumn
+    Private m_Update_user_idColumn As System.Data.DataColumn
+    Private m_Data_stateColumn As System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Dm_controlTable")

@@ -10,19 +10,19 @@ Public Class Cg_custom_detailTable
 
 
     ''' <summary>
-    ''' These fields are Shared, so all instances of this class use one set of column references.
-    ''' InitClass and InitVars overwrite them.
+    ''' These fields belong to this instance, so each table has its own column references.
+    ''' InitClass and InitVars set them.
     ''' </summary>
-    Private Shared m_Custom_detail_idColumn As DataColumn
-    Private Shared m_Custom_layout_idColumn As DataColumn
-    Private Shared m_Detail_sheet_idColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Custom_detail_idColumn As DataColumn
+    Private m_Custom_layout_idColumn As DataColumn
+    Private m_Detail_sheet_idColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' The table name is fixed here, and InitClass builds the ten columns.

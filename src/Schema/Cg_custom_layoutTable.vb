@@ -10,19 +10,19 @@ Public Class Cg_custom_layoutTable
 
 
     ''' <summary>
-    ''' Shared fields: one set of column references serves all instances, and InitClass or InitVars
-    ''' replaces them.
+    ''' Instance fields: each table holds its own column references, and InitClass or InitVars
+    ''' sets them.
     ''' </summary>
-    Private Shared m_Custom_layout_idColumn As DataColumn
-    Private Shared m_Custom_layout_nameColumn As DataColumn
-    Private Shared m_Basis_sheet_idColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Custom_layout_idColumn As DataColumn
+    Private m_Custom_layout_nameColumn As DataColumn
+    Private m_Basis_sheet_idColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' Uses the fixed table name, and InitClass creates the ten columns.

@@ -10,18 +10,17 @@ Public Class Cg_layoutTable
 
 
     ''' <summary>
-    ''' Shared across instances, so the latest InitClass or InitVars sets these for every table of
-    ''' this class.
+    ''' These belong to this instance; its own InitClass or InitVars sets them.
     ''' </summary>
-    Private Shared m_Layout_idColumn As DataColumn
-    Private Shared m_Layout_nameColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Layout_idColumn As DataColumn
+    Private m_Layout_nameColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' The table name is fixed, and InitClass creates the nine columns.

@@ -15,23 +15,23 @@ Public Class Drugs_genericTable
 Inherits DataTable
 Implements System.Collections.IEnumerable
 
-      Private Shared m_Drugs_generic_idColumn As DataColumn
-      Private Shared m_Yakkakizyun_codeColumn As DataColumn
-      Private Shared m_Ingredients_nameColumn As DataColumn
-      Private Shared m_NameColumn As DataColumn
-      Private Shared m_Generic_kbnColumn As DataColumn
-      Private Shared m_Henkou_dateColumn As DataColumn
-      Private Shared m_Keika_dateColumn As DataColumn
-      Private Shared m_RemarkColumn As DataColumn
-      Private Shared m_Start_dateColumn As DataColumn
-      Private Shared m_End_dateColumn As DataColumn
-      Private Shared m_Base_idColumn As DataColumn
-      Private Shared m_Create_dateColumn As DataColumn
-      Private Shared m_Create_user_idColumn As DataColumn
-      Private Shared m_Update_dateColumn As DataColumn
-      Private Shared m_Update_user_idColumn As DataColumn
+      Private m_Drugs_generic_idColumn As DataColumn
+      Private m_Yakkakizyun_codeColumn As DataColumn
+      Private m_Ingredients_nameColumn As DataColumn
+      Private m_NameColumn As DataColumn
+      Private m_Generic_kbnColumn As DataColumn
+      Private m_Henkou_dateColumn As DataColumn
+      Private m_Keika_dateColumn As DataColumn
+      Private m_RemarkColumn As DataColumn
+      Private m_Start_dateColumn As DataColumn
+      Private m_End_dateColumn As DataColumn
+      Private m_Base_idColumn As DataColumn
+      Private m_Create_dateColumn As DataColumn
+      Private m_Create_user_idColumn As DataColumn
+      Private m_Update_dateColumn As DataColumn
+      Private m_Update_user_idColumn As DataColumn
     
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 
     Friend Sub New()
@@ -383,15 +383,15 @@ Public Class Drugallergy_yakutblTable
 Inherits DataTable
 Implements System.Collections.IEnumerable
 
-      Private Shared m_Allergy_numColumn As DataColumn
-      Private Shared m_Toroku_codeColumn As DataColumn
-      Private Shared m_Base_idColumn As DataColumn
-      Private Shared m_Create_dateColumn As DataColumn
-      Private Shared m_Create_user_idColumn As DataColumn
-      Private Shared m_Update_dateColumn As DataColumn
-      Private Shared m_Update_user_idColumn As DataColumn
+      Private m_Allergy_numColumn As DataColumn
+      Private m_Toroku_codeColumn As DataColumn
+      Private m_Base_idColumn As DataColumn
+      Private m_Create_dateColumn As DataColumn
+      Private m_Create_user_idColumn As DataColumn
+      Private m_Update_dateColumn As DataColumn
+      Private m_Update_user_idColumn As DataColumn
     
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 
     Friend Sub New()

@@ -15,99 +15,99 @@ Public Class ClinicTable
     ''' InitClass sets each field when a table is built, and InitVars sets them again after Clone.
     ''' The Friend properties below return these fields unchanged.
     ''' </summary>
-    Private Shared m_Clinic_idColumn As DataColumn
-    Private Shared m_Auto_medical_no_flagColumn As DataColumn
-    Private Shared m_Initial_medical_noColumn As DataColumn
-    Private Shared m_Clinic_nameColumn As DataColumn
-    Private Shared m_Representative_positionColumn As DataColumn
-    Private Shared m_Representative_nameColumn As DataColumn
-    Private Shared m_ZipcodeColumn As DataColumn
-    Private Shared m_Address1Column As DataColumn
-    Private Shared m_Address2Column As DataColumn
-    Private Shared m_PhoneColumn As DataColumn
-    Private Shared m_FaxColumn As DataColumn
-    Private Shared m_Start_timeColumn As DataColumn
-    Private Shared m_End_timeColumn As DataColumn
-    Private Shared m_Unit_timeColumn As DataColumn
-    Private Shared m_Reserve_repetition_flagColumn As DataColumn
-    Private Shared m_Reserve_start_time_kbnColumn As DataColumn
-    Private Shared m_Blink_minutesColumn As DataColumn
-    Private Shared m_Off_sunday_flagColumn As DataColumn
-    Private Shared m_Off_monday_flagColumn As DataColumn
-    Private Shared m_Off_tuesday_flagColumn As DataColumn
-    Private Shared m_Off_wednesday_flagColumn As DataColumn
-    Private Shared m_Off_thursday_flagColumn As DataColumn
-    Private Shared m_Off_friday_flagColumn As DataColumn
-    Private Shared m_Off_saturday_flagColumn As DataColumn
-    Private Shared m_Course_expire_kbnColumn As DataColumn
-    Private Shared m_Course_account_timingColumn As DataColumn
-    Private Shared m_Course_odd_timingColumn As DataColumn
-    Private Shared m_Course_earmarkedColumn As DataColumn
-    Private Shared m_Option_point_flagColumn As DataColumn
-    Private Shared m_Option_schedule_flagColumn As DataColumn
-    Private Shared m_Option_receipt_flagColumn As DataColumn
-    Private Shared m_Option_image_flagColumn As DataColumn
-    Private Shared m_Pas_patient_flagColumn As DataColumn
-    Private Shared m_Pas_contact_flagColumn As DataColumn
-    Private Shared m_Pas_todo_flagColumn As DataColumn
-    Private Shared m_Pas_memo_flagColumn As DataColumn
-    Private Shared m_Pas_reservation_flagColumn As DataColumn
-    Private Shared m_Pas_medicalrecord_flagColumn As DataColumn
-    Private Shared m_Pas_image_flagColumn As DataColumn
-    Private Shared m_Pas_account_flagColumn As DataColumn
-    Private Shared m_Pas_file_flagColumn As DataColumn
-    Private Shared m_Pas_course_flagColumn As DataColumn
-    Private Shared m_Pas_calendar_flagColumn As DataColumn
-    Private Shared m_Pas_insurance_flagColumn As DataColumn
-    Private Shared m_Pas_insurance_practice_flagColumn As DataColumn
-    Private Shared m_Pas_insurance_account_flagColumn As DataColumn
-    Private Shared m_Sender_addressColumn As DataColumn
-    Private Shared m_Smtp_serverColumn As DataColumn
-    Private Shared m_License_dbColumn As DataColumn
-    Private Shared m_License_countColumn As DataColumn
-    Private Shared m_License_support_dateColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Expire_dateColumn As DataColumn
-    Private Shared m_Reservation_compulsory_input_flagColumn As DataColumn
-    Private Shared m_Clinic_codeColumn As DataColumn
-    Private Shared m_Clinic_receipt_nameColumn As DataColumn
-    Private Shared m_EstablishColumn As DataColumn
-    Private Shared m_Medical_kbnColumn As DataColumn
-    Private Shared m_Prefecture_codeColumn As DataColumn
-    Private Shared m_Syoho_kbnColumn As DataColumn
-    Private Shared m_Medical_no_digitsColumn As DataColumn
-    Private Shared m_Option_eye_flagColumn As DataColumn
-    Private Shared m_Option_qrcode_flagColumn As DataColumn
-    Private Shared m_Option_multi_server_flagColumn As DataColumn
-    Private Shared m_Option_migrated_flagColumn As DataColumn
-    Private Shared m_Generic_kbnColumn As DataColumn
-    Private Shared m_Option_interview_sheet_flagColumn As DataColumn
-    Private Shared m_Option_dental_formula_flagColumn As DataColumn
-    Private Shared m_Option_kinki_check_flagColumn As DataColumn
-    Private Shared m_Option_examination_card_flagColumn As DataColumn
-    Private Shared m_Option_pconnect_flagColumn As DataColumn
-    Private Shared m_Option_drugs_info_flagColumn As DataColumn
-    Private Shared m_Accounting_default_kbnColumn As DataColumn
-    Private Shared m_Course_expire_day_kbnColumn As DataColumn
-    Private Shared m_Priority_patient_color1Column As DataColumn
-    Private Shared m_Priority_patient_color2Column As DataColumn
-    Private Shared m_Priority_patient_color3Column As DataColumn
-    Private Shared m_Comment_kbnColumn As DataColumn
-    Private Shared m_Option_online_reservation_flagColumn As DataColumn
-    Private Shared m_Option_cash_drawer_flagColumn As DataColumn
-    Private Shared m_Option_cash_change_flagColumn As DataColumn
-    Private Shared m_Option_monshin_flagColumn As DataColumn
-    Private Shared m_Auto_time_kbnColumn As DataColumn
-    Private Shared m_Discount_decimals_kbnColumn As DataColumn
-    Private Shared m_Medicalrecord71_view_flagColumn As DataColumn
-    Private Shared m_Clinic_name_receipt_fileColumn As DataColumn
-    Private Shared m_Option_video_chat_flagColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Clinic_idColumn As DataColumn
+    Private m_Auto_medical_no_flagColumn As DataColumn
+    Private m_Initial_medical_noColumn As DataColumn
+    Private m_Clinic_nameColumn As DataColumn
+    Private m_Representative_positionColumn As DataColumn
+    Private m_Representative_nameColumn As DataColumn
+    Private m_ZipcodeColumn As DataColumn
+    Private m_Address1Column As DataColumn
+    Private m_Address2Column As DataColumn
+    Private m_PhoneColumn As DataColumn
+    Private m_FaxColumn As DataColumn
+    Private m_Start_timeColumn As DataColumn
+    Private m_End_timeColumn As DataColumn
+    Private m_Unit_timeColumn As DataColumn
+    Private m_Reserve_repetition_flagColumn As DataColumn
+    Private m_Reserve_start_time_kbnColumn As DataColumn
+    Private m_Blink_minutesColumn As DataColumn
+    Private m_Off_sunday_flagColumn As DataColumn
+    Private m_Off_monday_flagColumn As DataColumn
+    Private m_Off_tuesday_flagColumn As DataColumn
+    Private m_Off_wednesday_flagColumn As DataColumn
+    Private m_Off_thursday_flagColumn As DataColumn
+    Private m_Off_friday_flagColumn As DataColumn
+    Private m_Off_saturday_flagColumn As DataColumn
+    Private m_Course_expire_kbnColumn As DataColumn
+    Private m_Course_account_timingColumn As DataColumn
+    Private m_Course_odd_timingColumn As DataColumn
+    Private m_Course_earmarkedColumn As DataColumn
+    Private m_Option_point_flagColumn As DataColumn
+    Private m_Option_schedule_flagColumn As DataColumn
+    Private m_Option_receipt_flagColumn As DataColumn
+    Private m_Option_image_flagColumn As DataColumn
+    Private m_Pas_patient_flagColumn As DataColumn
+    Private m_Pas_contact_flagColumn As DataColumn
+    Private m_Pas_todo_flagColumn As DataColumn
+    Private m_Pas_memo_flagColumn As DataColumn
+    Private m_Pas_reservation_flagColumn As DataColumn
+    Private m_Pas_medicalrecord_flagColumn As DataColumn
+    Private m_Pas_image_flagColumn As DataColumn
+    Private m_Pas_account_flagColumn As DataColumn
+    Private m_Pas_file_flagColumn As DataColumn
+    Private m_Pas_course_flagColumn As DataColumn
+    Private m_Pas_calendar_flagColumn As DataColumn
+    Private m_Pas_insurance_flagColumn As DataColumn
+    Private m_Pas_insurance_practice_flagColumn As DataColumn
+    Private m_Pas_insurance_account_flagColumn As DataColumn
+    Private m_Sender_addressColumn As DataColumn
+    Private m_Smtp_serverColumn As DataColumn
+    Private m_License_dbColumn As DataColumn
+    Private m_License_countColumn As DataColumn
+    Private m_License_support_dateColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Expire_dateColumn As DataColumn
+    Private m_Reservation_compulsory_input_flagColumn As DataColumn
+    Private m_Clinic_codeColumn As DataColumn
+    Private m_Clinic_receipt_nameColumn As DataColumn
+    Private m_EstablishColumn As DataColumn
+    Private m_Medical_kbnColumn As DataColumn
+    Private m_Prefecture_codeColumn As DataColumn
+    Private m_Syoho_kbnColumn As DataColumn
+    Private m_Medical_no_digitsColumn As DataColumn
+    Private m_Option_eye_flagColumn As DataColumn
+    Private m_Option_qrcode_flagColumn As DataColumn
+    Private m_Option_multi_server_flagColumn As DataColumn
+    Private m_Option_migrated_flagColumn As DataColumn
+    Private m_Generic_kbnColumn As DataColumn
+    Private m_Option_interview_sheet_flagColumn As DataColumn
+    Private m_Option_dental_formula_flagColumn As DataColumn
+    Private m_Option_kinki_check_flagColumn As DataColumn
+    Private m_Option_examination_card_flagColumn As DataColumn
+    Private m_Option_pconnect_flagColumn As DataColumn
+    Private m_Option_drugs_info_flagColumn As DataColumn
+    Private m_Accounting_default_kbnColumn As DataColumn
+    Private m_Course_expire_day_kbnColumn As DataColumn
+    Private m_Priority_patient_color1Column As DataColumn
+    Private m_Priority_patient_color2Column As DataColumn
+    Private m_Priority_patient_color3Column As DataColumn
+    Private m_Comment_kbnColumn As DataColumn
+    Private m_Option_online_reservation_flagColumn As DataColumn
+    Private m_Option_cash_drawer_flagColumn As DataColumn
+    Private m_Option_cash_change_flagColumn As DataColumn
+    Private m_Option_monshin_flagColumn As DataColumn
+    Private m_Auto_time_kbnColumn As DataColumn
+    Private m_Discount_decimals_kbnColumn As DataColumn
+    Private m_Medicalrecord71_view_flagColumn As DataColumn
+    Private m_Clinic_name_receipt_fileColumn As DataColumn
+    Private m_Option_video_chat_flagColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' Names the table ClinicTable and builds all columns through InitClass. No primary key and no

@@ -13,40 +13,40 @@ Public Class ContraindicationTable
   Implements System.Collections.IEnumerable
 
 #Region " Private Data "
-  Private Shared m_Contraindication_idColumn As DataColumn
-  Private Shared m_Staff_idColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_1_flagColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_2_flagColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_3_flagColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_4_flagColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_5_flagColumn As DataColumn
-  Private Shared m_Incompatible_drugs_level_6_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_1_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_2_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_3_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_4_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_5_flagColumn As DataColumn
-  Private Shared m_Contraindication_level_6_flagColumn As DataColumn
-  Private Shared m_Target_age_level_1_flagColumn As DataColumn
-  Private Shared m_Target_age_level_2_flagColumn As DataColumn
-  Private Shared m_Target_age_level_3_flagColumn As DataColumn
-  Private Shared m_Target_age_level_4_flagColumn As DataColumn
-  Private Shared m_Target_age_level_5_flagColumn As DataColumn
-  Private Shared m_Target_age_level_6_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_1_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_2_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_3_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_4_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_5_flagColumn As DataColumn
-  Private Shared m_Food_allerg_level_6_flagColumn As DataColumn
-  Private Shared m_Drug_allergy_flagColumn As DataColumn
-  Private Shared m_Dosage_flagColumn As DataColumn
-  Private Shared m_Base_idColumn As DataColumn
-  Private Shared m_Create_dateColumn As DataColumn
-  Private Shared m_Create_user_idColumn As DataColumn
-  Private Shared m_Update_dateColumn As DataColumn
-  Private Shared m_Update_user_idColumn As DataColumn
-  Private Shared m_Data_stateColumn As DataColumn
+  Private m_Contraindication_idColumn As DataColumn
+  Private m_Staff_idColumn As DataColumn
+  Private m_Incompatible_drugs_level_1_flagColumn As DataColumn
+  Private m_Incompatible_drugs_level_2_flagColumn As DataColumn
+  Private m_Incompatible_drugs_level_3_flagColumn As DataColumn
+  Private m_Incompatible_drugs_level_4_flagColumn As DataColumn
+  Private m_Incompatible_drugs_level_5_flagColumn As DataColumn
+  Private m_Incompatible_drugs_level_6_flagColumn As DataColumn
+  Private m_Contraindication_level_1_flagColumn As DataColumn
+  Private m_Contraindication_level_2_flagColumn As DataColumn
+  Private m_Contraindication_level_3_flagColumn As DataColumn
+  Private m_Contraindication_level_4_flagColumn As DataColumn
+  Private m_Contraindication_level_5_flagColumn As DataColumn
+  Private m_Contraindication_level_6_flagColumn As DataColumn
+  Private m_Target_age_level_1_flagColumn As DataColumn
+  Private m_Target_age_level_2_flagColumn As DataColumn
+  Private m_Target_age_level_3_flagColumn As DataColumn
+  Private m_Target_age_level_4_flagColumn As DataColumn
+  Private m_Target_age_level_5_flagColumn As DataColumn
+  Private m_Target_age_level_6_flagColumn As DataColumn
+  Private m_Food_allerg_level_1_flagColumn As DataColumn
+  Private m_Food_allerg_level_2_flagColumn As DataColumn
+  Private m_Food_allerg_level_3_flagColumn As DataColumn
+  Private m_Food_allerg_level_4_flagColumn As DataColumn
+  Private m_Food_allerg_level_5_flagColumn As DataColumn
+  Private m_Food_allerg_level_6_flagColumn As DataColumn
+  Private m_Drug_allergy_flagColumn As DataColumn
+  Private m_Dosage_flagColumn As DataColumn
+  Private m_Base_idColumn As DataColumn
+  Private m_Create_dateColumn As DataColumn
+  Private m_Create_user_idColumn As DataColumn
+  Private m_Update_dateColumn As DataColumn
+  Private m_Update_user_idColumn As DataColumn
+  Private m_Data_stateColumn As DataColumn
 #End Region
 
 #Region " Constructors "

@@ -14,14 +14,14 @@ Namespace Schema
         Implements IEnumerable
 
 
-        Private Shared m_Ryoho_codeColumn As DataColumn '料金コード(比較用)
-        Private Shared m_Ryoho_meiColumn As DataColumn '料金名
-        Private Shared m_Base_idColumn As DataColumn '施設コード
-        Private Shared m_Create_dateColumn As DataColumn '作成日
-        Private Shared m_Create_user_idColumn As DataColumn '作成者ID
-        Private Shared m_Update_dateColumn As DataColumn '更新日
-        Private Shared m_Update_user_idColumn As DataColumn '更新者ID
-        Private Shared m_Data_stateColumn As DataColumn 'データステータス
+        Private m_Ryoho_codeColumn As DataColumn '料金コード(比較用)
+        Private m_Ryoho_meiColumn As DataColumn '料金名
+        Private m_Base_idColumn As DataColumn '施設コード
+        Private m_Create_dateColumn As DataColumn '作成日
+        Private m_Create_user_idColumn As DataColumn '作成者ID
+        Private m_Update_dateColumn As DataColumn '更新日
+        Private m_Update_user_idColumn As DataColumn '更新者ID
+        Private m_Data_stateColumn As DataColumn 'データステータス
 
 #Region "Constructor"
         Friend Sub New()

@@ -13,25 +13,25 @@ Namespace Schema
         Implements IEnumerable
 
 
-        Private Shared m_Saler_idColumn As DataColumn '販売店ID
-        Private Shared m_Saler_nameColumn As DataColumn '販売店名
-        Private Shared m_ZipcodeColumn As DataColumn '郵便番号
-        Private Shared m_Address1Column As DataColumn '住所1
-        Private Shared m_Address2Column As DataColumn '住所2
-        Private Shared m_PhoneColumn As DataColumn '電話番号
-        Private Shared m_FaxColumn As DataColumn 'FAX
-        Private Shared m_Charge_sectionColumn As DataColumn '担当者部署
-        Private Shared m_Charge_nameColumn As DataColumn '担当者名
-        Private Shared m_Email_addressColumn As DataColumn 'メールアドレス
-        Private Shared m_RemarkColumn As DataColumn 'Remark
-        Private Shared m_SeqColumn As DataColumn '並び順
-        Private Shared m_Expire_dateColumn As DataColumn '失効日
-        Private Shared m_Base_idColumn As DataColumn '施設コード
-        Private Shared m_Create_dateColumn As DataColumn '作成日
-        Private Shared m_Create_user_idColumn As DataColumn '作成者ID
-        Private Shared m_Update_dateColumn As DataColumn '更新日
-        Private Shared m_Update_user_idColumn As DataColumn '更新者ID
-        Private Shared m_Data_stateColumn As DataColumn 'データステータス
+        Private m_Saler_idColumn As DataColumn '販売店ID
+        Private m_Saler_nameColumn As DataColumn '販売店名
+        Private m_ZipcodeColumn As DataColumn '郵便番号
+        Private m_Address1Column As DataColumn '住所1
+        Private m_Address2Column As DataColumn '住所2
+        Private m_PhoneColumn As DataColumn '電話番号
+        Private m_FaxColumn As DataColumn 'FAX
+        Private m_Charge_sectionColumn As DataColumn '担当者部署
+        Private m_Charge_nameColumn As DataColumn '担当者名
+        Private m_Email_addressColumn As DataColumn 'メールアドレス
+        Private m_RemarkColumn As DataColumn 'Remark
+        Private m_SeqColumn As DataColumn '並び順
+        Private m_Expire_dateColumn As DataColumn '失効日
+        Private m_Base_idColumn As DataColumn '施設コード
+        Private m_Create_dateColumn As DataColumn '作成日
+        Private m_Create_user_idColumn As DataColumn '作成者ID
+        Private m_Update_dateColumn As DataColumn '更新日
+        Private m_Update_user_idColumn As DataColumn '更新者ID
+        Private m_Data_stateColumn As DataColumn 'データステータス
 
 #Region "Constructor"
         Friend Sub New()

@@ -6,9 +6,7 @@ Namespace Schema
 
     ''' <summary>
     ''' Typed table for form values. Each row ties a Value string to option, column, layout,
-    ''' patient, record and base ids, plus audit fields. The column fields are Shared, so every
-    ''' instance of this class reads the same references. Whichever instance last ran InitClass or
-    ''' InitVars decides which table's columns those references belong to.
+    ''' patient, record and base ids, plus audit fields.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class Cg_valueTable
@@ -16,33 +14,33 @@ Namespace Schema
         Implements System.Collections.IEnumerable
         ' TABLE SCHEMA
 
-        Private Shared m_Value_idColumn As DataColumn          ' Value_id
+        Private m_Value_idColumn As DataColumn          ' Value_id
 
-        Private Shared m_ValueColumn As DataColumn          ' Value
+        Private m_ValueColumn As DataColumn          ' Value
 
-        Private Shared m_Option_idColumn As DataColumn          ' Option_id
+        Private m_Option_idColumn As DataColumn          ' Option_id
 
-        Private Shared m_Column_idColumn As DataColumn          ' Column_id
+        Private m_Column_idColumn As DataColumn          ' Column_id
 
-        Private Shared m_Layout_idColumn As DataColumn          ' Layout_id
+        Private m_Layout_idColumn As DataColumn          ' Layout_id
 
-        Private Shared m_Patient_idColumn As DataColumn          ' Patient_id
+        Private m_Patient_idColumn As DataColumn          ' Patient_id
 
-        Private Shared m_Row_noColumn As DataColumn          ' Row_no
+        Private m_Row_noColumn As DataColumn          ' Row_no
 
-        Private Shared m_Medicalrecord_idColumn As DataColumn          ' Medicalrecord_id
+        Private m_Medicalrecord_idColumn As DataColumn          ' Medicalrecord_id
 
-        Private Shared m_Base_idColumn As DataColumn          ' Base_id
+        Private m_Base_idColumn As DataColumn          ' Base_id
 
-        Private Shared m_Create_dateColumn As DataColumn          ' Create_date
+        Private m_Create_dateColumn As DataColumn          ' Create_date
 
-        Private Shared m_Create_user_idColumn As DataColumn          ' Create_user_id
+        Private m_Create_user_idColumn As DataColumn          ' Create_user_id
 
-        Private Shared m_Update_dateColumn As DataColumn          ' Update_date
+        Private m_Update_dateColumn As DataColumn          ' Update_date
 
-        Private Shared m_Update_user_idColumn As DataColumn          ' Update_user_id
+        Private m_Update_user_idColumn As DataColumn          ' Update_user_id
 
-        Private Shared m_Data_stateColumn As DataColumn          ' Data_state
+        Private m_Data_stateColumn As DataColumn          ' Data_state
 
 
 #Region "Construstors"
@@ -51,7 +49,7 @@ Namespace Schema
 
         Friend Sub New()
             ' The table name is fixed here. InitClass must run before any column property is read,
-            ' because it also sets the Shared fields.
+            ' because it also sets the column fields.
             MyBase.New("Cg_valueTable")
             Me.InitClass()
         End Sub 'New		
@@ -224,16 +222,16 @@ Namespace Schema
         ' CREATEINSTANCE & CLONE
 
         Public Overrides Function Clone() As DataTable
-            ' MyBase.Clone builds the copy through CreateInstance, so the Shared column fields may
-            ' still point at another instance's columns. InitVars looks each column up by name and
-            ' rebinds them to the clone's columns before the clone is returned.
+            ' MyBase.Clone builds the copy through CreateInstance, so the clone's column fields may
+            ' still point at the columns its InitClass built. InitVars looks each column up by name
+            ' and rebinds them to the clone's columns before the clone is returned.
             Dim cln As Cg_valueTable = CType(MyBase.Clone(), Cg_valueTable)
             cln.InitVars()
             Return cln
         End Function 'Clone
 
         Protected Overrides Function CreateInstance() As DataTable
-            ' Called by the base Clone. New runs InitClass, which also resets the Shared column
+            ' Called by the base Clone. New runs InitClass, which also sets the new table's column
             ' fields.
             Return New Cg_valueTable
         End Function
@@ -432,9 +430,7 @@ Namespace Schema
 #Region "DataTable"
     ''' <summary>
     ''' Typed table for the check view: application ids, patient, nine integer check flags, a
-    ''' patient update stamp and the common audit fields. The column fields are Shared, so every
-    ''' instance of this class reads the same references. Whichever instance last ran InitClass or
-    ''' InitVars decides which table's columns those references belong to.
+    ''' patient update stamp and the common audit fields.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Public Class Check_viewTable
@@ -442,49 +438,49 @@ Namespace Schema
         Implements System.Collections.IEnumerable
         ' TABLE SCHEMA
 
-        Private Shared m_App_log_idColumn As DataColumn          ' App_log_id
+        Private m_App_log_idColumn As DataColumn          ' App_log_id
 
-        Private Shared m_App_kbnColumn As DataColumn          ' App_kbn
+        Private m_App_kbnColumn As DataColumn          ' App_kbn
 
-        Private Shared m_App_function_kbnColumn As DataColumn          ' App_function_kbn
+        Private m_App_function_kbnColumn As DataColumn          ' App_function_kbn
 
-        Private Shared m_Patient_idColumn As DataColumn          ' Patient_id
+        Private m_Patient_idColumn As DataColumn          ' Patient_id
 
-        Private Shared m_Check_1Column As DataColumn          ' Check_1
+        Private m_Check_1Column As DataColumn          ' Check_1
 
-        Private Shared m_Check_2Column As DataColumn          ' Check_2
+        Private m_Check_2Column As DataColumn          ' Check_2
 
-        Private Shared m_Check_3Column As DataColumn          ' Check_3
+        Private m_Check_3Column As DataColumn          ' Check_3
 
-        Private Shared m_Check_4Column As DataColumn          ' Check_4
+        Private m_Check_4Column As DataColumn          ' Check_4
 
-        Private Shared m_Check_5Column As DataColumn          ' Check_5
+        Private m_Check_5Column As DataColumn          ' Check_5
 
-        Private Shared m_Check_6Column As DataColumn          ' Check_6
+        Private m_Check_6Column As DataColumn          ' Check_6
 
-        Private Shared m_Check_7Column As DataColumn          ' Check_7
+        Private m_Check_7Column As DataColumn          ' Check_7
 
-        Private Shared m_Check_8Column As DataColumn          ' Check_8
+        Private m_Check_8Column As DataColumn          ' Check_8
 
-        Private Shared m_Check_9Column As DataColumn          ' Check_9
+        Private m_Check_9Column As DataColumn          ' Check_9
 
-        Private Shared m_Updatepatient_dateColumn As DataColumn          ' Updatepatient_date
+        Private m_Updatepatient_dateColumn As DataColumn          ' Updatepatient_date
 
-        Private Shared m_Updatepatient_user_idColumn As DataColumn          ' Updatepatient_user_id
+        Private m_Updatepatient_user_idColumn As DataColumn          ' Updatepatient_user_id
 
-        Private Shared m_Medical_noColumn As DataColumn          ' Medical_no
+        Private m_Medical_noColumn As DataColumn          ' Medical_no
 
-        Private Shared m_Base_idColumn As DataColumn          ' Base_id
+        Private m_Base_idColumn As DataColumn          ' Base_id
 
-        Private Shared m_Create_dateColumn As DataColumn          ' Create_date
+        Private m_Create_dateColumn As DataColumn          ' Create_date
 
-        Private Shared m_Create_user_idColumn As DataColumn          ' Create_user_id
+        Private m_Create_user_idColumn As DataColumn          ' Create_user_id
 
-        Private Shared m_Update_dateColumn As DataColumn          ' Update_date
+        Private m_Update_dateColumn As DataColumn          ' Update_date
 
-        Private Shared m_Update_user_idColumn As DataColumn          ' Update_user_id
+        Private m_Update_user_idColumn As DataColumn          ' Update_user_id
 
-        Private Shared m_Data_stateColumn As DataColumn          ' Data_state
+        Private m_Data_stateColumn As DataColumn          ' Data_state
 
 
 #Region "Construstors"
@@ -493,7 +489,7 @@ Namespace Schema
 
         Friend Sub New()
             ' The table name is fixed here. InitClass must run before any column property is read,
-            ' because it also sets the Shared fields.
+            ' because it also sets the column fields.
             MyBase.New("Check_viewTable")
             Me.InitClass()
         End Sub 'New		
@@ -711,16 +707,16 @@ Namespace Schema
         ' CREATEINSTANCE & CLONE
 
         Public Overrides Function Clone() As DataTable
-            ' MyBase.Clone builds the copy through CreateInstance, so the Shared column fields may
-            ' still point at another instance's columns. InitVars looks each column up by name and
-            ' rebinds them to the clone's columns before the clone is returned.
+            ' MyBase.Clone builds the copy through CreateInstance, so the clone's column fields may
+            ' still point at the columns its InitClass built. InitVars looks each column up by name
+            ' and rebinds them to the clone's columns before the clone is returned.
             Dim cln As Check_viewTable = CType(MyBase.Clone(), Check_viewTable)
             cln.InitVars()
             Return cln
         End Function 'Clone
 
         Protected Overrides Function CreateInstance() As DataTable
-            ' Called by the base Clone. New runs InitClass, which also resets the Shared column
+            ' Called by the base Clone. New runs InitClass, which also sets the new table's column
             ' fields.
             Return New Check_viewTable
         End Function

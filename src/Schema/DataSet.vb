@@ -22,19 +22,19 @@ Namespace Schema
     Inherits DataTable
     Implements IEnumerable
     ''' <summary>
-    ''' These column fields are Shared, so every instance of this table reads the column objects set
-    ''' by the most recent InitClass or InitVars call on any instance.
+    ''' These column fields belong to this instance, so it reads the column objects set by its own
+    ''' InitClass or InitVars call.
     ''' </summary>
-    Private Shared m_Announce_mail_log_idColumn As DataColumn
-    Private Shared m_Announce_timeColumn As DataColumn
-    Private Shared m_Send_reservation_date_fromColumn As DataColumn
-    Private Shared m_Send_reservation_date_toColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Announce_mail_log_idColumn As DataColumn
+    Private m_Announce_timeColumn As DataColumn
+    Private m_Send_reservation_date_fromColumn As DataColumn
+    Private m_Send_reservation_date_toColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
     Friend Sub New()
       MyBase.New("Announce_mail_logTable")
       Me.InitClass()
@@ -42,7 +42,7 @@ Namespace Schema
 
     ''' <summary>
     ''' Copies table settings from another table but creates no columns and does not call InitClass,
-    ''' so the Shared column fields are left as they were. table.DataSet must not be Nothing, or the
+    ''' so the column fields stay Nothing. table.DataSet must not be Nothing, or the
     ''' comparisons below throw.
     ''' </summary>
     Friend Sub New(table As DataTable)
@@ -159,7 +159,7 @@ Namespace Schema
     End Function
 
     ''' <summary>
-    ''' The base Clone copies only the schema, with no rows. InitVars then points the Shared column
+    ''' The base Clone copies only the schema, with no rows. InitVars then points the column
     ''' fields at the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
@@ -311,21 +311,21 @@ Namespace Schema
     Inherits DataTable
     Implements IEnumerable
     ''' <summary>
-    ''' These fields are Shared too, so Clone or InitClass on any instance re-points them for all
-    ''' instances.
+    ''' These fields belong to this instance too, so Clone or InitClass on another instance leaves
+    ''' them alone.
     ''' </summary>
-    Private Shared m_App_control_idColumn As DataColumn
-    Private Shared m_App_category_kbnColumn As DataColumn
-    Private Shared m_App_kbnColumn As DataColumn
-    Private Shared m_App_detailes_kbnColumn As DataColumn
-    Private Shared m_Power_idColumn As DataColumn
-    Private Shared m_Use_flagColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_App_control_idColumn As DataColumn
+    Private m_App_category_kbnColumn As DataColumn
+    Private m_App_kbnColumn As DataColumn
+    Private m_App_detailes_kbnColumn As DataColumn
+    Private m_Power_idColumn As DataColumn
+    Private m_Use_flagColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
     Friend Sub New()
       MyBase.New("App_controlTable")
       Me.InitClass()
@@ -451,7 +451,7 @@ Namespace Schema
     End Function
 
     ''' <summary>
-    ''' InitVars re-points the Shared column fields at the clone's columns.
+    ''' InitVars re-points the column fields at the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
       Dim cln As App_controlTable = DirectCast(MyBase.Clone(), App_controlTable)

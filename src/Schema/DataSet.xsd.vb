@@ -9,14 +9,14 @@ Public Class YJBunshoNoTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Yb_toroku_codeColumn As DataColumn
-    Private Shared m_Yb_bunsho_noColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Yb_toroku_codeColumn As DataColumn
+    Private m_Yb_bunsho_noColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("YJBunshoNoTable")
@@ -263,17 +263,17 @@ Public Class YJReceLinkTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Yrl_toroku_codeColumn As DataColumn
-    Private Shared m_Yrl_rece_codeColumn As DataColumn
-    Private Shared m_Yrl_ippanColumn As DataColumn
-    Private Shared m_Yrl_shohinColumn As DataColumn
-    Private Shared m_Yrl_kikakuColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Yrl_toroku_codeColumn As DataColumn
+    Private m_Yrl_rece_codeColumn As DataColumn
+    Private m_Yrl_ippanColumn As DataColumn
+    Private m_Yrl_shohinColumn As DataColumn
+    Private m_Yrl_kikakuColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("YJReceLinkTable")

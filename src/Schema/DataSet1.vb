@@ -11,9 +11,9 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Drug_codeColumn As DataColumn
-        Private Shared m_Wrd_rece_code_shuColumn As DataColumn
-        Private Shared m_Wrd_rece_matching_shuColumn As DataColumn
+        Private m_Drug_codeColumn As DataColumn
+        Private m_Wrd_rece_code_shuColumn As DataColumn
+        Private m_Wrd_rece_matching_shuColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Tekio_rece_shu_viewTable")
@@ -203,17 +203,17 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Wrd_wrd_codeColumn As DataColumn
-        Private Shared m_Wrd_nameColumn As DataColumn
-        Private Shared m_Wrd_rece_codeColumn As DataColumn
-        Private Shared m_Wrd_rece_matchingColumn As DataColumn
-        Private Shared m_Link_levelColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Wrd_wrd_codeColumn As DataColumn
+        Private m_Wrd_nameColumn As DataColumn
+        Private m_Wrd_rece_codeColumn As DataColumn
+        Private m_Wrd_rece_matchingColumn As DataColumn
+        Private m_Link_levelColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("TekioReceLinkLevelTable")
@@ -477,18 +477,18 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Template_codeColumn As DataColumn
-        Private Shared m_Template_seqColumn As DataColumn
-        Private Shared m_Template_nameColumn As DataColumn
-        Private Shared m_Jpg_image_noColumn As DataColumn
-        Private Shared m_Pnp_image_noColumn As DataColumn
-        Private Shared m_Clinic_kbColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Template_codeColumn As DataColumn
+        Private m_Template_seqColumn As DataColumn
+        Private m_Template_nameColumn As DataColumn
+        Private m_Jpg_image_noColumn As DataColumn
+        Private m_Pnp_image_noColumn As DataColumn
+        Private m_Clinic_kbColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Templatemst_v6Table")

@@ -9,69 +9,69 @@ Public Class Account_insuranceTable
     Inherits DataTable
     Implements IEnumerable
 
-    Private Shared m_Account_insurance_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Examination_dateColumn As DataColumn
-    Private Shared m_Treatment_user_idColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Division_receipt_sum_idColumn As DataColumn
-    Private Shared m_Medical_examination_scoreColumn As DataColumn
-    Private Shared m_Medical_management_scoreColumn As DataColumn
-    Private Shared m_Home_medical_scoreColumn As DataColumn
-    Private Shared m_Medicine_scoreColumn As DataColumn
-    Private Shared m_Injection_scoreColumn As DataColumn
-    Private Shared m_Treatment_scoreColumn As DataColumn
-    Private Shared m_Operation_scoreColumn As DataColumn
-    Private Shared m_Esthesia_scoreColumn As DataColumn
-    Private Shared m_Inspection_scoreColumn As DataColumn
-    Private Shared m_Image_examination_scoreColumn As DataColumn
-    Private Shared m_Rehabilitation_scoreColumn As DataColumn
-    Private Shared m_Mental_scoreColumn As DataColumn
-    Private Shared m_Radiation_scoreColumn As DataColumn
-    Private Shared m_Pathology_examination_scoreColumn As DataColumn
-    Private Shared m_Other_scoreColumn As DataColumn
-    Private Shared m_Total_scoreColumn As DataColumn
-    Private Shared m_Burden_amountColumn As DataColumn
-    Private Shared m_Insurance_combi_idColumn As DataColumn
-    Private Shared m_Burden_rateColumn As DataColumn
-    Private Shared m_Upper_amountColumn As DataColumn
-    Private Shared m_No_demand_amountColumn As DataColumn
-    Private Shared m_Overpaying_amountColumn As DataColumn
-    Private Shared m_Own_expense_item_id1Column As DataColumn
-    Private Shared m_Own_expense1Column As DataColumn
-    Private Shared m_Own_expense_no_tax_flag1Column As DataColumn
-    Private Shared m_Own_expense_item_id2Column As DataColumn
-    Private Shared m_Own_expense2Column As DataColumn
-    Private Shared m_Own_expense_no_tax_flag2Column As DataColumn
-    Private Shared m_Own_expense_item_id3Column As DataColumn
-    Private Shared m_Own_expense3Column As DataColumn
-    Private Shared m_Own_expense_no_tax_flag3Column As DataColumn
-    Private Shared m_Total_own_expense_atColumn As DataColumn
-    Private Shared m_Total_own_expense_taxColumn As DataColumn
-    Private Shared m_Total_own_expenseColumn As DataColumn
-    Private Shared m_RemarksColumn As DataColumn
-    Private Shared m_ExplainingColumn As DataColumn
-    Private Shared m_Demand_amountColumn As DataColumn
-    Private Shared m_No_demand_recoveryColumn As DataColumn
-    Private Shared m_Overpaying_repaymentColumn As DataColumn
-    Private Shared m_Outstanding_recoveryColumn As DataColumn
-    Private Shared m_Total_receipt_amountColumn As DataColumn
-    Private Shared m_Cash_amountColumn As DataColumn
-    Private Shared m_Total_card_amountColumn As DataColumn
-    Private Shared m_Outstanding_amountColumn As DataColumn
-    Private Shared m_Limit_amount_flgColumn As DataColumn
-    Private Shared m_Total_payment_amountColumn As DataColumn
-    Private Shared m_Prescription_remarksColumn As DataColumn
-    Private Shared m_Amount_cash_registerColumn As DataColumn
-    Private Shared m_Amount_receipt_registerColumn As DataColumn
-    Private Shared m_Change_registerColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
-    Private Shared m_Bank_amountColumn As DataColumn
+    Private m_Account_insurance_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Examination_dateColumn As DataColumn
+    Private m_Treatment_user_idColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Division_receipt_sum_idColumn As DataColumn
+    Private m_Medical_examination_scoreColumn As DataColumn
+    Private m_Medical_management_scoreColumn As DataColumn
+    Private m_Home_medical_scoreColumn As DataColumn
+    Private m_Medicine_scoreColumn As DataColumn
+    Private m_Injection_scoreColumn As DataColumn
+    Private m_Treatment_scoreColumn As DataColumn
+    Private m_Operation_scoreColumn As DataColumn
+    Private m_Esthesia_scoreColumn As DataColumn
+    Private m_Inspection_scoreColumn As DataColumn
+    Private m_Image_examination_scoreColumn As DataColumn
+    Private m_Rehabilitation_scoreColumn As DataColumn
+    Private m_Mental_scoreColumn As DataColumn
+    Private m_Radiation_scoreColumn As DataColumn
+    Private m_Pathology_examination_scoreColumn As DataColumn
+    Private m_Other_scoreColumn As DataColumn
+    Private m_Total_scoreColumn As DataColumn
+    Private m_Burden_amountColumn As DataColumn
+    Private m_Insurance_combi_idColumn As DataColumn
+    Private m_Burden_rateColumn As DataColumn
+    Private m_Upper_amountColumn As DataColumn
+    Private m_No_demand_amountColumn As DataColumn
+    Private m_Overpaying_amountColumn As DataColumn
+    Private m_Own_expense_item_id1Column As DataColumn
+    Private m_Own_expense1Column As DataColumn
+    Private m_Own_expense_no_tax_flag1Column As DataColumn
+    Private m_Own_expense_item_id2Column As DataColumn
+    Private m_Own_expense2Column As DataColumn
+    Private m_Own_expense_no_tax_flag2Column As DataColumn
+    Private m_Own_expense_item_id3Column As DataColumn
+    Private m_Own_expense3Column As DataColumn
+    Private m_Own_expense_no_tax_flag3Column As DataColumn
+    Private m_Total_own_expense_atColumn As DataColumn
+    Private m_Total_own_expense_taxColumn As DataColumn
+    Private m_Total_own_expenseColumn As DataColumn
+    Private m_RemarksColumn As DataColumn
+    Private m_ExplainingColumn As DataColumn
+    Private m_Demand_amountColumn As DataColumn
+    Private m_No_demand_recoveryColumn As DataColumn
+    Private m_Overpaying_repaymentColumn As DataColumn
+    Private m_Outstanding_recoveryColumn As DataColumn
+    Private m_Total_receipt_amountColumn As DataColumn
+    Private m_Cash_amountColumn As DataColumn
+    Private m_Total_card_amountColumn As DataColumn
+    Private m_Outstanding_amountColumn As DataColumn
+    Private m_Limit_amount_flgColumn As DataColumn
+    Private m_Total_payment_amountColumn As DataColumn
+    Private m_Prescription_remarksColumn As DataColumn
+    Private m_Amount_cash_registerColumn As DataColumn
+    Private m_Amount_receipt_registerColumn As DataColumn
+    Private m_Change_registerColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
+    Private m_Bank_amountColumn As DataColumn
 
     ''' <summary>
     ''' Names the table Account_insuranceTable and creates the full 63-column schema through
@@ -544,8 +544,8 @@ Public Class Account_insuranceTable
     ''' </summary>
     Public Overrides Function Clone() As DataTable
         Dim cln As Account_insuranceTable = CType(MyBase.Clone, Account_insuranceTable)
-        ' Skipping this leaves the column fields pointing at columns of whichever table set them
-        ' last, not at the clone's columns.
+        ' Skipping this leaves the column fields pointing at the columns the clone's InitClass
+        ' built, not at the clone's columns.
         cln.InitVars()
         Return cln
     End Function

@@ -14,22 +14,22 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
 #Region "Column定義"
-        Private Shared m_Document_typeColumn As DataColumn
-        Private Shared m_Document_seqColumn As DataColumn
-        Private Shared m_Document_nameColumn As DataColumn
-        Private Shared m_Insurance_flgColumn As DataColumn
-        Private Shared m_Dentistry_kbnColumn As DataColumn
-        Private Shared m_Remark_only_flgColumn As DataColumn
-        Private Shared m_Karte_kbnColumn As DataColumn
-        Private Shared m_Karte_colorColumn As DataColumn
-        Private Shared m_Type_nameColumn As DataColumn
-        Private Shared m_Karte_typeColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Document_typeColumn As DataColumn
+        Private m_Document_seqColumn As DataColumn
+        Private m_Document_nameColumn As DataColumn
+        Private m_Insurance_flgColumn As DataColumn
+        Private m_Dentistry_kbnColumn As DataColumn
+        Private m_Remark_only_flgColumn As DataColumn
+        Private m_Karte_kbnColumn As DataColumn
+        Private m_Karte_colorColumn As DataColumn
+        Private m_Type_nameColumn As DataColumn
+        Private m_Karte_typeColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 #End Region
 
         Friend Sub New()
@@ -318,21 +318,21 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
 #Region "Column定義"
-        Private Shared m_Document_idColumn As DataColumn
-        Private Shared m_File_nameColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_TagColumn As DataColumn
-        Private Shared m_MemoColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Import_dateColumn As DataColumn
-        Private Shared m_Document_tag_idColumn As DataColumn
-        Private Shared m_Extra_pathColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Document_idColumn As DataColumn
+        Private m_File_nameColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_TagColumn As DataColumn
+        Private m_MemoColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Import_dateColumn As DataColumn
+        Private m_Document_tag_idColumn As DataColumn
+        Private m_Extra_pathColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 #End Region
 
         Friend Sub New()

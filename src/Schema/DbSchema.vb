@@ -6,18 +6,18 @@ Namespace Schema
 Public Class NenreikubunTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
-    Private Shared m_Nenrei_kubun_codeColumn As Global.System.Data.DataColumn
-    Private Shared m_Nenrei_kubun_meiColumn As Global.System.Data.DataColumn
-    Private Shared m_Nenrei_kubun_nenrei_kansan_saishoColumn As Global.System.Data.DataColumn
-    Private Shared m_Nenrei_kubun_nenrei_kansan_saidaiColumn As Global.System.Data.DataColumn
-    Private Shared m_Nenrei_kubun_nissu_kansan_saishoColumn As Global.System.Data.DataColumn
-    Private Shared m_Nenrei_kubun_nissu_kansa_saidaiColumn As Global.System.Data.DataColumn
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_codeColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_meiColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_nenrei_kansan_saishoColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_nenrei_kansan_saidaiColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_nissu_kansan_saishoColumn As Global.System.Data.DataColumn
+    Private m_Nenrei_kubun_nissu_kansa_saidaiColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
     ''' <summary>
     ''' InitClass must run here, since the column fields are set only there or in InitVars.
     ''' </summary>
@@ -288,23 +288,23 @@ End Class
 Public Class Online_reservation_mail_logTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
-    Private Shared m_Online_reservation_mail_log_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Online_reservation_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Send_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Reservation_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Reservation_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Reservation_start_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Announce_mail_log_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Announce_timeColumn As Global.System.Data.DataColumn
-    Private Shared m_Send_bodyColumn As Global.System.Data.DataColumn
-    Private Shared m_Send_stateColumn As Global.System.Data.DataColumn
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Online_reservation_mail_log_idColumn As Global.System.Data.DataColumn
+    Private m_Online_reservation_kbnColumn As Global.System.Data.DataColumn
+    Private m_Send_dateColumn As Global.System.Data.DataColumn
+    Private m_Reservation_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_Reservation_dateColumn As Global.System.Data.DataColumn
+    Private m_Reservation_start_dateColumn As Global.System.Data.DataColumn
+    Private m_Announce_mail_log_idColumn As Global.System.Data.DataColumn
+    Private m_Announce_timeColumn As Global.System.Data.DataColumn
+    Private m_Send_bodyColumn As Global.System.Data.DataColumn
+    Private m_Send_stateColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
     ''' <summary>
     ''' InitClass must run here, since the column fields are set only there or in InitVars.
     ''' </summary>

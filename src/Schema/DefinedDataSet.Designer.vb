@@ -4,25 +4,25 @@ Public Class Patient_drug_allergyTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
-    Private Shared m_Drug_allergy_idColumn As Global.System.Data.DataColumn
+    Private m_Drug_allergy_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Drug_codeColumn As Global.System.Data.DataColumn
+    Private m_Drug_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Input_dateColumn As Global.System.Data.DataColumn
+    Private m_Input_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Patient_drug_allergyTable")
@@ -249,27 +249,27 @@ Public Class Patient_food_allergy_viewTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
-    Private Shared m_Food_allergy_idColumn As Global.System.Data.DataColumn
+    Private m_Food_allergy_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Food_codeColumn As Global.System.Data.DataColumn
+    Private m_Food_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_FoodNameColumn As Global.System.Data.DataColumn
+    Private m_FoodNameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Input_dateColumn As Global.System.Data.DataColumn
+    Private m_Input_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Patient_food_allergy_viewTable")

@@ -11,185 +11,183 @@ Public Class Dental_formula_search_viewTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column references are Shared, so one set serves every instance of the table. Each call
-    ''' to InitClass or InitVars on any instance repoints all of them to that instance's columns.
-    ''' The accessor properties return whatever the most recent such call stored, which may not
-    ''' belong to this instance.
+    ''' These column references belong to this instance. InitClass or InitVars points them at its
+    ''' columns, and the accessor properties return them.
     ''' </summary>
-    Private Shared m_Dental_formula_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Medical_noColumn As DataColumn
-    Private Shared m_Patient_nameColumn As DataColumn
-    Private Shared m_Examination_dateColumn As DataColumn
+    Private m_Dental_formula_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Medical_noColumn As DataColumn
+    Private m_Patient_nameColumn As DataColumn
+    Private m_Examination_dateColumn As DataColumn
     ''' <summary>
     ''' Tooth fields follow two-digit tooth numbering, where the first digit is the quadrant and the
     ''' second is the position counted from the midline. For example, 36 is quadrant 3, sixth tooth.
     ''' The order runs 18 down to 11, then 21 up to 28, then 48 down to 41, then 31 up to 38, which
     ''' lays the teeth out as a chart.
     ''' </summary>
-    Private Shared m_Tooth_18Column As DataColumn
-    Private Shared m_Tooth_18_codeColumn As DataColumn
-    Private Shared m_Tooth_17Column As DataColumn
-    Private Shared m_Tooth_17_codeColumn As DataColumn
-    Private Shared m_Tooth_16Column As DataColumn
-    Private Shared m_Tooth_16_codeColumn As DataColumn
-    Private Shared m_Tooth_15Column As DataColumn
-    Private Shared m_Tooth_15_codeColumn As DataColumn
-    Private Shared m_Tooth_14Column As DataColumn
-    Private Shared m_Tooth_14_codeColumn As DataColumn
-    Private Shared m_Tooth_13Column As DataColumn
-    Private Shared m_Tooth_13_codeColumn As DataColumn
-    Private Shared m_Tooth_12Column As DataColumn
-    Private Shared m_Tooth_12_codeColumn As DataColumn
-    Private Shared m_Tooth_11Column As DataColumn
-    Private Shared m_Tooth_11_codeColumn As DataColumn
-    Private Shared m_Tooth_21Column As DataColumn
-    Private Shared m_Tooth_21_codeColumn As DataColumn
-    Private Shared m_Tooth_22Column As DataColumn
-    Private Shared m_Tooth_22_codeColumn As DataColumn
-    Private Shared m_Tooth_23Column As DataColumn
-    Private Shared m_Tooth_23_codeColumn As DataColumn
-    Private Shared m_Tooth_24Column As DataColumn
-    Private Shared m_Tooth_24_codeColumn As DataColumn
-    Private Shared m_Tooth_25Column As DataColumn
-    Private Shared m_Tooth_25_codeColumn As DataColumn
-    Private Shared m_Tooth_26Column As DataColumn
-    Private Shared m_Tooth_26_codeColumn As DataColumn
-    Private Shared m_Tooth_27Column As DataColumn
-    Private Shared m_Tooth_27_codeColumn As DataColumn
-    Private Shared m_Tooth_28Column As DataColumn
-    Private Shared m_Tooth_28_codeColumn As DataColumn
-    Private Shared m_Tooth_48Column As DataColumn
-    Private Shared m_Tooth_48_codeColumn As DataColumn
-    Private Shared m_Tooth_47Column As DataColumn
-    Private Shared m_Tooth_47_codeColumn As DataColumn
-    Private Shared m_Tooth_46Column As DataColumn
-    Private Shared m_Tooth_46_codeColumn As DataColumn
-    Private Shared m_Tooth_45Column As DataColumn
-    Private Shared m_Tooth_45_codeColumn As DataColumn
-    Private Shared m_Tooth_44Column As DataColumn
-    Private Shared m_Tooth_44_codeColumn As DataColumn
-    Private Shared m_Tooth_43Column As DataColumn
-    Private Shared m_Tooth_43_codeColumn As DataColumn
-    Private Shared m_Tooth_42Column As DataColumn
-    Private Shared m_Tooth_42_codeColumn As DataColumn
-    Private Shared m_Tooth_41Column As DataColumn
-    Private Shared m_Tooth_41_codeColumn As DataColumn
-    Private Shared m_Tooth_31Column As DataColumn
-    Private Shared m_Tooth_31_codeColumn As DataColumn
-    Private Shared m_Tooth_32Column As DataColumn
-    Private Shared m_Tooth_32_codeColumn As DataColumn
-    Private Shared m_Tooth_33Column As DataColumn
-    Private Shared m_Tooth_33_codeColumn As DataColumn
-    Private Shared m_Tooth_34Column As DataColumn
-    Private Shared m_Tooth_34_codeColumn As DataColumn
-    Private Shared m_Tooth_35Column As DataColumn
-    Private Shared m_Tooth_35_codeColumn As DataColumn
-    Private Shared m_Tooth_36Column As DataColumn
-    Private Shared m_Tooth_36_codeColumn As DataColumn
-    Private Shared m_Tooth_37Column As DataColumn
-    Private Shared m_Tooth_37_codeColumn As DataColumn
-    Private Shared m_Tooth_38Column As DataColumn
-    Private Shared m_Tooth_38_codeColumn As DataColumn
+    Private m_Tooth_18Column As DataColumn
+    Private m_Tooth_18_codeColumn As DataColumn
+    Private m_Tooth_17Column As DataColumn
+    Private m_Tooth_17_codeColumn As DataColumn
+    Private m_Tooth_16Column As DataColumn
+    Private m_Tooth_16_codeColumn As DataColumn
+    Private m_Tooth_15Column As DataColumn
+    Private m_Tooth_15_codeColumn As DataColumn
+    Private m_Tooth_14Column As DataColumn
+    Private m_Tooth_14_codeColumn As DataColumn
+    Private m_Tooth_13Column As DataColumn
+    Private m_Tooth_13_codeColumn As DataColumn
+    Private m_Tooth_12Column As DataColumn
+    Private m_Tooth_12_codeColumn As DataColumn
+    Private m_Tooth_11Column As DataColumn
+    Private m_Tooth_11_codeColumn As DataColumn
+    Private m_Tooth_21Column As DataColumn
+    Private m_Tooth_21_codeColumn As DataColumn
+    Private m_Tooth_22Column As DataColumn
+    Private m_Tooth_22_codeColumn As DataColumn
+    Private m_Tooth_23Column As DataColumn
+    Private m_Tooth_23_codeColumn As DataColumn
+    Private m_Tooth_24Column As DataColumn
+    Private m_Tooth_24_codeColumn As DataColumn
+    Private m_Tooth_25Column As DataColumn
+    Private m_Tooth_25_codeColumn As DataColumn
+    Private m_Tooth_26Column As DataColumn
+    Private m_Tooth_26_codeColumn As DataColumn
+    Private m_Tooth_27Column As DataColumn
+    Private m_Tooth_27_codeColumn As DataColumn
+    Private m_Tooth_28Column As DataColumn
+    Private m_Tooth_28_codeColumn As DataColumn
+    Private m_Tooth_48Column As DataColumn
+    Private m_Tooth_48_codeColumn As DataColumn
+    Private m_Tooth_47Column As DataColumn
+    Private m_Tooth_47_codeColumn As DataColumn
+    Private m_Tooth_46Column As DataColumn
+    Private m_Tooth_46_codeColumn As DataColumn
+    Private m_Tooth_45Column As DataColumn
+    Private m_Tooth_45_codeColumn As DataColumn
+    Private m_Tooth_44Column As DataColumn
+    Private m_Tooth_44_codeColumn As DataColumn
+    Private m_Tooth_43Column As DataColumn
+    Private m_Tooth_43_codeColumn As DataColumn
+    Private m_Tooth_42Column As DataColumn
+    Private m_Tooth_42_codeColumn As DataColumn
+    Private m_Tooth_41Column As DataColumn
+    Private m_Tooth_41_codeColumn As DataColumn
+    Private m_Tooth_31Column As DataColumn
+    Private m_Tooth_31_codeColumn As DataColumn
+    Private m_Tooth_32Column As DataColumn
+    Private m_Tooth_32_codeColumn As DataColumn
+    Private m_Tooth_33Column As DataColumn
+    Private m_Tooth_33_codeColumn As DataColumn
+    Private m_Tooth_34Column As DataColumn
+    Private m_Tooth_34_codeColumn As DataColumn
+    Private m_Tooth_35Column As DataColumn
+    Private m_Tooth_35_codeColumn As DataColumn
+    Private m_Tooth_36Column As DataColumn
+    Private m_Tooth_36_codeColumn As DataColumn
+    Private m_Tooth_37Column As DataColumn
+    Private m_Tooth_37_codeColumn As DataColumn
+    Private m_Tooth_38Column As DataColumn
+    Private m_Tooth_38_codeColumn As DataColumn
     ''' <summary>
     ''' Free-text comment fields close the tooth block and the gum block.
     ''' </summary>
-    Private Shared m_Tooth_commentColumn As DataColumn
-    Private Shared m_Gum_17_16Column As DataColumn
-    Private Shared m_Gum_17_16_codeColumn As DataColumn
-    Private Shared m_Gum_11Column As DataColumn
-    Private Shared m_Gum_11_codeColumn As DataColumn
-    Private Shared m_Gum_26_27Column As DataColumn
-    Private Shared m_Gum_26_27_codeColumn As DataColumn
-    Private Shared m_Gum_47_46Column As DataColumn
-    Private Shared m_Gum_47_46_codeColumn As DataColumn
-    Private Shared m_Gum_31Column As DataColumn
-    Private Shared m_Gum_31_codeColumn As DataColumn
-    Private Shared m_Gum_36_37Column As DataColumn
-    Private Shared m_Gum_36_37_codeColumn As DataColumn
+    Private m_Tooth_commentColumn As DataColumn
+    Private m_Gum_17_16Column As DataColumn
+    Private m_Gum_17_16_codeColumn As DataColumn
+    Private m_Gum_11Column As DataColumn
+    Private m_Gum_11_codeColumn As DataColumn
+    Private m_Gum_26_27Column As DataColumn
+    Private m_Gum_26_27_codeColumn As DataColumn
+    Private m_Gum_47_46Column As DataColumn
+    Private m_Gum_47_46_codeColumn As DataColumn
+    Private m_Gum_31Column As DataColumn
+    Private m_Gum_31_codeColumn As DataColumn
+    Private m_Gum_36_37Column As DataColumn
+    Private m_Gum_36_37_codeColumn As DataColumn
     ''' <summary>
     ''' The staff, patient-detail and audit fields that follow are nullable unless InitClass sets
     ''' AllowDBNull to False.
     ''' </summary>
-    Private Shared m_Gum_commentColumn As DataColumn
-    Private Shared m_Doctor_idColumn As DataColumn
-    Private Shared m_Doctor_nameColumn As DataColumn
-    Private Shared m_Hygienist_idColumn As DataColumn
-    Private Shared m_Hygienist_nameColumn As DataColumn
-    Private Shared m_Patient_name_kanaColumn As DataColumn
-    Private Shared m_Marriage_flagColumn As DataColumn
-    Private Shared m_Birth_nameColumn As DataColumn
-    Private Shared m_Receipt_nameColumn As DataColumn
-    Private Shared m_Sex_kbnColumn As DataColumn
-    Private Shared m_Birth_dateColumn As DataColumn
-    Private Shared m_AgeColumn As DataColumn
-    Private Shared m_Home_phoneColumn As DataColumn
-    Private Shared m_Contactable_home_phone_flagColumn As DataColumn
-    Private Shared m_Mobile_phoneColumn As DataColumn
-    Private Shared m_Contactable_mobile_phone_flagColumn As DataColumn
-    Private Shared m_FaxColumn As DataColumn
-    Private Shared m_Contactable_fax_flagColumn As DataColumn
-    Private Shared m_Call_by_kbnColumn As DataColumn
-    Private Shared m_Call_by_memoColumn As DataColumn
-    Private Shared m_Mail_personalColumn As DataColumn
-    Private Shared m_Mail_personal_allowed_flagColumn As DataColumn
-    Private Shared m_Mail_mobileColumn As DataColumn
-    Private Shared m_Mail_mobile_allowed_flagColumn As DataColumn
-    Private Shared m_Zip_code_homeColumn As DataColumn
-    Private Shared m_Address_home1Column As DataColumn
-    Private Shared m_Address_home2Column As DataColumn
-    Private Shared m_Dm_home_flagColumn As DataColumn
-    Private Shared m_Other_nameColumn As DataColumn
-    Private Shared m_Zip_code_otherColumn As DataColumn
-    Private Shared m_Address_other1Column As DataColumn
-    Private Shared m_Address_other2Column As DataColumn
-    Private Shared m_Dm_other_flagColumn As DataColumn
-    Private Shared m_First_visit_dateColumn As DataColumn
-    Private Shared m_PrecautionsColumn As DataColumn
-    Private Shared m_Occupation_nameColumn As DataColumn
-    Private Shared m_Death_flagColumn As DataColumn
-    Private Shared m_Death_dateColumn As DataColumn
-    Private Shared m_Point_member_flagColumn As DataColumn
-    Private Shared m_Introduce_nameColumn As DataColumn
-    Private Shared m_Special_name1Column As DataColumn
-    Private Shared m_Special_name2Column As DataColumn
-    Private Shared m_Special_name3Column As DataColumn
-    Private Shared m_HeightColumn As DataColumn
-    Private Shared m_WeightColumn As DataColumn
-    Private Shared m_Blood_rhway_kbnColumn As DataColumn
-    Private Shared m_Blood_abway_kbnColumn As DataColumn
-    Private Shared m_Smoking_flagColumn As DataColumn
-    Private Shared m_Smoking_detailColumn As DataColumn
-    Private Shared m_Drinking_flagColumn As DataColumn
-    Private Shared m_Drinking_detailColumn As DataColumn
-    Private Shared m_Infection_name1Column As DataColumn
-    Private Shared m_Infection_name2Column As DataColumn
-    Private Shared m_Infection_name3Column As DataColumn
-    Private Shared m_Allergy_name1Column As DataColumn
-    Private Shared m_Allergy_name2Column As DataColumn
-    Private Shared m_Allergy_name3Column As DataColumn
-    Private Shared m_Infection_remarksColumn As DataColumn
-    Private Shared m_Medical_historyColumn As DataColumn
-    Private Shared m_Other_clinic_time_1Column As DataColumn
-    Private Shared m_Other_clinic_content_1Column As DataColumn
-    Private Shared m_Other_clinic_time_2Column As DataColumn
-    Private Shared m_Other_clinic_content_2Column As DataColumn
-    Private Shared m_Staff_job_name1Column As DataColumn
-    Private Shared m_Staff_name1Column As DataColumn
-    Private Shared m_Staff_job_name2Column As DataColumn
-    Private Shared m_Staff_name2Column As DataColumn
-    Private Shared m_Reception_dateColumn As DataColumn
-    Private Shared m_Patient_pconnect_idColumn As DataColumn
-    Private Shared m_Patient_pconnect_create_dateColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Gum_commentColumn As DataColumn
+    Private m_Doctor_idColumn As DataColumn
+    Private m_Doctor_nameColumn As DataColumn
+    Private m_Hygienist_idColumn As DataColumn
+    Private m_Hygienist_nameColumn As DataColumn
+    Private m_Patient_name_kanaColumn As DataColumn
+    Private m_Marriage_flagColumn As DataColumn
+    Private m_Birth_nameColumn As DataColumn
+    Private m_Receipt_nameColumn As DataColumn
+    Private m_Sex_kbnColumn As DataColumn
+    Private m_Birth_dateColumn As DataColumn
+    Private m_AgeColumn As DataColumn
+    Private m_Home_phoneColumn As DataColumn
+    Private m_Contactable_home_phone_flagColumn As DataColumn
+    Private m_Mobile_phoneColumn As DataColumn
+    Private m_Contactable_mobile_phone_flagColumn As DataColumn
+    Private m_FaxColumn As DataColumn
+    Private m_Contactable_fax_flagColumn As DataColumn
+    Private m_Call_by_kbnColumn As DataColumn
+    Private m_Call_by_memoColumn As DataColumn
+    Private m_Mail_personalColumn As DataColumn
+    Private m_Mail_personal_allowed_flagColumn As DataColumn
+    Private m_Mail_mobileColumn As DataColumn
+    Private m_Mail_mobile_allowed_flagColumn As DataColumn
+    Private m_Zip_code_homeColumn As DataColumn
+    Private m_Address_home1Column As DataColumn
+    Private m_Address_home2Column As DataColumn
+    Private m_Dm_home_flagColumn As DataColumn
+    Private m_Other_nameColumn As DataColumn
+    Private m_Zip_code_otherColumn As DataColumn
+    Private m_Address_other1Column As DataColumn
+    Private m_Address_other2Column As DataColumn
+    Private m_Dm_other_flagColumn As DataColumn
+    Private m_First_visit_dateColumn As DataColumn
+    Private m_PrecautionsColumn As DataColumn
+    Private m_Occupation_nameColumn As DataColumn
+    Private m_Death_flagColumn As DataColumn
+    Private m_Death_dateColumn As DataColumn
+    Private m_Point_member_flagColumn As DataColumn
+    Private m_Introduce_nameColumn As DataColumn
+    Private m_Special_name1Column As DataColumn
+    Private m_Special_name2Column As DataColumn
+    Private m_Special_name3Column As DataColumn
+    Private m_HeightColumn As DataColumn
+    Private m_WeightColumn As DataColumn
+    Private m_Blood_rhway_kbnColumn As DataColumn
+    Private m_Blood_abway_kbnColumn As DataColumn
+    Private m_Smoking_flagColumn As DataColumn
+    Private m_Smoking_detailColumn As DataColumn
+    Private m_Drinking_flagColumn As DataColumn
+    Private m_Drinking_detailColumn As DataColumn
+    Private m_Infection_name1Column As DataColumn
+    Private m_Infection_name2Column As DataColumn
+    Private m_Infection_name3Column As DataColumn
+    Private m_Allergy_name1Column As DataColumn
+    Private m_Allergy_name2Column As DataColumn
+    Private m_Allergy_name3Column As DataColumn
+    Private m_Infection_remarksColumn As DataColumn
+    Private m_Medical_historyColumn As DataColumn
+    Private m_Other_clinic_time_1Column As DataColumn
+    Private m_Other_clinic_content_1Column As DataColumn
+    Private m_Other_clinic_time_2Column As DataColumn
+    Private m_Other_clinic_content_2Column As DataColumn
+    Private m_Staff_job_name1Column As DataColumn
+    Private m_Staff_name1Column As DataColumn
+    Private m_Staff_job_name2Column As DataColumn
+    Private m_Staff_name2Column As DataColumn
+    Private m_Reception_dateColumn As DataColumn
+    Private m_Patient_pconnect_idColumn As DataColumn
+    Private m_Patient_pconnect_create_dateColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
     ''' <summary>
     ''' Audit fields. All four are required in InitClass.
     ''' </summary>
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' Builds the full column schema through InitClass. The table name set here is the one a
@@ -257,7 +255,7 @@ Public Class Dental_formula_search_viewTable
 
     ''' <summary>
     ''' The column accessors are Friend, so only code in this assembly can reach the DataColumn
-    ''' objects. Each one returns the Shared field as last set by InitClass or InitVars.
+    ''' objects. Each one returns this instance's field as set by InitClass or InitVars.
     ''' </summary>
     Friend ReadOnly Property Dental_formula_idColumn() As DataColumn
         Get
@@ -1247,9 +1245,9 @@ Public Class Dental_formula_search_viewTable
     Public Overrides Function Clone() As DataTable
         Dim cln As Dental_formula_search_viewTable = CType(MyBase.Clone, Dental_formula_search_viewTable)
         ' MyBase.Clone builds the copy through CreateInstance, then copies the schema onto it.
-        ' InitVars then looks the columns up by name and repoints the Shared fields to the clone's
-        ' columns. After Clone returns, the accessor properties refer to the clone's columns, not
-        ' to this table's.
+        ' InitVars then looks the columns up by name and points the clone's fields at its columns.
+        ' After Clone returns, the clone's accessor properties refer to the clone's columns, and
+        ' this table's to its own.
         cln.InitVars()
         Return cln
     End Function
@@ -1261,7 +1259,7 @@ Public Class Dental_formula_search_viewTable
     End Function
 
     ''' <summary>
-    ''' Repoints the Shared column fields to the columns of this instance, found by name. It must
+    ''' Repoints the column fields to the columns of this instance, found by name. It must
     ''' run after columns exist, as Clone does it after copying the schema.
     ''' </summary>
     Friend Sub InitVars()
@@ -1429,7 +1427,7 @@ Public Class Dental_formula_search_viewTable
         m_Update_dateColumn = MyBase.Columns("Update_date")
         m_Update_user_idColumn = MyBase.Columns("Update_user_id")
         ' Data_state is the last lookup. A column added to InitClass needs a matching line here,
-        ' or its Shared field stays Nothing after Clone.
+        ' or its field does not point at the clone's column after Clone.
         m_Data_stateColumn = MyBase.Columns("Data_state")
     End Sub
 

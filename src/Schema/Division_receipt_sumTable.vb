@@ -19,105 +19,105 @@ Namespace Schema
         ''' again by name after Clone. Every field here must have a matching name in both of those
         ''' methods.
         ''' </summary>
-        Private Shared m_Division_receipt_sum_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Examination_dateColumn As DataColumn
-        Private Shared m_Treatment_user_idColumn As DataColumn
-        Private Shared m_Medical_seqColumn As DataColumn
-        Private Shared m_Firstvisit_countColumn As DataColumn
-        Private Shared m_Firstvisit_scoreColumn As DataColumn
-        Private Shared m_Secondvisit_unitColumn As DataColumn
-        Private Shared m_Secondvisit_countColumn As DataColumn
-        Private Shared m_Secondvisit_scoreColumn As DataColumn
-        Private Shared m_Out_management_unitColumn As DataColumn
-        Private Shared m_Out_management_countColumn As DataColumn
-        Private Shared m_Out_management_scoreColumn As DataColumn
-        Private Shared m_Overtime_unitColumn As DataColumn
-        Private Shared m_Overtime_countColumn As DataColumn
-        Private Shared m_Overtime_scoreColumn As DataColumn
-        Private Shared m_Holiday_unitColumn As DataColumn
-        Private Shared m_Holiday_countColumn As DataColumn
-        Private Shared m_Holiday_scoreColumn As DataColumn
-        Private Shared m_Midnight_unitColumn As DataColumn
-        Private Shared m_Midnight_countColumn As DataColumn
-        Private Shared m_Midnight_scoreColumn As DataColumn
-        Private Shared m_Medical_management_scoreColumn As DataColumn
-        Private Shared m_House_call_countColumn As DataColumn
-        Private Shared m_House_call_scoreColumn As DataColumn
-        Private Shared m_Nocturnal_countColumn As DataColumn
-        Private Shared m_Nocturnal_scoreColumn As DataColumn
-        Private Shared m_Midnight_and_emergency_countColumn As DataColumn
-        Private Shared m_Midnight_and_emergency_scoreColumn As DataColumn
-        Private Shared m_Home_medical_countColumn As DataColumn
-        Private Shared m_Home_medical_scoreColumn As DataColumn
-        Private Shared m_Home_other_scoreColumn As DataColumn
-        Private Shared m_Home_medicine_scoreColumn As DataColumn
-        Private Shared m_Internal_medicine_unitColumn As DataColumn
-        Private Shared m_Internal_medicine_scoreColumn As DataColumn
-        Private Shared m_Internal_dispensing_unitColumn As DataColumn
-        Private Shared m_Internal_dispensing_countColumn As DataColumn
-        Private Shared m_Internal_dispensing_scoreColumn As DataColumn
-        Private Shared m_Potion_unitColumn As DataColumn
-        Private Shared m_Potion_scoreColumn As DataColumn
-        Private Shared m_External_medicine_unitColumn As DataColumn
-        Private Shared m_External_medicine_scoreColumn As DataColumn
-        Private Shared m_External_dispensing_unitColumn As DataColumn
-        Private Shared m_External_dispensing_countColumn As DataColumn
-        Private Shared m_External_dispensing_scoreColumn As DataColumn
-        Private Shared m_Prescription_unitColumn As DataColumn
-        Private Shared m_Prescription_countColumn As DataColumn
-        Private Shared m_Prescription_scoreColumn As DataColumn
-        Private Shared m_Toxin_countColumn As DataColumn
-        Private Shared m_Toxin_scoreColumn As DataColumn
-        Private Shared m_Basic_dispensing_scoreColumn As DataColumn
-        Private Shared m_Sc_im_countColumn As DataColumn
-        Private Shared m_Sc_im_scoreColumn As DataColumn
-        Private Shared m_Iv_countColumn As DataColumn
-        Private Shared m_Iv_scoreColumn As DataColumn
-        Private Shared m_Injection_other_countColumn As DataColumn
-        Private Shared m_Injection_other_scoreColumn As DataColumn
-        Private Shared m_Treatment_countColumn As DataColumn
-        Private Shared m_Treatment_scoreColumn As DataColumn
-        Private Shared m_Treatment_medicine_scoreColumn As DataColumn
-        Private Shared m_Operation_countColumn As DataColumn
-        Private Shared m_Operation_scoreColumn As DataColumn
-        Private Shared m_Operation_medicine_scoreColumn As DataColumn
-        Private Shared m_Anesthesia_countColumn As DataColumn
-        Private Shared m_Anesthesia_scoreColumn As DataColumn
-        Private Shared m_Anesthesia_medicine_scoreColumn As DataColumn
-        Private Shared m_Inspection_countColumn As DataColumn
-        Private Shared m_Inspection_scoreColumn As DataColumn
-        Private Shared m_Inspection_medicine_scoreColumn As DataColumn
-        Private Shared m_Pathology_countColumn As DataColumn
-        Private Shared m_Pathology_scoreColumn As DataColumn
-        Private Shared m_Pathology_medicine_scoreColumn As DataColumn
-        Private Shared m_Image_examination_countColumn As DataColumn
-        Private Shared m_Image_examination_scoreColumn As DataColumn
-        Private Shared m_Image_examination_medicine_scoreColumn As DataColumn
-        Private Shared m_Rehabilitation_scoreColumn As DataColumn
-        Private Shared m_Rehabilitation_medicine_scoreColumn As DataColumn
-        Private Shared m_Mental_scoreColumn As DataColumn
-        Private Shared m_Mental_medicine_scoreColumn As DataColumn
-        Private Shared m_Radiation_scoreColumn As DataColumn
-        Private Shared m_Radiation_medicine_scoreColumn As DataColumn
-        Private Shared m_Prescription_note_countColumn As DataColumn
-        Private Shared m_Prescription_note_scoreColumn As DataColumn
-        Private Shared m_Other_scoreColumn As DataColumn
-        Private Shared m_Other_medicine_scoreColumn As DataColumn
-        Private Shared m_Total_scoreColumn As DataColumn
-        Private Shared m_Fault_kbnColumn As DataColumn
-        Private Shared m_Fault_examination_monthColumn As DataColumn
-        Private Shared m_RemarksColumn As DataColumn
-        Private Shared m_Doctor_idColumn As DataColumn
-        Private Shared m_Insurance_combi_idColumn As DataColumn
-        Private Shared m_Time_kbnColumn As DataColumn
-        Private Shared m_Nissu_count_flgColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Division_receipt_sum_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Examination_dateColumn As DataColumn
+        Private m_Treatment_user_idColumn As DataColumn
+        Private m_Medical_seqColumn As DataColumn
+        Private m_Firstvisit_countColumn As DataColumn
+        Private m_Firstvisit_scoreColumn As DataColumn
+        Private m_Secondvisit_unitColumn As DataColumn
+        Private m_Secondvisit_countColumn As DataColumn
+        Private m_Secondvisit_scoreColumn As DataColumn
+        Private m_Out_management_unitColumn As DataColumn
+        Private m_Out_management_countColumn As DataColumn
+        Private m_Out_management_scoreColumn As DataColumn
+        Private m_Overtime_unitColumn As DataColumn
+        Private m_Overtime_countColumn As DataColumn
+        Private m_Overtime_scoreColumn As DataColumn
+        Private m_Holiday_unitColumn As DataColumn
+        Private m_Holiday_countColumn As DataColumn
+        Private m_Holiday_scoreColumn As DataColumn
+        Private m_Midnight_unitColumn As DataColumn
+        Private m_Midnight_countColumn As DataColumn
+        Private m_Midnight_scoreColumn As DataColumn
+        Private m_Medical_management_scoreColumn As DataColumn
+        Private m_House_call_countColumn As DataColumn
+        Private m_House_call_scoreColumn As DataColumn
+        Private m_Nocturnal_countColumn As DataColumn
+        Private m_Nocturnal_scoreColumn As DataColumn
+        Private m_Midnight_and_emergency_countColumn As DataColumn
+        Private m_Midnight_and_emergency_scoreColumn As DataColumn
+        Private m_Home_medical_countColumn As DataColumn
+        Private m_Home_medical_scoreColumn As DataColumn
+        Private m_Home_other_scoreColumn As DataColumn
+        Private m_Home_medicine_scoreColumn As DataColumn
+        Private m_Internal_medicine_unitColumn As DataColumn
+        Private m_Internal_medicine_scoreColumn As DataColumn
+        Private m_Internal_dispensing_unitColumn As DataColumn
+        Private m_Internal_dispensing_countColumn As DataColumn
+        Private m_Internal_dispensing_scoreColumn As DataColumn
+        Private m_Potion_unitColumn As DataColumn
+        Private m_Potion_scoreColumn As DataColumn
+        Private m_External_medicine_unitColumn As DataColumn
+        Private m_External_medicine_scoreColumn As DataColumn
+        Private m_External_dispensing_unitColumn As DataColumn
+        Private m_External_dispensing_countColumn As DataColumn
+        Private m_External_dispensing_scoreColumn As DataColumn
+        Private m_Prescription_unitColumn As DataColumn
+        Private m_Prescription_countColumn As DataColumn
+        Private m_Prescription_scoreColumn As DataColumn
+        Private m_Toxin_countColumn As DataColumn
+        Private m_Toxin_scoreColumn As DataColumn
+        Private m_Basic_dispensing_scoreColumn As DataColumn
+        Private m_Sc_im_countColumn As DataColumn
+        Private m_Sc_im_scoreColumn As DataColumn
+        Private m_Iv_countColumn As DataColumn
+        Private m_Iv_scoreColumn As DataColumn
+        Private m_Injection_other_countColumn As DataColumn
+        Private m_Injection_other_scoreColumn As DataColumn
+        Private m_Treatment_countColumn As DataColumn
+        Private m_Treatment_scoreColumn As DataColumn
+        Private m_Treatment_medicine_scoreColumn As DataColumn
+        Private m_Operation_countColumn As DataColumn
+        Private m_Operation_scoreColumn As DataColumn
+        Private m_Operation_medicine_scoreColumn As DataColumn
+        Private m_Anesthesia_countColumn As DataColumn
+        Private m_Anesthesia_scoreColumn As DataColumn
+        Private m_Anesthesia_medicine_scoreColumn As DataColumn
+        Private m_Inspection_countColumn As DataColumn
+        Private m_Inspection_scoreColumn As DataColumn
+        Private m_Inspection_medicine_scoreColumn As DataColumn
+        Private m_Pathology_countColumn As DataColumn
+        Private m_Pathology_scoreColumn As DataColumn
+        Private m_Pathology_medicine_scoreColumn As DataColumn
+        Private m_Image_examination_countColumn As DataColumn
+        Private m_Image_examination_scoreColumn As DataColumn
+        Private m_Image_examination_medicine_scoreColumn As DataColumn
+        Private m_Rehabilitation_scoreColumn As DataColumn
+        Private m_Rehabilitation_medicine_scoreColumn As DataColumn
+        Private m_Mental_scoreColumn As DataColumn
+        Private m_Mental_medicine_scoreColumn As DataColumn
+        Private m_Radiation_scoreColumn As DataColumn
+        Private m_Radiation_medicine_scoreColumn As DataColumn
+        Private m_Prescription_note_countColumn As DataColumn
+        Private m_Prescription_note_scoreColumn As DataColumn
+        Private m_Other_scoreColumn As DataColumn
+        Private m_Other_medicine_scoreColumn As DataColumn
+        Private m_Total_scoreColumn As DataColumn
+        Private m_Fault_kbnColumn As DataColumn
+        Private m_Fault_examination_monthColumn As DataColumn
+        Private m_RemarksColumn As DataColumn
+        Private m_Doctor_idColumn As DataColumn
+        Private m_Insurance_combi_idColumn As DataColumn
+        Private m_Time_kbnColumn As DataColumn
+        Private m_Nissu_count_flgColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         ''' <summary>
         ''' Builds the complete column set. CreateInstance uses this constructor, so Clone and Copy

@@ -17,16 +17,16 @@ Namespace Schema
         ''' Column fields are set by InitClass for a new table and by InitVars after a clone. The
         ''' column accessors below return them.
         ''' </summary>
-        Private Shared m_Expression_idColumn As DataColumn
-        Private Shared m_ExpressionColumn As DataColumn
-        Private Shared m_Group_idColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Expression_idColumn As DataColumn
+        Private m_ExpressionColumn As DataColumn
+        Private m_Group_idColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
 #Region "	Constructors 	 "
 
@@ -382,18 +382,18 @@ Namespace Schema
         ''' <summary>
         ''' Column fields are set by InitClass for a new table and by InitVars after a clone.
         ''' </summary>
-        Private Shared m_Eyeclinic_record_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Medicalrecord_category_idColumn As DataColumn
-        Private Shared m_Examination_dateColumn As DataColumn
-        Private Shared m_Medicalrecord_dataColumn As DataColumn
-        Private Shared m_Medicalrecord_idColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Eyeclinic_record_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Medicalrecord_category_idColumn As DataColumn
+        Private m_Examination_dateColumn As DataColumn
+        Private m_Medicalrecord_dataColumn As DataColumn
+        Private m_Medicalrecord_idColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
 #Region "	Constructors 	 "
 

@@ -14,95 +14,95 @@ Public Class EquipmentTable
     ''' These fields are filled by InitClass when the table is built and are set again by InitVars
     ''' after Clone. The accessor properties below return them as they are.
     ''' </summary>
-    Private Shared m_Henkou_kbnColumn As Global.System.Data.DataColumn
+    Private m_Henkou_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Master_kindColumn As Global.System.Data.DataColumn
+    Private m_Master_kindColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Equipment_codeColumn As Global.System.Data.DataColumn
+    Private m_Equipment_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Equipment_name_ketaColumn As Global.System.Data.DataColumn
+    Private m_Equipment_name_ketaColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Equipment_nameColumn As Global.System.Data.DataColumn
+    Private m_Equipment_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Equipment_kananame_ketaColumn As Global.System.Data.DataColumn
+    Private m_Equipment_kananame_ketaColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Equipment_kananameColumn As Global.System.Data.DataColumn
+    Private m_Equipment_kananameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kikaku_codeColumn As Global.System.Data.DataColumn
+    Private m_Kikaku_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kikaku_name_ketaColumn As Global.System.Data.DataColumn
+    Private m_Kikaku_name_ketaColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kikaku_nameColumn As Global.System.Data.DataColumn
+    Private m_Kikaku_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Amount_kindColumn As Global.System.Data.DataColumn
+    Private m_Amount_kindColumn As Global.System.Data.DataColumn
 
-    Private Shared m_AmountColumn As Global.System.Data.DataColumn
+    Private m_AmountColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Nameshiyou_kbnColumn As Global.System.Data.DataColumn
+    Private m_Nameshiyou_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Age_kasan_kbnColumn As Global.System.Data.DataColumn
+    Private m_Age_kasan_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Lower_ageColumn As Global.System.Data.DataColumn
+    Private m_Lower_ageColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Upper_ageColumn As Global.System.Data.DataColumn
+    Private m_Upper_ageColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Old_amount_kindColumn As Global.System.Data.DataColumn
+    Private m_Old_amount_kindColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Old_amountColumn As Global.System.Data.DataColumn
+    Private m_Old_amountColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kanjihenkou_kbnColumn As Global.System.Data.DataColumn
+    Private m_Kanjihenkou_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kanahenkou_kbnColumn As Global.System.Data.DataColumn
+    Private m_Kanahenkou_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Sanso_kbnColumn As Global.System.Data.DataColumn
+    Private m_Sanso_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Material_kbn1Column As Global.System.Data.DataColumn
+    Private m_Material_kbn1Column As Global.System.Data.DataColumn
 
-    Private Shared m_Upper_priceColumn As Global.System.Data.DataColumn
+    Private m_Upper_priceColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Upper_pointColumn As Global.System.Data.DataColumn
+    Private m_Upper_pointColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Yobi1Column As Global.System.Data.DataColumn
+    Private m_Yobi1Column As Global.System.Data.DataColumn
 
-    Private Shared m_Order_noColumn As Global.System.Data.DataColumn
+    Private m_Order_noColumn As Global.System.Data.DataColumn
 
-    Private Shared m_HaishikanrenColumn As Global.System.Data.DataColumn
+    Private m_HaishikanrenColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Henkou_dateColumn As Global.System.Data.DataColumn
+    Private m_Henkou_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Keika_dateColumn As Global.System.Data.DataColumn
+    Private m_Keika_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Haishi_dateColumn As Global.System.Data.DataColumn
+    Private m_Haishi_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kokuji_beppyou_noColumn As Global.System.Data.DataColumn
+    Private m_Kokuji_beppyou_noColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Kokuji_kubun_noColumn As Global.System.Data.DataColumn
+    Private m_Kokuji_kubun_noColumn As Global.System.Data.DataColumn
 
-    Private Shared m_DpcColumn As Global.System.Data.DataColumn
+    Private m_DpcColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Yobi2Column As Global.System.Data.DataColumn
+    Private m_Yobi2Column As Global.System.Data.DataColumn
 
-    Private Shared m_Yobi3Column As Global.System.Data.DataColumn
+    Private m_Yobi3Column As Global.System.Data.DataColumn
 
-    Private Shared m_Yobi4Column As Global.System.Data.DataColumn
+    Private m_Yobi4Column As Global.System.Data.DataColumn
 
-    Private Shared m_Base_nameColumn As Global.System.Data.DataColumn
+    Private m_Base_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
+    Private m_Start_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_End_dateColumn As Global.System.Data.DataColumn
+    Private m_End_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Hidden_flagColumn As Global.System.Data.DataColumn
+    Private m_Hidden_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds the full schema. Every instance made through this constructor, including those made
@@ -461,7 +461,7 @@ Public Class EquipmentTable
 
     ''' <summary>
     ''' InitVars must run after MyBase.Clone so the column fields point at the clone's columns by
-    ''' name. Without it, typed access would resolve against columns of another table.
+    ''' name. Without it, typed access on the clone would miss the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable
         Dim cln As EquipmentTable = CType(MyBase.Clone,EquipmentTable)

@@ -68,153 +68,152 @@ Namespace Schema
 #Region "  スキーマ  "
 
     ''' <summary>
-    ''' Every column field is Shared, so all instances of this class and all clones use one set of
-    ''' fields. Whichever table last ran InitClass or InitVars decides which table's columns these
-    ''' fields, and the accessors below, point to.
+    ''' Every column field belongs to this instance, so each table and each clone has its own set.
+    ''' Its InitClass or InitVars points these fields, and the accessors below, at its columns.
     ''' </summary>
-    Private Shared m_Yoho_YJcodeColumn As DataColumn
+    Private m_Yoho_YJcodeColumn As DataColumn
 
-    Private Shared m_Yoho_sikkan_codeColumn As DataColumn
+    Private m_Yoho_sikkan_codeColumn As DataColumn
 
-    Private Shared m_Yoho_ryoho_kubunColumn As DataColumn
+    Private m_Yoho_ryoho_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_ryoho_codeColumn As DataColumn
+    Private m_Yoho_ryoho_codeColumn As DataColumn
 
-    Private Shared m_Yoho_nenrei_taiju_menseki_kubunColumn As DataColumn
+    Private m_Yoho_nenrei_taiju_menseki_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_nenrei_kubun_codeColumn As DataColumn
+    Private m_Yoho_nenrei_kubun_codeColumn As DataColumn
 
-    Private Shared m_Yoho_taiju_keisuColumn As DataColumn
+    Private m_Yoho_taiju_keisuColumn As DataColumn
 
-    Private Shared m_Yoho_taihyomenseki_keisuColumn As DataColumn
+    Private m_Yoho_taihyomenseki_keisuColumn As DataColumn
 
-    Private Shared m_Yoho_taihyomenseki_taniColumn As DataColumn
+    Private m_Yoho_taihyomenseki_taniColumn As DataColumn
 
-    Private Shared m_Yoho_toyoryo_kubunColumn As DataColumn
+    Private m_Yoho_toyoryo_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_toyokaisu_kubun_kagenColumn As DataColumn
+    Private m_Yoho_toyokaisu_kubun_kagenColumn As DataColumn
 
-    Private Shared m_Yoho_toyokaisu_kubun_jogenColumn As DataColumn
+    Private m_Yoho_toyokaisu_kubun_jogenColumn As DataColumn
 
-    Private Shared m_Yoho_toyokeiro1Column As DataColumn
+    Private m_Yoho_toyokeiro1Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro2Column As DataColumn
+    Private m_Yoho_toyokeiro2Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro3Column As DataColumn
+    Private m_Yoho_toyokeiro3Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro4Column As DataColumn
+    Private m_Yoho_toyokeiro4Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro5Column As DataColumn
+    Private m_Yoho_toyokeiro5Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro6Column As DataColumn
+    Private m_Yoho_toyokeiro6Column As DataColumn
 
-    Private Shared m_Yoho_toyokeiro7Column As DataColumn
+    Private m_Yoho_toyokeiro7Column As DataColumn
 
-    Private Shared m_Yoho_toyotaniColumn As DataColumn
+    Private m_Yoho_toyotaniColumn As DataColumn
 
-    Private Shared m_Yoho_toyosaishoyoryoColumn As DataColumn
+    Private m_Yoho_toyosaishoyoryoColumn As DataColumn
 
-    Private Shared m_Yoho_toyotujoyoryo_saishoColumn As DataColumn
+    Private m_Yoho_toyotujoyoryo_saishoColumn As DataColumn
 
-    Private Shared m_Yoho_toyotujoyoryo_saidaiColumn As DataColumn
+    Private m_Yoho_toyotujoyoryo_saidaiColumn As DataColumn
 
-    Private Shared m_Yoho_toyosaidaiyoryoColumn As DataColumn
+    Private m_Yoho_toyosaidaiyoryoColumn As DataColumn
 
-    Private Shared m_Yoho_toyoshokiryo_saishoColumn As DataColumn
+    Private m_Yoho_toyoshokiryo_saishoColumn As DataColumn
 
-    Private Shared m_Yoho_toyoshokiryo_saidaiColumn As DataColumn
+    Private m_Yoho_toyoshokiryo_saidaiColumn As DataColumn
 
-    Private Shared m_Yoho_toyoijiryo_saishoColumn As DataColumn
+    Private m_Yoho_toyoijiryo_saishoColumn As DataColumn
 
-    Private Shared m_Yoho_toyoijiryo_saidaiColumn As DataColumn
+    Private m_Yoho_toyoijiryo_saidaiColumn As DataColumn
 
-    Private Shared m_Yoho_toyotani_szColumn As DataColumn
+    Private m_Yoho_toyotani_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyosaishoyoryo_szColumn As DataColumn
+    Private m_Yoho_toyosaishoyoryo_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyotujoyoryo_saisho_szColumn As DataColumn
+    Private m_Yoho_toyotujoyoryo_saisho_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyotujoyoryo_saidai_szColumn As DataColumn
+    Private m_Yoho_toyotujoyoryo_saidai_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyosaidaiyoryo_szColumn As DataColumn
+    Private m_Yoho_toyosaidaiyoryo_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyoshokiryo_saisho_szColumn As DataColumn
+    Private m_Yoho_toyoshokiryo_saisho_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyoshokiryo_saidai_szColumn As DataColumn
+    Private m_Yoho_toyoshokiryo_saidai_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyoijiryo_saisho_szColumn As DataColumn
+    Private m_Yoho_toyoijiryo_saisho_szColumn As DataColumn
 
-    Private Shared m_Yoho_toyoijiryo_saidai_szColumn As DataColumn
+    Private m_Yoho_toyoijiryo_saidai_szColumn As DataColumn
 
-    Private Shared m_Yoho_mujokentoyoryo_jogen_kubunColumn As DataColumn
+    Private m_Yoho_mujokentoyoryo_jogen_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_mujokentoyoryo_jogenColumn As DataColumn
+    Private m_Yoho_mujokentoyoryo_jogenColumn As DataColumn
 
-    Private Shared m_Yoho_mujokentoyoryo_jogen_szColumn As DataColumn
+    Private m_Yoho_mujokentoyoryo_jogen_szColumn As DataColumn
 
-    Private Shared m_Yoho_mujokentoyoryo__tani_kubunColumn As DataColumn
+    Private m_Yoho_mujokentoyoryo__tani_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_tujo_toyakunisu_jogenColumn As DataColumn
+    Private m_Yoho_tujo_toyakunisu_jogenColumn As DataColumn
 
-    Private Shared m_Yoho_tujo_toyakunisu_kagenColumn As DataColumn
+    Private m_Yoho_tujo_toyakunisu_kagenColumn As DataColumn
 
-    Private Shared m_Yoho_toyakunisu_jogenColumn As DataColumn
+    Private m_Yoho_toyakunisu_jogenColumn As DataColumn
 
-    Private Shared m_Yoho_kyuyaku_nissu_kagenColumn As DataColumn
+    Private m_Yoho_kyuyaku_nissu_kagenColumn As DataColumn
 
-    Private Shared m_Yoho_toyaku_kur_saishoColumn As DataColumn
+    Private m_Yoho_toyaku_kur_saishoColumn As DataColumn
 
-    Private Shared m_Yoho_toyaku_kur_saidaiColumn As DataColumn
+    Private m_Yoho_toyaku_kur_saidaiColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_kubunColumn As DataColumn
+    Private m_Yoho_toyosokudo_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_jikan_keisuColumn As DataColumn
+    Private m_Yoho_toyosokudo_jikan_keisuColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_jikan_keisu_taniColumn As DataColumn
+    Private m_Yoho_toyosokudo_jikan_keisu_taniColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_taiju_keisuColumn As DataColumn
+    Private m_Yoho_toyosokudo_taiju_keisuColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_taiju_keisu_taniColumn As DataColumn
+    Private m_Yoho_toyosokudo_taiju_keisu_taniColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_taihyomenseki_keisuColumn As DataColumn
+    Private m_Yoho_toyosokudo_taihyomenseki_keisuColumn As DataColumn
 
-    Private Shared m_Yoho_toyosokudo_taihyomenseki_keisu_taniColumn As DataColumn
+    Private m_Yoho_toyosokudo_taihyomenseki_keisu_taniColumn As DataColumn
 
-    Private Shared m_Yoho_tazai_heiyo_kubunColumn As DataColumn
+    Private m_Yoho_tazai_heiyo_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_tazai_heiyo_code1Column As DataColumn
+    Private m_Yoho_tazai_heiyo_code1Column As DataColumn
 
-    Private Shared m_Yoho_tazai_heiyo_code2Column As DataColumn
+    Private m_Yoho_tazai_heiyo_code2Column As DataColumn
 
-    Private Shared m_Yoho_tazai_heiyo_code3Column As DataColumn
+    Private m_Yoho_tazai_heiyo_code3Column As DataColumn
 
-    Private Shared m_Yoho_tekigizogen_kubunColumn As DataColumn
+    Private m_Yoho_tekigizogen_kubunColumn As DataColumn
 
-    Private Shared m_Yoho_setumeiColumn As DataColumn
+    Private m_Yoho_setumeiColumn As DataColumn
 
-    Private Shared m_Yoho_bikouColumn As DataColumn
+    Private m_Yoho_bikouColumn As DataColumn
 
-    Private Shared m_Yoho_kaitonichi_flagColumn As DataColumn
+    Private m_Yoho_kaitonichi_flagColumn As DataColumn
 
-    Private Shared m_Yoho_yobi_flagColumn As DataColumn
+    Private m_Yoho_yobi_flagColumn As DataColumn
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 #End Region
 
 #Region "  列アクセサ  "
     ''' <summary>
-    ''' Friend accessors that return the Shared column fields unchanged. They refer to this
-    ''' instance's columns only while this instance was the last to run InitClass or InitVars.
+    ''' Friend accessors that return the column fields unchanged. They refer to this instance's
+    ''' columns once InitClass or InitVars has run.
     ''' </summary>
     Friend ReadOnly Property Yoho_YJcodeColumn() As DataColumn
         Get
@@ -659,8 +658,6 @@ Namespace Schema
     ''' <summary>
     ''' The base Clone copies the schema but not the data, and creates the new instance through
     ''' CreateInstance. InitVars then rebinds the column fields by name to the clone's columns.
-    ''' Because the fields are Shared, the original table's accessors also return the clone's
-    ''' columns after this call.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
         Dim cln As Yohoyoryo_allTable = CType(MyBase.Clone(), Yohoyoryo_allTable)

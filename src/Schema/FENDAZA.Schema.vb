@@ -15,19 +15,19 @@ Public Class Soap_expressionTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column references are Shared, so one set serves every instance of this table, and the
-    ''' last InitClass or InitVars call on any instance decides which table's columns they point to.
+    ''' These column references belong to this instance, and its own InitClass or InitVars call
+    ''' points them at its columns.
     ''' </summary>
-    Private Shared m_Expression_idColumn As DataColumn
-    Private Shared m_Soap_kbnColumn As DataColumn
-    Private Shared m_ExpressionColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Expression_idColumn As DataColumn
+    Private m_Soap_kbnColumn As DataColumn
+    Private m_ExpressionColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Soap_expressionTable")
@@ -302,11 +302,11 @@ Public Class Sougo_sayou_check_viewTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Yrl_toroku_code_oyaColumn As DataColumn
-    Private Shared m_Yrl_shohin_oyaColumn As DataColumn
-    Private Shared m_Yrl_toroku_code_koColumn As DataColumn
-    Private Shared m_Yrl_shohin_koColumn As DataColumn
-    Private Shared m_Ri_prm_codeColumn As DataColumn
+    Private m_Yrl_toroku_code_oyaColumn As DataColumn
+    Private m_Yrl_shohin_oyaColumn As DataColumn
+    Private m_Yrl_toroku_code_koColumn As DataColumn
+    Private m_Yrl_shohin_koColumn As DataColumn
+    Private m_Ri_prm_codeColumn As DataColumn
 
     ''' <summary>
     ''' Builds the columns at construction, so any instance made this way has the full schema.
@@ -489,22 +489,22 @@ Public Class Special_noteTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' Shared like the other tables' column fields, so the last InitClass or InitVars call on any
-    ''' instance decides which table's columns these point to.
+    ''' These belong to this instance like the other tables' column fields, so its own InitClass or
+    ''' InitVars call decides which columns these point to.
     ''' </summary>
-    Private Shared m_Special_note_idColumn As DataColumn
-    Private Shared m_Special_note_nameColumn As DataColumn
-    Private Shared m_SymbolColumn As DataColumn
-    Private Shared m_Reservation_show_flagColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Expire_dateColumn As DataColumn
-    Private Shared m_Back_colorColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Special_note_idColumn As DataColumn
+    Private m_Special_note_nameColumn As DataColumn
+    Private m_SymbolColumn As DataColumn
+    Private m_Reservation_show_flagColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Expire_dateColumn As DataColumn
+    Private m_Back_colorColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Special_noteTable")

@@ -9,25 +9,24 @@ Namespace Schema
         Implements IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared. Each InitClass or InitVars call, on any HospTable
-        ''' instance, rebinds them for every instance, so the column properties return the columns
-        ''' of the table initialised most recently.
+        ''' These column fields belong to this instance. Its InitClass or InitVars call binds them,
+        ''' so the column properties return this table's columns.
         ''' </summary>
-        Private Shared m_Henkou_kbnColumn As DataColumn
-        Private Shared m_Group_noColumn As DataColumn
-        Private Shared m_Master_codeColumn As DataColumn
-        Private Shared m_Master_nameColumn As DataColumn
-        Private Shared m_AdditionColumn As DataColumn
-        Private Shared m_Other1Column As DataColumn
-        Private Shared m_Henkou_dateColumn As DataColumn
-        Private Shared m_Haishi_dateColumn As DataColumn
-        Private Shared m_Start_dateColumn As DataColumn
-        Private Shared m_End_dateColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Henkou_kbnColumn As DataColumn
+        Private m_Group_noColumn As DataColumn
+        Private m_Master_codeColumn As DataColumn
+        Private m_Master_nameColumn As DataColumn
+        Private m_AdditionColumn As DataColumn
+        Private m_Other1Column As DataColumn
+        Private m_Henkou_dateColumn As DataColumn
+        Private m_Haishi_dateColumn As DataColumn
+        Private m_Start_dateColumn As DataColumn
+        Private m_End_dateColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("HospTable")
@@ -188,7 +187,7 @@ Namespace Schema
         End Function
 
         ''' <summary>
-        ''' CreateInstance gives the clone its HospTable type. InitVars then points the Shared
+        ''' CreateInstance gives the clone its HospTable type. InitVars then points the
         ''' column fields at the clone's own columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable

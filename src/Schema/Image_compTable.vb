@@ -9,20 +9,20 @@ Namespace Schema
         Implements IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared, so the most recent InitClass or InitVars call on any
-        ''' Image_compTable instance decides which columns every instance's properties return.
+        ''' These column fields belong to this instance, so its own InitClass or InitVars call
+        ''' decides which columns its properties return.
         ''' </summary>
-        Private Shared m_Image_comp_idColumn As DataColumn
-        Private Shared m_TitleColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_ColsColumn As DataColumn
-        Private Shared m_RowsColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Image_comp_idColumn As DataColumn
+        Private m_TitleColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_ColsColumn As DataColumn
+        Private m_RowsColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Image_compTable")
@@ -154,8 +154,8 @@ Namespace Schema
         End Function
 
         ''' <summary>
-        ''' InitVars points the Shared column fields at the clone's columns. Until it runs, they
-        ''' still refer to another table's columns.
+        ''' InitVars points the column fields at the clone's columns. Until it runs, they still
+        ''' refer to the columns the clone's InitClass built.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As Image_compTable = CType(MyBase.Clone(), Image_compTable)

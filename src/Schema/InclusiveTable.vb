@@ -20,20 +20,20 @@ Namespace Schema
         ''' Column references set by InitClass or InitVars, so the typed accessors need no name
         ''' lookup.
         ''' </summary>
-        Private Shared m_Henkou_kbnColumn As DataColumn
-        Private Shared m_Group_noColumn As DataColumn
-        Private Shared m_Master_codeColumn As DataColumn
-        Private Shared m_Master_nameColumn As DataColumn
-        Private Shared m_Other1Column As DataColumn
-        Private Shared m_Henkou_dateColumn As DataColumn
-        Private Shared m_Haishi_dateColumn As DataColumn
-        Private Shared m_Start_dateColumn As DataColumn
-        Private Shared m_End_dateColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Henkou_kbnColumn As DataColumn
+        Private m_Group_noColumn As DataColumn
+        Private m_Master_codeColumn As DataColumn
+        Private m_Master_nameColumn As DataColumn
+        Private m_Other1Column As DataColumn
+        Private m_Henkou_dateColumn As DataColumn
+        Private m_Haishi_dateColumn As DataColumn
+        Private m_Start_dateColumn As DataColumn
+        Private m_End_dateColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         ''' <summary>
         ''' Builds the full column schema, so a table made here is ready for rows at once.

@@ -20,18 +20,18 @@ Namespace Schema
         ''' Column references set by InitClass or InitVars, so the typed accessors need no name
         ''' lookup.
         ''' </summary>
-        Private Shared m_Infection_idColumn As DataColumn
-        Private Shared m_Infection_nameColumn As DataColumn
-        Private Shared m_Infection_categoryColumn As DataColumn
-        Private Shared m_Back_colorColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Expire_dateColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Infection_idColumn As DataColumn
+        Private m_Infection_nameColumn As DataColumn
+        Private m_Infection_categoryColumn As DataColumn
+        Private m_Back_colorColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Expire_dateColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         ''' <summary>
         ''' Builds the full column schema, so a table made here is ready for rows at once.

@@ -18,106 +18,106 @@ Namespace Schema
         ''' run directly over this table and yield its rows. The class-level DebuggerStepThrough
         ''' makes the debugger step over these members.
         ''' </summary>
-        Private Shared m_Insurance_combi_idColumn As Global.System.Data.DataColumn
+        Private m_Insurance_combi_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Medical_noColumn As Global.System.Data.DataColumn
+        Private m_Medical_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_combi_seqColumn As Global.System.Data.DataColumn
+        Private m_Insurance_combi_seqColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
+        Private m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurance_noColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurance_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurer_noColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurer_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurer_first_nameColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurer_first_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurer_last_nameColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurer_last_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_familyColumn As Global.System.Data.DataColumn
+        Private m_Primary_familyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_rateColumn As Global.System.Data.DataColumn
+        Private m_Primary_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurance_codeColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurance_codeColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Primary_insurance_numColumn As Global.System.Data.DataColumn
+        Private m_Primary_insurance_numColumn As Global.System.Data.DataColumn
 
         ''' <summary>
         ''' Each public-money entry repeats the same seven columns with suffix 1 to 4. InitClass and
         ''' InitVars name every one of them, so a rename has to be made in both places for all four
         ''' entries.
         ''' </summary>
-        Private Shared m_Patient_public_money_id1Column As Global.System.Data.DataColumn
+        Private m_Patient_public_money_id1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Public_no1Column As Global.System.Data.DataColumn
+        Private m_Public_no1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Payment1Column As Global.System.Data.DataColumn
+        Private m_Payment1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Burden_no1Column As Global.System.Data.DataColumn
+        Private m_Burden_no1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Recipient_no1Column As Global.System.Data.DataColumn
+        Private m_Recipient_no1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Rate1Column As Global.System.Data.DataColumn
+        Private m_Rate1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Upper_amount1Column As Global.System.Data.DataColumn
+        Private m_Upper_amount1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_public_money_id2Column As Global.System.Data.DataColumn
+        Private m_Patient_public_money_id2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Public_no2Column As Global.System.Data.DataColumn
+        Private m_Public_no2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Payment2Column As Global.System.Data.DataColumn
+        Private m_Payment2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Burden_no2Column As Global.System.Data.DataColumn
+        Private m_Burden_no2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Recipient_no2Column As Global.System.Data.DataColumn
+        Private m_Recipient_no2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Rate2Column As Global.System.Data.DataColumn
+        Private m_Rate2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Upper_amount2Column As Global.System.Data.DataColumn
+        Private m_Upper_amount2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_public_money_id3Column As Global.System.Data.DataColumn
+        Private m_Patient_public_money_id3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Public_no3Column As Global.System.Data.DataColumn
+        Private m_Public_no3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Payment3Column As Global.System.Data.DataColumn
+        Private m_Payment3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Burden_no3Column As Global.System.Data.DataColumn
+        Private m_Burden_no3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Recipient_no3Column As Global.System.Data.DataColumn
+        Private m_Recipient_no3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Rate3Column As Global.System.Data.DataColumn
+        Private m_Rate3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Upper_amount3Column As Global.System.Data.DataColumn
+        Private m_Upper_amount3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_public_money_id4Column As Global.System.Data.DataColumn
+        Private m_Patient_public_money_id4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Public_no4Column As Global.System.Data.DataColumn
+        Private m_Public_no4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Payment4Column As Global.System.Data.DataColumn
+        Private m_Payment4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Burden_no4Column As Global.System.Data.DataColumn
+        Private m_Burden_no4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Recipient_no4Column As Global.System.Data.DataColumn
+        Private m_Recipient_no4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Rate4Column As Global.System.Data.DataColumn
+        Private m_Rate4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Upper_amount4Column As Global.System.Data.DataColumn
+        Private m_Upper_amount4Column As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_kindColumn As Global.System.Data.DataColumn
+        Private m_Insurance_kindColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         ''' <summary>
         ''' Builds a table named "Insurance_combi_viewTable" and adds all 48 columns through

@@ -5,229 +5,229 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Insurance_noColumn As Global.System.Data.DataColumn
+        Private m_Insurance_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Application_start_dateColumn As Global.System.Data.DataColumn
+        Private m_Application_start_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Application_end_dateColumn As Global.System.Data.DataColumn
+        Private m_Application_end_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_PaymentColumn As Global.System.Data.DataColumn
+        Private m_PaymentColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Law_noColumn As Global.System.Data.DataColumn
+        Private m_Law_noColumn As Global.System.Data.DataColumn
 
-        Private Shared m_System_nameColumn As Global.System.Data.DataColumn
+        Private m_System_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_System_name_shortColumn As Global.System.Data.DataColumn
+        Private m_System_name_shortColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_or_publicColumn As Global.System.Data.DataColumn
+        Private m_Insurance_or_publicColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Law_checkColumn As Global.System.Data.DataColumn
+        Private m_Law_checkColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Inspection_checkColumn As Global.System.Data.DataColumn
+        Private m_Inspection_checkColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Recipient_checkColumn As Global.System.Data.DataColumn
+        Private m_Recipient_checkColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_subColumn As Global.System.Data.DataColumn
+        Private m_Insurance_subColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_no_limit1Column As Global.System.Data.DataColumn
+        Private m_Insurance_no_limit1Column As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_no_limit2Column As Global.System.Data.DataColumn
+        Private m_Insurance_no_limit2Column As Global.System.Data.DataColumn
 
-        Private Shared m_Insurance_no_limit3Column As Global.System.Data.DataColumn
+        Private m_Insurance_no_limit3Column As Global.System.Data.DataColumn
 
-        Private Shared m_Age_startColumn As Global.System.Data.DataColumn
+        Private m_Age_startColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Age_endColumn As Global.System.Data.DataColumn
+        Private m_Age_endColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Unit_priceColumn As Global.System.Data.DataColumn
+        Private m_Unit_priceColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Receipt_requestColumn As Global.System.Data.DataColumn
+        Private m_Receipt_requestColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Receipt_1yen_viewColumn As Global.System.Data.DataColumn
+        Private m_Receipt_1yen_viewColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Receipt_burden_checkColumn As Global.System.Data.DataColumn
+        Private m_Receipt_burden_checkColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_burdenColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_day_countColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_month_in_upperColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_month_in_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_month_out_upperColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_month_out_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_month_countColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Outpatient_drugColumn As Global.System.Data.DataColumn
+        Private m_Outpatient_drugColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_burdenColumn As Global.System.Data.DataColumn
+        Private m_Hosp_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Hosp_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Hosp_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Hosp_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Hosp_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_day_countColumn As Global.System.Data.DataColumn
+        Private m_Hosp_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_month_upperColumn As Global.System.Data.DataColumn
+        Private m_Hosp_month_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_month_countColumn As Global.System.Data.DataColumn
+        Private m_Hosp_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_eatColumn As Global.System.Data.DataColumn
+        Private m_Hosp_eatColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hosp_eat_subsidyColumn As Global.System.Data.DataColumn
+        Private m_Hosp_eat_subsidyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_burdenColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_day_upperColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_day_countColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_month_out_upperColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_month_out_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_month_countColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_outpatient_drugColumn As Global.System.Data.DataColumn
+        Private m_F_outpatient_drugColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_burdenColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_day_upperColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_day_countColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_month_upperColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_month_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_month_countColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_eatColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_eatColumn As Global.System.Data.DataColumn
 
-        Private Shared m_F_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
+        Private m_F_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_burdenColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_day_countColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_month_out_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_month_out_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_month_countColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_outpatient_drugColumn As Global.System.Data.DataColumn
+        Private m_Low_income_outpatient_drugColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_burdenColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_day_countColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_month_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_month_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_month_countColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_eatColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_eatColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_income_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
+        Private m_Low_income_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_burdenColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_day_countColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_month_in_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_month_out_uppertColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_month_out_uppertColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_month_countColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_outpatient_drugColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_outpatient_drugColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_burdenColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_burdenColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_cout_rateColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_cout_rateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_cout_fixColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_cout_fixColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_cout_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_cout_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_day_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_day_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_day_countColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_day_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_month_upperColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_month_upperColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_month_countColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_month_countColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_eatColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_eatColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Low_pensions_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
+        Private m_Low_pensions_hosp_eat_subsidyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Prefectures_kbnColumn As Global.System.Data.DataColumn
+        Private m_Prefectures_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Public_money_area_kbnColumn As Global.System.Data.DataColumn
+        Private m_Public_money_area_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Hidden_flagColumn As Global.System.Data.DataColumn
+        Private m_Hidden_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
+        Private m_Start_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_End_dateColumn As Global.System.Data.DataColumn
+        Private m_End_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_User_flgColumn As Global.System.Data.DataColumn
+        Private m_User_flgColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Insurance_infoTable")

@@ -17,21 +17,21 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Shared, so one set of column references serves every instance of this class; InitClass
-        ''' or InitVars on any table reassigns them for all.
+        ''' Instance fields, so each table has its own column references; its InitClass or InitVars
+        ''' assigns them.
         ''' </summary>
-        Private Shared m_Interview_choice_idColumn As DataColumn
-        Private Shared m_Interview_choice_textColumn As DataColumn
-        Private Shared m_Interview_choice_seqColumn As DataColumn
-        Private Shared m_HiddenColumn As DataColumn
-        Private Shared m_With_memoColumn As DataColumn
-        Private Shared m_Interview_question_idColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Interview_choice_idColumn As DataColumn
+        Private m_Interview_choice_textColumn As DataColumn
+        Private m_Interview_choice_seqColumn As DataColumn
+        Private m_HiddenColumn As DataColumn
+        Private m_With_memoColumn As DataColumn
+        Private m_Interview_question_idColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
 #Region "Constructor"
 
@@ -193,7 +193,7 @@ Namespace Schema
 
         ''' <summary>
         ''' MyBase.Clone builds the copy through CreateInstance, so the cast holds; InitVars then
-        ''' points the Shared column fields at the clone's columns.
+        ''' points the column fields at the clone's columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As Interview_choiceTable = CType(MyBase.Clone, Interview_choiceTable)

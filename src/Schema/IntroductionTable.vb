@@ -8,35 +8,34 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared, so every IntroductionTable instance reads the same
-        ''' fields. The getters return the columns of whichever instance last ran InitClass or
-        ''' InitVars.
+        ''' These column fields belong to each IntroductionTable instance. The getters return the
+        ''' columns this instance's InitClass or InitVars set.
         ''' </summary>
-        Private Shared m_Introduction_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Created_dateColumn As DataColumn
-        Private Shared m_Institution_idColumn As DataColumn
-        Private Shared m_ZipcodeColumn As DataColumn
-        Private Shared m_Address1Column As DataColumn
-        Private Shared m_Address2Column As DataColumn
-        Private Shared m_DoctorColumn As DataColumn
-        Private Shared m_Name_title_kbnColumn As DataColumn
-        Private Shared m_DiseasenameColumn As DataColumn
-        Private Shared m_Introduction_goalColumn As DataColumn
-        Private Shared m_AnamnesisColumn As DataColumn
-        Private Shared m_ConditionColumn As DataColumn
-        Private Shared m_MeidcalColumn As DataColumn
-        Private Shared m_Drug_nowColumn As DataColumn
-        Private Shared m_RemarksColumn As DataColumn
-        Private Shared m_ServicesColumn As DataColumn
-        Private Shared m_ContentColumn As DataColumn
-        Private Shared m_Institution_nameColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Introduction_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Created_dateColumn As DataColumn
+        Private m_Institution_idColumn As DataColumn
+        Private m_ZipcodeColumn As DataColumn
+        Private m_Address1Column As DataColumn
+        Private m_Address2Column As DataColumn
+        Private m_DoctorColumn As DataColumn
+        Private m_Name_title_kbnColumn As DataColumn
+        Private m_DiseasenameColumn As DataColumn
+        Private m_Introduction_goalColumn As DataColumn
+        Private m_AnamnesisColumn As DataColumn
+        Private m_ConditionColumn As DataColumn
+        Private m_MeidcalColumn As DataColumn
+        Private m_Drug_nowColumn As DataColumn
+        Private m_RemarksColumn As DataColumn
+        Private m_ServicesColumn As DataColumn
+        Private m_ContentColumn As DataColumn
+        Private m_Institution_nameColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
 
         ''' <summary>
@@ -270,7 +269,7 @@ Namespace Schema
 
         ''' <summary>
         ''' MyBase.Clone builds the copy through CreateInstance and copies the schema. InitVars then
-        ''' re-points the Shared column fields at the clone's columns by name.
+        ''' re-points the column fields at the clone's columns by name.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As IntroductionTable = CType(MyBase.Clone, IntroductionTable)

@@ -8,20 +8,20 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Shared fields, so all instances share them. They point at the columns of whichever
-        ''' instance last ran InitClass or InitVars.
+        ''' Instance fields, so each table has its own. They point at the columns this instance's
+        ''' InitClass or InitVars set.
         ''' </summary>
-        Private Shared m_JyukyuNoCity_IDColumn As DataColumn
-        Private Shared m_JyukyuNoColumn As DataColumn
-        Private Shared m_CityNameColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Expire_dateColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_JyukyuNoCity_IDColumn As DataColumn
+        Private m_JyukyuNoColumn As DataColumn
+        Private m_CityNameColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Expire_dateColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("JyukyuNoCityTable")
@@ -143,7 +143,7 @@ Namespace Schema
         End Function
 
         ''' <summary>
-        ''' Re-points the Shared column fields at the clone's own columns after MyBase.Clone copies
+        ''' Re-points the column fields at the clone's own columns after MyBase.Clone copies
         ''' the schema.
         ''' </summary>
         Public Overrides Function Clone() As DataTable

@@ -9,15 +9,15 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Kwd_prm_code1Column As DataColumn
-        Private Shared m_Kwd_prm_code2Column As DataColumn
-        Private Shared m_Kwd_bunsho_noColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Kwd_prm_code1Column As DataColumn
+        Private m_Kwd_prm_code2Column As DataColumn
+        Private m_Kwd_bunsho_noColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Kwdidx_l1_27Table")
@@ -273,19 +273,19 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Kwd_bunsho_noColumn As DataColumn
-        Private Shared m_Kwd_kubun_codeColumn As DataColumn
-        Private Shared m_Kwd_bunsetu_noColumn As DataColumn
-        Private Shared m_Kwd_occurs_noColumn As DataColumn
-        Private Shared m_Kwd_prm_codeColumn As DataColumn
-        Private Shared m_Kwd_wrd_codeColumn As DataColumn
-        Private Shared m_Kwd_dataColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Kwd_bunsho_noColumn As DataColumn
+        Private m_Kwd_kubun_codeColumn As DataColumn
+        Private m_Kwd_bunsetu_noColumn As DataColumn
+        Private m_Kwd_occurs_noColumn As DataColumn
+        Private m_Kwd_prm_codeColumn As DataColumn
+        Private m_Kwd_wrd_codeColumn As DataColumn
+        Private m_Kwd_dataColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Kwdidx_l1Table")

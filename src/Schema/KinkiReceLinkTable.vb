@@ -13,19 +13,19 @@ Public Class KinkiReceLinkTable
 
 
 	''' <summary>
-	''' These column fields are Shared. Every instance reads the same references, and whichever
-	''' instance last ran InitClass or InitVars decides which columns they point at.
+	''' These column fields belong to this instance, and its own InitClass or InitVars decides
+	''' which columns they point at.
 	''' </summary>
-	Private Shared m_Wrd_wrd_codeColumn As System.Data.DataColumn
-	Private Shared m_Wrd_nameColumn As System.Data.DataColumn
-	Private Shared m_Wrd_rece_codeColumn As System.Data.DataColumn
-	Private Shared m_Wrd_rece_matchingColumn As System.Data.DataColumn
-	Private Shared m_Base_idColumn As System.Data.DataColumn
-	Private Shared m_Create_dateColumn As System.Data.DataColumn
-	Private Shared m_Create_user_idColumn As System.Data.DataColumn
-	Private Shared m_Update_dateColumn As System.Data.DataColumn
-	Private Shared m_Update_user_idColumn As System.Data.DataColumn
-	Private Shared m_Data_stateColumn As System.Data.DataColumn
+	Private m_Wrd_wrd_codeColumn As System.Data.DataColumn
+	Private m_Wrd_nameColumn As System.Data.DataColumn
+	Private m_Wrd_rece_codeColumn As System.Data.DataColumn
+	Private m_Wrd_rece_matchingColumn As System.Data.DataColumn
+	Private m_Base_idColumn As System.Data.DataColumn
+	Private m_Create_dateColumn As System.Data.DataColumn
+	Private m_Create_user_idColumn As System.Data.DataColumn
+	Private m_Update_dateColumn As System.Data.DataColumn
+	Private m_Update_user_idColumn As System.Data.DataColumn
+	Private m_Data_stateColumn As System.Data.DataColumn
 
 
     Friend Sub New()
@@ -149,8 +149,7 @@ Public Class KinkiReceLinkTable
 	End Function
 
 	''' <summary>
-	''' InitVars repoints the Shared column fields at the clone's columns by name. The original
-	''' table's accessors then return the clone's columns too.
+	''' InitVars repoints the column fields at the clone's columns by name.
 	''' </summary>
 	Public Overrides Function Clone() As System.Data.DataTable
 		Dim cln As KinkiReceLinkTable = CType(MyBase.Clone, KinkiReceLinkTable)

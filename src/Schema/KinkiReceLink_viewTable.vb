@@ -9,15 +9,15 @@ Public Class KinkiReceLink_viewTable
 
 
 	''' <summary>
-	''' Shared like the other typed tables: all instances share these references, and the last
-	''' InitClass or InitVars run sets them.
+	''' Like the other typed tables, each instance holds its own references, set by its own
+	''' InitClass or InitVars run.
 	''' </summary>
-	Private Shared m_Drug_codeColumn As System.Data.DataColumn
-	Private Shared m_Drug_nameColumn As System.Data.DataColumn
-	Private Shared m_Kwd_prm_codeColumn As System.Data.DataColumn
-	Private Shared m_Wrd_nameColumn As System.Data.DataColumn
-	Private Shared m_Wrd_rece_codeColumn As System.Data.DataColumn
-	Private Shared m_Wrd_rece_matchingColumn As System.Data.DataColumn
+	Private m_Drug_codeColumn As System.Data.DataColumn
+	Private m_Drug_nameColumn As System.Data.DataColumn
+	Private m_Kwd_prm_codeColumn As System.Data.DataColumn
+	Private m_Wrd_nameColumn As System.Data.DataColumn
+	Private m_Wrd_rece_codeColumn As System.Data.DataColumn
+	Private m_Wrd_rece_matchingColumn As System.Data.DataColumn
 
 
     Friend Sub New()
@@ -113,9 +113,6 @@ Public Class KinkiReceLink_viewTable
 		Return Me.Rows.GetEnumerator
 	End Function
 
-	''' <summary>
-	''' Repointing the Shared fields also changes what the source table's column accessors return.
-	''' </summary>
 	Public Overrides Function Clone() As System.Data.DataTable
 		Dim cln As KinkiReceLink_viewTable = CType(MyBase.Clone, KinkiReceLink_viewTable)
 		cln.InitVars()

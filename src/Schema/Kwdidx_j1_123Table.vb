@@ -12,17 +12,17 @@ Public Class Kwdidx_j1_123Table
 
 
 	''' <summary>
-	''' These fields are Shared. All Kwdidx_j1_123Table instances see the same column references,
-	''' set by whichever instance last ran InitClass or InitVars.
+	''' These fields belong to this instance. Each Kwdidx_j1_123Table holds its own column
+	''' references, set by its own InitClass or InitVars.
 	''' </summary>
-	Private Shared m_Kwd_wrd_codeColumn As System.Data.DataColumn
-	Private Shared m_Bun_noColumn As System.Data.DataColumn
-    Private Shared m_Base_idColumn As System.Data.DataColumn
-	Private Shared m_Create_dateColumn As System.Data.DataColumn
-	Private Shared m_Create_user_idColumn As System.Data.DataColumn
-	Private Shared m_Update_dateColumn As System.Data.DataColumn
-	Private Shared m_Update_user_idColumn As System.Data.DataColumn
-	Private Shared m_Data_stateColumn As System.Data.DataColumn
+	Private m_Kwd_wrd_codeColumn As System.Data.DataColumn
+	Private m_Bun_noColumn As System.Data.DataColumn
+    Private m_Base_idColumn As System.Data.DataColumn
+	Private m_Create_dateColumn As System.Data.DataColumn
+	Private m_Create_user_idColumn As System.Data.DataColumn
+	Private m_Update_dateColumn As System.Data.DataColumn
+	Private m_Update_user_idColumn As System.Data.DataColumn
+	Private m_Data_stateColumn As System.Data.DataColumn
 
 
     Friend Sub New()
@@ -132,8 +132,7 @@ Public Class Kwdidx_j1_123Table
 	End Function
 
     ''' <summary>
-    ''' InitVars rebinds the Shared column fields to the clone's columns. Accessors on the original
-    ''' table then return the clone's columns as well.
+    ''' InitVars rebinds the column fields to the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As System.Data.DataTable
         Dim cln As Kwdidx_j1_123Table = CType(MyBase.Clone, Kwdidx_j1_123Table)

@@ -8,22 +8,21 @@ Inherits DataTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared, so every LetterTable instance uses one set of references.
-    ''' Whichever instance last ran InitClass or InitVars decides which table's columns they point
-    ''' at.
+    ''' These column fields belong to this instance, so each LetterTable has its own references.
+    ''' Its own InitClass or InitVars decides which columns they point at.
     ''' </summary>
-    Private Shared m_Letter_idColumn As DataColumn
-    Private Shared m_Letter_category_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_File_idColumn As DataColumn
-    Private Shared m_File_nameColumn As DataColumn
-    Private Shared m_Extra_pathColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Letter_idColumn As DataColumn
+    Private m_Letter_category_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_File_idColumn As DataColumn
+    Private m_File_nameColumn As DataColumn
+    Private m_Extra_pathColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' Builds the full column set. Clone also comes through here by way of CreateInstance.
@@ -169,8 +168,8 @@ Inherits DataTable
     End Function
 
     ''' <summary>
-    ''' The base clone copies the schema into a new instance. InitVars then points the shared column
-    ''' fields at the clone's columns, which moves them away from this table.
+    ''' The base clone copies the schema into a new instance. InitVars then points the column
+    ''' fields at the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
         Dim cln As LetterTable = CType(MyBase.Clone,LetterTable)

@@ -8,22 +8,22 @@ Inherits DataTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' Shared fields: all Letter_templateTable instances hold one set of column references. They
-    ''' follow whichever instance last ran InitClass or InitVars.
+    ''' Instance fields: each Letter_templateTable holds its own column references. They follow
+    ''' its own InitClass or InitVars.
     ''' </summary>
-    Private Shared m_Letter_template_idColumn As DataColumn
-    Private Shared m_Letter_category_idColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_File_idColumn As DataColumn
-    Private Shared m_File_nameColumn As DataColumn
-    Private Shared m_TitleColumn As DataColumn
-    Private Shared m_Extra_pathColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Letter_template_idColumn As DataColumn
+    Private m_Letter_category_idColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_File_idColumn As DataColumn
+    Private m_File_nameColumn As DataColumn
+    Private m_TitleColumn As DataColumn
+    Private m_Extra_pathColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     ''' <summary>
     ''' Creates all thirteen columns. CreateInstance, and through it Clone, also comes this way.
@@ -174,8 +174,8 @@ Inherits DataTable
     End Function
 
     ''' <summary>
-    ''' After the base clone copies the schema, InitVars repoints the shared column fields to the
-    ''' clone. This table's column properties then return the clone's columns too.
+    ''' After the base clone copies the schema, InitVars repoints the column fields to the
+    ''' clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As DataTable
         Dim cln As Letter_templateTable = CType(MyBase.Clone,Letter_templateTable)

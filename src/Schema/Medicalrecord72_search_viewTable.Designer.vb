@@ -8,83 +8,83 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
 #Region "Columns"
-        Private Shared m_Medicalrecord72_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Medical_noColumn As DataColumn
-        Private Shared m_Patient_nameColumn As DataColumn
-        Private Shared m_Medicalrecord_category_idColumn As DataColumn
-        Private Shared m_Medicalrecord_category_nameColumn As DataColumn
-        Private Shared m_Patient_name_kanaColumn As DataColumn
-        Private Shared m_Marriage_flagColumn As DataColumn
-        Private Shared m_Birth_nameColumn As DataColumn
-        Private Shared m_Receipt_nameColumn As DataColumn
-        Private Shared m_Sex_kbnColumn As DataColumn
-        Private Shared m_Birth_dateColumn As DataColumn
-        Private Shared m_AgeColumn As DataColumn
-        Private Shared m_Home_phoneColumn As DataColumn
-        Private Shared m_Contactable_home_phone_flagColumn As DataColumn
-        Private Shared m_Mobile_phoneColumn As DataColumn
-        Private Shared m_Contactable_mobile_phone_flagColumn As DataColumn
-        Private Shared m_FaxColumn As DataColumn
-        Private Shared m_Contactable_fax_flagColumn As DataColumn
-        Private Shared m_Call_by_kbnColumn As DataColumn
-        Private Shared m_Call_by_memoColumn As DataColumn
-        Private Shared m_Mail_personalColumn As DataColumn
-        Private Shared m_Mail_personal_allowed_flagColumn As DataColumn
-        Private Shared m_Mail_mobileColumn As DataColumn
-        Private Shared m_Mail_mobile_allowed_flagColumn As DataColumn
-        Private Shared m_Zip_code_homeColumn As DataColumn
-        Private Shared m_Address_home1Column As DataColumn
-        Private Shared m_Address_home2Column As DataColumn
-        Private Shared m_Dm_home_flagColumn As DataColumn
-        Private Shared m_Other_nameColumn As DataColumn
-        Private Shared m_Zip_code_otherColumn As DataColumn
-        Private Shared m_Address_other1Column As DataColumn
-        Private Shared m_Address_other2Column As DataColumn
-        Private Shared m_Dm_other_flagColumn As DataColumn
-        Private Shared m_First_visit_dateColumn As DataColumn
-        Private Shared m_PrecautionsColumn As DataColumn
-        Private Shared m_Occupation_nameColumn As DataColumn
-        Private Shared m_Death_flagColumn As DataColumn
-        Private Shared m_Death_dateColumn As DataColumn
-        Private Shared m_Point_member_flagColumn As DataColumn
-        Private Shared m_Introduce_nameColumn As DataColumn
-        Private Shared m_Special_name1Column As DataColumn
-        Private Shared m_Special_name2Column As DataColumn
-        Private Shared m_Special_name3Column As DataColumn
-        Private Shared m_HeightColumn As DataColumn
-        Private Shared m_WeightColumn As DataColumn
-        Private Shared m_Blood_rhway_kbnColumn As DataColumn
-        Private Shared m_Blood_abway_kbnColumn As DataColumn
-        Private Shared m_Smoking_flagColumn As DataColumn
-        Private Shared m_Smoking_detailColumn As DataColumn
-        Private Shared m_Drinking_flagColumn As DataColumn
-        Private Shared m_Drinking_detailColumn As DataColumn
-        Private Shared m_Infection_name1Column As DataColumn
-        Private Shared m_Infection_name2Column As DataColumn
-        Private Shared m_Infection_name3Column As DataColumn
-        Private Shared m_Allergy_name1Column As DataColumn
-        Private Shared m_Allergy_name2Column As DataColumn
-        Private Shared m_Allergy_name3Column As DataColumn
-        Private Shared m_Infection_remarksColumn As DataColumn
-        Private Shared m_Medical_historyColumn As DataColumn
-        Private Shared m_Other_clinic_time_1Column As DataColumn
-        Private Shared m_Other_clinic_content_1Column As DataColumn
-        Private Shared m_Other_clinic_time_2Column As DataColumn
-        Private Shared m_Other_clinic_content_2Column As DataColumn
-        Private Shared m_Staff_job_name1Column As DataColumn
-        Private Shared m_Staff_name1Column As DataColumn
-        Private Shared m_Staff_job_name2Column As DataColumn
-        Private Shared m_Staff_name2Column As DataColumn
-        Private Shared m_Reception_dateColumn As DataColumn
-        Private Shared m_Patient_pconnect_idColumn As DataColumn
-        Private Shared m_Patient_pconnect_create_dateColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Medicalrecord72_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Medical_noColumn As DataColumn
+        Private m_Patient_nameColumn As DataColumn
+        Private m_Medicalrecord_category_idColumn As DataColumn
+        Private m_Medicalrecord_category_nameColumn As DataColumn
+        Private m_Patient_name_kanaColumn As DataColumn
+        Private m_Marriage_flagColumn As DataColumn
+        Private m_Birth_nameColumn As DataColumn
+        Private m_Receipt_nameColumn As DataColumn
+        Private m_Sex_kbnColumn As DataColumn
+        Private m_Birth_dateColumn As DataColumn
+        Private m_AgeColumn As DataColumn
+        Private m_Home_phoneColumn As DataColumn
+        Private m_Contactable_home_phone_flagColumn As DataColumn
+        Private m_Mobile_phoneColumn As DataColumn
+        Private m_Contactable_mobile_phone_flagColumn As DataColumn
+        Private m_FaxColumn As DataColumn
+        Private m_Contactable_fax_flagColumn As DataColumn
+        Private m_Call_by_kbnColumn As DataColumn
+        Private m_Call_by_memoColumn As DataColumn
+        Private m_Mail_personalColumn As DataColumn
+        Private m_Mail_personal_allowed_flagColumn As DataColumn
+        Private m_Mail_mobileColumn As DataColumn
+        Private m_Mail_mobile_allowed_flagColumn As DataColumn
+        Private m_Zip_code_homeColumn As DataColumn
+        Private m_Address_home1Column As DataColumn
+        Private m_Address_home2Column As DataColumn
+        Private m_Dm_home_flagColumn As DataColumn
+        Private m_Other_nameColumn As DataColumn
+        Private m_Zip_code_otherColumn As DataColumn
+        Private m_Address_other1Column As DataColumn
+        Private m_Address_other2Column As DataColumn
+        Private m_Dm_other_flagColumn As DataColumn
+        Private m_First_visit_dateColumn As DataColumn
+        Private m_PrecautionsColumn As DataColumn
+        Private m_Occupation_nameColumn As DataColumn
+        Private m_Death_flagColumn As DataColumn
+        Private m_Death_dateColumn As DataColumn
+        Private m_Point_member_flagColumn As DataColumn
+        Private m_Introduce_nameColumn As DataColumn
+        Private m_Special_name1Column As DataColumn
+        Private m_Special_name2Column As DataColumn
+        Private m_Special_name3Column As DataColumn
+        Private m_HeightColumn As DataColumn
+        Private m_WeightColumn As DataColumn
+        Private m_Blood_rhway_kbnColumn As DataColumn
+        Private m_Blood_abway_kbnColumn As DataColumn
+        Private m_Smoking_flagColumn As DataColumn
+        Private m_Smoking_detailColumn As DataColumn
+        Private m_Drinking_flagColumn As DataColumn
+        Private m_Drinking_detailColumn As DataColumn
+        Private m_Infection_name1Column As DataColumn
+        Private m_Infection_name2Column As DataColumn
+        Private m_Infection_name3Column As DataColumn
+        Private m_Allergy_name1Column As DataColumn
+        Private m_Allergy_name2Column As DataColumn
+        Private m_Allergy_name3Column As DataColumn
+        Private m_Infection_remarksColumn As DataColumn
+        Private m_Medical_historyColumn As DataColumn
+        Private m_Other_clinic_time_1Column As DataColumn
+        Private m_Other_clinic_content_1Column As DataColumn
+        Private m_Other_clinic_time_2Column As DataColumn
+        Private m_Other_clinic_content_2Column As DataColumn
+        Private m_Staff_job_name1Column As DataColumn
+        Private m_Staff_name1Column As DataColumn
+        Private m_Staff_job_name2Column As DataColumn
+        Private m_Staff_name2Column As DataColumn
+        Private m_Reception_dateColumn As DataColumn
+        Private m_Patient_pconnect_idColumn As DataColumn
+        Private m_Patient_pconnect_create_dateColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 #End Region
 
         Friend Sub New()

@@ -11,17 +11,17 @@ Namespace Schema
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Medicalrecord_page_idColumn As DataColumn
-    Private Shared m_Medicalrecord_idColumn As DataColumn
-    Private Shared m_PageColumn As DataColumn
-    Private Shared m_Object_idColumn As DataColumn
-    Private Shared m_Thumbnail_idColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Medicalrecord_page_idColumn As DataColumn
+    Private m_Medicalrecord_idColumn As DataColumn
+    Private m_PageColumn As DataColumn
+    Private m_Object_idColumn As DataColumn
+    Private m_Thumbnail_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("Medicalrecord_pageTable")

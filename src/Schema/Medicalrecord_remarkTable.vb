@@ -11,24 +11,24 @@ Namespace Schema
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Medicalrecord_remark_idColumn As DataColumn
-    Private Shared m_Medicalrecord_idColumn As DataColumn
-    Private Shared m_Soap_codeColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_RtfColumn As DataColumn
-    Private Shared m_Plain_textColumn As DataColumn
-    Private Shared m_File_idColumn As DataColumn
-    Private Shared m_Image_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Image_widthColumn As DataColumn
-    Private Shared m_Image_heightColumn As DataColumn
-    Private Shared m_Extra_pathColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Medicalrecord_remark_idColumn As DataColumn
+    Private m_Medicalrecord_idColumn As DataColumn
+    Private m_Soap_codeColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_RtfColumn As DataColumn
+    Private m_Plain_textColumn As DataColumn
+    Private m_File_idColumn As DataColumn
+    Private m_Image_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Image_widthColumn As DataColumn
+    Private m_Image_heightColumn As DataColumn
+    Private m_Extra_pathColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("Medicalrecord_remarkTable")

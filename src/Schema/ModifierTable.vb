@@ -13,38 +13,37 @@ Public Class ModifierTable
 #Region " Table Schema issues"
 
 	''' <summary>
-	''' All column fields are Shared, so every instance reads the same references. Whichever
-	''' instance last ran InitClass or InitVars decides which table's DataColumn objects they point
-	''' to.
+	''' All column fields belong to this instance, so its own InitClass or InitVars decides which
+	''' DataColumn objects they point to.
 	''' </summary>
-	Private Shared m_Henkou_kbnColumn As DataColumn
-	Private Shared m_Master_kindColumn As DataColumn
-	Private Shared m_Modifier_codeColumn As DataColumn
-	Private Shared m_Yobi1Column As DataColumn
-	Private Shared m_Yobi2Column As DataColumn
-	Private Shared m_Modifier_name_ketaColumn As DataColumn
-	Private Shared m_Modifier_nameColumn As DataColumn
-	Private Shared m_Yobi3Column As DataColumn
-	Private Shared m_Modifier_kananame_ketaColumn As DataColumn
-	Private Shared m_Modifier_kananameColumn As DataColumn
-	Private Shared m_Yobi4Column As DataColumn
-	Private Shared m_Modifier_name_henkouColumn As DataColumn
-	Private Shared m_Modifier_kananame_henkouColumn As DataColumn
-	Private Shared m_Syusai_dateColumn As DataColumn
-	Private Shared m_Henkou_dateColumn As DataColumn
-	Private Shared m_Haishi_dateColumn As DataColumn
-	Private Shared m_Modifier_kanribangoColumn As DataColumn
-	Private Shared m_Modifier_koukancodeColumn As DataColumn
-	Private Shared m_Modifier_kbnColumn As DataColumn
-	Private Shared m_User_flgColumn As DataColumn
-	Private Shared m_Start_dateColumn As DataColumn
-	Private Shared m_End_dateColumn As DataColumn
-	Private Shared m_Hidden_flagColumn As DataColumn
-	Private Shared m_Create_dateColumn As DataColumn
-	Private Shared m_Create_user_idColumn As DataColumn
-	Private Shared m_Update_dateColumn As DataColumn
-	Private Shared m_Update_user_idColumn As DataColumn
-	Private Shared m_Data_stateColumn As DataColumn
+	Private m_Henkou_kbnColumn As DataColumn
+	Private m_Master_kindColumn As DataColumn
+	Private m_Modifier_codeColumn As DataColumn
+	Private m_Yobi1Column As DataColumn
+	Private m_Yobi2Column As DataColumn
+	Private m_Modifier_name_ketaColumn As DataColumn
+	Private m_Modifier_nameColumn As DataColumn
+	Private m_Yobi3Column As DataColumn
+	Private m_Modifier_kananame_ketaColumn As DataColumn
+	Private m_Modifier_kananameColumn As DataColumn
+	Private m_Yobi4Column As DataColumn
+	Private m_Modifier_name_henkouColumn As DataColumn
+	Private m_Modifier_kananame_henkouColumn As DataColumn
+	Private m_Syusai_dateColumn As DataColumn
+	Private m_Henkou_dateColumn As DataColumn
+	Private m_Haishi_dateColumn As DataColumn
+	Private m_Modifier_kanribangoColumn As DataColumn
+	Private m_Modifier_koukancodeColumn As DataColumn
+	Private m_Modifier_kbnColumn As DataColumn
+	Private m_User_flgColumn As DataColumn
+	Private m_Start_dateColumn As DataColumn
+	Private m_End_dateColumn As DataColumn
+	Private m_Hidden_flagColumn As DataColumn
+	Private m_Create_dateColumn As DataColumn
+	Private m_Create_user_idColumn As DataColumn
+	Private m_Update_dateColumn As DataColumn
+	Private m_Update_user_idColumn As DataColumn
+	Private m_Data_stateColumn As DataColumn
 
 	Friend Sub New()
 		MyBase.New("ModifierTable")
@@ -262,7 +261,7 @@ Public Class ModifierTable
 	End Function
 
 	''' <summary>
-	''' MyBase.Clone builds the copy through CreateInstance. InitVars then points the shared column
+	''' MyBase.Clone builds the copy through CreateInstance. InitVars then points the column
 	''' fields at the clone's columns.
 	''' </summary>
 	Public Overrides Function Clone() As DataTable

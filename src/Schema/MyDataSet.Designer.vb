@@ -10,29 +10,29 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Mail_control_idColumn As Global.System.Data.DataColumn
+        Private m_Mail_control_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_From_addressColumn As Global.System.Data.DataColumn
+        Private m_From_addressColumn As Global.System.Data.DataColumn
 
-        Private Shared m_SubjectColumn As Global.System.Data.DataColumn
+        Private m_SubjectColumn As Global.System.Data.DataColumn
 
-        Private Shared m_BodyColumn As Global.System.Data.DataColumn
+        Private m_BodyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Send_kbnColumn As Global.System.Data.DataColumn
+        Private m_Send_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Send_dateColumn As Global.System.Data.DataColumn
+        Private m_Send_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Mail_controlTable")
@@ -166,69 +166,69 @@ Namespace Schema
         End Function
 
         Friend Sub InitVars()
-            Mail_controlTable.m_Mail_control_idColumn = Me.Columns("Mail_control_id")
-            Mail_controlTable.m_From_addressColumn = Me.Columns("From_address")
-            Mail_controlTable.m_SubjectColumn = Me.Columns("Subject")
-            Mail_controlTable.m_BodyColumn = Me.Columns("Body")
-            Mail_controlTable.m_Send_kbnColumn = Me.Columns("Send_kbn")
-            Mail_controlTable.m_Send_dateColumn = Me.Columns("Send_date")
-            Mail_controlTable.m_Base_idColumn = Me.Columns("Base_id")
-            Mail_controlTable.m_Create_dateColumn = Me.Columns("Create_date")
-            Mail_controlTable.m_Create_user_idColumn = Me.Columns("Create_user_id")
-            Mail_controlTable.m_Update_dateColumn = Me.Columns("Update_date")
-            Mail_controlTable.m_Update_user_idColumn = Me.Columns("Update_user_id")
-            Mail_controlTable.m_Data_stateColumn = Me.Columns("Data_state")
+            Me.m_Mail_control_idColumn = Me.Columns("Mail_control_id")
+            Me.m_From_addressColumn = Me.Columns("From_address")
+            Me.m_SubjectColumn = Me.Columns("Subject")
+            Me.m_BodyColumn = Me.Columns("Body")
+            Me.m_Send_kbnColumn = Me.Columns("Send_kbn")
+            Me.m_Send_dateColumn = Me.Columns("Send_date")
+            Me.m_Base_idColumn = Me.Columns("Base_id")
+            Me.m_Create_dateColumn = Me.Columns("Create_date")
+            Me.m_Create_user_idColumn = Me.Columns("Create_user_id")
+            Me.m_Update_dateColumn = Me.Columns("Update_date")
+            Me.m_Update_user_idColumn = Me.Columns("Update_user_id")
+            Me.m_Data_stateColumn = Me.Columns("Data_state")
         End Sub
 
         Friend Sub InitClass()
-            Mail_controlTable.m_Mail_control_idColumn = New Global.System.Data.DataColumn("Mail_control_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Mail_control_idColumn)
-            Mail_controlTable.m_Mail_control_idColumn.AllowDBNull = false
-            Mail_controlTable.m_Mail_control_idColumn.Caption = "Mail_control_id"
-            Mail_controlTable.m_From_addressColumn = New Global.System.Data.DataColumn("From_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_From_addressColumn)
-            Mail_controlTable.m_From_addressColumn.AllowDBNull = false
-            Mail_controlTable.m_From_addressColumn.Caption = "From_address"
-            Mail_controlTable.m_SubjectColumn = New Global.System.Data.DataColumn("Subject", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_SubjectColumn)
-            Mail_controlTable.m_SubjectColumn.AllowDBNull = false
-            Mail_controlTable.m_SubjectColumn.Caption = "Subject"
-            Mail_controlTable.m_BodyColumn = New Global.System.Data.DataColumn("Body", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_BodyColumn)
-            Mail_controlTable.m_BodyColumn.AllowDBNull = false
-            Mail_controlTable.m_BodyColumn.Caption = "Body"
-            Mail_controlTable.m_Send_kbnColumn = New Global.System.Data.DataColumn("Send_kbn", GetType(Common.Enums.SendKbn), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Send_kbnColumn)
-            Mail_controlTable.m_Send_kbnColumn.AllowDBNull = false
-            Mail_controlTable.m_Send_kbnColumn.Caption = "Send_kbn"
-            Mail_controlTable.m_Send_dateColumn = New Global.System.Data.DataColumn("Send_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Send_dateColumn)
-            Mail_controlTable.m_Send_dateColumn.AllowDBNull = false
-            Mail_controlTable.m_Send_dateColumn.Caption = "Send_date"
-            Mail_controlTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Base_idColumn)
-            Mail_controlTable.m_Base_idColumn.AllowDBNull = false
-            Mail_controlTable.m_Base_idColumn.Caption = "Base_id"
-            Mail_controlTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Create_dateColumn)
-            Mail_controlTable.m_Create_dateColumn.AllowDBNull = false
-            Mail_controlTable.m_Create_dateColumn.Caption = "Create_date"
-            Mail_controlTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Create_user_idColumn)
-            Mail_controlTable.m_Create_user_idColumn.AllowDBNull = false
-            Mail_controlTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Mail_controlTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Update_dateColumn)
-            Mail_controlTable.m_Update_dateColumn.AllowDBNull = false
-            Mail_controlTable.m_Update_dateColumn.Caption = "Update_date"
-            Mail_controlTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Update_user_idColumn)
-            Mail_controlTable.m_Update_user_idColumn.AllowDBNull = false
-            Mail_controlTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Mail_controlTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_controlTable.m_Data_stateColumn)
-            Mail_controlTable.m_Data_stateColumn.AllowDBNull = false
-            Mail_controlTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Mail_control_idColumn = New Global.System.Data.DataColumn("Mail_control_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Mail_control_idColumn)
+            Me.m_Mail_control_idColumn.AllowDBNull = false
+            Me.m_Mail_control_idColumn.Caption = "Mail_control_id"
+            Me.m_From_addressColumn = New Global.System.Data.DataColumn("From_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_From_addressColumn)
+            Me.m_From_addressColumn.AllowDBNull = false
+            Me.m_From_addressColumn.Caption = "From_address"
+            Me.m_SubjectColumn = New Global.System.Data.DataColumn("Subject", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_SubjectColumn)
+            Me.m_SubjectColumn.AllowDBNull = false
+            Me.m_SubjectColumn.Caption = "Subject"
+            Me.m_BodyColumn = New Global.System.Data.DataColumn("Body", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_BodyColumn)
+            Me.m_BodyColumn.AllowDBNull = false
+            Me.m_BodyColumn.Caption = "Body"
+            Me.m_Send_kbnColumn = New Global.System.Data.DataColumn("Send_kbn", GetType(Common.Enums.SendKbn), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Send_kbnColumn)
+            Me.m_Send_kbnColumn.AllowDBNull = false
+            Me.m_Send_kbnColumn.Caption = "Send_kbn"
+            Me.m_Send_dateColumn = New Global.System.Data.DataColumn("Send_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Send_dateColumn)
+            Me.m_Send_dateColumn.AllowDBNull = false
+            Me.m_Send_dateColumn.Caption = "Send_date"
+            Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = false
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = false
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = false
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = false
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = false
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = false
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         Public Function NewMail_controlRow() As Mail_controlRow
@@ -278,37 +278,37 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Mail_react_idColumn As Global.System.Data.DataColumn
+        Private m_Mail_react_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_control_idColumn As Global.System.Data.DataColumn
+        Private m_Mail_control_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_From_addressColumn As Global.System.Data.DataColumn
+        Private m_From_addressColumn As Global.System.Data.DataColumn
 
-        Private Shared m_SubjectColumn As Global.System.Data.DataColumn
+        Private m_SubjectColumn As Global.System.Data.DataColumn
 
-        Private Shared m_BodyColumn As Global.System.Data.DataColumn
+        Private m_BodyColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Send_kbnColumn As Global.System.Data.DataColumn
+        Private m_Send_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Send_dateColumn As Global.System.Data.DataColumn
+        Private m_Send_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Send_stateColumn As Global.System.Data.DataColumn
+        Private m_Send_stateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Mail_react_kbnColumn As Global.System.Data.DataColumn
+        Private m_Mail_react_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Mail_react_viewTable")
@@ -466,89 +466,89 @@ Namespace Schema
         End Function
 
         Friend Sub InitVars()
-            Mail_react_viewTable.m_Mail_react_idColumn = Me.Columns("Mail_react_id")
-            Mail_react_viewTable.m_Mail_control_idColumn = Me.Columns("Mail_control_id")
-            Mail_react_viewTable.m_From_addressColumn = Me.Columns("From_address")
-            Mail_react_viewTable.m_SubjectColumn = Me.Columns("Subject")
-            Mail_react_viewTable.m_BodyColumn = Me.Columns("Body")
-            Mail_react_viewTable.m_Send_kbnColumn = Me.Columns("Send_kbn")
-            Mail_react_viewTable.m_Send_dateColumn = Me.Columns("Send_date")
-            Mail_react_viewTable.m_Patient_idColumn = Me.Columns("Patient_id")
-            Mail_react_viewTable.m_Send_stateColumn = Me.Columns("Send_state")
-            Mail_react_viewTable.m_Mail_react_kbnColumn = Me.Columns("Mail_react_kbn")
-            Mail_react_viewTable.m_Base_idColumn = Me.Columns("Base_id")
-            Mail_react_viewTable.m_Create_dateColumn = Me.Columns("Create_date")
-            Mail_react_viewTable.m_Create_user_idColumn = Me.Columns("Create_user_id")
-            Mail_react_viewTable.m_Update_dateColumn = Me.Columns("Update_date")
-            Mail_react_viewTable.m_Update_user_idColumn = Me.Columns("Update_user_id")
-            Mail_react_viewTable.m_Data_stateColumn = Me.Columns("Data_state")
+            Me.m_Mail_react_idColumn = Me.Columns("Mail_react_id")
+            Me.m_Mail_control_idColumn = Me.Columns("Mail_control_id")
+            Me.m_From_addressColumn = Me.Columns("From_address")
+            Me.m_SubjectColumn = Me.Columns("Subject")
+            Me.m_BodyColumn = Me.Columns("Body")
+            Me.m_Send_kbnColumn = Me.Columns("Send_kbn")
+            Me.m_Send_dateColumn = Me.Columns("Send_date")
+            Me.m_Patient_idColumn = Me.Columns("Patient_id")
+            Me.m_Send_stateColumn = Me.Columns("Send_state")
+            Me.m_Mail_react_kbnColumn = Me.Columns("Mail_react_kbn")
+            Me.m_Base_idColumn = Me.Columns("Base_id")
+            Me.m_Create_dateColumn = Me.Columns("Create_date")
+            Me.m_Create_user_idColumn = Me.Columns("Create_user_id")
+            Me.m_Update_dateColumn = Me.Columns("Update_date")
+            Me.m_Update_user_idColumn = Me.Columns("Update_user_id")
+            Me.m_Data_stateColumn = Me.Columns("Data_state")
         End Sub
 
         Friend Sub InitClass()
-            Mail_react_viewTable.m_Mail_react_idColumn = New Global.System.Data.DataColumn("Mail_react_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Mail_react_idColumn)
-            Mail_react_viewTable.m_Mail_react_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Mail_react_idColumn.Caption = "Mail_react_id"
-            Mail_react_viewTable.m_Mail_control_idColumn = New Global.System.Data.DataColumn("Mail_control_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Mail_control_idColumn)
-            Mail_react_viewTable.m_Mail_control_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Mail_control_idColumn.Caption = "Mail_control_id"
-            Mail_react_viewTable.m_From_addressColumn = New Global.System.Data.DataColumn("From_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_From_addressColumn)
-            Mail_react_viewTable.m_From_addressColumn.AllowDBNull = false
-            Mail_react_viewTable.m_From_addressColumn.Caption = "From_address"
-            Mail_react_viewTable.m_SubjectColumn = New Global.System.Data.DataColumn("Subject", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_SubjectColumn)
-            Mail_react_viewTable.m_SubjectColumn.AllowDBNull = false
-            Mail_react_viewTable.m_SubjectColumn.Caption = "Subject"
-            Mail_react_viewTable.m_BodyColumn = New Global.System.Data.DataColumn("Body", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_BodyColumn)
-            Mail_react_viewTable.m_BodyColumn.AllowDBNull = false
-            Mail_react_viewTable.m_BodyColumn.Caption = "Body"
-            Mail_react_viewTable.m_Send_kbnColumn = New Global.System.Data.DataColumn("Send_kbn", GetType(Common.Enums.SendKbn), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Send_kbnColumn)
-            Mail_react_viewTable.m_Send_kbnColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Send_kbnColumn.Caption = "Send_kbn"
-            Mail_react_viewTable.m_Send_dateColumn = New Global.System.Data.DataColumn("Send_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Send_dateColumn)
-            Mail_react_viewTable.m_Send_dateColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Send_dateColumn.Caption = "Send_date"
-            Mail_react_viewTable.m_Patient_idColumn = New Global.System.Data.DataColumn("Patient_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Patient_idColumn)
-            Mail_react_viewTable.m_Patient_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Patient_idColumn.Caption = "Patient_id"
-            Mail_react_viewTable.m_Send_stateColumn = New Global.System.Data.DataColumn("Send_state", GetType(Common.Enums.SendState), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Send_stateColumn)
-            Mail_react_viewTable.m_Send_stateColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Send_stateColumn.Caption = "Send_state"
-            Mail_react_viewTable.m_Mail_react_kbnColumn = New Global.System.Data.DataColumn("Mail_react_kbn", GetType(Common.Enums.MailReactKbn), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Mail_react_kbnColumn)
-            Mail_react_viewTable.m_Mail_react_kbnColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Mail_react_kbnColumn.Caption = "Mail_react_kbn"
-            Mail_react_viewTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Base_idColumn)
-            Mail_react_viewTable.m_Base_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Base_idColumn.Caption = "Base_id"
-            Mail_react_viewTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Create_dateColumn)
-            Mail_react_viewTable.m_Create_dateColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Create_dateColumn.Caption = "Create_date"
-            Mail_react_viewTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Create_user_idColumn)
-            Mail_react_viewTable.m_Create_user_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Mail_react_viewTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Update_dateColumn)
-            Mail_react_viewTable.m_Update_dateColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Update_dateColumn.Caption = "Update_date"
-            Mail_react_viewTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Update_user_idColumn)
-            Mail_react_viewTable.m_Update_user_idColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Mail_react_viewTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
-            Me.Columns.Add(Mail_react_viewTable.m_Data_stateColumn)
-            Mail_react_viewTable.m_Data_stateColumn.AllowDBNull = false
-            Mail_react_viewTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Mail_react_idColumn = New Global.System.Data.DataColumn("Mail_react_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Mail_react_idColumn)
+            Me.m_Mail_react_idColumn.AllowDBNull = false
+            Me.m_Mail_react_idColumn.Caption = "Mail_react_id"
+            Me.m_Mail_control_idColumn = New Global.System.Data.DataColumn("Mail_control_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Mail_control_idColumn)
+            Me.m_Mail_control_idColumn.AllowDBNull = false
+            Me.m_Mail_control_idColumn.Caption = "Mail_control_id"
+            Me.m_From_addressColumn = New Global.System.Data.DataColumn("From_address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_From_addressColumn)
+            Me.m_From_addressColumn.AllowDBNull = false
+            Me.m_From_addressColumn.Caption = "From_address"
+            Me.m_SubjectColumn = New Global.System.Data.DataColumn("Subject", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_SubjectColumn)
+            Me.m_SubjectColumn.AllowDBNull = false
+            Me.m_SubjectColumn.Caption = "Subject"
+            Me.m_BodyColumn = New Global.System.Data.DataColumn("Body", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_BodyColumn)
+            Me.m_BodyColumn.AllowDBNull = false
+            Me.m_BodyColumn.Caption = "Body"
+            Me.m_Send_kbnColumn = New Global.System.Data.DataColumn("Send_kbn", GetType(Common.Enums.SendKbn), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Send_kbnColumn)
+            Me.m_Send_kbnColumn.AllowDBNull = false
+            Me.m_Send_kbnColumn.Caption = "Send_kbn"
+            Me.m_Send_dateColumn = New Global.System.Data.DataColumn("Send_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Send_dateColumn)
+            Me.m_Send_dateColumn.AllowDBNull = false
+            Me.m_Send_dateColumn.Caption = "Send_date"
+            Me.m_Patient_idColumn = New Global.System.Data.DataColumn("Patient_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Patient_idColumn)
+            Me.m_Patient_idColumn.AllowDBNull = false
+            Me.m_Patient_idColumn.Caption = "Patient_id"
+            Me.m_Send_stateColumn = New Global.System.Data.DataColumn("Send_state", GetType(Common.Enums.SendState), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Send_stateColumn)
+            Me.m_Send_stateColumn.AllowDBNull = false
+            Me.m_Send_stateColumn.Caption = "Send_state"
+            Me.m_Mail_react_kbnColumn = New Global.System.Data.DataColumn("Mail_react_kbn", GetType(Common.Enums.MailReactKbn), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Mail_react_kbnColumn)
+            Me.m_Mail_react_kbnColumn.AllowDBNull = false
+            Me.m_Mail_react_kbnColumn.Caption = "Mail_react_kbn"
+            Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = false
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = false
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = false
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = false
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = false
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
+            Me.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = false
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         Public Function NewMail_react_viewRow() As Mail_react_viewRow

@@ -2,8 +2,8 @@ Imports System.Xml.Serialization
 
 Namespace Schema
 ''' <summary>
-''' Column fields are Shared, so every instance of this table reads the same DataColumn objects;
-''' whichever instance last ran InitClass or InitVars decides which table's columns they point to.
+''' Column fields belong to each instance of this table; its own InitClass or InitVars decides
+''' which columns they point to.
 ''' </summary>
 <System.Diagnostics.DebuggerStepThrough()> Public Class PatientFoodAllergyTable
     Inherits DataTable
@@ -13,16 +13,16 @@ Namespace Schema
 
 #Region " Member variables "
 
-    Private Shared m_Food_allergy_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Food_codeColumn As DataColumn
-    Private Shared m_Input_dateColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Food_allergy_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Food_codeColumn As DataColumn
+    Private m_Input_dateColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 #End Region
 
 #Region " Constructors "

@@ -9,101 +9,100 @@ Public Class PatientTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' Every column field below is Shared. All PatientTable instances read the same references, and
-    ''' each one points at whatever column the most recent InitClass or InitVars call assigned.
-    ''' Creating or cloning a second table repoints these fields for every existing instance.
+    ''' Every column field below belongs to this instance and points at the column its own
+    ''' InitClass or InitVars call assigned. Creating or cloning another table leaves them alone.
     ''' </summary>
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Medical_noColumn As Global.System.Data.DataColumn
-    Private Shared m_First_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Last_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_First_name_kanaColumn As Global.System.Data.DataColumn
-    Private Shared m_Last_name_kanaColumn As Global.System.Data.DataColumn
-    Private Shared m_Marriage_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Birth_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Sex_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Birth_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_AgeColumn As Global.System.Data.DataColumn
-    Private Shared m_Home_phoneColumn As Global.System.Data.DataColumn
-    Private Shared m_Contactable_home_phone_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Mobile_phoneColumn As Global.System.Data.DataColumn
-    Private Shared m_Contactable_mobile_phone_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_FaxColumn As Global.System.Data.DataColumn
-    Private Shared m_Contactable_fax_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Call_by_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Call_by_memoColumn As Global.System.Data.DataColumn
-    Private Shared m_Mail_personalColumn As Global.System.Data.DataColumn
-    Private Shared m_Mail_personal_allowed_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Mail_mobileColumn As Global.System.Data.DataColumn
-    Private Shared m_Mail_mobile_allowed_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Regular_mail_allowed_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Zip_code_homeColumn As Global.System.Data.DataColumn
-    Private Shared m_Address_home1Column As Global.System.Data.DataColumn
-    Private Shared m_Address_home2Column As Global.System.Data.DataColumn
-    Private Shared m_Dm_home_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Other_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Zip_code_otherColumn As Global.System.Data.DataColumn
-    Private Shared m_Address_other1Column As Global.System.Data.DataColumn
-    Private Shared m_Address_other2Column As Global.System.Data.DataColumn
-    Private Shared m_Dm_other_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_First_visit_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Occupation_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Death_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Death_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Point_member_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Introduce_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Special_id1Column As Global.System.Data.DataColumn
-    Private Shared m_Special_id2Column As Global.System.Data.DataColumn
-    Private Shared m_Special_id3Column As Global.System.Data.DataColumn
-    Private Shared m_HeightColumn As Global.System.Data.DataColumn
-    Private Shared m_WeightColumn As Global.System.Data.DataColumn
-    Private Shared m_Blood_rhway_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Blood_abway_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Smoking_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Smoking_detailColumn As Global.System.Data.DataColumn
-    Private Shared m_Drinking_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Drinking_detailColumn As Global.System.Data.DataColumn
-    Private Shared m_Infection_id1Column As Global.System.Data.DataColumn
-    Private Shared m_Infection_id2Column As Global.System.Data.DataColumn
-    Private Shared m_Infection_id3Column As Global.System.Data.DataColumn
-    Private Shared m_Allergy_id1Column As Global.System.Data.DataColumn
-    Private Shared m_Allergy_id2Column As Global.System.Data.DataColumn
-    Private Shared m_Allergy_id3Column As Global.System.Data.DataColumn
-    Private Shared m_Infection_remarksColumn As Global.System.Data.DataColumn
-    Private Shared m_Medical_historyColumn As Global.System.Data.DataColumn
-    Private Shared m_Other_clinic_time_1Column As Global.System.Data.DataColumn
-    Private Shared m_Other_clinic_content_1Column As Global.System.Data.DataColumn
-    Private Shared m_Other_clinic_time_2Column As Global.System.Data.DataColumn
-    Private Shared m_Other_clinic_content_2Column As Global.System.Data.DataColumn
-    Private Shared m_Staff_job_1Column As Global.System.Data.DataColumn
-    Private Shared m_Staff_id1Column As Global.System.Data.DataColumn
-    Private Shared m_Staff_job_2Column As Global.System.Data.DataColumn
-    Private Shared m_Staff_id2Column As Global.System.Data.DataColumn
-    Private Shared m_Image_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Reception_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_PrecautionsColumn As Global.System.Data.DataColumn
-    Private Shared m_Receipt_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Initial_base_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Old_medical_noColumn As Global.System.Data.DataColumn
-    Private Shared m_Pregnancy_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Pregnancy_detailColumn As Global.System.Data.DataColumn
-    Private Shared m_Suckle_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Suckle_detailColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Foreigner_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Monitor_flagColumn As Global.System.Data.DataColumn
-    Private Shared m_Introduce_kbn_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Treatment_experienceColumn As Global.System.Data.DataColumn
-    Private Shared m_SeasonColumn As Global.System.Data.DataColumn
-    Private Shared m_Cl_drColumn As Global.System.Data.DataColumn
-    Private Shared m_Advertise_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Extra_pathColumn As Global.System.Data.DataColumn
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_Medical_noColumn As Global.System.Data.DataColumn
+    Private m_First_nameColumn As Global.System.Data.DataColumn
+    Private m_Last_nameColumn As Global.System.Data.DataColumn
+    Private m_First_name_kanaColumn As Global.System.Data.DataColumn
+    Private m_Last_name_kanaColumn As Global.System.Data.DataColumn
+    Private m_Marriage_flagColumn As Global.System.Data.DataColumn
+    Private m_Birth_nameColumn As Global.System.Data.DataColumn
+    Private m_Sex_kbnColumn As Global.System.Data.DataColumn
+    Private m_Birth_dateColumn As Global.System.Data.DataColumn
+    Private m_AgeColumn As Global.System.Data.DataColumn
+    Private m_Home_phoneColumn As Global.System.Data.DataColumn
+    Private m_Contactable_home_phone_flagColumn As Global.System.Data.DataColumn
+    Private m_Mobile_phoneColumn As Global.System.Data.DataColumn
+    Private m_Contactable_mobile_phone_flagColumn As Global.System.Data.DataColumn
+    Private m_FaxColumn As Global.System.Data.DataColumn
+    Private m_Contactable_fax_flagColumn As Global.System.Data.DataColumn
+    Private m_Call_by_kbnColumn As Global.System.Data.DataColumn
+    Private m_Call_by_memoColumn As Global.System.Data.DataColumn
+    Private m_Mail_personalColumn As Global.System.Data.DataColumn
+    Private m_Mail_personal_allowed_flagColumn As Global.System.Data.DataColumn
+    Private m_Mail_mobileColumn As Global.System.Data.DataColumn
+    Private m_Mail_mobile_allowed_flagColumn As Global.System.Data.DataColumn
+    Private m_Regular_mail_allowed_flagColumn As Global.System.Data.DataColumn
+    Private m_Zip_code_homeColumn As Global.System.Data.DataColumn
+    Private m_Address_home1Column As Global.System.Data.DataColumn
+    Private m_Address_home2Column As Global.System.Data.DataColumn
+    Private m_Dm_home_flagColumn As Global.System.Data.DataColumn
+    Private m_Other_nameColumn As Global.System.Data.DataColumn
+    Private m_Zip_code_otherColumn As Global.System.Data.DataColumn
+    Private m_Address_other1Column As Global.System.Data.DataColumn
+    Private m_Address_other2Column As Global.System.Data.DataColumn
+    Private m_Dm_other_flagColumn As Global.System.Data.DataColumn
+    Private m_First_visit_dateColumn As Global.System.Data.DataColumn
+    Private m_Occupation_idColumn As Global.System.Data.DataColumn
+    Private m_Death_flagColumn As Global.System.Data.DataColumn
+    Private m_Death_dateColumn As Global.System.Data.DataColumn
+    Private m_Point_member_flagColumn As Global.System.Data.DataColumn
+    Private m_Introduce_idColumn As Global.System.Data.DataColumn
+    Private m_Special_id1Column As Global.System.Data.DataColumn
+    Private m_Special_id2Column As Global.System.Data.DataColumn
+    Private m_Special_id3Column As Global.System.Data.DataColumn
+    Private m_HeightColumn As Global.System.Data.DataColumn
+    Private m_WeightColumn As Global.System.Data.DataColumn
+    Private m_Blood_rhway_kbnColumn As Global.System.Data.DataColumn
+    Private m_Blood_abway_kbnColumn As Global.System.Data.DataColumn
+    Private m_Smoking_flagColumn As Global.System.Data.DataColumn
+    Private m_Smoking_detailColumn As Global.System.Data.DataColumn
+    Private m_Drinking_flagColumn As Global.System.Data.DataColumn
+    Private m_Drinking_detailColumn As Global.System.Data.DataColumn
+    Private m_Infection_id1Column As Global.System.Data.DataColumn
+    Private m_Infection_id2Column As Global.System.Data.DataColumn
+    Private m_Infection_id3Column As Global.System.Data.DataColumn
+    Private m_Allergy_id1Column As Global.System.Data.DataColumn
+    Private m_Allergy_id2Column As Global.System.Data.DataColumn
+    Private m_Allergy_id3Column As Global.System.Data.DataColumn
+    Private m_Infection_remarksColumn As Global.System.Data.DataColumn
+    Private m_Medical_historyColumn As Global.System.Data.DataColumn
+    Private m_Other_clinic_time_1Column As Global.System.Data.DataColumn
+    Private m_Other_clinic_content_1Column As Global.System.Data.DataColumn
+    Private m_Other_clinic_time_2Column As Global.System.Data.DataColumn
+    Private m_Other_clinic_content_2Column As Global.System.Data.DataColumn
+    Private m_Staff_job_1Column As Global.System.Data.DataColumn
+    Private m_Staff_id1Column As Global.System.Data.DataColumn
+    Private m_Staff_job_2Column As Global.System.Data.DataColumn
+    Private m_Staff_id2Column As Global.System.Data.DataColumn
+    Private m_Image_idColumn As Global.System.Data.DataColumn
+    Private m_Reception_dateColumn As Global.System.Data.DataColumn
+    Private m_PrecautionsColumn As Global.System.Data.DataColumn
+    Private m_Receipt_nameColumn As Global.System.Data.DataColumn
+    Private m_Initial_base_idColumn As Global.System.Data.DataColumn
+    Private m_Old_medical_noColumn As Global.System.Data.DataColumn
+    Private m_Pregnancy_flagColumn As Global.System.Data.DataColumn
+    Private m_Pregnancy_detailColumn As Global.System.Data.DataColumn
+    Private m_Suckle_flagColumn As Global.System.Data.DataColumn
+    Private m_Suckle_detailColumn As Global.System.Data.DataColumn
+    Private m_Update_flagColumn As Global.System.Data.DataColumn
+    Private m_Foreigner_flagColumn As Global.System.Data.DataColumn
+    Private m_Monitor_flagColumn As Global.System.Data.DataColumn
+    Private m_Introduce_kbn_idColumn As Global.System.Data.DataColumn
+    Private m_Treatment_experienceColumn As Global.System.Data.DataColumn
+    Private m_SeasonColumn As Global.System.Data.DataColumn
+    Private m_Cl_drColumn As Global.System.Data.DataColumn
+    Private m_Advertise_idColumn As Global.System.Data.DataColumn
+    Private m_Extra_pathColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds the full column set through InitClass. CreateInstance also uses this constructor, so
@@ -113,14 +112,13 @@ Public Class PatientTable
         ' The table name given here is the one InitVars and serialization see. Renaming it changes
         ' the name a containing DataSet uses for this table.
         MyBase.New("PatientTable")
-        ' InitClass assigns the Shared column fields to this instance's new columns. That
-        ' overwrites the fields for any table created earlier.
+        ' InitClass assigns the column fields to this instance's new columns.
         InitClass()
     End Sub
 
     ''' <summary>
     ''' Copies settings from another table. It creates no columns and does not call InitClass or
-    ''' InitVars, so the Shared column fields keep whatever an earlier table set. The argument must
+    ''' InitVars, so the column fields stay Nothing. The argument must
     ''' belong to a DataSet, because table.DataSet is read below without a Nothing check.
     ''' </summary>
     Friend Sub New(ByVal table As Global.System.Data.DataTable)
@@ -173,8 +171,7 @@ Public Class PatientTable
     End Property
 
     ''' <summary>
-    ''' The column properties below return the Shared fields. If the table that last ran InitClass
-    ''' or InitVars is a different instance, they return that table's columns.
+    ''' The column properties below return this instance's column fields.
     ''' </summary>
     Friend ReadOnly Property Patient_idColumn() As Global.System.Data.DataColumn
         Get
@@ -758,8 +755,7 @@ Public Class PatientTable
         ' Base Clone obtains the new table through CreateInstance, so the result is a PatientTable
         ' whose constructor has already run InitClass.
         Dim cln As PatientTable = CType(MyBase.Clone(), PatientTable)
-        ' Rebinds the column fields by name to the copy's columns. Because the fields are Shared,
-        ' every PatientTable now returns the clone's columns from its column properties.
+        ' Rebinds the column fields by name to the copy's columns.
         cln.InitVars()
         Return cln
     End Function

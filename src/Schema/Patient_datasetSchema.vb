@@ -13,19 +13,19 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared, so all instances share one set. Each holds whatever
-        ''' column the most recent InitClass or InitVars call assigned, on any instance.
+        ''' These column fields belong to this instance. Each holds the column its own InitClass or
+        ''' InitVars call assigned.
         ''' </summary>
-        Private Shared m_Patient_pconnect_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Member_idColumn As DataColumn
-        Private Shared m_Bpass_idColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Patient_pconnect_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Member_idColumn As DataColumn
+        Private m_Bpass_idColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         ''' <summary>
         ''' Builds the full schema. This is the constructor CreateInstance uses, so clones also
@@ -38,7 +38,7 @@ Namespace Schema
 
         ''' <summary>
         ''' Copies table-level settings from an existing table but builds no columns and sets none
-        ''' of the Shared column fields.
+        ''' of the column fields.
         ''' </summary>
         Friend Sub New(ByVal table As DataTable)
             MyBase.New(table.TableName)
@@ -86,61 +86,61 @@ Namespace Schema
 
         Friend ReadOnly Property Patient_pconnect_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Patient_pconnect_idColumn
+                Return Me.m_Patient_pconnect_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Patient_idColumn
+                Return Me.m_Patient_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Member_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Member_idColumn
+                Return Me.m_Member_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Bpass_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Bpass_idColumn
+                Return Me.m_Bpass_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Base_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Base_idColumn
+                Return Me.m_Base_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_dateColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Create_dateColumn
+                Return Me.m_Create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_user_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Create_user_idColumn
+                Return Me.m_Create_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_dateColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Update_dateColumn
+                Return Me.m_Update_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_user_idColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Update_user_idColumn
+                Return Me.m_Update_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Data_stateColumn() As DataColumn
             Get
-                Return Patient_pconnectTable.m_Data_stateColumn
+                Return Me.m_Data_stateColumn
             End Get
         End Property
 
@@ -174,8 +174,7 @@ Namespace Schema
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As Patient_pconnectTable = CType(MyBase.Clone, Patient_pconnectTable)
-            ' Re-points the Shared column fields to the clone's columns. From then on, the column
-            ' properties of every instance return the clone's columns.
+            ' Re-points the column fields to the clone's columns.
             cln.InitVars()
             Return cln
         End Function
@@ -192,16 +191,16 @@ Namespace Schema
         ''' Nothing without any error.
         ''' </summary>
         Friend Sub InitVars()
-            Patient_pconnectTable.m_Patient_pconnect_idColumn = MyBase.Columns("Patient_pconnect_id")
-            Patient_pconnectTable.m_Patient_idColumn = MyBase.Columns("Patient_id")
-            Patient_pconnectTable.m_Member_idColumn = MyBase.Columns("Member_id")
-            Patient_pconnectTable.m_Bpass_idColumn = MyBase.Columns("Bpass_id")
-            Patient_pconnectTable.m_Base_idColumn = MyBase.Columns("Base_id")
-            Patient_pconnectTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-            Patient_pconnectTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-            Patient_pconnectTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-            Patient_pconnectTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-            Patient_pconnectTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+            Me.m_Patient_pconnect_idColumn = MyBase.Columns("Patient_pconnect_id")
+            Me.m_Patient_idColumn = MyBase.Columns("Patient_id")
+            Me.m_Member_idColumn = MyBase.Columns("Member_id")
+            Me.m_Bpass_idColumn = MyBase.Columns("Bpass_id")
+            Me.m_Base_idColumn = MyBase.Columns("Base_id")
+            Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+            Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+            Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+            Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+            Me.m_Data_stateColumn = MyBase.Columns("Data_state")
         End Sub
 
         ''' <summary>
@@ -209,52 +208,52 @@ Namespace Schema
         ''' stay at ordinal 0 because AddPatient_pconnectRow() fills the row by position.
         ''' </summary>
         Friend Sub InitClass()
-            Patient_pconnectTable.m_Patient_pconnect_idColumn = New DataColumn("Patient_pconnect_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Patient_pconnect_idColumn)
-            Patient_pconnectTable.m_Patient_pconnect_idColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Patient_pconnect_idColumn.Caption = "Patient_pconnect_id"
-            Patient_pconnectTable.m_Patient_idColumn = New DataColumn("Patient_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Patient_idColumn)
-            Patient_pconnectTable.m_Patient_idColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Patient_idColumn.Caption = "Patient_id"
-            Patient_pconnectTable.m_Member_idColumn = New DataColumn("Member_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Member_idColumn)
+            Me.m_Patient_pconnect_idColumn = New DataColumn("Patient_pconnect_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_pconnect_idColumn)
+            Me.m_Patient_pconnect_idColumn.AllowDBNull = False
+            Me.m_Patient_pconnect_idColumn.Caption = "Patient_pconnect_id"
+            Me.m_Patient_idColumn = New DataColumn("Patient_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_idColumn)
+            Me.m_Patient_idColumn.AllowDBNull = False
+            Me.m_Patient_idColumn.Caption = "Patient_id"
+            Me.m_Member_idColumn = New DataColumn("Member_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Member_idColumn)
             ' Member_id, Bpass_id and Base_id may be null, so read them only after checking
             ' IsNull.
-            Patient_pconnectTable.m_Member_idColumn.AllowDBNull = True
-            Patient_pconnectTable.m_Member_idColumn.Caption = "Member_id"
-            Patient_pconnectTable.m_Bpass_idColumn = New DataColumn("Bpass_id", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Bpass_idColumn)
-            Patient_pconnectTable.m_Bpass_idColumn.AllowDBNull = True
-            Patient_pconnectTable.m_Bpass_idColumn.Caption = "Bpass_id"
-            Patient_pconnectTable.m_Base_idColumn = New DataColumn("Base_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Base_idColumn)
-            Patient_pconnectTable.m_Base_idColumn.AllowDBNull = True
-            Patient_pconnectTable.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Member_idColumn.AllowDBNull = True
+            Me.m_Member_idColumn.Caption = "Member_id"
+            Me.m_Bpass_idColumn = New DataColumn("Bpass_id", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Bpass_idColumn)
+            Me.m_Bpass_idColumn.AllowDBNull = True
+            Me.m_Bpass_idColumn.Caption = "Bpass_id"
+            Me.m_Base_idColumn = New DataColumn("Base_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = True
+            Me.m_Base_idColumn.Caption = "Base_id"
             ' Create_date, Create_user_id, Update_date, Update_user_id and Data_state reject null.
             ' Each one must be set before the row is added, or Rows.Add throws.
-            Patient_pconnectTable.m_Create_dateColumn = New DataColumn("Create_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Create_dateColumn)
-            Patient_pconnectTable.m_Create_dateColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Create_dateColumn.Caption = "Create_date"
-            Patient_pconnectTable.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Create_user_idColumn)
-            Patient_pconnectTable.m_Create_user_idColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Patient_pconnectTable.m_Update_dateColumn = New DataColumn("Update_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Update_dateColumn)
-            Patient_pconnectTable.m_Update_dateColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Update_dateColumn.Caption = "Update_date"
-            Patient_pconnectTable.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Update_user_idColumn)
-            Patient_pconnectTable.m_Update_user_idColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Create_dateColumn = New DataColumn("Create_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = False
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = False
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New DataColumn("Update_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = False
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = False
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
             ' The column is typed as the DataState enum, so a value must be that enum or
             ' convertible to it.
-            Patient_pconnectTable.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_pconnectTable.m_Data_stateColumn)
-            Patient_pconnectTable.m_Data_stateColumn.AllowDBNull = False
-            Patient_pconnectTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = False
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         ''' <summary>
@@ -332,32 +331,32 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' Shared like the fields above. A Clone or InitClass on any instance changes what every
-        ''' instance's column properties return.
+        ''' Instance fields like those above. A Clone or InitClass on another instance does not
+        ''' change what this instance's column properties return.
         ''' </summary>
-        Private Shared m_Patient_public_money_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Public_seqColumn As DataColumn
-        Private Shared m_Public_noColumn As DataColumn
-        Private Shared m_PaymentColumn As DataColumn
-        Private Shared m_Burden_noColumn As DataColumn
-        Private Shared m_Recipient_noColumn As DataColumn
-        Private Shared m_Application_start_dateColumn As DataColumn
-        Private Shared m_Application_end_dateColumn As DataColumn
-        Private Shared m_Check_dateColumn As DataColumn
-        Private Shared m_Time_limitColumn As DataColumn
-        Private Shared m_Public_disp_noColumn As DataColumn
-        Private Shared m_RateColumn As DataColumn
-        Private Shared m_Upper_amountColumn As DataColumn
-        Private Shared m_Low_incomeColumn As DataColumn
-        Private Shared m_Upper_burden_amountColumn As DataColumn
-        Private Shared m_Delete_kbnColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Patient_public_money_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Public_seqColumn As DataColumn
+        Private m_Public_noColumn As DataColumn
+        Private m_PaymentColumn As DataColumn
+        Private m_Burden_noColumn As DataColumn
+        Private m_Recipient_noColumn As DataColumn
+        Private m_Application_start_dateColumn As DataColumn
+        Private m_Application_end_dateColumn As DataColumn
+        Private m_Check_dateColumn As DataColumn
+        Private m_Time_limitColumn As DataColumn
+        Private m_Public_disp_noColumn As DataColumn
+        Private m_RateColumn As DataColumn
+        Private m_Upper_amountColumn As DataColumn
+        Private m_Low_incomeColumn As DataColumn
+        Private m_Upper_burden_amountColumn As DataColumn
+        Private m_Delete_kbnColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         ''' <summary>
         ''' Builds the full schema. CreateInstance uses this constructor, so clones start with every
@@ -410,139 +409,139 @@ Namespace Schema
 
         Friend ReadOnly Property Patient_public_money_idColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Patient_public_money_idColumn
+                Return Me.m_Patient_public_money_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_idColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Patient_idColumn
+                Return Me.m_Patient_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Public_seqColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Public_seqColumn
+                Return Me.m_Public_seqColumn
             End Get
         End Property
 
         Friend ReadOnly Property Public_noColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Public_noColumn
+                Return Me.m_Public_noColumn
             End Get
         End Property
 
         Friend ReadOnly Property PaymentColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_PaymentColumn
+                Return Me.m_PaymentColumn
             End Get
         End Property
 
         Friend ReadOnly Property Burden_noColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Burden_noColumn
+                Return Me.m_Burden_noColumn
             End Get
         End Property
 
         Friend ReadOnly Property Recipient_noColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Recipient_noColumn
+                Return Me.m_Recipient_noColumn
             End Get
         End Property
 
         Friend ReadOnly Property Application_start_dateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Application_start_dateColumn
+                Return Me.m_Application_start_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Application_end_dateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Application_end_dateColumn
+                Return Me.m_Application_end_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Check_dateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Check_dateColumn
+                Return Me.m_Check_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Time_limitColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Time_limitColumn
+                Return Me.m_Time_limitColumn
             End Get
         End Property
 
         Friend ReadOnly Property Public_disp_noColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Public_disp_noColumn
+                Return Me.m_Public_disp_noColumn
             End Get
         End Property
 
         Friend ReadOnly Property RateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_RateColumn
+                Return Me.m_RateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Upper_amountColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Upper_amountColumn
+                Return Me.m_Upper_amountColumn
             End Get
         End Property
 
         Friend ReadOnly Property Low_incomeColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Low_incomeColumn
+                Return Me.m_Low_incomeColumn
             End Get
         End Property
 
         Friend ReadOnly Property Upper_burden_amountColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Upper_burden_amountColumn
+                Return Me.m_Upper_burden_amountColumn
             End Get
         End Property
 
         Friend ReadOnly Property Delete_kbnColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Delete_kbnColumn
+                Return Me.m_Delete_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Base_idColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Base_idColumn
+                Return Me.m_Base_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_dateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Create_dateColumn
+                Return Me.m_Create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_user_idColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Create_user_idColumn
+                Return Me.m_Create_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_dateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Update_dateColumn
+                Return Me.m_Update_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_user_idColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Update_user_idColumn
+                Return Me.m_Update_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Data_stateColumn() As DataColumn
             Get
-                Return Patient_public_moneyTable.m_Data_stateColumn
+                Return Me.m_Data_stateColumn
             End Get
         End Property
 
@@ -570,8 +569,8 @@ Namespace Schema
         End Function
 
         ''' <summary>
-        ''' The cast depends on CreateInstance. InitVars then points the Shared column fields at the
-        ''' clone's columns for every instance.
+        ''' The cast depends on CreateInstance. InitVars then points the column fields at the
+        ''' clone's columns.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As Patient_public_moneyTable = CType(MyBase.Clone, Patient_public_moneyTable)
@@ -588,29 +587,29 @@ Namespace Schema
         ''' Nothing.
         ''' </summary>
         Friend Sub InitVars()
-            Patient_public_moneyTable.m_Patient_public_money_idColumn = MyBase.Columns("Patient_public_money_id")
-            Patient_public_moneyTable.m_Patient_idColumn = MyBase.Columns("Patient_id")
-            Patient_public_moneyTable.m_Public_seqColumn = MyBase.Columns("Public_seq")
-            Patient_public_moneyTable.m_Public_noColumn = MyBase.Columns("Public_no")
-            Patient_public_moneyTable.m_PaymentColumn = MyBase.Columns("Payment")
-            Patient_public_moneyTable.m_Burden_noColumn = MyBase.Columns("Burden_no")
-            Patient_public_moneyTable.m_Recipient_noColumn = MyBase.Columns("Recipient_no")
-            Patient_public_moneyTable.m_Application_start_dateColumn = MyBase.Columns("Application_start_date")
-            Patient_public_moneyTable.m_Application_end_dateColumn = MyBase.Columns("Application_end_date")
-            Patient_public_moneyTable.m_Check_dateColumn = MyBase.Columns("Check_date")
-            Patient_public_moneyTable.m_Time_limitColumn = MyBase.Columns("Time_limit")
-            Patient_public_moneyTable.m_Public_disp_noColumn = MyBase.Columns("Public_disp_no")
-            Patient_public_moneyTable.m_RateColumn = MyBase.Columns("Rate")
-            Patient_public_moneyTable.m_Upper_amountColumn = MyBase.Columns("Upper_amount")
-            Patient_public_moneyTable.m_Low_incomeColumn = MyBase.Columns("Low_income")
-            Patient_public_moneyTable.m_Upper_burden_amountColumn = MyBase.Columns("Upper_burden_amount")
-            Patient_public_moneyTable.m_Delete_kbnColumn = MyBase.Columns("Delete_kbn")
-            Patient_public_moneyTable.m_Base_idColumn = MyBase.Columns("Base_id")
-            Patient_public_moneyTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-            Patient_public_moneyTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-            Patient_public_moneyTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-            Patient_public_moneyTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-            Patient_public_moneyTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+            Me.m_Patient_public_money_idColumn = MyBase.Columns("Patient_public_money_id")
+            Me.m_Patient_idColumn = MyBase.Columns("Patient_id")
+            Me.m_Public_seqColumn = MyBase.Columns("Public_seq")
+            Me.m_Public_noColumn = MyBase.Columns("Public_no")
+            Me.m_PaymentColumn = MyBase.Columns("Payment")
+            Me.m_Burden_noColumn = MyBase.Columns("Burden_no")
+            Me.m_Recipient_noColumn = MyBase.Columns("Recipient_no")
+            Me.m_Application_start_dateColumn = MyBase.Columns("Application_start_date")
+            Me.m_Application_end_dateColumn = MyBase.Columns("Application_end_date")
+            Me.m_Check_dateColumn = MyBase.Columns("Check_date")
+            Me.m_Time_limitColumn = MyBase.Columns("Time_limit")
+            Me.m_Public_disp_noColumn = MyBase.Columns("Public_disp_no")
+            Me.m_RateColumn = MyBase.Columns("Rate")
+            Me.m_Upper_amountColumn = MyBase.Columns("Upper_amount")
+            Me.m_Low_incomeColumn = MyBase.Columns("Low_income")
+            Me.m_Upper_burden_amountColumn = MyBase.Columns("Upper_burden_amount")
+            Me.m_Delete_kbnColumn = MyBase.Columns("Delete_kbn")
+            Me.m_Base_idColumn = MyBase.Columns("Base_id")
+            Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+            Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+            Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+            Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+            Me.m_Data_stateColumn = MyBase.Columns("Data_state")
         End Sub
 
         ''' <summary>
@@ -619,104 +618,104 @@ Namespace Schema
         ''' Create_user_id, Update_date, Update_user_id and Data_state reject null.
         ''' </summary>
         Friend Sub InitClass()
-            Patient_public_moneyTable.m_Patient_public_money_idColumn = New DataColumn("Patient_public_money_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Patient_public_money_idColumn)
-            Patient_public_moneyTable.m_Patient_public_money_idColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Patient_public_money_idColumn.Caption = "Patient_public_money_id"
-            Patient_public_moneyTable.m_Patient_idColumn = New DataColumn("Patient_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Patient_idColumn)
-            Patient_public_moneyTable.m_Patient_idColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Patient_idColumn.Caption = "Patient_id"
-            Patient_public_moneyTable.m_Public_seqColumn = New DataColumn("Public_seq", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Public_seqColumn)
-            Patient_public_moneyTable.m_Public_seqColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Public_seqColumn.Caption = "Public_seq"
+            Me.m_Patient_public_money_idColumn = New DataColumn("Patient_public_money_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_public_money_idColumn)
+            Me.m_Patient_public_money_idColumn.AllowDBNull = False
+            Me.m_Patient_public_money_idColumn.Caption = "Patient_public_money_id"
+            Me.m_Patient_idColumn = New DataColumn("Patient_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_idColumn)
+            Me.m_Patient_idColumn.AllowDBNull = False
+            Me.m_Patient_idColumn.Caption = "Patient_id"
+            Me.m_Public_seqColumn = New DataColumn("Public_seq", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Public_seqColumn)
+            Me.m_Public_seqColumn.AllowDBNull = False
+            Me.m_Public_seqColumn.Caption = "Public_seq"
             ' Public_no, Payment, Burden_no, Recipient_no, Time_limit and Delete_kbn are stored as
             ' strings, so comparisons on them are textual, not numeric.
-            Patient_public_moneyTable.m_Public_noColumn = New DataColumn("Public_no", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Public_noColumn)
-            Patient_public_moneyTable.m_Public_noColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Public_noColumn.Caption = "Public_no"
-            Patient_public_moneyTable.m_PaymentColumn = New DataColumn("Payment", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_PaymentColumn)
-            Patient_public_moneyTable.m_PaymentColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_PaymentColumn.Caption = "Payment"
-            Patient_public_moneyTable.m_Burden_noColumn = New DataColumn("Burden_no", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Burden_noColumn)
-            Patient_public_moneyTable.m_Burden_noColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Burden_noColumn.Caption = "Burden_no"
-            Patient_public_moneyTable.m_Recipient_noColumn = New DataColumn("Recipient_no", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Recipient_noColumn)
-            Patient_public_moneyTable.m_Recipient_noColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Recipient_noColumn.Caption = "Recipient_no"
+            Me.m_Public_noColumn = New DataColumn("Public_no", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Public_noColumn)
+            Me.m_Public_noColumn.AllowDBNull = True
+            Me.m_Public_noColumn.Caption = "Public_no"
+            Me.m_PaymentColumn = New DataColumn("Payment", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_PaymentColumn)
+            Me.m_PaymentColumn.AllowDBNull = True
+            Me.m_PaymentColumn.Caption = "Payment"
+            Me.m_Burden_noColumn = New DataColumn("Burden_no", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Burden_noColumn)
+            Me.m_Burden_noColumn.AllowDBNull = True
+            Me.m_Burden_noColumn.Caption = "Burden_no"
+            Me.m_Recipient_noColumn = New DataColumn("Recipient_no", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Recipient_noColumn)
+            Me.m_Recipient_noColumn.AllowDBNull = True
+            Me.m_Recipient_noColumn.Caption = "Recipient_no"
             ' Application_start_date, Application_end_date and Check_date may each be null. Check
             ' IsNull before reading them.
-            Patient_public_moneyTable.m_Application_start_dateColumn = New DataColumn("Application_start_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Application_start_dateColumn)
-            Patient_public_moneyTable.m_Application_start_dateColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Application_start_dateColumn.Caption = "Application_start_date"
-            Patient_public_moneyTable.m_Application_end_dateColumn = New DataColumn("Application_end_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Application_end_dateColumn)
-            Patient_public_moneyTable.m_Application_end_dateColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Application_end_dateColumn.Caption = "Application_end_date"
-            Patient_public_moneyTable.m_Check_dateColumn = New DataColumn("Check_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Check_dateColumn)
-            Patient_public_moneyTable.m_Check_dateColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Check_dateColumn.Caption = "Check_date"
-            Patient_public_moneyTable.m_Time_limitColumn = New DataColumn("Time_limit", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Time_limitColumn)
-            Patient_public_moneyTable.m_Time_limitColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Time_limitColumn.Caption = "Time_limit"
-            Patient_public_moneyTable.m_Public_disp_noColumn = New DataColumn("Public_disp_no", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Public_disp_noColumn)
-            Patient_public_moneyTable.m_Public_disp_noColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Public_disp_noColumn.Caption = "Public_disp_no"
-            Patient_public_moneyTable.m_RateColumn = New DataColumn("Rate", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_RateColumn)
-            Patient_public_moneyTable.m_RateColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_RateColumn.Caption = "Rate"
-            Patient_public_moneyTable.m_Upper_amountColumn = New DataColumn("Upper_amount", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Upper_amountColumn)
-            Patient_public_moneyTable.m_Upper_amountColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Upper_amountColumn.Caption = "Upper_amount"
-            Patient_public_moneyTable.m_Low_incomeColumn = New DataColumn("Low_income", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Low_incomeColumn)
-            Patient_public_moneyTable.m_Low_incomeColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Low_incomeColumn.Caption = "Low_income"
+            Me.m_Application_start_dateColumn = New DataColumn("Application_start_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Application_start_dateColumn)
+            Me.m_Application_start_dateColumn.AllowDBNull = True
+            Me.m_Application_start_dateColumn.Caption = "Application_start_date"
+            Me.m_Application_end_dateColumn = New DataColumn("Application_end_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Application_end_dateColumn)
+            Me.m_Application_end_dateColumn.AllowDBNull = True
+            Me.m_Application_end_dateColumn.Caption = "Application_end_date"
+            Me.m_Check_dateColumn = New DataColumn("Check_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Check_dateColumn)
+            Me.m_Check_dateColumn.AllowDBNull = True
+            Me.m_Check_dateColumn.Caption = "Check_date"
+            Me.m_Time_limitColumn = New DataColumn("Time_limit", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Time_limitColumn)
+            Me.m_Time_limitColumn.AllowDBNull = True
+            Me.m_Time_limitColumn.Caption = "Time_limit"
+            Me.m_Public_disp_noColumn = New DataColumn("Public_disp_no", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Public_disp_noColumn)
+            Me.m_Public_disp_noColumn.AllowDBNull = True
+            Me.m_Public_disp_noColumn.Caption = "Public_disp_no"
+            Me.m_RateColumn = New DataColumn("Rate", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_RateColumn)
+            Me.m_RateColumn.AllowDBNull = True
+            Me.m_RateColumn.Caption = "Rate"
+            Me.m_Upper_amountColumn = New DataColumn("Upper_amount", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Upper_amountColumn)
+            Me.m_Upper_amountColumn.AllowDBNull = True
+            Me.m_Upper_amountColumn.Caption = "Upper_amount"
+            Me.m_Low_incomeColumn = New DataColumn("Low_income", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Low_incomeColumn)
+            Me.m_Low_incomeColumn.AllowDBNull = True
+            Me.m_Low_incomeColumn.Caption = "Low_income"
             ' Upper_burden_amount is Decimal, while Rate, Upper_amount and Low_income are Integer.
             ' Assigning a fractional value to those Integer columns will not keep the fraction.
-            Patient_public_moneyTable.m_Upper_burden_amountColumn = New DataColumn("Upper_burden_amount", GetType(Decimal), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Upper_burden_amountColumn)
-            Patient_public_moneyTable.m_Upper_burden_amountColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Upper_burden_amountColumn.Caption = "Upper_burden_amount"
-            Patient_public_moneyTable.m_Delete_kbnColumn = New DataColumn("Delete_kbn", GetType(String), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Delete_kbnColumn)
-            Patient_public_moneyTable.m_Delete_kbnColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Delete_kbnColumn.Caption = "Delete_kbn"
-            Patient_public_moneyTable.m_Base_idColumn = New DataColumn("Base_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Base_idColumn)
-            Patient_public_moneyTable.m_Base_idColumn.AllowDBNull = True
-            Patient_public_moneyTable.m_Base_idColumn.Caption = "Base_id"
-            Patient_public_moneyTable.m_Create_dateColumn = New DataColumn("Create_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Create_dateColumn)
-            Patient_public_moneyTable.m_Create_dateColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Create_dateColumn.Caption = "Create_date"
-            Patient_public_moneyTable.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Create_user_idColumn)
-            Patient_public_moneyTable.m_Create_user_idColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Patient_public_moneyTable.m_Update_dateColumn = New DataColumn("Update_date", GetType(Date), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Update_dateColumn)
-            Patient_public_moneyTable.m_Update_dateColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Update_dateColumn.Caption = "Update_date"
-            Patient_public_moneyTable.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Update_user_idColumn)
-            Patient_public_moneyTable.m_Update_user_idColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Patient_public_moneyTable.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
-            MyBase.Columns.Add(Patient_public_moneyTable.m_Data_stateColumn)
-            Patient_public_moneyTable.m_Data_stateColumn.AllowDBNull = False
-            Patient_public_moneyTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Upper_burden_amountColumn = New DataColumn("Upper_burden_amount", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Upper_burden_amountColumn)
+            Me.m_Upper_burden_amountColumn.AllowDBNull = True
+            Me.m_Upper_burden_amountColumn.Caption = "Upper_burden_amount"
+            Me.m_Delete_kbnColumn = New DataColumn("Delete_kbn", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Delete_kbnColumn)
+            Me.m_Delete_kbnColumn.AllowDBNull = True
+            Me.m_Delete_kbnColumn.Caption = "Delete_kbn"
+            Me.m_Base_idColumn = New DataColumn("Base_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = True
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New DataColumn("Create_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = False
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = False
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New DataColumn("Update_date", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = False
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = False
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = False
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         ''' <summary>

@@ -20,20 +20,20 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' These fields are Shared, so every instance of this table reads the same column
-        ''' references. Each InitClass or InitVars call rebinds them for all instances at once.
+        ''' These fields belong to this instance, so each table reads its own column references.
+        ''' Its InitClass or InitVars call binds them.
         ''' </summary>
-        Private Shared m_Patient_disease_modifier_idColumn As DataColumn
-        Private Shared m_Patient_disease_idColumn As DataColumn
-        Private Shared m_Disease_code_kbnColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Disease_codeColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Patient_disease_modifier_idColumn As DataColumn
+        Private m_Patient_disease_idColumn As DataColumn
+        Private m_Disease_code_kbnColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Disease_codeColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Patient_disease_modifierTable")

@@ -8,22 +8,22 @@ Public Class Patient_inspectionTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These fields are Shared, so every instance reads the columns last bound by InitClass or
-    ''' InitVars on any instance, including a clone.
+    ''' These fields belong to this instance, so it reads the columns bound by its own InitClass or
+    ''' InitVars, and a clone reads its own.
     ''' </summary>
-    Private Shared m_Patient_inspection_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Medicalrecord_idColumn As DataColumn
-    Private Shared m_Inspection_idColumn As DataColumn
-    Private Shared m_Inspection_dateColumn As DataColumn
-    Private Shared m_Completion_flagColumn As DataColumn
-    Private Shared m_RemarksColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Patient_inspection_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Medicalrecord_idColumn As DataColumn
+    Private m_Inspection_idColumn As DataColumn
+    Private m_Inspection_dateColumn As DataColumn
+    Private m_Completion_flagColumn As DataColumn
+    Private m_RemarksColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Patient_inspectionTable")

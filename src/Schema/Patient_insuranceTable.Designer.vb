@@ -8,46 +8,46 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
 
-        Private Shared m_Patient_insurance_idColumn As DataColumn
-        Private Shared m_Patient_idColumn As DataColumn
-        Private Shared m_Insurance_seqColumn As DataColumn
-        Private Shared m_Insurance_noColumn As DataColumn
-        Private Shared m_Insurer_noColumn As DataColumn
-        Private Shared m_Insurer_first_nameColumn As DataColumn
-        Private Shared m_Insurer_last_nameColumn As DataColumn
-        Private Shared m_FamilyColumn As DataColumn
-        Private Shared m_RateColumn As DataColumn
-        Private Shared m_RenewalColumn As DataColumn
-        Private Shared m_ReasonColumn As DataColumn
-        Private Shared m_Delivering_noColumn As DataColumn
-        Private Shared m_Insurance_codeColumn As DataColumn
-        Private Shared m_Insurance_numColumn As DataColumn
-        Private Shared m_Special_itemColumn As DataColumn
-        Private Shared m_Qualification_dateColumn As DataColumn
-        Private Shared m_Application_start_dateColumn As DataColumn
-        Private Shared m_Application_end_dateColumn As DataColumn
-        Private Shared m_Check_dateColumn As DataColumn
-        Private Shared m_Age_kbnColumn As DataColumn
-        Private Shared m_Largemedical_idColumn As DataColumn
-        Private Shared m_Insurance_change_flgColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
-        Private Shared m_Main_first_nameColumn As DataColumn
-        Private Shared m_Main_last_nameColumn As DataColumn
-        Private Shared m_Ins_address1Column As DataColumn
-        Private Shared m_Ins_address2Column As DataColumn
-        Private Shared m_Ins_phoneColumn As DataColumn
-        Private Shared m_Ins_titleColumn As DataColumn
-        Private Shared m_Office_address1Column As DataColumn
-        Private Shared m_Office_address2Column As DataColumn
-        Private Shared m_Office_phoneColumn As DataColumn
-        Private Shared m_Office_titleColumn As DataColumn
-        Private Shared m_Insurer_first_name_kanaColumn As DataColumn
-        Private Shared m_Insurer_last_name_kanaColumn As DataColumn
+        Private m_Patient_insurance_idColumn As DataColumn
+        Private m_Patient_idColumn As DataColumn
+        Private m_Insurance_seqColumn As DataColumn
+        Private m_Insurance_noColumn As DataColumn
+        Private m_Insurer_noColumn As DataColumn
+        Private m_Insurer_first_nameColumn As DataColumn
+        Private m_Insurer_last_nameColumn As DataColumn
+        Private m_FamilyColumn As DataColumn
+        Private m_RateColumn As DataColumn
+        Private m_RenewalColumn As DataColumn
+        Private m_ReasonColumn As DataColumn
+        Private m_Delivering_noColumn As DataColumn
+        Private m_Insurance_codeColumn As DataColumn
+        Private m_Insurance_numColumn As DataColumn
+        Private m_Special_itemColumn As DataColumn
+        Private m_Qualification_dateColumn As DataColumn
+        Private m_Application_start_dateColumn As DataColumn
+        Private m_Application_end_dateColumn As DataColumn
+        Private m_Check_dateColumn As DataColumn
+        Private m_Age_kbnColumn As DataColumn
+        Private m_Largemedical_idColumn As DataColumn
+        Private m_Insurance_change_flgColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
+        Private m_Main_first_nameColumn As DataColumn
+        Private m_Main_last_nameColumn As DataColumn
+        Private m_Ins_address1Column As DataColumn
+        Private m_Ins_address2Column As DataColumn
+        Private m_Ins_phoneColumn As DataColumn
+        Private m_Ins_titleColumn As DataColumn
+        Private m_Office_address1Column As DataColumn
+        Private m_Office_address2Column As DataColumn
+        Private m_Office_phoneColumn As DataColumn
+        Private m_Office_titleColumn As DataColumn
+        Private m_Insurer_first_name_kanaColumn As DataColumn
+        Private m_Insurer_last_name_kanaColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Patient_insuranceTable")

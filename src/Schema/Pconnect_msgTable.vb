@@ -16,39 +16,39 @@ Public Class Pconnect_msgTable
     ''' Column handles for this table. InitClass fills them for a new table and InitVars fills them
     ''' again for a clone. Every Friend column accessor below returns one of these fields.
     ''' </summary>
-    Private Shared m_Pconnect_msg_idColumn As Global.System.Data.DataColumn
+    Private m_Pconnect_msg_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
+    Private m_Start_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_End_dateColumn As Global.System.Data.DataColumn
+    Private m_End_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_TitleColumn As Global.System.Data.DataColumn
+    Private m_TitleColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Title2Column As Global.System.Data.DataColumn
+    Private m_Title2Column As Global.System.Data.DataColumn
 
-    Private Shared m_Title3Column As Global.System.Data.DataColumn
+    Private m_Title3Column As Global.System.Data.DataColumn
 
-    Private Shared m_MessageColumn As Global.System.Data.DataColumn
+    Private m_MessageColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Link_textColumn As Global.System.Data.DataColumn
+    Private m_Link_textColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Link_addressColumn As Global.System.Data.DataColumn
+    Private m_Link_addressColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Individual_flagColumn As Global.System.Data.DataColumn
+    Private m_Individual_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Disp_flagColumn As Global.System.Data.DataColumn
+    Private m_Disp_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds the full seventeen-column schema under the fixed table name "Pconnect_msgTable".

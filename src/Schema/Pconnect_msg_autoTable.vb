@@ -12,21 +12,21 @@ Public Class Pconnect_msg_autoTable
     Implements IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared, so every instance of this table reads the same references,
-    ''' set by whichever instance last ran InitClass or InitVars.
+    ''' These column fields belong to this instance, so it reads its own references, set by its
+    ''' own InitClass or InitVars.
     ''' </summary>
-    Private Shared m_Pconnect_msg_auto_idColumn As DataColumn
-    Private Shared m_Start_dateColumn As DataColumn
-    Private Shared m_End_dateColumn As DataColumn
-    Private Shared m_Mail_kbnColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Reservation_idColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Pconnect_msg_auto_idColumn As DataColumn
+    Private m_Start_dateColumn As DataColumn
+    Private m_End_dateColumn As DataColumn
+    Private m_Mail_kbnColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Reservation_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Pconnect_msg_autoTable")

@@ -12,18 +12,18 @@ Public Class Pconnect_msg_dispTable
     Implements IEnumerable
 
     ''' <summary>
-    ''' Shared across all instances of this table; the last InitClass or InitVars call on any
-    ''' instance decides which columns these fields hold.
+    ''' These belong to this instance of the table; its own InitClass or InitVars call decides
+    ''' which columns these fields hold.
     ''' </summary>
-    Private Shared m_Pconnect_msg_disp_idColumn As DataColumn
-    Private Shared m_Pconnect_msg_idColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Pconnect_msg_disp_idColumn As DataColumn
+    Private m_Pconnect_msg_idColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Pconnect_msg_dispTable")

@@ -12,39 +12,39 @@ Public Class Pconnect_subTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
-    Private Shared m_Pconnect_sub_idColumn As Global.System.Data.DataColumn
+    Private m_Pconnect_sub_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Pconnect_idColumn As Global.System.Data.DataColumn
+    Private m_Pconnect_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Location_idColumn As Global.System.Data.DataColumn
+    Private m_Location_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Location_nameColumn As Global.System.Data.DataColumn
+    Private m_Location_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_LatitudeColumn As Global.System.Data.DataColumn
+    Private m_LatitudeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_LongitudeColumn As Global.System.Data.DataColumn
+    Private m_LongitudeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Mail_addressColumn As Global.System.Data.DataColumn
+    Private m_Mail_addressColumn As Global.System.Data.DataColumn
 
-    Private Shared m_ZipcodeColumn As Global.System.Data.DataColumn
+    Private m_ZipcodeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Address1Column As Global.System.Data.DataColumn
+    Private m_Address1Column As Global.System.Data.DataColumn
 
-    Private Shared m_Address2Column As Global.System.Data.DataColumn
+    Private m_Address2Column As Global.System.Data.DataColumn
 
-    Private Shared m_PhoneColumn As Global.System.Data.DataColumn
+    Private m_PhoneColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds all seventeen columns under the fixed table name "Pconnect_subTable".

@@ -12,19 +12,19 @@ Public Class Psychotropic_mstTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' The column handles are Shared, so one set serves every instance and is rebound whenever
-    ''' InitClass or InitVars runs.
+    ''' The column handles belong to this instance, and are bound when its InitClass or InitVars
+    ''' runs.
     ''' </summary>
-    Private Shared m_Psychotropic_mst_idColumn As DataColumn
-    Private Shared m_Yakka_codeColumn As DataColumn
-    Private Shared m_Drug_nameColumn As DataColumn
-    Private Shared m_Psychotropic_kbnColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Psychotropic_mst_idColumn As DataColumn
+    Private m_Yakka_codeColumn As DataColumn
+    Private m_Drug_nameColumn As DataColumn
+    Private m_Psychotropic_kbnColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Psychotropic_mstTable")

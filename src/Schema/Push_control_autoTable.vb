@@ -12,23 +12,23 @@ Public Class Push_control_autoTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' Shared like the drug master's handles: one set serves all instances and is rebound by
+    ''' Like the drug master's handles, these belong to this instance and are bound by its
     ''' InitClass and InitVars.
     ''' </summary>
-    Private Shared m_Push_control_auto_idColumn As DataColumn
-    Private Shared m_SubjectColumn As DataColumn
-    Private Shared m_BodyColumn As DataColumn
-    Private Shared m_Send_dateColumn As DataColumn
-    Private Shared m_Patient_idColumn As DataColumn
-    Private Shared m_Mail_kbnColumn As DataColumn
-    Private Shared m_Reservation_idColumn As DataColumn
-    Private Shared m_Push_countColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Push_control_auto_idColumn As DataColumn
+    Private m_SubjectColumn As DataColumn
+    Private m_BodyColumn As DataColumn
+    Private m_Send_dateColumn As DataColumn
+    Private m_Patient_idColumn As DataColumn
+    Private m_Mail_kbnColumn As DataColumn
+    Private m_Reservation_idColumn As DataColumn
+    Private m_Push_countColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Push_control_autoTable")

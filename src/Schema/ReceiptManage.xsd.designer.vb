@@ -4,209 +4,209 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private Shared m_Division_receipt_sum_idColumn As Global.System.Data.DataColumn
+        Private m_Division_receipt_sum_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Medical_noColumn As Global.System.Data.DataColumn
+        Private m_Medical_noColumn As Global.System.Data.DataColumn
         
-        Private Shared m_First_nameColumn As Global.System.Data.DataColumn
+        Private m_First_nameColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Last_nameColumn As Global.System.Data.DataColumn
+        Private m_Last_nameColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Examination_dateColumn As Global.System.Data.DataColumn
+        Private m_Examination_dateColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Treatment_user_idColumn As Global.System.Data.DataColumn
+        Private m_Treatment_user_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Treatment_user_nameColumn As Global.System.Data.DataColumn
+        Private m_Treatment_user_nameColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Medical_seqColumn As Global.System.Data.DataColumn
+        Private m_Medical_seqColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Firstvisit_countColumn As Global.System.Data.DataColumn
+        Private m_Firstvisit_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Firstvisit_scoreColumn As Global.System.Data.DataColumn
+        Private m_Firstvisit_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Secondvisit_unitColumn As Global.System.Data.DataColumn
+        Private m_Secondvisit_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Secondvisit_countColumn As Global.System.Data.DataColumn
+        Private m_Secondvisit_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Secondvisit_scoreColumn As Global.System.Data.DataColumn
+        Private m_Secondvisit_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Out_management_unitColumn As Global.System.Data.DataColumn
+        Private m_Out_management_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Out_management_countColumn As Global.System.Data.DataColumn
+        Private m_Out_management_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Out_management_scoreColumn As Global.System.Data.DataColumn
+        Private m_Out_management_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Overtime_unitColumn As Global.System.Data.DataColumn
+        Private m_Overtime_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Overtime_countColumn As Global.System.Data.DataColumn
+        Private m_Overtime_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Overtime_scoreColumn As Global.System.Data.DataColumn
+        Private m_Overtime_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Holiday_unitColumn As Global.System.Data.DataColumn
+        Private m_Holiday_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Holiday_countColumn As Global.System.Data.DataColumn
+        Private m_Holiday_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Holiday_scoreColumn As Global.System.Data.DataColumn
+        Private m_Holiday_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Midnight_unitColumn As Global.System.Data.DataColumn
+        Private m_Midnight_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Midnight_countColumn As Global.System.Data.DataColumn
+        Private m_Midnight_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Midnight_scoreColumn As Global.System.Data.DataColumn
+        Private m_Midnight_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Medical_management_scoreColumn As Global.System.Data.DataColumn
+        Private m_Medical_management_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_House_call_countColumn As Global.System.Data.DataColumn
+        Private m_House_call_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_House_call_scoreColumn As Global.System.Data.DataColumn
+        Private m_House_call_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Nocturnal_countColumn As Global.System.Data.DataColumn
+        Private m_Nocturnal_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Nocturnal_scoreColumn As Global.System.Data.DataColumn
+        Private m_Nocturnal_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Midnight_and_emergency_countColumn As Global.System.Data.DataColumn
+        Private m_Midnight_and_emergency_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Midnight_and_emergency_scoreColumn As Global.System.Data.DataColumn
+        Private m_Midnight_and_emergency_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Home_medical_countColumn As Global.System.Data.DataColumn
+        Private m_Home_medical_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Home_medical_scoreColumn As Global.System.Data.DataColumn
+        Private m_Home_medical_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Home_other_scoreColumn As Global.System.Data.DataColumn
+        Private m_Home_other_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Home_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Home_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Internal_medicine_unitColumn As Global.System.Data.DataColumn
+        Private m_Internal_medicine_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Internal_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Internal_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Internal_dispensing_unitColumn As Global.System.Data.DataColumn
+        Private m_Internal_dispensing_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Internal_dispensing_countColumn As Global.System.Data.DataColumn
+        Private m_Internal_dispensing_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Internal_dispensing_scoreColumn As Global.System.Data.DataColumn
+        Private m_Internal_dispensing_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Potion_unitColumn As Global.System.Data.DataColumn
+        Private m_Potion_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Potion_scoreColumn As Global.System.Data.DataColumn
+        Private m_Potion_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_External_medicine_unitColumn As Global.System.Data.DataColumn
+        Private m_External_medicine_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_External_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_External_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_External_dispensing_unitColumn As Global.System.Data.DataColumn
+        Private m_External_dispensing_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_External_dispensing_countColumn As Global.System.Data.DataColumn
+        Private m_External_dispensing_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_External_dispensing_scoreColumn As Global.System.Data.DataColumn
+        Private m_External_dispensing_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Prescription_unitColumn As Global.System.Data.DataColumn
+        Private m_Prescription_unitColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Prescription_countColumn As Global.System.Data.DataColumn
+        Private m_Prescription_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Prescription_scoreColumn As Global.System.Data.DataColumn
+        Private m_Prescription_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Toxin_countColumn As Global.System.Data.DataColumn
+        Private m_Toxin_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Toxin_scoreColumn As Global.System.Data.DataColumn
+        Private m_Toxin_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Basic_dispensing_scoreColumn As Global.System.Data.DataColumn
+        Private m_Basic_dispensing_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Sc_im_countColumn As Global.System.Data.DataColumn
+        Private m_Sc_im_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Sc_im_scoreColumn As Global.System.Data.DataColumn
+        Private m_Sc_im_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Iv_countColumn As Global.System.Data.DataColumn
+        Private m_Iv_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Iv_scoreColumn As Global.System.Data.DataColumn
+        Private m_Iv_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Injection_other_countColumn As Global.System.Data.DataColumn
+        Private m_Injection_other_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Injection_other_scoreColumn As Global.System.Data.DataColumn
+        Private m_Injection_other_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Treatment_countColumn As Global.System.Data.DataColumn
+        Private m_Treatment_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Treatment_scoreColumn As Global.System.Data.DataColumn
+        Private m_Treatment_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Treatment_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Treatment_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Operation_countColumn As Global.System.Data.DataColumn
+        Private m_Operation_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Operation_scoreColumn As Global.System.Data.DataColumn
+        Private m_Operation_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Operation_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Operation_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Anesthesia_countColumn As Global.System.Data.DataColumn
+        Private m_Anesthesia_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Anesthesia_scoreColumn As Global.System.Data.DataColumn
+        Private m_Anesthesia_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Anesthesia_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Anesthesia_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Inspection_countColumn As Global.System.Data.DataColumn
+        Private m_Inspection_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Inspection_scoreColumn As Global.System.Data.DataColumn
+        Private m_Inspection_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Inspection_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Inspection_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Pathology_countColumn As Global.System.Data.DataColumn
+        Private m_Pathology_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Pathology_scoreColumn As Global.System.Data.DataColumn
+        Private m_Pathology_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Pathology_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Pathology_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Image_examination_countColumn As Global.System.Data.DataColumn
+        Private m_Image_examination_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Image_examination_scoreColumn As Global.System.Data.DataColumn
+        Private m_Image_examination_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Image_examination_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Image_examination_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Rehabilitation_scoreColumn As Global.System.Data.DataColumn
+        Private m_Rehabilitation_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Rehabilitation_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Rehabilitation_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Mental_scoreColumn As Global.System.Data.DataColumn
+        Private m_Mental_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Mental_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Mental_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Radiation_scoreColumn As Global.System.Data.DataColumn
+        Private m_Radiation_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Radiation_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Radiation_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Prescription_note_countColumn As Global.System.Data.DataColumn
+        Private m_Prescription_note_countColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Prescription_note_scoreColumn As Global.System.Data.DataColumn
+        Private m_Prescription_note_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Other_scoreColumn As Global.System.Data.DataColumn
+        Private m_Other_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Other_medicine_scoreColumn As Global.System.Data.DataColumn
+        Private m_Other_medicine_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Total_scoreColumn As Global.System.Data.DataColumn
+        Private m_Total_scoreColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Fault_kbnColumn As Global.System.Data.DataColumn
+        Private m_Fault_kbnColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Fault_examination_monthColumn As Global.System.Data.DataColumn
+        Private m_Fault_examination_monthColumn As Global.System.Data.DataColumn
         
-        Private Shared m_RemarksColumn As Global.System.Data.DataColumn
+        Private m_RemarksColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Doctor_idColumn As Global.System.Data.DataColumn
+        Private m_Doctor_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Insurance_kindColumn As Global.System.Data.DataColumn
+        Private m_Insurance_kindColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
+        Private m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
         
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
         
         Friend Sub New()
             MyBase.New("Division_receipt_sum_viewTable")

@@ -4,30 +4,30 @@ Public Class Receipt_output_viewTable
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
-    Private Shared m_Division_receipt_sum_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Medical_noColumn As Global.System.Data.DataColumn
-    Private Shared m_Insurer_first_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Insurer_last_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Insurer_noColumn As Global.System.Data.DataColumn
-    Private Shared m_RateColumn As Global.System.Data.DataColumn
-    Private Shared m_Insurance_combi_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Patient_public_money_id1Column As Global.System.Data.DataColumn
-    Private Shared m_Patient_public_money_id2Column As Global.System.Data.DataColumn
-    Private Shared m_Patient_public_money_id3Column As Global.System.Data.DataColumn
-    Private Shared m_Patient_public_money_id4Column As Global.System.Data.DataColumn
-    Private Shared m_Treatment_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Treatment_user_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Insurance_kindColumn As Global.System.Data.DataColumn
-    Private Shared m_Total_scoreColumn As Global.System.Data.DataColumn
-    Private Shared m_Burden_amountColumn As Global.System.Data.DataColumn
-    Private Shared m_Limit_amount_flgColumn As Global.System.Data.DataColumn
-    Private Shared m_Fault_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Nissu_count_flgColumn As Global.System.Data.DataColumn
-    Private Shared m_Fault_examination_monthColumn As Global.System.Data.DataColumn
-    Private Shared m_Examination_monthColumn As Global.System.Data.DataColumn
-    Private Shared m_Examination_dateColumn As Global.System.Data.DataColumn
+    Private m_Division_receipt_sum_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_Medical_noColumn As Global.System.Data.DataColumn
+    Private m_Insurer_first_nameColumn As Global.System.Data.DataColumn
+    Private m_Insurer_last_nameColumn As Global.System.Data.DataColumn
+    Private m_Insurer_noColumn As Global.System.Data.DataColumn
+    Private m_RateColumn As Global.System.Data.DataColumn
+    Private m_Insurance_combi_idColumn As Global.System.Data.DataColumn
+    Private m_Primary_patient_insurance_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_public_money_id1Column As Global.System.Data.DataColumn
+    Private m_Patient_public_money_id2Column As Global.System.Data.DataColumn
+    Private m_Patient_public_money_id3Column As Global.System.Data.DataColumn
+    Private m_Patient_public_money_id4Column As Global.System.Data.DataColumn
+    Private m_Treatment_user_idColumn As Global.System.Data.DataColumn
+    Private m_Treatment_user_nameColumn As Global.System.Data.DataColumn
+    Private m_Insurance_kindColumn As Global.System.Data.DataColumn
+    Private m_Total_scoreColumn As Global.System.Data.DataColumn
+    Private m_Burden_amountColumn As Global.System.Data.DataColumn
+    Private m_Limit_amount_flgColumn As Global.System.Data.DataColumn
+    Private m_Fault_kbnColumn As Global.System.Data.DataColumn
+    Private m_Nissu_count_flgColumn As Global.System.Data.DataColumn
+    Private m_Fault_examination_monthColumn As Global.System.Data.DataColumn
+    Private m_Examination_monthColumn As Global.System.Data.DataColumn
+    Private m_Examination_dateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Receipt_output_viewTable")

@@ -15,17 +15,17 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Reservation_layout_idColumn As DataColumn
-        Private Shared m_Reservation_layout_nameColumn As DataColumn
-        Private Shared m_SeqColumn As DataColumn
-        Private Shared m_Expire_dateColumn As DataColumn
-        Private Shared m_Fixed_layoutColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Reservation_layout_idColumn As DataColumn
+        Private m_Reservation_layout_nameColumn As DataColumn
+        Private m_SeqColumn As DataColumn
+        Private m_Expire_dateColumn As DataColumn
+        Private m_Fixed_layoutColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Reservation_layoutTable")

@@ -18,111 +18,110 @@ Namespace Schema
 		Implements System.Collections.IEnumerable
 		
 		''' <summary>
-		''' Every column field is Shared, so all instances read the same set. Each InitClass or
-		''' InitVars call, on any instance, rebinds them to that instance's columns, and the
-		''' accessors below return whatever was bound last.
+		''' Every column field belongs to this instance. Its InitClass or InitVars call binds them
+		''' to its columns, and the accessors below return them.
 		''' </summary>
-		Private Shared m_Reservation_layout_item_idColumn As DataColumn
+		Private m_Reservation_layout_item_idColumn As DataColumn
 		
-		Private Shared m_Reservation_layout_idColumn As DataColumn
+		Private m_Reservation_layout_idColumn As DataColumn
 		
-		Private Shared m_Exam_room_idColumn As DataColumn
+		Private m_Exam_room_idColumn As DataColumn
 		
-		Private Shared m_Item_show_flag1Column As DataColumn
+		Private m_Item_show_flag1Column As DataColumn
 		
-		Private Shared m_Item_show_flag2Column As DataColumn
+		Private m_Item_show_flag2Column As DataColumn
 		
-		Private Shared m_Item_show_flag3Column As DataColumn
+		Private m_Item_show_flag3Column As DataColumn
 		
-		Private Shared m_Item_show_flag4Column As DataColumn
+		Private m_Item_show_flag4Column As DataColumn
 		
-		Private Shared m_Item_show_flag5Column As DataColumn
+		Private m_Item_show_flag5Column As DataColumn
 		
-		Private Shared m_Item_show_flag6Column As DataColumn
+		Private m_Item_show_flag6Column As DataColumn
 		
-		Private Shared m_Item_show_flag7Column As DataColumn
+		Private m_Item_show_flag7Column As DataColumn
 		
-		Private Shared m_Item_show_flag8Column As DataColumn
+		Private m_Item_show_flag8Column As DataColumn
 		
-		Private Shared m_Item_show_flag9Column As DataColumn
+		Private m_Item_show_flag9Column As DataColumn
 		
-		Private Shared m_Item_show_flag10Column As DataColumn
+		Private m_Item_show_flag10Column As DataColumn
 		
-		Private Shared m_Item_show_flag11Column As DataColumn
+		Private m_Item_show_flag11Column As DataColumn
 		
-		Private Shared m_Item_show_flag12Column As DataColumn
+		Private m_Item_show_flag12Column As DataColumn
 		
-		Private Shared m_Item_show_flag13Column As DataColumn
+		Private m_Item_show_flag13Column As DataColumn
 		
-		Private Shared m_Item_show_flag14Column As DataColumn
+		Private m_Item_show_flag14Column As DataColumn
 		
-		Private Shared m_Item_show_flag15Column As DataColumn
+		Private m_Item_show_flag15Column As DataColumn
 		
-		Private Shared m_Item_show_flag16Column As DataColumn
+		Private m_Item_show_flag16Column As DataColumn
 		
-		Private Shared m_Item_show_flag17Column As DataColumn
+		Private m_Item_show_flag17Column As DataColumn
 		
-		Private Shared m_Item_show_flag18Column As DataColumn
+		Private m_Item_show_flag18Column As DataColumn
 		
-		Private Shared m_Item_show_flag19Column As DataColumn
+		Private m_Item_show_flag19Column As DataColumn
 		
-		Private Shared m_Item_show_flag20Column As DataColumn
+		Private m_Item_show_flag20Column As DataColumn
 		
-		Private Shared m_View_modeColumn As DataColumn
+		Private m_View_modeColumn As DataColumn
 		
-		Private Shared m_Zero_suppression_flgColumn As DataColumn
+		Private m_Zero_suppression_flgColumn As DataColumn
 		
-		Private Shared m_Item_seq1Column As DataColumn
+		Private m_Item_seq1Column As DataColumn
 		
-		Private Shared m_Item_seq2Column As DataColumn
+		Private m_Item_seq2Column As DataColumn
 		
-		Private Shared m_Item_seq3Column As DataColumn
+		Private m_Item_seq3Column As DataColumn
 		
-		Private Shared m_Item_seq4Column As DataColumn
+		Private m_Item_seq4Column As DataColumn
 		
-		Private Shared m_Item_seq5Column As DataColumn
+		Private m_Item_seq5Column As DataColumn
 		
-		Private Shared m_Item_seq6Column As DataColumn
+		Private m_Item_seq6Column As DataColumn
 		
-		Private Shared m_Item_seq7Column As DataColumn
+		Private m_Item_seq7Column As DataColumn
 		
-		Private Shared m_Item_seq8Column As DataColumn
+		Private m_Item_seq8Column As DataColumn
 		
-		Private Shared m_Item_seq9Column As DataColumn
+		Private m_Item_seq9Column As DataColumn
 		
-		Private Shared m_Item_seq10Column As DataColumn
+		Private m_Item_seq10Column As DataColumn
 		
-		Private Shared m_Item_seq11Column As DataColumn
+		Private m_Item_seq11Column As DataColumn
 		
-		Private Shared m_Item_seq12Column As DataColumn
+		Private m_Item_seq12Column As DataColumn
 		
-		Private Shared m_Item_seq13Column As DataColumn
+		Private m_Item_seq13Column As DataColumn
 		
-		Private Shared m_Item_seq14Column As DataColumn
+		Private m_Item_seq14Column As DataColumn
 		
-		Private Shared m_Item_seq15Column As DataColumn
+		Private m_Item_seq15Column As DataColumn
 		
-		Private Shared m_Item_seq16Column As DataColumn
+		Private m_Item_seq16Column As DataColumn
 		
-		Private Shared m_Item_seq17Column As DataColumn
+		Private m_Item_seq17Column As DataColumn
 		
-		Private Shared m_Item_seq18Column As DataColumn
+		Private m_Item_seq18Column As DataColumn
 		
-		Private Shared m_Item_seq19Column As DataColumn
+		Private m_Item_seq19Column As DataColumn
 		
-		Private Shared m_Item_seq20Column As DataColumn
+		Private m_Item_seq20Column As DataColumn
 		
-		Private Shared m_Base_idColumn As DataColumn
+		Private m_Base_idColumn As DataColumn
 		
-		Private Shared m_Create_dateColumn As DataColumn
+		Private m_Create_dateColumn As DataColumn
 		
-		Private Shared m_Create_user_idColumn As DataColumn
+		Private m_Create_user_idColumn As DataColumn
 		
-		Private Shared m_Update_dateColumn As DataColumn
+		Private m_Update_dateColumn As DataColumn
 		
-		Private Shared m_Update_user_idColumn As DataColumn
+		Private m_Update_user_idColumn As DataColumn
 		
-		Private Shared m_Data_stateColumn As DataColumn
+		Private m_Data_stateColumn As DataColumn
 		
 		
 		Friend Sub New()
@@ -513,12 +512,10 @@ Namespace Schema
 		
 		''' <summary>
 		''' MyBase.Clone creates the copy through CreateInstance and copies the schema without rows.
-		''' InitVars then rebinds the shared fields to the clone's columns.
+		''' InitVars then rebinds the column fields to the clone's columns.
 		''' </summary>
 		Public Overrides Function Clone() As DataTable
 			Dim cln As Reservation_layout_itemTable = CType(MyBase.Clone(),Reservation_layout_itemTable)
-			' After this call the column accessors on the original table also return the clone's
-			' columns, because the fields are Shared.
 			cln.InitVars
 			Return cln
 		End Function
@@ -532,7 +529,7 @@ Namespace Schema
 		End Function
 		
 		''' <summary>
-		''' Rebinds the shared fields by column name, not by position. Every name here must match
+		''' Rebinds the fields by column name, not by position. Every name here must match
 		''' the one given in InitClass, because DataColumnCollection returns Nothing for an unknown
 		''' name and the field would then hold Nothing.
 		''' </summary>

@@ -12,52 +12,51 @@ Namespace Schema
 
 #Region "プライベートフィールド"
       ''' <summary>
-      ''' These column fields are Shared, so every instance of this table reads and writes the same
-      ''' references. The last InitClass or InitVars call on any instance decides which table's
-      ''' columns they point to.
+      ''' These column fields belong to this instance, so each table reads and writes its own
+      ''' references. Its own InitClass or InitVars call decides which columns they point to.
       ''' </summary>
-      Private Shared m_Reservation_idColumn As System.Data.DataColumn
-      Private Shared m_Patient_idColumn As System.Data.DataColumn
-      Private Shared m_Reservation_dateColumn As System.Data.DataColumn
-      Private Shared m_Advertise_idColumn As System.Data.DataColumn
-      Private Shared m_Advertise_nameColumn As System.Data.DataColumn
-      Private Shared m_Cancel_reasonColumn As System.Data.DataColumn
-      Private Shared m_RemarksColumn As System.Data.DataColumn
-      Private Shared m_Online_reservation_memoColumn As System.Data.DataColumn
-      Private Shared m_Reservation_line_idColumn As System.Data.DataColumn
-      Private Shared m_Medical_item_kbnColumn As System.Data.DataColumn
-      Private Shared m_Treatment_idColumn As System.Data.DataColumn
-      Private Shared m_Treatment_nameColumn As System.Data.DataColumn
-      Private Shared m_Course_idColumn As System.Data.DataColumn
-      Private Shared m_Actions_idColumn As System.Data.DataColumn
-      Private Shared m_Actions_nameColumn As System.Data.DataColumn
-      Private Shared m_Room_idColumn As System.Data.DataColumn
-      Private Shared m_Room_nameColumn As System.Data.DataColumn
-      Private Shared m_Treatment_staff_idColumn As System.Data.DataColumn
-      Private Shared m_Treatment_staff_nameColumn As System.Data.DataColumn
-      Private Shared m_Start_timeColumn As System.Data.DataColumn
-      Private Shared m_End_timeColumn As System.Data.DataColumn
-      Private Shared m_Cancel_flagColumn As System.Data.DataColumn
-      Private Shared m_Cancel_dateColumn As System.Data.DataColumn
-      Private Shared m_Current_status_idColumn As System.Data.DataColumn
-      Private Shared m_Current_status_nameColumn As System.Data.DataColumn
-      Private Shared m_Accept_timeColumn As System.Data.DataColumn
-      Private Shared m_Accept_seqColumn As System.Data.DataColumn
-      Private Shared m_Course_account_kbnColumn As System.Data.DataColumn
-      Private Shared m_Account_flagColumn As System.Data.DataColumn
-      Private Shared m_Treatment_start_timeColumn As System.Data.DataColumn
-      Private Shared m_Treatment_end_timeColumn As System.Data.DataColumn
-      Private Shared m_Account_timeColumn As System.Data.DataColumn
-      Private Shared m_Online_reservation_idColumn As System.Data.DataColumn
-      Private Shared m_Reception_dateColumn As System.Data.DataColumn
-      Private Shared m_Online_reservation_check_flagColumn As System.Data.DataColumn
-      Private Shared m_Video_chat_flagColumn As System.Data.DataColumn
-      Private Shared m_Base_idColumn As System.Data.DataColumn
-      Private Shared m_Create_dateColumn As System.Data.DataColumn
-      Private Shared m_Create_user_idColumn As System.Data.DataColumn
-      Private Shared m_Update_dateColumn As System.Data.DataColumn
-      Private Shared m_Update_user_idColumn As System.Data.DataColumn
-      Private Shared m_Data_stateColumn As System.Data.DataColumn
+      Private m_Reservation_idColumn As System.Data.DataColumn
+      Private m_Patient_idColumn As System.Data.DataColumn
+      Private m_Reservation_dateColumn As System.Data.DataColumn
+      Private m_Advertise_idColumn As System.Data.DataColumn
+      Private m_Advertise_nameColumn As System.Data.DataColumn
+      Private m_Cancel_reasonColumn As System.Data.DataColumn
+      Private m_RemarksColumn As System.Data.DataColumn
+      Private m_Online_reservation_memoColumn As System.Data.DataColumn
+      Private m_Reservation_line_idColumn As System.Data.DataColumn
+      Private m_Medical_item_kbnColumn As System.Data.DataColumn
+      Private m_Treatment_idColumn As System.Data.DataColumn
+      Private m_Treatment_nameColumn As System.Data.DataColumn
+      Private m_Course_idColumn As System.Data.DataColumn
+      Private m_Actions_idColumn As System.Data.DataColumn
+      Private m_Actions_nameColumn As System.Data.DataColumn
+      Private m_Room_idColumn As System.Data.DataColumn
+      Private m_Room_nameColumn As System.Data.DataColumn
+      Private m_Treatment_staff_idColumn As System.Data.DataColumn
+      Private m_Treatment_staff_nameColumn As System.Data.DataColumn
+      Private m_Start_timeColumn As System.Data.DataColumn
+      Private m_End_timeColumn As System.Data.DataColumn
+      Private m_Cancel_flagColumn As System.Data.DataColumn
+      Private m_Cancel_dateColumn As System.Data.DataColumn
+      Private m_Current_status_idColumn As System.Data.DataColumn
+      Private m_Current_status_nameColumn As System.Data.DataColumn
+      Private m_Accept_timeColumn As System.Data.DataColumn
+      Private m_Accept_seqColumn As System.Data.DataColumn
+      Private m_Course_account_kbnColumn As System.Data.DataColumn
+      Private m_Account_flagColumn As System.Data.DataColumn
+      Private m_Treatment_start_timeColumn As System.Data.DataColumn
+      Private m_Treatment_end_timeColumn As System.Data.DataColumn
+      Private m_Account_timeColumn As System.Data.DataColumn
+      Private m_Online_reservation_idColumn As System.Data.DataColumn
+      Private m_Reception_dateColumn As System.Data.DataColumn
+      Private m_Online_reservation_check_flagColumn As System.Data.DataColumn
+      Private m_Video_chat_flagColumn As System.Data.DataColumn
+      Private m_Base_idColumn As System.Data.DataColumn
+      Private m_Create_dateColumn As System.Data.DataColumn
+      Private m_Create_user_idColumn As System.Data.DataColumn
+      Private m_Update_dateColumn As System.Data.DataColumn
+      Private m_Update_user_idColumn As System.Data.DataColumn
+      Private m_Data_stateColumn As System.Data.DataColumn
 #End Region
 
 #Region "コンストラクタ"
@@ -120,8 +119,7 @@ Namespace Schema
 
 #Region "フィールドカラム"
         ''' <summary>
-        ''' The column accessors return the Shared fields as they are, so they reflect whichever
-        ''' instance last set them.
+        ''' The column accessors return this instance's fields as they are.
         ''' </summary>
         Friend ReadOnly Property Reservation_idColumn() As System.Data.DataColumn
             Get
@@ -401,8 +399,7 @@ Namespace Schema
 
         ''' <summary>
         ''' The base Clone copies the schema without rows. InitVars then points the column fields at
-        ''' the clone's columns, which also redirects them for every other instance because the
-        ''' fields are Shared.
+        ''' the clone's columns.
         ''' </summary>
         Public Overrides Function Clone() As System.Data.DataTable
             Dim cln As Reservation_viewTable = CType(MyBase.Clone, Reservation_viewTable)

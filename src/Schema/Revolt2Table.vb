@@ -11,27 +11,26 @@ Public Class Revolt2Table
     Implements Global.System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared. Every instance's column properties return the columns last
-    ''' assigned by InitClass or InitVars on any instance of this class, which may not be this
-    ''' table's own.
+    ''' These column fields belong to this instance. Its column properties return the columns its
+    ''' own InitClass or InitVars assigned.
     ''' </summary>
-    Private Shared m_Henkou_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Master_code1Column As Global.System.Data.DataColumn
-    Private Shared m_Master_name1Column As Global.System.Data.DataColumn
-    Private Shared m_Master_code2Column As Global.System.Data.DataColumn
-    Private Shared m_Master_name2Column As Global.System.Data.DataColumn
-    Private Shared m_Revolt_kbnColumn As Global.System.Data.DataColumn
-    Private Shared m_Special_caseColumn As Global.System.Data.DataColumn
-    Private Shared m_Other1Column As Global.System.Data.DataColumn
-    Private Shared m_Henkou_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Haishi_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_End_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Henkou_kbnColumn As Global.System.Data.DataColumn
+    Private m_Master_code1Column As Global.System.Data.DataColumn
+    Private m_Master_name1Column As Global.System.Data.DataColumn
+    Private m_Master_code2Column As Global.System.Data.DataColumn
+    Private m_Master_name2Column As Global.System.Data.DataColumn
+    Private m_Revolt_kbnColumn As Global.System.Data.DataColumn
+    Private m_Special_caseColumn As Global.System.Data.DataColumn
+    Private m_Other1Column As Global.System.Data.DataColumn
+    Private m_Henkou_dateColumn As Global.System.Data.DataColumn
+    Private m_Haishi_dateColumn As Global.System.Data.DataColumn
+    Private m_Start_dateColumn As Global.System.Data.DataColumn
+    Private m_End_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' This builds the full column set. CreateInstance also comes through here.
@@ -215,8 +214,8 @@ Public Class Revolt2Table
     End Function
 
     ''' <summary>
-    ''' InitVars points the Shared column fields at the clone's columns by name, so afterwards the
-    ''' accessors refer to the clone.
+    ''' InitVars points the column fields at the clone's columns by name, so afterwards the
+    ''' clone's accessors refer to the clone.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable
         Dim cln As Revolt2Table = CType(MyBase.Clone(), Revolt2Table)

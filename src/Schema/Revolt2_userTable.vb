@@ -10,21 +10,20 @@ Public Class Revolt2_userTable
     Implements Global.System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared. Every instance's column properties return the columns last
-    ''' assigned by InitClass or InitVars on any instance of this class, which may not be this
-    ''' table's own.
+    ''' These column fields belong to this instance. Its column properties return the columns its
+    ''' own InitClass or InitVars assigned.
     ''' </summary>
-    Private Shared m_Revolt2_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Revolt2_user_group_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Revolt2_user_group_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Master_codeColumn As Global.System.Data.DataColumn
-    Private Shared m_Master_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_SanteikanousuuColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Revolt2_user_idColumn As Global.System.Data.DataColumn
+    Private m_Revolt2_user_group_idColumn As Global.System.Data.DataColumn
+    Private m_Revolt2_user_group_nameColumn As Global.System.Data.DataColumn
+    Private m_Master_codeColumn As Global.System.Data.DataColumn
+    Private m_Master_nameColumn As Global.System.Data.DataColumn
+    Private m_SanteikanousuuColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' This builds the full column set. CreateInstance also comes through here.
@@ -169,8 +168,8 @@ Public Class Revolt2_userTable
     End Function
 
     ''' <summary>
-    ''' InitVars points the Shared column fields at the clone's columns by name, so afterwards the
-    ''' accessors refer to the clone.
+    ''' InitVars points the column fields at the clone's columns by name, so afterwards the
+    ''' clone's accessors refer to the clone.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable
         Dim cln As Revolt2_userTable = CType(MyBase.Clone(), Revolt2_userTable)

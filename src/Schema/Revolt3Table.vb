@@ -12,27 +12,27 @@ Public Class Revolt3Table
 
 #Region "共有メンバ"
     ' メンバ変数
-    Private Shared m_Henkou_kbnColumn As System.Data.DataColumn
+    Private m_Henkou_kbnColumn As System.Data.DataColumn
     ''' <summary>
     ''' These fields are filled by InitClass for a new table and by InitVars after Clone. The column
     ''' properties below hand them out.
     ''' </summary>
-    Private Shared m_Master_code1Column As System.Data.DataColumn
-    Private Shared m_Master_name1Column As System.Data.DataColumn
-    Private Shared m_Master_code2Column As System.Data.DataColumn
-    Private Shared m_Master_name2Column As System.Data.DataColumn
-    Private Shared m_Revolt_kbnColumn As System.Data.DataColumn
-    Private Shared m_Special_caseColumn As System.Data.DataColumn
-    Private Shared m_Other1Column As System.Data.DataColumn
-    Private Shared m_Henkou_dateColumn As System.Data.DataColumn
-    Private Shared m_Haishi_dateColumn As System.Data.DataColumn
-    Private Shared m_Start_dateColumn As System.Data.DataColumn
-    Private Shared m_End_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As System.Data.DataColumn
-    Private Shared m_Update_dateColumn As System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As System.Data.DataColumn
-    Private Shared m_Data_stateColumn As System.Data.DataColumn
+    Private m_Master_code1Column As System.Data.DataColumn
+    Private m_Master_name1Column As System.Data.DataColumn
+    Private m_Master_code2Column As System.Data.DataColumn
+    Private m_Master_name2Column As System.Data.DataColumn
+    Private m_Revolt_kbnColumn As System.Data.DataColumn
+    Private m_Special_caseColumn As System.Data.DataColumn
+    Private m_Other1Column As System.Data.DataColumn
+    Private m_Henkou_dateColumn As System.Data.DataColumn
+    Private m_Haishi_dateColumn As System.Data.DataColumn
+    Private m_Start_dateColumn As System.Data.DataColumn
+    Private m_End_dateColumn As System.Data.DataColumn
+    Private m_Create_dateColumn As System.Data.DataColumn
+    Private m_Create_user_idColumn As System.Data.DataColumn
+    Private m_Update_dateColumn As System.Data.DataColumn
+    Private m_Update_user_idColumn As System.Data.DataColumn
+    Private m_Data_stateColumn As System.Data.DataColumn
 #End Region
 
 #Region "コンストラクタ"
@@ -93,7 +93,7 @@ Public Class Revolt3Table
     ' 変更区分
     Friend ReadOnly Property Henkou_kbnColumn() As System.Data.DataColumn
         Get
-            ' Each column property returns a Shared field, which is Nothing until InitClass or
+            ' Each column property returns a field, which is Nothing until InitClass or
             ' InitVars has run.
             Return m_Henkou_kbnColumn
         End Get

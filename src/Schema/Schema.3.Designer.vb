@@ -13,17 +13,17 @@ Namespace Schema
     Inherits DataTable
     Implements IEnumerable
 
-    Private Shared m_App_log_idColumn As DataColumn
-    Private Shared m_App_kbnColumn As DataColumn
-    Private Shared m_App_function_kbnColumn As DataColumn
-    Private Shared m_DetailesColumn As DataColumn
-    Private Shared m_User_nameColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_App_log_idColumn As DataColumn
+    Private m_App_kbnColumn As DataColumn
+    Private m_App_function_kbnColumn As DataColumn
+    Private m_DetailesColumn As DataColumn
+    Private m_User_nameColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("App_logTable")
@@ -254,15 +254,15 @@ Namespace Schema
     Inherits DataTable
     Implements IEnumerable
 
-    Private Shared m_App_settings_idColumn As DataColumn
-    Private Shared m_Setting_nameColumn As DataColumn
-    Private Shared m_Setting_valueColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_App_settings_idColumn As DataColumn
+    Private m_Setting_nameColumn As DataColumn
+    Private m_Setting_valueColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("App_settingsTable")
@@ -472,17 +472,17 @@ Namespace Schema
     Inherits DataTable
     Implements IEnumerable
 
-    Private Shared m_CodeColumn As DataColumn
-    Private Shared m_NameColumn As DataColumn
-    Private Shared m_Shoku_FlgColumn As DataColumn
-    Private Shared m_FoodCodeColumn As DataColumn
-    Private Shared m_FoodNameColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_CodeColumn As DataColumn
+    Private m_NameColumn As DataColumn
+    Private m_Shoku_FlgColumn As DataColumn
+    Private m_FoodCodeColumn As DataColumn
+    Private m_FoodNameColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
       MyBase.New("ArerugiTable")

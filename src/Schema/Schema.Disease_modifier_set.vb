@@ -18,17 +18,17 @@ Public Class Disease_modifier_setTable
     ''' One field per column, filled by InitClass for a new table and by InitVars for a clone, so
     ''' typed members reach columns without looking them up by name.
     ''' </summary>
-    Private Shared m_Disease_modifier_set_idColumn As DataColumn
-    Private Shared m_Disease_set_idColumn As DataColumn
-    Private Shared m_Disease_code_kbnColumn As DataColumn
-    Private Shared m_SeqColumn As DataColumn
-    Private Shared m_Disease_codeColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Disease_modifier_set_idColumn As DataColumn
+    Private m_Disease_set_idColumn As DataColumn
+    Private m_Disease_code_kbnColumn As DataColumn
+    Private m_SeqColumn As DataColumn
+    Private m_Disease_codeColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 #Region " Constructor "
     ' ----------------------------------------------------------------------

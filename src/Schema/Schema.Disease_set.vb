@@ -18,20 +18,20 @@ Public Class Disease_setTable
     ''' One field per column, set by InitClass for a new table and by InitVars for a clone, so typed
     ''' members reach columns directly instead of by name.
     ''' </summary>
-    Private Shared m_Disease_set_idColumn As DataColumn
-    Private Shared m_Start_dateColumn As DataColumn
-    Private Shared m_End_dateColumn As DataColumn
-    Private Shared m_Disease_codeColumn As DataColumn
-    Private Shared m_Disease_set_nameColumn As DataColumn
-    Private Shared m_Tokuteitaisyo_kbnColumn As DataColumn
-    Private Shared m_Utagai_flagColumn As DataColumn
-    Private Shared m_Kyuusei_flagColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Disease_set_idColumn As DataColumn
+    Private m_Start_dateColumn As DataColumn
+    Private m_End_dateColumn As DataColumn
+    Private m_Disease_codeColumn As DataColumn
+    Private m_Disease_set_nameColumn As DataColumn
+    Private m_Tokuteitaisyo_kbnColumn As DataColumn
+    Private m_Utagai_flagColumn As DataColumn
+    Private m_Kyuusei_flagColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 #Region " Constructor "
     ' ----------------------------------------------------------------------
@@ -185,8 +185,8 @@ Public Class Disease_setTable
         ' The base Clone calls CreateInstance, which is why the result can be cast to
         ' Disease_setTable.
         Dim cln As Disease_setTable = CType(MyBase.Clone(), Disease_setTable)
-        ' Without this call, the column fields would still point at the source table's columns
-        ' rather than the clone's.
+        ' Without this call, the column fields would still point at the columns the clone's
+        ' InitClass built rather than the ones it holds.
         cln.InitVars()
         Return cln
     End Function

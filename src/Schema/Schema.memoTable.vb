@@ -11,19 +11,19 @@ Public Class MemoTable
     Public Const TABLE_NAME As String = "memo"
 
     ''' <summary>
-    ''' The column fields are Shared, so one set serves every MemoTable instance. InitClass and
-    ''' InitVars overwrite them each time they run.
+    ''' The column fields belong to this instance, so each MemoTable has its own set. Its InitClass
+    ''' and InitVars set them.
     ''' </summary>
-    Private Shared m_Memo_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
-    Private Shared m_MemoColumn As Global.System.Data.DataColumn
-    Private Shared m_Memo_textColumn As Global.System.Data.DataColumn
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Memo_idColumn As Global.System.Data.DataColumn
+    Private m_Patient_idColumn As Global.System.Data.DataColumn
+    Private m_MemoColumn As Global.System.Data.DataColumn
+    Private m_Memo_textColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
 
     ''' <summary>
@@ -34,7 +34,7 @@ Public Class MemoTable
         Me.InitClass()
     End Sub
     ''' <summary>
-    ''' Copies table settings from an existing table but adds no columns and leaves the Shared
+    ''' Copies table settings from an existing table but adds no columns and leaves the
     ''' column fields untouched. The table must belong to a DataSet, or the DataSet comparisons
     ''' below throw NullReferenceException.
     ''' </summary>
@@ -157,7 +157,7 @@ Public Class MemoTable
     End Function
 
     ''' <summary>
-    ''' The base Clone creates the new table through CreateInstance. InitVars then points the Shared
+    ''' The base Clone creates the new table through CreateInstance. InitVars then points the
     ''' column fields at the clone's columns.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable

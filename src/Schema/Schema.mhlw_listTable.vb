@@ -11,18 +11,18 @@ Public Class Mhlw_listTable
     Public Const TABLE_NAME As String = "mhlw_list"
 
     ''' <summary>
-    ''' Shared fields mean every Mhlw_listTable instance reads the same column references. InitClass
-    ''' and InitVars replace them.
+    ''' Instance fields, so each Mhlw_listTable reads its own column references. InitClass and
+    ''' InitVars set them.
     ''' </summary>
-    Private Shared m_Mhlw_list_idColumn As Global.System.Data.DataColumn
-    Private Shared m_File_nameColumn As Global.System.Data.DataColumn
-    Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Import_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Mhlw_list_idColumn As Global.System.Data.DataColumn
+    Private m_File_nameColumn As Global.System.Data.DataColumn
+    Private m_Start_dateColumn As Global.System.Data.DataColumn
+    Private m_Import_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
 
     Friend Sub New()
@@ -138,7 +138,7 @@ Public Class Mhlw_listTable
     End Function
 
     ''' <summary>
-    ''' InitVars runs after the base Clone, so the Shared fields refer to the clone's columns.
+    ''' InitVars runs after the base Clone, so the clone's fields refer to its columns.
     ''' </summary>
     Public Overrides Function Clone() As Global.System.Data.DataTable
         Dim cln As Mhlw_listTable = CType(MyBase.Clone(), Mhlw_listTable)

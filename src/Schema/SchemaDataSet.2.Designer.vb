@@ -11,29 +11,29 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Dm_react_idColumn As Global.System.Data.DataColumn
+        Private m_Dm_react_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_control_idColumn As Global.System.Data.DataColumn
+        Private m_Dm_control_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Print_dateColumn As Global.System.Data.DataColumn
+        Private m_Print_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_TitleColumn As Global.System.Data.DataColumn
+        Private m_TitleColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_react_kbnColumn As Global.System.Data.DataColumn
+        Private m_Dm_react_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Dm_react_viewTable")
@@ -289,25 +289,25 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Dm_react_idColumn As Global.System.Data.DataColumn
+        Private m_Dm_react_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_control_idColumn As Global.System.Data.DataColumn
+        Private m_Dm_control_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_idColumn As Global.System.Data.DataColumn
+        Private m_Patient_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Dm_react_kbnColumn As Global.System.Data.DataColumn
+        Private m_Dm_react_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Dm_reactTable")

@@ -66,90 +66,90 @@ Public Class Division_disease_set_lineTable
     End Property
 
     ''' <summary>
-    ''' These column fields are Shared, so one value serves every instance of this class. A property
-    ''' returns the column of whichever table last ran InitClass or InitVars.
+    ''' These column fields belong to this instance. A property returns the column its own
+    ''' InitClass or InitVars set.
     ''' </summary>
-    Private Shared m_Division_disease_set_line_idColumn As DataColumn
+    Private m_Division_disease_set_line_idColumn As DataColumn
     Friend ReadOnly Property Division_disease_set_line_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Division_disease_set_line_idColumn
+            Return Me.m_Division_disease_set_line_idColumn
         End Get
     End Property
 
-    Private Shared m_Division_disease_set_idColumn As DataColumn
+    Private m_Division_disease_set_idColumn As DataColumn
     Friend ReadOnly Property Division_disease_set_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Division_disease_set_idColumn
+            Return Me.m_Division_disease_set_idColumn
         End Get
     End Property
 
-    Private Shared m_Disease_codeColumn As DataColumn
+    Private m_Disease_codeColumn As DataColumn
     Friend ReadOnly Property Disease_codeColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Disease_codeColumn
+            Return Me.m_Disease_codeColumn
         End Get
     End Property
 
-    Private Shared m_Disease_nameColumn As DataColumn
+    Private m_Disease_nameColumn As DataColumn
     Friend ReadOnly Property Disease_nameColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Disease_nameColumn
+            Return Me.m_Disease_nameColumn
         End Get
     End Property
 
-    Private Shared m_Set_flgColumn As DataColumn
+    Private m_Set_flgColumn As DataColumn
     Friend ReadOnly Property Set_flgColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Set_flgColumn
+            Return Me.m_Set_flgColumn
         End Get
     End Property
 
-    Private Shared m_Disease_set_idColumn As DataColumn
+    Private m_Disease_set_idColumn As DataColumn
     Friend ReadOnly Property Disease_set_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Disease_set_idColumn
+            Return Me.m_Disease_set_idColumn
         End Get
     End Property
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
     Friend ReadOnly Property Base_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Base_idColumn
+            Return Me.m_Base_idColumn
         End Get
     End Property
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
     Friend ReadOnly Property Create_dateColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Create_dateColumn
+            Return Me.m_Create_dateColumn
         End Get
     End Property
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Create_user_idColumn
+            Return Me.m_Create_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
     Friend ReadOnly Property Update_dateColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Update_dateColumn
+            Return Me.m_Update_dateColumn
         End Get
     End Property
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Update_user_idColumn
+            Return Me.m_Update_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
     Friend ReadOnly Property Data_stateColumn() As DataColumn
         Get
-            Return Division_disease_set_lineTable.m_Data_stateColumn
+            Return Me.m_Data_stateColumn
         End Get
     End Property
 
@@ -179,7 +179,7 @@ Public Class Division_disease_set_lineTable
         Dim cln As Division_disease_set_lineTable
         cln = CType(MyBase.Clone(), Division_disease_set_lineTable)
         ' MyBase.Clone builds the new table through CreateInstance and copies the schema. InitVars
-        ' then points the shared column fields at the clone's columns, found by name.
+        ' then points the column fields at the clone's columns, found by name.
         cln.InitVars()
         Return cln
     End Function
@@ -194,88 +194,88 @@ Public Class Division_disease_set_lineTable
     Friend Sub InitVars()
         ' Columns(name) returns Nothing for an unknown name. Any column renamed in InitClass must
         ' be renamed here too.
-        Division_disease_set_lineTable.m_Division_disease_set_line_idColumn = MyBase.Columns("Division_disease_set_line_id")
-        Division_disease_set_lineTable.m_Division_disease_set_idColumn = MyBase.Columns("Division_disease_set_id")
-        Division_disease_set_lineTable.m_Disease_codeColumn = MyBase.Columns("Disease_code")
-        Division_disease_set_lineTable.m_Disease_nameColumn = MyBase.Columns("Disease_name")
-        Division_disease_set_lineTable.m_Set_flgColumn = MyBase.Columns("Set_flg")
-        Division_disease_set_lineTable.m_Disease_set_idColumn = MyBase.Columns("Disease_set_id")
-        Division_disease_set_lineTable.m_Base_idColumn = MyBase.Columns("Base_id")
-        Division_disease_set_lineTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-        Division_disease_set_lineTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-        Division_disease_set_lineTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-        Division_disease_set_lineTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-        Division_disease_set_lineTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+        Me.m_Division_disease_set_line_idColumn = MyBase.Columns("Division_disease_set_line_id")
+        Me.m_Division_disease_set_idColumn = MyBase.Columns("Division_disease_set_id")
+        Me.m_Disease_codeColumn = MyBase.Columns("Disease_code")
+        Me.m_Disease_nameColumn = MyBase.Columns("Disease_name")
+        Me.m_Set_flgColumn = MyBase.Columns("Set_flg")
+        Me.m_Disease_set_idColumn = MyBase.Columns("Disease_set_id")
+        Me.m_Base_idColumn = MyBase.Columns("Base_id")
+        Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+        Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+        Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+        Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+        Me.m_Data_stateColumn = MyBase.Columns("Data_state")
     End Sub
 
     Friend Sub InitClass()
         ' Column order here fixes each column's ItemArray index. The id must stay first for the
         ' default-key Add below.
-        Division_disease_set_lineTable.m_Division_disease_set_line_idColumn = New DataColumn("Division_disease_set_line_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Division_disease_set_line_idColumn)
-        Division_disease_set_lineTable.m_Division_disease_set_line_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Division_disease_set_line_idColumn.Caption = "Division_disease_set_line_id"
+        Me.m_Division_disease_set_line_idColumn = New DataColumn("Division_disease_set_line_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Division_disease_set_line_idColumn)
+        Me.m_Division_disease_set_line_idColumn.AllowDBNull = False
+        Me.m_Division_disease_set_line_idColumn.Caption = "Division_disease_set_line_id"
 
         ' Holds an Int32 like the key of Division_disease_setTable. This class creates no relation
         ' or constraint between the two tables.
-        Division_disease_set_lineTable.m_Division_disease_set_idColumn = New DataColumn("Division_disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Division_disease_set_idColumn)
-        Division_disease_set_lineTable.m_Division_disease_set_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Division_disease_set_idColumn.Caption = "Division_disease_set_id"
+        Me.m_Division_disease_set_idColumn = New DataColumn("Division_disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Division_disease_set_idColumn)
+        Me.m_Division_disease_set_idColumn.AllowDBNull = False
+        Me.m_Division_disease_set_idColumn.Caption = "Division_disease_set_id"
 
         ' Disease_code and Disease_name are the only columns in this table that may be DBNull.
-        Division_disease_set_lineTable.m_Disease_codeColumn = New DataColumn("Disease_code", GetType(String), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Disease_codeColumn)
-        Division_disease_set_lineTable.m_Disease_codeColumn.AllowDBNull = True
-        Division_disease_set_lineTable.m_Disease_codeColumn.Caption = "Disease_code"
+        Me.m_Disease_codeColumn = New DataColumn("Disease_code", GetType(String), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Disease_codeColumn)
+        Me.m_Disease_codeColumn.AllowDBNull = True
+        Me.m_Disease_codeColumn.Caption = "Disease_code"
 
-        Division_disease_set_lineTable.m_Disease_nameColumn = New DataColumn("Disease_name", GetType(String), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Disease_nameColumn)
-        Division_disease_set_lineTable.m_Disease_nameColumn.AllowDBNull = True
-        Division_disease_set_lineTable.m_Disease_nameColumn.Caption = "Disease_name"
+        Me.m_Disease_nameColumn = New DataColumn("Disease_name", GetType(String), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Disease_nameColumn)
+        Me.m_Disease_nameColumn.AllowDBNull = True
+        Me.m_Disease_nameColumn.Caption = "Disease_name"
 
         ' Set_flg allows no DBNull, so every row must carry True or False before it is added.
-        Division_disease_set_lineTable.m_Set_flgColumn = New DataColumn("Set_flg", GetType(Boolean), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Set_flgColumn)
-        Division_disease_set_lineTable.m_Set_flgColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Set_flgColumn.Caption = "Set_flg"
+        Me.m_Set_flgColumn = New DataColumn("Set_flg", GetType(Boolean), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Set_flgColumn)
+        Me.m_Set_flgColumn.AllowDBNull = False
+        Me.m_Set_flgColumn.Caption = "Set_flg"
 
-        Division_disease_set_lineTable.m_Disease_set_idColumn = New DataColumn("Disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Disease_set_idColumn)
-        Division_disease_set_lineTable.m_Disease_set_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Disease_set_idColumn.Caption = "Disease_set_id"
+        Me.m_Disease_set_idColumn = New DataColumn("Disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Disease_set_idColumn)
+        Me.m_Disease_set_idColumn.AllowDBNull = False
+        Me.m_Disease_set_idColumn.Caption = "Disease_set_id"
 
-        Division_disease_set_lineTable.m_Base_idColumn = New DataColumn("Base_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Base_idColumn)
-        Division_disease_set_lineTable.m_Base_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Base_idColumn.Caption = "Base_id"
+        Me.m_Base_idColumn = New DataColumn("Base_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Base_idColumn)
+        Me.m_Base_idColumn.AllowDBNull = False
+        Me.m_Base_idColumn.Caption = "Base_id"
 
-        Division_disease_set_lineTable.m_Create_dateColumn = New DataColumn("Create_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Create_dateColumn)
-        Division_disease_set_lineTable.m_Create_dateColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Create_dateColumn.Caption = "Create_date"
+        Me.m_Create_dateColumn = New DataColumn("Create_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_dateColumn)
+        Me.m_Create_dateColumn.AllowDBNull = False
+        Me.m_Create_dateColumn.Caption = "Create_date"
 
-        Division_disease_set_lineTable.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Create_user_idColumn)
-        Division_disease_set_lineTable.m_Create_user_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Create_user_idColumn.Caption = "Create_user_id"
+        Me.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_user_idColumn)
+        Me.m_Create_user_idColumn.AllowDBNull = False
+        Me.m_Create_user_idColumn.Caption = "Create_user_id"
 
-        Division_disease_set_lineTable.m_Update_dateColumn = New DataColumn("Update_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Update_dateColumn)
-        Division_disease_set_lineTable.m_Update_dateColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Update_dateColumn.Caption = "Update_date"
+        Me.m_Update_dateColumn = New DataColumn("Update_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_dateColumn)
+        Me.m_Update_dateColumn.AllowDBNull = False
+        Me.m_Update_dateColumn.Caption = "Update_date"
 
-        Division_disease_set_lineTable.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Update_user_idColumn)
-        Division_disease_set_lineTable.m_Update_user_idColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Update_user_idColumn.Caption = "Update_user_id"
+        Me.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_user_idColumn)
+        Me.m_Update_user_idColumn.AllowDBNull = False
+        Me.m_Update_user_idColumn.Caption = "Update_user_id"
 
         ' The column is typed as the DataState enum. A value of any other type is converted on
         ' assignment or rejected with an exception.
-        Division_disease_set_lineTable.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_set_lineTable.m_Data_stateColumn)
-        Division_disease_set_lineTable.m_Data_stateColumn.AllowDBNull = False
-        Division_disease_set_lineTable.m_Data_stateColumn.Caption = "Data_state"
+        Me.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Data_stateColumn)
+        Me.m_Data_stateColumn.AllowDBNull = False
+        Me.m_Data_stateColumn.Caption = "Data_state"
 
         Return
     End Sub
@@ -404,73 +404,73 @@ Public Class Division_disease_setTable
         End Get
     End Property
 
-    Private Shared m_Division_disease_set_idColumn As DataColumn
+    Private m_Division_disease_set_idColumn As DataColumn
     Friend ReadOnly Property Division_disease_set_idColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Division_disease_set_idColumn
+            Return Me.m_Division_disease_set_idColumn
         End Get
     End Property
 
-    Private Shared m_Master_codeColumn As DataColumn
+    Private m_Master_codeColumn As DataColumn
     Friend ReadOnly Property Master_codeColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Master_codeColumn
+            Return Me.m_Master_codeColumn
         End Get
     End Property
 
-    Private Shared m_Master_kindColumn As DataColumn
+    Private m_Master_kindColumn As DataColumn
     Friend ReadOnly Property Master_kindColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Master_kindColumn
+            Return Me.m_Master_kindColumn
         End Get
     End Property
 
-    Private Shared m_Division_codeColumn As DataColumn
+    Private m_Division_codeColumn As DataColumn
     Friend ReadOnly Property Division_codeColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Division_codeColumn
+            Return Me.m_Division_codeColumn
         End Get
     End Property
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
     Friend ReadOnly Property Base_idColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Base_idColumn
+            Return Me.m_Base_idColumn
         End Get
     End Property
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
     Friend ReadOnly Property Create_dateColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Create_dateColumn
+            Return Me.m_Create_dateColumn
         End Get
     End Property
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Create_user_idColumn
+            Return Me.m_Create_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
     Friend ReadOnly Property Update_dateColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Update_dateColumn
+            Return Me.m_Update_dateColumn
         End Get
     End Property
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Update_user_idColumn
+            Return Me.m_Update_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
     Friend ReadOnly Property Data_stateColumn() As DataColumn
         Get
-            Return Division_disease_setTable.m_Data_stateColumn
+            Return Me.m_Data_stateColumn
         End Get
     End Property
 
@@ -502,71 +502,71 @@ Public Class Division_disease_setTable
     End Function
 
     Friend Sub InitVars()
-        Division_disease_setTable.m_Division_disease_set_idColumn = MyBase.Columns("Division_disease_set_id")
-        Division_disease_setTable.m_Master_codeColumn = MyBase.Columns("Master_code")
-        Division_disease_setTable.m_Master_kindColumn = MyBase.Columns("Master_kind")
-        Division_disease_setTable.m_Division_codeColumn = MyBase.Columns("Division_code")
-        Division_disease_setTable.m_Base_idColumn = MyBase.Columns("Base_id")
-        Division_disease_setTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-        Division_disease_setTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-        Division_disease_setTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-        Division_disease_setTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-        Division_disease_setTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+        Me.m_Division_disease_set_idColumn = MyBase.Columns("Division_disease_set_id")
+        Me.m_Master_codeColumn = MyBase.Columns("Master_code")
+        Me.m_Master_kindColumn = MyBase.Columns("Master_kind")
+        Me.m_Division_codeColumn = MyBase.Columns("Division_code")
+        Me.m_Base_idColumn = MyBase.Columns("Base_id")
+        Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+        Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+        Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+        Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+        Me.m_Data_stateColumn = MyBase.Columns("Data_state")
     End Sub
 
     Friend Sub InitClass()
         ' Kept first so the default-key Add below can set it through a one-element ItemArray.
-        Division_disease_setTable.m_Division_disease_set_idColumn = New DataColumn("Division_disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Division_disease_set_idColumn)
-        Division_disease_setTable.m_Division_disease_set_idColumn.AllowDBNull = False
-        Division_disease_setTable.m_Division_disease_set_idColumn.Caption = "Division_disease_set_id"
+        Me.m_Division_disease_set_idColumn = New DataColumn("Division_disease_set_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Division_disease_set_idColumn)
+        Me.m_Division_disease_set_idColumn.AllowDBNull = False
+        Me.m_Division_disease_set_idColumn.Caption = "Division_disease_set_id"
 
         ' Master_code, Master_kind and Division_code are the only columns in this table that may
         ' be DBNull.
-        Division_disease_setTable.m_Master_codeColumn = New DataColumn("Master_code", GetType(String), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Master_codeColumn)
-        Division_disease_setTable.m_Master_codeColumn.AllowDBNull = True
-        Division_disease_setTable.m_Master_codeColumn.Caption = "Master_code"
+        Me.m_Master_codeColumn = New DataColumn("Master_code", GetType(String), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Master_codeColumn)
+        Me.m_Master_codeColumn.AllowDBNull = True
+        Me.m_Master_codeColumn.Caption = "Master_code"
 
-        Division_disease_setTable.m_Master_kindColumn = New DataColumn("Master_kind", GetType(String), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Master_kindColumn)
-        Division_disease_setTable.m_Master_kindColumn.AllowDBNull = True
-        Division_disease_setTable.m_Master_kindColumn.Caption = "Master_kind"
+        Me.m_Master_kindColumn = New DataColumn("Master_kind", GetType(String), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Master_kindColumn)
+        Me.m_Master_kindColumn.AllowDBNull = True
+        Me.m_Master_kindColumn.Caption = "Master_kind"
 
-        Division_disease_setTable.m_Division_codeColumn = New DataColumn("Division_code", GetType(String), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Division_codeColumn)
-        Division_disease_setTable.m_Division_codeColumn.AllowDBNull = True
-        Division_disease_setTable.m_Division_codeColumn.Caption = "Division_code"
+        Me.m_Division_codeColumn = New DataColumn("Division_code", GetType(String), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Division_codeColumn)
+        Me.m_Division_codeColumn.AllowDBNull = True
+        Me.m_Division_codeColumn.Caption = "Division_code"
 
-        Division_disease_setTable.m_Base_idColumn = New DataColumn("Base_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Base_idColumn)
-        Division_disease_setTable.m_Base_idColumn.AllowDBNull = False
-        Division_disease_setTable.m_Base_idColumn.Caption = "Base_id"
+        Me.m_Base_idColumn = New DataColumn("Base_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Base_idColumn)
+        Me.m_Base_idColumn.AllowDBNull = False
+        Me.m_Base_idColumn.Caption = "Base_id"
 
-        Division_disease_setTable.m_Create_dateColumn = New DataColumn("Create_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Create_dateColumn)
-        Division_disease_setTable.m_Create_dateColumn.AllowDBNull = False
-        Division_disease_setTable.m_Create_dateColumn.Caption = "Create_date"
+        Me.m_Create_dateColumn = New DataColumn("Create_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_dateColumn)
+        Me.m_Create_dateColumn.AllowDBNull = False
+        Me.m_Create_dateColumn.Caption = "Create_date"
 
-        Division_disease_setTable.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Create_user_idColumn)
-        Division_disease_setTable.m_Create_user_idColumn.AllowDBNull = False
-        Division_disease_setTable.m_Create_user_idColumn.Caption = "Create_user_id"
+        Me.m_Create_user_idColumn = New DataColumn("Create_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Create_user_idColumn)
+        Me.m_Create_user_idColumn.AllowDBNull = False
+        Me.m_Create_user_idColumn.Caption = "Create_user_id"
 
-        Division_disease_setTable.m_Update_dateColumn = New DataColumn("Update_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Update_dateColumn)
-        Division_disease_setTable.m_Update_dateColumn.AllowDBNull = False
-        Division_disease_setTable.m_Update_dateColumn.Caption = "Update_date"
+        Me.m_Update_dateColumn = New DataColumn("Update_date", GetType(System.DateTime), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_dateColumn)
+        Me.m_Update_dateColumn.AllowDBNull = False
+        Me.m_Update_dateColumn.Caption = "Update_date"
 
-        Division_disease_setTable.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Update_user_idColumn)
-        Division_disease_setTable.m_Update_user_idColumn.AllowDBNull = False
-        Division_disease_setTable.m_Update_user_idColumn.Caption = "Update_user_id"
+        Me.m_Update_user_idColumn = New DataColumn("Update_user_id", GetType(Int32), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Update_user_idColumn)
+        Me.m_Update_user_idColumn.AllowDBNull = False
+        Me.m_Update_user_idColumn.Caption = "Update_user_id"
 
-        Division_disease_setTable.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
-        MyBase.Columns.Add(Division_disease_setTable.m_Data_stateColumn)
-        Division_disease_setTable.m_Data_stateColumn.AllowDBNull = False
-        Division_disease_setTable.m_Data_stateColumn.Caption = "Data_state"
+        Me.m_Data_stateColumn = New DataColumn("Data_state", GetType(FENDAZA.Common.Enums.DataState), Nothing, System.Data.MappingType.Element)
+        MyBase.Columns.Add(Me.m_Data_stateColumn)
+        Me.m_Data_stateColumn.AllowDBNull = False
+        Me.m_Data_stateColumn.Caption = "Data_state"
 
         Return
     End Sub

@@ -13,63 +13,62 @@ Public Class StaffTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared, so every instance and clone reads the same DataColumn
-    ''' objects. Whichever instance last ran InitClass or InitVars decides which table's columns
-    ''' they refer to.
+    ''' These column fields belong to this instance, so each table and clone reads its own
+    ''' DataColumn objects, set by its own InitClass or InitVars.
     ''' </summary>
-    Private Shared m_Staff_idColumn As DataColumn
+    Private m_Staff_idColumn As DataColumn
 
-    Private Shared m_Staff_nameColumn As DataColumn
+    Private m_Staff_nameColumn As DataColumn
 
-    Private Shared m_Short_nameColumn As DataColumn
+    Private m_Short_nameColumn As DataColumn
 
-    Private Shared m_User_nameColumn As DataColumn
+    Private m_User_nameColumn As DataColumn
 
-    Private Shared m_PasswordColumn As DataColumn
+    Private m_PasswordColumn As DataColumn
 
-    Private Shared m_Position_idColumn As DataColumn
+    Private m_Position_idColumn As DataColumn
 
-    Private Shared m_Power_idColumn As DataColumn
+    Private m_Power_idColumn As DataColumn
 
-    Private Shared m_Reservation_layout_idColumn As DataColumn
+    Private m_Reservation_layout_idColumn As DataColumn
 
-    Private Shared m_MadokunoColumn As DataColumn
+    Private m_MadokunoColumn As DataColumn
 
-    Private Shared m_Mask_flagColumn As DataColumn
+    Private m_Mask_flagColumn As DataColumn
 
-    Private Shared m_Show_patient_form1Column As DataColumn
+    Private m_Show_patient_form1Column As DataColumn
 
-    Private Shared m_Show_patient_form2Column As DataColumn
+    Private m_Show_patient_form2Column As DataColumn
 
-    Private Shared m_Staff_name_kanaColumn As DataColumn
+    Private m_Staff_name_kanaColumn As DataColumn
 
-    Private Shared m_SeqColumn As DataColumn
+    Private m_SeqColumn As DataColumn
 
-    Private Shared m_Expire_dateColumn As DataColumn
+    Private m_Expire_dateColumn As DataColumn
 
-    Private Shared m_Img_comp_colsColumn As DataColumn
+    Private m_Img_comp_colsColumn As DataColumn
 
-    Private Shared m_Img_comp_rowsColumn As DataColumn
+    Private m_Img_comp_rowsColumn As DataColumn
 
-    Private Shared m_Back_colorColumn As DataColumn
+    Private m_Back_colorColumn As DataColumn
 
-    Private Shared m_Fore_colorColumn As DataColumn
+    Private m_Fore_colorColumn As DataColumn
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("StaffTable")
-        ' InitClass runs for each new instance, so the shared column fields are repointed at this
+        ' InitClass runs for each new instance, so the column fields are pointed at this
         ' instance's columns.
         Call InitClass()
     End Sub
@@ -291,7 +290,7 @@ Public Class StaffTable
 
     Public Overrides Function Clone() As DataTable
         ' MyBase.Clone builds the copy through CreateInstance and gives it its own columns.
-        ' InitVars then repoints the shared fields, by name, at the clone's columns.
+        ' InitVars then repoints the fields, by name, at the clone's columns.
         Dim cln As StaffTable = CType(MyBase.Clone, StaffTable)
         cln.InitVars()
         Return cln

@@ -1,8 +1,7 @@
 Namespace Schema
   ''' <summary>
-  ''' Typed table of Staff_jobRow rows. The column fields are Shared, so every instance reads one
-  ''' set of column references. The most recent InitClass or InitVars call, including the one inside
-  ''' Clone, decides which table's columns they point to. Step Into skips this class.
+  ''' Typed table of Staff_jobRow rows. The column fields belong to each instance, set by its own
+  ''' InitClass or InitVars call. Step Into skips this class.
   ''' </summary>
   <System.Diagnostics.DebuggerStepThrough()> _
   Public Class Staff_jobTable
@@ -11,27 +10,27 @@ Namespace Schema
 
     '  テーブルの項目に対するフィールド
     '  Staff_jobテーブル
-    Private Shared m_Staff_job_idColumn As System.Data.DataColumn
-    Private Shared m_Staff_job_nameColumn As System.Data.DataColumn
-    Private Shared m_Short_nameColumn As System.Data.DataColumn
-    Private Shared m_Display_flag1Column As System.Data.DataColumn
-    Private Shared m_Display_flag2Column As System.Data.DataColumn
-    Private Shared m_Display_flag3Column As System.Data.DataColumn
-    Private Shared m_Display_flag4Column As System.Data.DataColumn
-    Private Shared m_Display_flag5Column As System.Data.DataColumn
-    Private Shared m_Display_flag6Column As System.Data.DataColumn
-    Private Shared m_Display_flag7Column As System.Data.DataColumn
-    Private Shared m_Display_flag8Column As System.Data.DataColumn
-    Private Shared m_Display_flag9Column As System.Data.DataColumn
-    Private Shared m_Display_flag10Column As System.Data.DataColumn
-    Private Shared m_SeqColumn As System.Data.DataColumn
-    Private Shared m_Expire_dateColumn As System.Data.DataColumn
-    Private Shared m_Base_idColumn As System.Data.DataColumn
-    Private Shared m_Create_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As System.Data.DataColumn
-    Private Shared m_Update_dateColumn As System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As System.Data.DataColumn
-    Private Shared m_Data_stateColumn As System.Data.DataColumn
+    Private m_Staff_job_idColumn As System.Data.DataColumn
+    Private m_Staff_job_nameColumn As System.Data.DataColumn
+    Private m_Short_nameColumn As System.Data.DataColumn
+    Private m_Display_flag1Column As System.Data.DataColumn
+    Private m_Display_flag2Column As System.Data.DataColumn
+    Private m_Display_flag3Column As System.Data.DataColumn
+    Private m_Display_flag4Column As System.Data.DataColumn
+    Private m_Display_flag5Column As System.Data.DataColumn
+    Private m_Display_flag6Column As System.Data.DataColumn
+    Private m_Display_flag7Column As System.Data.DataColumn
+    Private m_Display_flag8Column As System.Data.DataColumn
+    Private m_Display_flag9Column As System.Data.DataColumn
+    Private m_Display_flag10Column As System.Data.DataColumn
+    Private m_SeqColumn As System.Data.DataColumn
+    Private m_Expire_dateColumn As System.Data.DataColumn
+    Private m_Base_idColumn As System.Data.DataColumn
+    Private m_Create_dateColumn As System.Data.DataColumn
+    Private m_Create_user_idColumn As System.Data.DataColumn
+    Private m_Update_dateColumn As System.Data.DataColumn
+    Private m_Update_user_idColumn As System.Data.DataColumn
+    Private m_Data_stateColumn As System.Data.DataColumn
     '  ===========================================================================================
     '  Friend Staff_jobTable Class 様式部
     Friend Sub New()
@@ -233,7 +232,7 @@ Namespace Schema
     Public Overrides Function Clone() As System.Data.DataTable
       Dim cln As Staff_jobTable = CType(MyBase.Clone, Staff_jobTable)
       ' Must follow MyBase.Clone, because the clone's columns exist only after it. This repoints
-      ' the Shared fields to the clone's columns for every instance.
+      ' the clone's fields to its columns.
       cln.InitVars()
       Return cln
     End Function

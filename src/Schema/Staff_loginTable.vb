@@ -1,8 +1,7 @@
 Namespace Schema
   ''' <summary>
-  ''' Typed table of Staff_loginRow rows. The column fields are Shared, so all instances share one
-  ''' set of column references, and the latest InitClass or InitVars call decides which table they
-  ''' belong to.
+  ''' Typed table of Staff_loginRow rows. The column fields belong to each instance, set by its
+  ''' own InitClass or InitVars call.
   ''' </summary>
   <System.Diagnostics.DebuggerStepThrough()> _
   Public Class Staff_loginTable
@@ -10,16 +9,16 @@ Namespace Schema
     Implements System.Collections.IEnumerable
 
     '  テーブルの項目に対するフィールド
-    Private Shared m_Staff_login_idColumn As System.Data.DataColumn
-    Private Shared m_Staff_idColumn As System.Data.DataColumn
-    Private Shared m_Server_info_idColumn As System.Data.DataColumn
-    Private Shared m_Use_flagColumn As System.Data.DataColumn
-    Private Shared m_Base_idColumn As System.Data.DataColumn
-    Private Shared m_Create_dateColumn As System.Data.DataColumn
-    Private Shared m_Create_user_idColumn As System.Data.DataColumn
-    Private Shared m_Update_dateColumn As System.Data.DataColumn
-    Private Shared m_Update_user_idColumn As System.Data.DataColumn
-    Private Shared m_Data_stateColumn As System.Data.DataColumn
+    Private m_Staff_login_idColumn As System.Data.DataColumn
+    Private m_Staff_idColumn As System.Data.DataColumn
+    Private m_Server_info_idColumn As System.Data.DataColumn
+    Private m_Use_flagColumn As System.Data.DataColumn
+    Private m_Base_idColumn As System.Data.DataColumn
+    Private m_Create_dateColumn As System.Data.DataColumn
+    Private m_Create_user_idColumn As System.Data.DataColumn
+    Private m_Update_dateColumn As System.Data.DataColumn
+    Private m_Update_user_idColumn As System.Data.DataColumn
+    Private m_Data_stateColumn As System.Data.DataColumn
     '  ===========================================================================================
     '  Friend Staff_loginTable Class 様式部
     Friend Sub New()
@@ -161,8 +160,7 @@ Namespace Schema
     Public Overrides Function Clone() As System.Data.DataTable
 
       Dim cln As Staff_loginTable = CType(MyBase.Clone, Staff_loginTable)
-      ' Runs after MyBase.Clone so the clone's columns exist. It repoints the Shared fields for
-      ' every instance.
+      ' Runs after MyBase.Clone so the clone's columns exist. It repoints the clone's fields.
       cln.InitVars()
       Return cln
 

@@ -13,29 +13,28 @@ Public Class Staff_use_templateTable
     Implements System.Collections.IEnumerable
 
     ''' <summary>
-    ''' These column fields are Shared, so every instance and clone reads the same DataColumn
-    ''' objects. Whichever instance last ran InitClass or InitVars decides which table's columns
-    ''' they refer to.
+    ''' These column fields belong to this instance, so each table and clone reads its own
+    ''' DataColumn objects, set by its own InitClass or InitVars.
     ''' </summary>
-    Private Shared m_Staff_idColumn As DataColumn
+    Private m_Staff_idColumn As DataColumn
 
-    Private Shared m_Template_idColumn As DataColumn
+    Private m_Template_idColumn As DataColumn
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Staff_use_templateTable")
-        ' InitClass runs for each new instance, so the shared column fields are repointed at this
+        ' InitClass runs for each new instance, so the column fields are pointed at this
         ' instance's columns.
         Call InitClass()
     End Sub
@@ -142,7 +141,7 @@ Public Class Staff_use_templateTable
 
     Public Overrides Function Clone() As DataTable
         ' MyBase.Clone builds the copy through CreateInstance and gives it its own columns.
-        ' InitVars then repoints the shared fields, by name, at the clone's columns.
+        ' InitVars then repoints the fields, by name, at the clone's columns.
         Dim cln As Staff_use_templateTable = CType(MyBase.Clone, Staff_use_templateTable)
         cln.InitVars()
         Return cln

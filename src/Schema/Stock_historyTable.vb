@@ -7,19 +7,19 @@ Public Class Stock_historyTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Stock_history_idColumn As DataColumn
-    Private Shared m_Goods_idColumn As DataColumn
-    Private Shared m_Inout_dateColumn As DataColumn
-    Private Shared m_Inout_kbnColumn As DataColumn
-    Private Shared m_Order_countColumn As DataColumn
-    Private Shared m_ReasonColumn As DataColumn
-    Private Shared m_Account_line_idColumn As DataColumn
-    Private Shared m_Base_idColumn As DataColumn
-    Private Shared m_Create_dateColumn As DataColumn
-    Private Shared m_Create_user_idColumn As DataColumn
-    Private Shared m_Update_dateColumn As DataColumn
-    Private Shared m_Update_user_idColumn As DataColumn
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Stock_history_idColumn As DataColumn
+    Private m_Goods_idColumn As DataColumn
+    Private m_Inout_dateColumn As DataColumn
+    Private m_Inout_kbnColumn As DataColumn
+    Private m_Order_countColumn As DataColumn
+    Private m_ReasonColumn As DataColumn
+    Private m_Account_line_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Stock_historyTable")

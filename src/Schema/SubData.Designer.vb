@@ -4,27 +4,27 @@ Public Class Short_codeTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Short_code_idColumn As DataColumn
+    Private m_Short_code_idColumn As DataColumn
 
-    Private Shared m_Short_codeColumn As DataColumn
+    Private m_Short_codeColumn As DataColumn
 
-    Private Shared m_Master_codeColumn As DataColumn
+    Private m_Master_codeColumn As DataColumn
 
-    Private Shared m_Master_kindColumn As DataColumn
+    Private m_Master_kindColumn As DataColumn
 
-    Private Shared m_Division_codeColumn As DataColumn
+    Private m_Division_codeColumn As DataColumn
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Short_codeTable")
@@ -268,39 +268,39 @@ Public Class Smtp_settingsTable
     Inherits DataTable
     Implements System.Collections.IEnumerable
 
-    Private Shared m_Smtp_settings_idColumn As DataColumn
+    Private m_Smtp_settings_idColumn As DataColumn
 
-    Private Shared m_HostColumn As DataColumn
+    Private m_HostColumn As DataColumn
 
-    Private Shared m_PortColumn As DataColumn
+    Private m_PortColumn As DataColumn
 
-    Private Shared m_From_addressColumn As DataColumn
+    Private m_From_addressColumn As DataColumn
 
-    Private Shared m_From_displaynameColumn As DataColumn
+    Private m_From_displaynameColumn As DataColumn
 
-    Private Shared m_Subject_templateColumn As DataColumn
+    Private m_Subject_templateColumn As DataColumn
 
-    Private Shared m_Body_templateColumn As DataColumn
+    Private m_Body_templateColumn As DataColumn
 
-    Private Shared m_Need_authColumn As DataColumn
+    Private m_Need_authColumn As DataColumn
 
-    Private Shared m_User_nameColumn As DataColumn
+    Private m_User_nameColumn As DataColumn
 
-    Private Shared m_PasswordColumn As DataColumn
+    Private m_PasswordColumn As DataColumn
 
-    Private Shared m_Dest_priorityColumn As DataColumn
+    Private m_Dest_priorityColumn As DataColumn
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
     Friend Sub New()
         MyBase.New("Smtp_settingsTable")

@@ -13,33 +13,33 @@ Public Class DiscountTable
     ''' Column fields are filled by InitClass for a new table and by InitVars for a copy. The
     ''' accessor properties below only return them.
     ''' </summary>
-    Private Shared m_Discount_idColumn As Global.System.Data.DataColumn
+    Private m_Discount_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Discount_nameColumn As Global.System.Data.DataColumn
+    Private m_Discount_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Discount_rateColumn As Global.System.Data.DataColumn
+    Private m_Discount_rateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Treatment_flagColumn As Global.System.Data.DataColumn
+    Private m_Treatment_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Course_flagColumn As Global.System.Data.DataColumn
+    Private m_Course_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Goods_flagColumn As Global.System.Data.DataColumn
+    Private m_Goods_flagColumn As Global.System.Data.DataColumn
 
-    Private Shared m_SeqColumn As Global.System.Data.DataColumn
+    Private m_SeqColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Expire_dateColumn As Global.System.Data.DataColumn
+    Private m_Expire_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     ''' <summary>
     ''' Builds the full column set. Clone reaches this constructor through CreateInstance.
@@ -374,27 +374,27 @@ Public Class Disease_bookmarkTable
     ''' <summary>
     ''' Column fields are filled by InitClass for a new table and by InitVars for a copy.
     ''' </summary>
-    Private Shared m_Disease_bookmark_idColumn As Global.System.Data.DataColumn
+    Private m_Disease_bookmark_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Staff_idColumn As Global.System.Data.DataColumn
+    Private m_Staff_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Disease_code_kbnColumn As Global.System.Data.DataColumn
+    Private m_Disease_code_kbnColumn As Global.System.Data.DataColumn
 
-    Private Shared m_SeqColumn As Global.System.Data.DataColumn
+    Private m_SeqColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Disease_codeColumn As Global.System.Data.DataColumn
+    Private m_Disease_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
         MyBase.New("Disease_bookmarkTable")

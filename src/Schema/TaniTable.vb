@@ -11,15 +11,15 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Tani_codeColumn As DataColumn
-        Private Shared m_Tani_meiColumn As DataColumn
-        Private Shared m_Tani_kansan_keisuColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Tani_codeColumn As DataColumn
+        Private m_Tani_meiColumn As DataColumn
+        Private m_Tani_kansan_keisuColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("TaniTable")

@@ -11,18 +11,18 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Tax_idColumn As DataColumn
-        Private Shared m_Start_dateColumn As DataColumn
-        Private Shared m_End_dateColumn As DataColumn
-        Private Shared m_Tax_kbnColumn As DataColumn
-        Private Shared m_Tax_rateColumn As DataColumn
-        Private Shared m_Decimals_kbnColumn As DataColumn
-        Private Shared m_Base_idColumn As DataColumn
-        Private Shared m_Create_dateColumn As DataColumn
-        Private Shared m_Create_user_idColumn As DataColumn
-        Private Shared m_Update_dateColumn As DataColumn
-        Private Shared m_Update_user_idColumn As DataColumn
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Tax_idColumn As DataColumn
+        Private m_Start_dateColumn As DataColumn
+        Private m_End_dateColumn As DataColumn
+        Private m_Tax_kbnColumn As DataColumn
+        Private m_Tax_rateColumn As DataColumn
+        Private m_Decimals_kbnColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("TaxTable")

@@ -11,11 +11,11 @@ Namespace Schema
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        Private Shared m_Drug_codeColumn As DataColumn
-        Private Shared m_Wrd_rece_code_shuColumn As DataColumn
-        Private Shared m_Wrd_rece_code_jyuColumn As DataColumn
-        Private Shared m_Wrd_rece_matching_shuColumn As DataColumn
-        Private Shared m_Wrd_rece_matching_jyuColumn As DataColumn
+        Private m_Drug_codeColumn As DataColumn
+        Private m_Wrd_rece_code_shuColumn As DataColumn
+        Private m_Wrd_rece_code_jyuColumn As DataColumn
+        Private m_Wrd_rece_matching_shuColumn As DataColumn
+        Private m_Wrd_rece_matching_jyuColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Tekio_rece_link_level_viewTable")

@@ -9,33 +9,32 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared, so every instance reads the same column objects.
-        ''' Whichever instance last ran InitClass or InitVars decides which table's columns they
-        ''' point to.
+        ''' These column fields belong to this instance, so its own InitClass or InitVars decides
+        ''' which columns they point to.
         ''' </summary>
-        Private Shared m_Tooth_state_idColumn As DataColumn
+        Private m_Tooth_state_idColumn As DataColumn
 
-        Private Shared m_Tooth_state_kbnColumn As DataColumn
+        Private m_Tooth_state_kbnColumn As DataColumn
 
-        Private Shared m_Tooth_state_codeColumn As DataColumn
+        Private m_Tooth_state_codeColumn As DataColumn
 
-        Private Shared m_Tooth_state_nameColumn As DataColumn
+        Private m_Tooth_state_nameColumn As DataColumn
 
-        Private Shared m_SeqColumn As DataColumn
+        Private m_SeqColumn As DataColumn
 
-        Private Shared m_Expire_dateColumn As DataColumn
+        Private m_Expire_dateColumn As DataColumn
 
-        Private Shared m_Base_idColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
 
-        Private Shared m_Create_dateColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
 
-        Private Shared m_Create_user_idColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
 
-        Private Shared m_Update_dateColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
 
-        Private Shared m_Update_user_idColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
 
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("Tooth_stateTable")

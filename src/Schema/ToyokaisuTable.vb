@@ -9,26 +9,25 @@ Namespace Schema
         Implements System.Collections.IEnumerable
 
         ''' <summary>
-        ''' These column fields are Shared across all instances. The last InitClass or InitVars call
-        ''' sets them.
+        ''' These column fields belong to this instance. Its InitClass or InitVars call sets them.
         ''' </summary>
-        Private Shared m_Toyokaisu_codeColumn As DataColumn
+        Private m_Toyokaisu_codeColumn As DataColumn
 
-        Private Shared m_Toyokaisu_meiColumn As DataColumn
+        Private m_Toyokaisu_meiColumn As DataColumn
 
-        Private Shared m_Toyokaisu_keisuColumn As DataColumn
+        Private m_Toyokaisu_keisuColumn As DataColumn
 
-        Private Shared m_Base_idColumn As DataColumn
+        Private m_Base_idColumn As DataColumn
 
-        Private Shared m_Create_dateColumn As DataColumn
+        Private m_Create_dateColumn As DataColumn
 
-        Private Shared m_Create_user_idColumn As DataColumn
+        Private m_Create_user_idColumn As DataColumn
 
-        Private Shared m_Update_dateColumn As DataColumn
+        Private m_Update_dateColumn As DataColumn
 
-        Private Shared m_Update_user_idColumn As DataColumn
+        Private m_Update_user_idColumn As DataColumn
 
-        Private Shared m_Data_stateColumn As DataColumn
+        Private m_Data_stateColumn As DataColumn
 
         Friend Sub New()
             MyBase.New("ToyokaisuTable")
@@ -144,7 +143,7 @@ Namespace Schema
         End Function
 
         ''' <summary>
-        ''' InitVars re-points the Shared column fields at the clone's columns, found by name.
+        ''' InitVars re-points the column fields at the clone's columns, found by name.
         ''' </summary>
         Public Overrides Function Clone() As DataTable
             Dim cln As ToyokaisuTable = CType(MyBase.Clone, ToyokaisuTable)

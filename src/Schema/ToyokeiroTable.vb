@@ -70,7 +70,7 @@ Public Class ToyokeiroTable
             Return m_Toyokeiro_codeColumn
         End Get
     End Property
-    Private Shared m_Toyokeiro_codeColumn As DataColumn
+    Private m_Toyokeiro_codeColumn As DataColumn
 
     ''' <summary>項目:東洋経路名</summary>
     Friend ReadOnly Property Toyokeiro_meiColumn() As DataColumn
@@ -78,7 +78,7 @@ Public Class ToyokeiroTable
             Return m_Toyokeiro_meiColumn
         End Get
     End Property
-    Private Shared m_Toyokeiro_meiColumn As DataColumn
+    Private m_Toyokeiro_meiColumn As DataColumn
 
     ''' <summary>項目:東洋経路大分類コード</summary>
     Friend ReadOnly Property Toyokeiro_daibunrui_codeColumn() As DataColumn
@@ -86,7 +86,7 @@ Public Class ToyokeiroTable
             Return m_Toyokeiro_daibunrui_codeColumn
         End Get
     End Property
-    Private Shared m_Toyokeiro_daibunrui_codeColumn As DataColumn
+    Private m_Toyokeiro_daibunrui_codeColumn As DataColumn
 
     ''' <summary>項目:東洋経路大分類名</summary>
     Friend ReadOnly Property Toyokeiro_daibunrui_meiColumn() As DataColumn
@@ -94,7 +94,7 @@ Public Class ToyokeiroTable
             Return m_Toyokeiro_daibunrui_meiColumn
         End Get
     End Property
-    Private Shared m_Toyokeiro_daibunrui_meiColumn As DataColumn
+    Private m_Toyokeiro_daibunrui_meiColumn As DataColumn
 
     ''' <summary>項目:拠点ID</summary>
     Friend ReadOnly Property Base_idColumn() As DataColumn
@@ -102,7 +102,7 @@ Public Class ToyokeiroTable
             Return m_Base_idColumn
         End Get
     End Property
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
     ''' <summary>項目:登録日時</summary>
     Friend ReadOnly Property Create_dateColumn() As DataColumn
@@ -110,7 +110,7 @@ Public Class ToyokeiroTable
             Return m_Create_dateColumn
         End Get
     End Property
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
     ''' <summary>項目:登録者ID</summary>
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
@@ -118,7 +118,7 @@ Public Class ToyokeiroTable
             Return m_Create_user_idColumn
         End Get
     End Property
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
     ''' <summary>項目:更新日時</summary>
     Friend ReadOnly Property Update_dateColumn() As DataColumn
@@ -126,7 +126,7 @@ Public Class ToyokeiroTable
             Return m_Update_dateColumn
         End Get
     End Property
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
     ''' <summary>項目:更新者ID</summary>
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
@@ -134,7 +134,7 @@ Public Class ToyokeiroTable
             Return m_Update_user_idColumn
         End Get
     End Property
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
     ''' <summary>項目:データ状態</summary>
     Friend ReadOnly Property Data_stateColumn() As DataColumn
@@ -142,7 +142,7 @@ Public Class ToyokeiroTable
             Return m_Data_stateColumn
         End Get
     End Property
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 #End Region
 

@@ -70,7 +70,7 @@ Public Class Treatment_categoryTable
             Return m_Treatment_category_idColumn
         End Get
     End Property
-    Private Shared m_Treatment_category_idColumn As DataColumn
+    Private m_Treatment_category_idColumn As DataColumn
 
     ''' <summary>項目:施術分類名</summary>
     Friend ReadOnly Property Treatment_category_nameColumn() As DataColumn
@@ -78,7 +78,7 @@ Public Class Treatment_categoryTable
             Return m_Treatment_category_nameColumn
         End Get
     End Property
-    Private Shared m_Treatment_category_nameColumn As DataColumn
+    Private m_Treatment_category_nameColumn As DataColumn
 
     ''' <summary>項目:定番順</summary>
     Friend ReadOnly Property SeqColumn() As DataColumn
@@ -86,7 +86,7 @@ Public Class Treatment_categoryTable
             Return m_SeqColumn
         End Get
     End Property
-    Private Shared m_SeqColumn As DataColumn
+    Private m_SeqColumn As DataColumn
 
     ''' <summary>項目:有効期限</summary>
     Friend ReadOnly Property Expire_dateColumn() As DataColumn
@@ -94,7 +94,7 @@ Public Class Treatment_categoryTable
             Return m_Expire_dateColumn
         End Get
     End Property
-    Private Shared m_Expire_dateColumn As DataColumn
+    Private m_Expire_dateColumn As DataColumn
 
     ''' <summary>項目:拠点ID</summary>
     Friend ReadOnly Property Base_idColumn() As DataColumn
@@ -102,7 +102,7 @@ Public Class Treatment_categoryTable
             Return m_Base_idColumn
         End Get
     End Property
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
     ''' <summary>項目:登録日時</summary>
     Friend ReadOnly Property Create_dateColumn() As DataColumn
@@ -110,7 +110,7 @@ Public Class Treatment_categoryTable
             Return m_Create_dateColumn
         End Get
     End Property
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
     ''' <summary>項目:登録者ID</summary>
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
@@ -118,7 +118,7 @@ Public Class Treatment_categoryTable
             Return m_Create_user_idColumn
         End Get
     End Property
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
     ''' <summary>項目:更新日時</summary>
     Friend ReadOnly Property Update_dateColumn() As DataColumn
@@ -126,7 +126,7 @@ Public Class Treatment_categoryTable
             Return m_Update_dateColumn
         End Get
     End Property
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
     ''' <summary>項目:更新者ID</summary>
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
@@ -134,7 +134,7 @@ Public Class Treatment_categoryTable
             Return m_Update_user_idColumn
         End Get
     End Property
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
     ''' <summary>項目:データ状態</summary>
     Friend ReadOnly Property Data_stateColumn() As DataColumn
@@ -142,7 +142,7 @@ Public Class Treatment_categoryTable
             Return m_Data_stateColumn
         End Get
     End Property
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 #End Region
 

@@ -69,7 +69,7 @@ Public Class Treatment_courseTable
             Return m_Treatment_course_idColumn
         End Get
     End Property
-    Private Shared m_Treatment_course_idColumn As DataColumn
+    Private m_Treatment_course_idColumn As DataColumn
 
     ''' <summary>項目:施術ID</summary>
     Friend ReadOnly Property Treatment_idColumn() As DataColumn
@@ -77,7 +77,7 @@ Public Class Treatment_courseTable
             Return m_Treatment_idColumn
         End Get
     End Property
-    Private Shared m_Treatment_idColumn As DataColumn
+    Private m_Treatment_idColumn As DataColumn
 
     ''' <summary>項目:回数</summary>
     Friend ReadOnly Property CountColumn() As DataColumn
@@ -85,7 +85,7 @@ Public Class Treatment_courseTable
             Return m_CountColumn
         End Get
     End Property
-    Private Shared m_CountColumn As DataColumn
+    Private m_CountColumn As DataColumn
 
     ''' <summary>項目:拠点ID</summary>
     Friend ReadOnly Property Base_idColumn() As DataColumn
@@ -93,7 +93,7 @@ Public Class Treatment_courseTable
             Return m_Base_idColumn
         End Get
     End Property
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
 
     ''' <summary>項目:登録日時</summary>
     Friend ReadOnly Property Create_dateColumn() As DataColumn
@@ -101,7 +101,7 @@ Public Class Treatment_courseTable
             Return m_Create_dateColumn
         End Get
     End Property
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
 
     ''' <summary>項目:登録者ID</summary>
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
@@ -109,7 +109,7 @@ Public Class Treatment_courseTable
             Return m_Create_user_idColumn
         End Get
     End Property
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
 
     ''' <summary>項目:更新日時</summary>
     Friend ReadOnly Property Update_dateColumn() As DataColumn
@@ -117,7 +117,7 @@ Public Class Treatment_courseTable
             Return m_Update_dateColumn
         End Get
     End Property
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
 
     ''' <summary>項目:更新者ID</summary>
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
@@ -125,7 +125,7 @@ Public Class Treatment_courseTable
             Return m_Update_user_idColumn
         End Get
     End Property
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
 
     ''' <summary>項目:データ状態</summary>
     Friend ReadOnly Property Data_stateColumn() As DataColumn
@@ -133,7 +133,7 @@ Public Class Treatment_courseTable
             Return m_Data_stateColumn
         End Get
     End Property
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
 
 #End Region
 

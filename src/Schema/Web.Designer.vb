@@ -6,29 +6,29 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Question_type_idColumn As Global.System.Data.DataColumn
+        Private m_Question_type_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Question_nameColumn As Global.System.Data.DataColumn
+        Private m_Question_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Input_type_codeColumn As Global.System.Data.DataColumn
+        Private m_Input_type_codeColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Value_master_kbnColumn As Global.System.Data.DataColumn
+        Private m_Value_master_kbnColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_teble_update_itemColumn As Global.System.Data.DataColumn
+        Private m_Patient_teble_update_itemColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Ray_asw_break_flagColumn As Global.System.Data.DataColumn
+        Private m_Ray_asw_break_flagColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Web_question_type_masterTable")
@@ -66,73 +66,73 @@ Namespace Schema
 
         Friend ReadOnly Property Question_type_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Question_type_idColumn
+                Return Me.m_Question_type_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Question_nameColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Question_nameColumn
+                Return Me.m_Question_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property Input_type_codeColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Input_type_codeColumn
+                Return Me.m_Input_type_codeColumn
             End Get
         End Property
 
         Friend ReadOnly Property Value_master_kbnColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Value_master_kbnColumn
+                Return Me.m_Value_master_kbnColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_teble_update_itemColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Patient_teble_update_itemColumn
+                Return Me.m_Patient_teble_update_itemColumn
             End Get
         End Property
 
         Friend ReadOnly Property Ray_asw_break_flagColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Ray_asw_break_flagColumn
+                Return Me.m_Ray_asw_break_flagColumn
             End Get
         End Property
 
         Friend ReadOnly Property Base_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Base_idColumn
+                Return Me.m_Base_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_dateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Create_dateColumn
+                Return Me.m_Create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_user_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Create_user_idColumn
+                Return Me.m_Create_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_dateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Update_dateColumn
+                Return Me.m_Update_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_user_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Update_user_idColumn
+                Return Me.m_Update_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Data_stateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_question_type_masterTable.m_Data_stateColumn
+                Return Me.m_Data_stateColumn
             End Get
         End Property
 
@@ -159,69 +159,69 @@ Namespace Schema
         End Function
 
         Friend Sub InitVars()
-            Web_question_type_masterTable.m_Question_type_idColumn = MyBase.Columns("Question_type_id")
-            Web_question_type_masterTable.m_Question_nameColumn = MyBase.Columns("Question_name")
-            Web_question_type_masterTable.m_Input_type_codeColumn = MyBase.Columns("Input_type_code")
-            Web_question_type_masterTable.m_Value_master_kbnColumn = MyBase.Columns("Value_master_kbn")
-            Web_question_type_masterTable.m_Patient_teble_update_itemColumn = MyBase.Columns("Patient_teble_update_item")
-            Web_question_type_masterTable.m_Ray_asw_break_flagColumn = MyBase.Columns("Ray_asw_break_flag")
-            Web_question_type_masterTable.m_Base_idColumn = MyBase.Columns("Base_id")
-            Web_question_type_masterTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-            Web_question_type_masterTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-            Web_question_type_masterTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-            Web_question_type_masterTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-            Web_question_type_masterTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+            Me.m_Question_type_idColumn = MyBase.Columns("Question_type_id")
+            Me.m_Question_nameColumn = MyBase.Columns("Question_name")
+            Me.m_Input_type_codeColumn = MyBase.Columns("Input_type_code")
+            Me.m_Value_master_kbnColumn = MyBase.Columns("Value_master_kbn")
+            Me.m_Patient_teble_update_itemColumn = MyBase.Columns("Patient_teble_update_item")
+            Me.m_Ray_asw_break_flagColumn = MyBase.Columns("Ray_asw_break_flag")
+            Me.m_Base_idColumn = MyBase.Columns("Base_id")
+            Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+            Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+            Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+            Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+            Me.m_Data_stateColumn = MyBase.Columns("Data_state")
         End Sub
 
         Friend Sub InitClass()
-            Web_question_type_masterTable.m_Question_type_idColumn = New Global.System.Data.DataColumn("Question_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Question_type_idColumn)
-            Web_question_type_masterTable.m_Question_type_idColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Question_type_idColumn.Caption = "Question_type_id"
-            Web_question_type_masterTable.m_Question_nameColumn = New Global.System.Data.DataColumn("Question_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Question_nameColumn)
-            Web_question_type_masterTable.m_Question_nameColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Question_nameColumn.Caption = "Question_name"
-            Web_question_type_masterTable.m_Input_type_codeColumn = New Global.System.Data.DataColumn("Input_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Input_type_codeColumn)
-            Web_question_type_masterTable.m_Input_type_codeColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Input_type_codeColumn.Caption = "Input_type_code"
-            Web_question_type_masterTable.m_Value_master_kbnColumn = New Global.System.Data.DataColumn("Value_master_kbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Value_master_kbnColumn)
-            Web_question_type_masterTable.m_Value_master_kbnColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Value_master_kbnColumn.Caption = "Value_master_kbn"
-            Web_question_type_masterTable.m_Patient_teble_update_itemColumn = New Global.System.Data.DataColumn("Patient_teble_update_item", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Patient_teble_update_itemColumn)
-            Web_question_type_masterTable.m_Patient_teble_update_itemColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Patient_teble_update_itemColumn.Caption = "Patient_teble_update_item"
-            Web_question_type_masterTable.m_Ray_asw_break_flagColumn = New Global.System.Data.DataColumn("Ray_asw_break_flag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Ray_asw_break_flagColumn)
-            Web_question_type_masterTable.m_Ray_asw_break_flagColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Ray_asw_break_flagColumn.Caption = "Ray_asw_break_flag"
-            Web_question_type_masterTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Base_idColumn)
-            Web_question_type_masterTable.m_Base_idColumn.AllowDBNull = True
-            Web_question_type_masterTable.m_Base_idColumn.Caption = "Base_id"
-            Web_question_type_masterTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Create_dateColumn)
-            Web_question_type_masterTable.m_Create_dateColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Create_dateColumn.Caption = "Create_date"
-            Web_question_type_masterTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Create_user_idColumn)
-            Web_question_type_masterTable.m_Create_user_idColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Web_question_type_masterTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Update_dateColumn)
-            Web_question_type_masterTable.m_Update_dateColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Update_dateColumn.Caption = "Update_date"
-            Web_question_type_masterTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Update_user_idColumn)
-            Web_question_type_masterTable.m_Update_user_idColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Web_question_type_masterTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_question_type_masterTable.m_Data_stateColumn)
-            Web_question_type_masterTable.m_Data_stateColumn.AllowDBNull = False
-            Web_question_type_masterTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Question_type_idColumn = New Global.System.Data.DataColumn("Question_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Question_type_idColumn)
+            Me.m_Question_type_idColumn.AllowDBNull = False
+            Me.m_Question_type_idColumn.Caption = "Question_type_id"
+            Me.m_Question_nameColumn = New Global.System.Data.DataColumn("Question_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Question_nameColumn)
+            Me.m_Question_nameColumn.AllowDBNull = True
+            Me.m_Question_nameColumn.Caption = "Question_name"
+            Me.m_Input_type_codeColumn = New Global.System.Data.DataColumn("Input_type_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Input_type_codeColumn)
+            Me.m_Input_type_codeColumn.AllowDBNull = True
+            Me.m_Input_type_codeColumn.Caption = "Input_type_code"
+            Me.m_Value_master_kbnColumn = New Global.System.Data.DataColumn("Value_master_kbn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Value_master_kbnColumn)
+            Me.m_Value_master_kbnColumn.AllowDBNull = True
+            Me.m_Value_master_kbnColumn.Caption = "Value_master_kbn"
+            Me.m_Patient_teble_update_itemColumn = New Global.System.Data.DataColumn("Patient_teble_update_item", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_teble_update_itemColumn)
+            Me.m_Patient_teble_update_itemColumn.AllowDBNull = True
+            Me.m_Patient_teble_update_itemColumn.Caption = "Patient_teble_update_item"
+            Me.m_Ray_asw_break_flagColumn = New Global.System.Data.DataColumn("Ray_asw_break_flag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Ray_asw_break_flagColumn)
+            Me.m_Ray_asw_break_flagColumn.AllowDBNull = True
+            Me.m_Ray_asw_break_flagColumn.Caption = "Ray_asw_break_flag"
+            Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = True
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = False
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = False
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = False
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = False
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = False
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         Public Function NewWeb_question_type_masterRow() As Web_question_type_masterRow
@@ -271,29 +271,29 @@ Namespace Schema
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
 
-        Private Shared m_Select_value_idColumn As Global.System.Data.DataColumn
+        Private m_Select_value_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Question_type_idColumn As Global.System.Data.DataColumn
+        Private m_Question_type_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Question_line_idColumn As Global.System.Data.DataColumn
+        Private m_Question_line_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Select_value_nameColumn As Global.System.Data.DataColumn
+        Private m_Select_value_nameColumn As Global.System.Data.DataColumn
 
-        Private Shared m_SeqColumn As Global.System.Data.DataColumn
+        Private m_SeqColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Patient_table_valueColumn As Global.System.Data.DataColumn
+        Private m_Patient_table_valueColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+        Private m_Base_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+        Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+        Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+        Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+        Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-        Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+        Private m_Data_stateColumn As Global.System.Data.DataColumn
 
         Friend Sub New()
             MyBase.New("Web_select_value_masterTable")
@@ -331,73 +331,73 @@ Namespace Schema
 
         Friend ReadOnly Property Select_value_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Select_value_idColumn
+                Return Me.m_Select_value_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Question_type_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Question_type_idColumn
+                Return Me.m_Question_type_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Question_line_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Question_line_idColumn
+                Return Me.m_Question_line_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Select_value_nameColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Select_value_nameColumn
+                Return Me.m_Select_value_nameColumn
             End Get
         End Property
 
         Friend ReadOnly Property SeqColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_SeqColumn
+                Return Me.m_SeqColumn
             End Get
         End Property
 
         Friend ReadOnly Property Patient_table_valueColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Patient_table_valueColumn
+                Return Me.m_Patient_table_valueColumn
             End Get
         End Property
 
         Friend ReadOnly Property Base_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Base_idColumn
+                Return Me.m_Base_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_dateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Create_dateColumn
+                Return Me.m_Create_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Create_user_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Create_user_idColumn
+                Return Me.m_Create_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_dateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Update_dateColumn
+                Return Me.m_Update_dateColumn
             End Get
         End Property
 
         Friend ReadOnly Property Update_user_idColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Update_user_idColumn
+                Return Me.m_Update_user_idColumn
             End Get
         End Property
 
         Friend ReadOnly Property Data_stateColumn As Global.System.Data.DataColumn
             Get
-                Return Web_select_value_masterTable.m_Data_stateColumn
+                Return Me.m_Data_stateColumn
             End Get
         End Property
 
@@ -424,69 +424,69 @@ Namespace Schema
         End Function
 
         Friend Sub InitVars()
-            Web_select_value_masterTable.m_Select_value_idColumn = MyBase.Columns("Select_value_id")
-            Web_select_value_masterTable.m_Question_type_idColumn = MyBase.Columns("Question_type_id")
-            Web_select_value_masterTable.m_Question_line_idColumn = MyBase.Columns("Question_line_id")
-            Web_select_value_masterTable.m_Select_value_nameColumn = MyBase.Columns("Select_value_name")
-            Web_select_value_masterTable.m_SeqColumn = MyBase.Columns("Seq")
-            Web_select_value_masterTable.m_Patient_table_valueColumn = MyBase.Columns("Patient_table_value")
-            Web_select_value_masterTable.m_Base_idColumn = MyBase.Columns("Base_id")
-            Web_select_value_masterTable.m_Create_dateColumn = MyBase.Columns("Create_date")
-            Web_select_value_masterTable.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
-            Web_select_value_masterTable.m_Update_dateColumn = MyBase.Columns("Update_date")
-            Web_select_value_masterTable.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
-            Web_select_value_masterTable.m_Data_stateColumn = MyBase.Columns("Data_state")
+            Me.m_Select_value_idColumn = MyBase.Columns("Select_value_id")
+            Me.m_Question_type_idColumn = MyBase.Columns("Question_type_id")
+            Me.m_Question_line_idColumn = MyBase.Columns("Question_line_id")
+            Me.m_Select_value_nameColumn = MyBase.Columns("Select_value_name")
+            Me.m_SeqColumn = MyBase.Columns("Seq")
+            Me.m_Patient_table_valueColumn = MyBase.Columns("Patient_table_value")
+            Me.m_Base_idColumn = MyBase.Columns("Base_id")
+            Me.m_Create_dateColumn = MyBase.Columns("Create_date")
+            Me.m_Create_user_idColumn = MyBase.Columns("Create_user_id")
+            Me.m_Update_dateColumn = MyBase.Columns("Update_date")
+            Me.m_Update_user_idColumn = MyBase.Columns("Update_user_id")
+            Me.m_Data_stateColumn = MyBase.Columns("Data_state")
         End Sub
 
         Friend Sub InitClass()
-            Web_select_value_masterTable.m_Select_value_idColumn = New Global.System.Data.DataColumn("Select_value_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Select_value_idColumn)
-            Web_select_value_masterTable.m_Select_value_idColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Select_value_idColumn.Caption = "Select_value_id"
-            Web_select_value_masterTable.m_Question_type_idColumn = New Global.System.Data.DataColumn("Question_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Question_type_idColumn)
-            Web_select_value_masterTable.m_Question_type_idColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Question_type_idColumn.Caption = "Question_type_id"
-            Web_select_value_masterTable.m_Question_line_idColumn = New Global.System.Data.DataColumn("Question_line_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Question_line_idColumn)
-            Web_select_value_masterTable.m_Question_line_idColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Question_line_idColumn.Caption = "Question_line_id"
-            Web_select_value_masterTable.m_Select_value_nameColumn = New Global.System.Data.DataColumn("Select_value_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Select_value_nameColumn)
-            Web_select_value_masterTable.m_Select_value_nameColumn.AllowDBNull = True
-            Web_select_value_masterTable.m_Select_value_nameColumn.Caption = "Select_value_name"
-            Web_select_value_masterTable.m_SeqColumn = New Global.System.Data.DataColumn("Seq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_SeqColumn)
-            Web_select_value_masterTable.m_SeqColumn.AllowDBNull = True
-            Web_select_value_masterTable.m_SeqColumn.Caption = "Seq"
-            Web_select_value_masterTable.m_Patient_table_valueColumn = New Global.System.Data.DataColumn("Patient_table_value", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Patient_table_valueColumn)
-            Web_select_value_masterTable.m_Patient_table_valueColumn.AllowDBNull = True
-            Web_select_value_masterTable.m_Patient_table_valueColumn.Caption = "Patient_table_value"
-            Web_select_value_masterTable.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Base_idColumn)
-            Web_select_value_masterTable.m_Base_idColumn.AllowDBNull = True
-            Web_select_value_masterTable.m_Base_idColumn.Caption = "Base_id"
-            Web_select_value_masterTable.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Create_dateColumn)
-            Web_select_value_masterTable.m_Create_dateColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Create_dateColumn.Caption = "Create_date"
-            Web_select_value_masterTable.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Create_user_idColumn)
-            Web_select_value_masterTable.m_Create_user_idColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Create_user_idColumn.Caption = "Create_user_id"
-            Web_select_value_masterTable.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Update_dateColumn)
-            Web_select_value_masterTable.m_Update_dateColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Update_dateColumn.Caption = "Update_date"
-            Web_select_value_masterTable.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Update_user_idColumn)
-            Web_select_value_masterTable.m_Update_user_idColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Update_user_idColumn.Caption = "Update_user_id"
-            Web_select_value_masterTable.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Web_select_value_masterTable.m_Data_stateColumn)
-            Web_select_value_masterTable.m_Data_stateColumn.AllowDBNull = False
-            Web_select_value_masterTable.m_Data_stateColumn.Caption = "Data_state"
+            Me.m_Select_value_idColumn = New Global.System.Data.DataColumn("Select_value_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Select_value_idColumn)
+            Me.m_Select_value_idColumn.AllowDBNull = False
+            Me.m_Select_value_idColumn.Caption = "Select_value_id"
+            Me.m_Question_type_idColumn = New Global.System.Data.DataColumn("Question_type_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Question_type_idColumn)
+            Me.m_Question_type_idColumn.AllowDBNull = False
+            Me.m_Question_type_idColumn.Caption = "Question_type_id"
+            Me.m_Question_line_idColumn = New Global.System.Data.DataColumn("Question_line_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Question_line_idColumn)
+            Me.m_Question_line_idColumn.AllowDBNull = False
+            Me.m_Question_line_idColumn.Caption = "Question_line_id"
+            Me.m_Select_value_nameColumn = New Global.System.Data.DataColumn("Select_value_name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Select_value_nameColumn)
+            Me.m_Select_value_nameColumn.AllowDBNull = True
+            Me.m_Select_value_nameColumn.Caption = "Select_value_name"
+            Me.m_SeqColumn = New Global.System.Data.DataColumn("Seq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_SeqColumn)
+            Me.m_SeqColumn.AllowDBNull = True
+            Me.m_SeqColumn.Caption = "Seq"
+            Me.m_Patient_table_valueColumn = New Global.System.Data.DataColumn("Patient_table_value", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Patient_table_valueColumn)
+            Me.m_Patient_table_valueColumn.AllowDBNull = True
+            Me.m_Patient_table_valueColumn.Caption = "Patient_table_value"
+            Me.m_Base_idColumn = New Global.System.Data.DataColumn("Base_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Base_idColumn)
+            Me.m_Base_idColumn.AllowDBNull = True
+            Me.m_Base_idColumn.Caption = "Base_id"
+            Me.m_Create_dateColumn = New Global.System.Data.DataColumn("Create_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_dateColumn)
+            Me.m_Create_dateColumn.AllowDBNull = False
+            Me.m_Create_dateColumn.Caption = "Create_date"
+            Me.m_Create_user_idColumn = New Global.System.Data.DataColumn("Create_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Create_user_idColumn)
+            Me.m_Create_user_idColumn.AllowDBNull = False
+            Me.m_Create_user_idColumn.Caption = "Create_user_id"
+            Me.m_Update_dateColumn = New Global.System.Data.DataColumn("Update_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_dateColumn)
+            Me.m_Update_dateColumn.AllowDBNull = False
+            Me.m_Update_dateColumn.Caption = "Update_date"
+            Me.m_Update_user_idColumn = New Global.System.Data.DataColumn("Update_user_id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Update_user_idColumn)
+            Me.m_Update_user_idColumn.AllowDBNull = False
+            Me.m_Update_user_idColumn.Caption = "Update_user_id"
+            Me.m_Data_stateColumn = New Global.System.Data.DataColumn("Data_state", GetType(Global.FENDAZA.Common.Enums.DataState), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.m_Data_stateColumn)
+            Me.m_Data_stateColumn.AllowDBNull = False
+            Me.m_Data_stateColumn.Caption = "Data_state"
         End Sub
 
         Public Function NewWeb_select_value_masterRow() As Web_select_value_masterRow

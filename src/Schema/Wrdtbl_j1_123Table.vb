@@ -12,27 +12,27 @@ Namespace Schema
     Inherits Global.System.Data.DataTable
     Implements Global.System.Collections.IEnumerable
 
-    Private Shared m_Wrd_wrd_code1Column As Global.System.Data.DataColumn
+    Private m_Wrd_wrd_code1Column As Global.System.Data.DataColumn
 
-    Private Shared m_Wrd_wrd_code2Column As Global.System.Data.DataColumn
+    Private m_Wrd_wrd_code2Column As Global.System.Data.DataColumn
 
-    Private Shared m_Wrd_wrd_code3Column As Global.System.Data.DataColumn
+    Private m_Wrd_wrd_code3Column As Global.System.Data.DataColumn
 
-    Private Shared m_Wrd_wrd_codeColumn As Global.System.Data.DataColumn
+    Private m_Wrd_wrd_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Wrd_nameColumn As Global.System.Data.DataColumn
+    Private m_Wrd_nameColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
       MyBase.New("Wrdtbl_j1_123Table")

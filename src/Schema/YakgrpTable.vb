@@ -13,21 +13,21 @@ Namespace Schema
     Implements Global.System.Collections.IEnumerable
 
 
-    Private Shared m_Yak_grp_codeColumn As Global.System.Data.DataColumn
+    Private m_Yak_grp_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Yak_toroku_codeColumn As Global.System.Data.DataColumn
+    Private m_Yak_toroku_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
       MyBase.New("YakgrpTable")

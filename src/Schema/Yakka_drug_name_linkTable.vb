@@ -13,25 +13,25 @@ Namespace Schema
     Implements Global.System.Collections.IEnumerable
 
 
-    Private Shared m_Yakkakizyun_codeColumn As Global.System.Data.DataColumn
+    Private m_Yakkakizyun_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Drug_name_codeColumn As Global.System.Data.DataColumn
+    Private m_Drug_name_codeColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Start_dateColumn As Global.System.Data.DataColumn
+    Private m_Start_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_End_dateColumn As Global.System.Data.DataColumn
+    Private m_End_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Base_idColumn As Global.System.Data.DataColumn
+    Private m_Base_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_dateColumn As Global.System.Data.DataColumn
+    Private m_Create_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Create_user_idColumn As Global.System.Data.DataColumn
+    Private m_Create_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_dateColumn As Global.System.Data.DataColumn
+    Private m_Update_dateColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Update_user_idColumn As Global.System.Data.DataColumn
+    Private m_Update_user_idColumn As Global.System.Data.DataColumn
 
-    Private Shared m_Data_stateColumn As Global.System.Data.DataColumn
+    Private m_Data_stateColumn As Global.System.Data.DataColumn
 
     Friend Sub New()
       MyBase.New("Yakka_drug_name_linkTable")

@@ -77,234 +77,234 @@ Public Class Yohoyoryo_stage2Table
 
 #Region " Friend Properties "
     ''' <summary>
-    ''' Every column field is Shared, so each property returns the column most recently set by
-    ''' InitClass or InitVars on any instance of this table.
+    ''' Every column field belongs to this instance, so each property returns the column set by
+    ''' its own InitClass or InitVars.
     ''' </summary>
-    Private Shared m_YJcodeColumn As DataColumn
+    Private m_YJcodeColumn As DataColumn
     Friend ReadOnly Property YJcodeColumn() As DataColumn
         Get
             Return m_YJcodeColumn
         End Get
     End Property
 
-    Private Shared m_Nenrei_saishoColumn As DataColumn
+    Private m_Nenrei_saishoColumn As DataColumn
     Friend ReadOnly Property Nenrei_saishoColumn() As DataColumn
         Get
             Return m_Nenrei_saishoColumn
         End Get
     End Property
 
-    Private Shared m_Nenrei_saidaiColumn As DataColumn
+    Private m_Nenrei_saidaiColumn As DataColumn
     Friend ReadOnly Property Nenrei_saidaiColumn() As DataColumn
         Get
             Return m_Nenrei_saidaiColumn
         End Get
     End Property
 
-    Private Shared m_Nichirei_saishoColumn As DataColumn
+    Private m_Nichirei_saishoColumn As DataColumn
     Friend ReadOnly Property Nichirei_saishoColumn() As DataColumn
         Get
             Return m_Nichirei_saishoColumn
         End Get
     End Property
 
-    Private Shared m_Nichirei_saidaiColumn As DataColumn
+    Private m_Nichirei_saidaiColumn As DataColumn
     Friend ReadOnly Property Nichirei_saidaiColumn() As DataColumn
         Get
             Return m_Nichirei_saidaiColumn
         End Get
     End Property
 
-    Private Shared m_Taiju_keisuColumn As DataColumn
+    Private m_Taiju_keisuColumn As DataColumn
     Friend ReadOnly Property Taiju_keisuColumn() As DataColumn
         Get
             Return m_Taiju_keisuColumn
         End Get
     End Property
 
-    Private Shared m_Taihyomenseki_keisuColumn As DataColumn
+    Private m_Taihyomenseki_keisuColumn As DataColumn
     Friend ReadOnly Property Taihyomenseki_keisuColumn() As DataColumn
         Get
             Return m_Taihyomenseki_keisuColumn
         End Get
     End Property
 
-    Private Shared m_Taihyomenseki_taniColumn As DataColumn
+    Private m_Taihyomenseki_taniColumn As DataColumn
     Friend ReadOnly Property Taihyomenseki_taniColumn() As DataColumn
         Get
             Return m_Taihyomenseki_taniColumn
         End Get
     End Property
 
-    Private Shared m_Toyoryo_kubunColumn As DataColumn
+    Private m_Toyoryo_kubunColumn As DataColumn
     Friend ReadOnly Property Toyoryo_kubunColumn() As DataColumn
         Get
             Return m_Toyoryo_kubunColumn
         End Get
     End Property
 
-    Private Shared m_Toyokaisu_kagenColumn As DataColumn
+    Private m_Toyokaisu_kagenColumn As DataColumn
     Friend ReadOnly Property Toyokaisu_kagenColumn() As DataColumn
         Get
             Return m_Toyokaisu_kagenColumn
         End Get
     End Property
 
-    Private Shared m_Toyokaisu_jogenColumn As DataColumn
+    Private m_Toyokaisu_jogenColumn As DataColumn
     Friend ReadOnly Property Toyokaisu_jogenColumn() As DataColumn
         Get
             Return m_Toyokaisu_jogenColumn
         End Get
     End Property
 
-    Private Shared m_Toyokeiro_daibunrui_codeColumn As DataColumn
+    Private m_Toyokeiro_daibunrui_codeColumn As DataColumn
     Friend ReadOnly Property Toyokeiro_daibunrui_codeColumn() As DataColumn
         Get
             Return m_Toyokeiro_daibunrui_codeColumn
         End Get
     End Property
 
-    Private Shared m_ToyokeiroColumn As DataColumn
+    Private m_ToyokeiroColumn As DataColumn
     Friend ReadOnly Property ToyokeiroColumn() As DataColumn
         Get
             Return m_ToyokeiroColumn
         End Get
     End Property
 
-    Private Shared m_ToyotaniColumn As DataColumn
+    Private m_ToyotaniColumn As DataColumn
     Friend ReadOnly Property ToyotaniColumn() As DataColumn
         Get
             Return m_ToyotaniColumn
         End Get
     End Property
 
-    Private Shared m_ToyosaishoyoryoColumn As DataColumn
+    Private m_ToyosaishoyoryoColumn As DataColumn
     Friend ReadOnly Property ToyosaishoyoryoColumn() As DataColumn
         Get
             Return m_ToyosaishoyoryoColumn
         End Get
     End Property
 
-    Private Shared m_Toyotujoyoryo_saishoColumn As DataColumn
+    Private m_Toyotujoyoryo_saishoColumn As DataColumn
     Friend ReadOnly Property Toyotujoyoryo_saishoColumn() As DataColumn
         Get
             Return m_Toyotujoyoryo_saishoColumn
         End Get
     End Property
 
-    Private Shared m_Toyotujoyoryo_saidaiColumn As DataColumn
+    Private m_Toyotujoyoryo_saidaiColumn As DataColumn
     Friend ReadOnly Property Toyotujoyoryo_saidaiColumn() As DataColumn
         Get
             Return m_Toyotujoyoryo_saidaiColumn
         End Get
     End Property
 
-    Private Shared m_ToyosaidaiyoryoColumn As DataColumn
+    Private m_ToyosaidaiyoryoColumn As DataColumn
     Friend ReadOnly Property ToyosaidaiyoryoColumn() As DataColumn
         Get
             Return m_ToyosaidaiyoryoColumn
         End Get
     End Property
 
-    Private Shared m_Toyotani_szColumn As DataColumn
+    Private m_Toyotani_szColumn As DataColumn
     Friend ReadOnly Property Toyotani_szColumn() As DataColumn
         Get
             Return m_Toyotani_szColumn
         End Get
     End Property
 
-    Private Shared m_Toyosaishoyoryo_szColumn As DataColumn
+    Private m_Toyosaishoyoryo_szColumn As DataColumn
     Friend ReadOnly Property Toyosaishoyoryo_szColumn() As DataColumn
         Get
             Return m_Toyosaishoyoryo_szColumn
         End Get
     End Property
 
-    Private Shared m_Toyotujoyoryo_saisho_szColumn As DataColumn
+    Private m_Toyotujoyoryo_saisho_szColumn As DataColumn
     Friend ReadOnly Property Toyotujoyoryo_saisho_szColumn() As DataColumn
         Get
             Return m_Toyotujoyoryo_saisho_szColumn
         End Get
     End Property
 
-    Private Shared m_Toyotujoyoryo_saidai_szColumn As DataColumn
+    Private m_Toyotujoyoryo_saidai_szColumn As DataColumn
     Friend ReadOnly Property Toyotujoyoryo_saidai_szColumn() As DataColumn
         Get
             Return m_Toyotujoyoryo_saidai_szColumn
         End Get
     End Property
 
-    Private Shared m_Toyosaidaiyoryo_szColumn As DataColumn
+    Private m_Toyosaidaiyoryo_szColumn As DataColumn
     Friend ReadOnly Property Toyosaidaiyoryo_szColumn() As DataColumn
         Get
             Return m_Toyosaidaiyoryo_szColumn
         End Get
     End Property
 
-    Private Shared m_Mujokentoyoryo_jogen_kubunColumn As DataColumn
+    Private m_Mujokentoyoryo_jogen_kubunColumn As DataColumn
     Friend ReadOnly Property Mujokentoyoryo_jogen_kubunColumn() As DataColumn
         Get
             Return m_Mujokentoyoryo_jogen_kubunColumn
         End Get
     End Property
 
-    Private Shared m_Mujokentoyoryo_jogenColumn As DataColumn
+    Private m_Mujokentoyoryo_jogenColumn As DataColumn
     Friend ReadOnly Property Mujokentoyoryo_jogenColumn() As DataColumn
         Get
             Return m_Mujokentoyoryo_jogenColumn
         End Get
     End Property
 
-    Private Shared m_Mujokentoyoryo_jogen_szColumn As DataColumn
+    Private m_Mujokentoyoryo_jogen_szColumn As DataColumn
     Friend ReadOnly Property Mujokentoyoryo_jogen_szColumn() As DataColumn
         Get
             Return m_Mujokentoyoryo_jogen_szColumn
         End Get
     End Property
 
-    Private Shared m_Mujokentoyoryo_tani_kubunColumn As DataColumn
+    Private m_Mujokentoyoryo_tani_kubunColumn As DataColumn
     Friend ReadOnly Property Mujokentoyoryo_tani_kubunColumn() As DataColumn
         Get
             Return m_Mujokentoyoryo_tani_kubunColumn
         End Get
     End Property
 
-    Private Shared m_Base_idColumn As DataColumn
+    Private m_Base_idColumn As DataColumn
     Friend ReadOnly Property Base_idColumn() As DataColumn
         Get
             Return m_Base_idColumn
         End Get
     End Property
 
-    Private Shared m_Create_dateColumn As DataColumn
+    Private m_Create_dateColumn As DataColumn
     Friend ReadOnly Property Create_dateColumn() As DataColumn
         Get
             Return m_Create_dateColumn
         End Get
     End Property
 
-    Private Shared m_Create_user_idColumn As DataColumn
+    Private m_Create_user_idColumn As DataColumn
     Friend ReadOnly Property Create_user_idColumn() As DataColumn
         Get
             Return m_Create_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Update_dateColumn As DataColumn
+    Private m_Update_dateColumn As DataColumn
     Friend ReadOnly Property Update_dateColumn() As DataColumn
         Get
             Return m_Update_dateColumn
         End Get
     End Property
 
-    Private Shared m_Update_user_idColumn As DataColumn
+    Private m_Update_user_idColumn As DataColumn
     Friend ReadOnly Property Update_user_idColumn() As DataColumn
         Get
             Return m_Update_user_idColumn
         End Get
     End Property
 
-    Private Shared m_Data_stateColumn As DataColumn
+    Private m_Data_stateColumn As DataColumn
     Friend ReadOnly Property Data_stateColumn() As DataColumn
         Get
             Return m_Data_stateColumn
@@ -340,8 +340,7 @@ Public Class Yohoyoryo_stage2Table
         ' MyBase.Clone builds the copy through CreateInstance, which is why this cast to the typed
         ' table holds.
         Dim cln As Yohoyoryo_stage2Table = CType(MyBase.Clone(), Yohoyoryo_stage2Table)
-        ' Because the column fields are Shared, this repoints them for every instance to the
-        ' columns of the clone.
+        ' This points the clone's column fields at its columns.
         cln.InitVars()
         Return cln
     End Function
