@@ -169,8 +169,8 @@ SELECT data_id, date, shift_id, data_state
  WHERE shift_id <> 0;
 
 CREATE VIEW shift_view AS
-SELECT v.data_id, v.shift_id, to_timestamp(v.date, 'YYYYMMDD')::timestamp AS start_date
-    , to_timestamp(v.date, 'YYYYMMDD')::timestamp AS end_date, v.data_state
+SELECT v.data_id, v.shift_id, to_date(v.date, 'YYYYMMDD')::timestamp AS start_date
+    , to_date(v.date, 'YYYYMMDD')::timestamp AS end_date, v.data_state
   FROM staff_shift_view v;
 
 CREATE VIEW todo_search_view AS
