@@ -21,7 +21,7 @@ Namespace Managers
             Dim sql As New StringBuilder
             sql.Append("SELECT * FROM accept_status WHERE ")
             sql.Append(String.Format("accept_status_id = {0}", Utility.ToSqlValue(accept_status_id)))
-            sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+            sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
             Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())
             '該当レコードがない場合、nullを返します
             If dt.Rows.Count = 0 Then Return Nothing

@@ -228,7 +228,7 @@ Public NotInheritable Class Account_listManager
 			<System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, True)> _
 			Public Shared Sub Delete()
 				Dim sql As New StringBuilder
-				sql.Append("DELETE FROM account_list WHERE ")
+				sql.Append("DELETE FROM account_list")
 	
 				DataHandler.Delete(sql.ToString)
 			End Sub

@@ -238,7 +238,7 @@ Public NotInheritable Class AgetblManager
 	Public Shared Sub Delete()
 
 		Dim sql As New StringBuilder()
-		sql.Append("DELETE FROM agetbl WHERE ")
+		sql.Append("DELETE FROM agetbl")
 
 		DataHandler.Delete(sql.ToString())
 

@@ -35,7 +35,7 @@ Namespace Managers
             Dim sb As New StringBuilder
             sb.Append("SELECT * FROM app_control WHERE ")
             sb.Append(String.Format("app_control_id = {0}", ToSqlValue(app_control_id)))
-            sb.Append(String.Format("AND data_state <> '{0}'", ToSqlValue(DataState.Deleted)))
+            sb.Append(String.Format(" AND data_state <> '{0}'", ToSqlValue(DataState.Deleted)))
 
             'データテーブルの取得
             Dim dt As DataTable = DataHandler.GetDataTable(sb.ToString())

@@ -172,7 +172,7 @@ Public Shared Function GetAll() As List(Of Business.Arerugi)
 
             Dim sql As New System.Text.StringBuilder()
 
-            sql.Append("DELETE FROM arerugi WHERE ")
+            sql.Append("DELETE FROM arerugi")
 
             DataHandler.Delete(sql.ToString())
         End Sub

@@ -30,7 +30,7 @@ Namespace Managers
 		Public Shared Function GetByPrimaryKey(ByVal value_id As Integer) As Cg_value_search_view
 		
 			Dim wheres As String = string.Format("value_id = {0}", Utility.ToSqlValue(value_id))
-			 wheres &= string.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
+			 wheres &= string.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 		
 			Dim sql As StringBuilder = new StringBuilder()
 			sql.Append("SELECT * FROM cg_value_search_view WHERE ")

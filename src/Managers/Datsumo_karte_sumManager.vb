@@ -31,7 +31,7 @@ Public NotInheritable Class Datsumo_karte_sumManager
         sql.Append(String.Format("datsumo_karte_sum_id = {0}", _
             Utility.ToSqlValue(datsumo_karte_sum_id)))
         ' Also only return rows that are not marked as deleted
-        sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
         If dt.Rows.Count = 0 Then

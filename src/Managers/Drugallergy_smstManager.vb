@@ -171,7 +171,7 @@ Public NotInheritable Class Drugallergy_smstManager
         ' Build query text
         Dim sb As New StringBuilder
 
-        sb.Append("DELETE FROM drugallergy_smst WHERE ")
+        sb.Append("DELETE FROM drugallergy_smst")
 
         ' Delete 
         DataHandler.Delete(sb.ToString())

@@ -166,7 +166,7 @@ Public NotInheritable Class Drugallergy_yakutblManager
         ' Build query text
         Dim sb As New StringBuilder
 
-        sb.Append("DELETE FROM drugallergy_yakutbl WHERE ")
+        sb.Append("DELETE FROM drugallergy_yakutbl")
 
         ' Delete 
         DataHandler.Delete(sb.ToString())

@@ -19,7 +19,7 @@ Public NotInheritable Class Insurance_combi_search_viewManager
 		sql.Append("SELECT * FROM insurance_combi_search_view ")
 		sql.Append("WHERE ")
 		sql.Append(String.Format("insurance_combi_id = {0}", ToSqlValue(insurance_combi_id)))
-		sql.Append(String.Format("AND data_state <> {0}", ToSqlValue(DataState.Deleted)))
+		sql.Append(String.Format(" AND data_state <> {0}", ToSqlValue(DataState.Deleted)))
 
 		Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 		If dt.Rows.Count = 0 Then

@@ -21,7 +21,7 @@ Public NotInheritable Class JyukyuNoCityManager
         Dim sql As StringBuilder = New StringBuilder()
         sql.Append("SELECT * FROM JyukyuNoCity WHERE ")
         sql.Append(String.Format("JyukyuNo = {0}", Utility.ToSqlValue(JyukyuNoCity_id)))
-        sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
         ' Execute SQL and return results
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())

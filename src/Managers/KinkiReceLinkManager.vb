@@ -181,7 +181,7 @@ Namespace Managers
         <DataObjectMethod(DataObjectMethodType.Delete, True)> _
         Public Shared Sub Delete()
             Dim sql As New StringBuilder()
-            sql.Append("DELETE FROM KinkiReceLink WHERE ")
+            sql.Append("DELETE FROM KinkiReceLink")
             DataHandler.Delete(sql.ToString())
         End Sub
 

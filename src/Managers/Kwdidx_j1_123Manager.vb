@@ -171,7 +171,7 @@ Namespace Managers
         <DataObjectMethod(DataObjectMethodType.Delete, True)> _
         Public Shared Sub Delete()
             Dim sql As New StringBuilder()
-            sql.Append("DELETE FROM kwdidx_j1_123 WHERE ")
+            sql.Append("DELETE FROM kwdidx_j1_123")
             DataHandler.Delete(sql.ToString())
         End Sub
 

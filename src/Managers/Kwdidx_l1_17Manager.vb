@@ -175,7 +175,7 @@ Namespace Managers
 		<DataObjectMethod(DataObjectMethodType.Delete, True)> _
 		Public Shared Sub Delete()
 			Dim sql As StringBuilder = New StringBuilder()
-			sql.Append("DELETE FROM kwdidx_l1_17 WHERE ")
+			sql.Append("DELETE FROM kwdidx_l1_17")
 
 			DataHandler.Delete(sql.ToString)
 		End Sub

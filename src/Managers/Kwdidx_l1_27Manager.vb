@@ -157,7 +157,7 @@ Public Shared Sub Update(ByVal biz As Models.Kwdidx_l1_27)
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, True)> _
     Public Shared Sub Delete()
         Dim sb As New StringBuilder
-        sb.Append("DELETE FROM kwdidx_l1_27 WHERE ")
+        sb.Append("DELETE FROM kwdidx_l1_27")
 
         DataHandler.Delete(sb.ToString)
     End Sub

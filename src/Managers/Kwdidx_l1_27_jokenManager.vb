@@ -167,7 +167,7 @@ Public Shared Sub Update(ByVal biz As Models.Kwdidx_l1_27_joken)
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, True)> _
     Public Shared Sub Delete()
         Dim sb As New StringBuilder
-        sb.Append("DELETE FROM kwdidx_l1_27_joken WHERE ")
+        sb.Append("DELETE FROM kwdidx_l1_27_joken")
 
         DataHandler.Delete(sb.ToString)
     End Sub

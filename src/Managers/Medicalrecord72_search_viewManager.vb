@@ -31,7 +31,7 @@ Namespace Managers
       Dim sql As StringBuilder = New StringBuilder
       sql.Append("SELECT * FROM medicalrecord72_search_view WHERE ")
       sql.Append(String.Format("medicalrecord72_id = {0}", Utility.ToSqlValue(medicalrecord72_id)))
-      sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+      sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
       Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 

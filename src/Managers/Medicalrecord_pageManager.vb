@@ -23,7 +23,7 @@ Namespace Managers
 			Dim sqlBuilder As New StringBuilder
 			sqlBuilder.Append("SELECT * FROM medicalrecord_page WHERE ")
 			sqlBuilder.Append(String.Format("medicalrecord_page_id = {0}", Utility.ToSqlValue(medicalrecord_page_id)))
-			sqlBuilder.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+			sqlBuilder.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
 			Dim dt As DataTable
 

@@ -21,7 +21,7 @@ Public NotInheritable Class MemoManager
         sqlQuery.Append("FROM memo ")
         sqlQuery.Append("WHERE ")
         sqlQuery.Append("memo_id" & " = " & FENDAZA.Common.Utility.ToSqlValue(memo_id))
-        sqlQuery.Append("AND data_state <> '" & FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted) & "'")
+        sqlQuery.Append(" AND data_state <> '" & FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted) & "'")
 
         dt = DataHandler.GetDataTable(sqlQuery.ToString())
         If dt.Rows.Count = 0 Then Return Nothing
@@ -258,7 +258,7 @@ Public NotInheritable Class MemoManager
         sqlQuery.Append("FROM memo ")
         sqlQuery.Append("WHERE ")
 		sqlQuery.Append("patient_id" & " = " & FENDAZA.Common.Utility.ToSqlValue(patient_id))
-		sqlQuery.Append("AND data_state <> '" & FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted) & "'")
+		sqlQuery.Append(" AND data_state <> '" & FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted) & "'")
 		sqlQuery.Append(" ORDER BY update_date desc")
 
         dt = DataHandler.GetDataTable(sqlQuery.ToString())

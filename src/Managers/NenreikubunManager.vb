@@ -189,7 +189,7 @@ Namespace Managers
 		<System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, True)> _
 		Public Shared Sub Delete()
 			Dim sql As StringBuilder = New StringBuilder()
-			sql.Append("DELETE FROM nenreikubun WHERE ")
+			sql.Append("DELETE FROM nenreikubun")
 
             DataHandler.Delete(sql.ToString())
 		End Sub

@@ -28,7 +28,7 @@ Public NotInheritable Class Patient_imageManager
 
         sql.Append("SELECT * FROM patient_image WHERE ")
         sql.Append(string.Format("image_id = {0}", Utility.ToSqlValue(image_id)))
-		sql.Append(string.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+		sql.Append(string.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())
 

@@ -196,7 +196,7 @@ Namespace Managers
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Delete, True)> _
     Public Shared Sub Delete()
       Dim sql As New StringBuilder
-      sql.Append("DELETE FROM postal WHERE ")
+      sql.Append("DELETE FROM postal")
 
       DataHandler.Delete(sql.ToString)
     End Sub

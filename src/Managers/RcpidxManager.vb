@@ -247,7 +247,7 @@ Public NotInheritable Class RcpidxManager
     '---------------------------------------------------
     Dim buf As New System.Text.StringBuilder
     '-- DELETE
-    buf.Append("DELETE FROM rcpidx WHERE ")
+    buf.Append("DELETE FROM rcpidx")
 
     '--SQL発行
     Common.DataHandler.Delete(buf.ToString)

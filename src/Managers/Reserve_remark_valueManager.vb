@@ -18,7 +18,7 @@ Public NotInheritable Class Reserve_remark_valueManager
         Dim sb As StringBuilder = New StringBuilder
         sb.Append("SELECT * FROM reserve_remark_value WHERE ")
         sb.Append([String].Format("value_id = {0}", Common.Utility.ToSqlValue(value_id)))
-        sb.Append([String].Format("AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
+        sb.Append([String].Format(" AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
 
         Dim dt As DataTable = Common.DataHandler.GetDataTable(sb.ToString())
         If dt.Rows.Count = 0 Then Return Nothing

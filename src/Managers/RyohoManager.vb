@@ -148,7 +148,7 @@ Namespace Managers
         Public Shared Sub Delete()
 
             Dim sql As New StringBuilder
-            sql.Append("DELETE FROM ryoho WHERE ")
+            sql.Append("DELETE FROM ryoho")
 
             DataHandler.Delete(sql.ToString)
         End Sub

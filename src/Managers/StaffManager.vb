@@ -22,7 +22,7 @@ Namespace Managers
 
 			sb.Append("SELECT * FROM staff WHERE ")
 			sb.Append(String.Format("staff_id = {0}", Utility.ToSqlValue(staff_id)))
-			sb.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+			sb.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
 			Dim dt As DataTable = DataHandler.GetDataTable(sb.ToString)
 			If dt.Rows.Count = 0 Then
@@ -316,7 +316,7 @@ Namespace Managers
 		Public Shared Function GetByUserName(userName As String, staff_id As Integer) As List(Of Staff)
 			Dim whereSQL As New StringBuilder
 			whereSQL.AppendFormat("user_name = {0} AND staff_id <> {1}", Utility.ToSqlValue(userName), Utility.ToSqlValue(staff_id))
-			whereSQL.Append(String.Format("AND data_state <> '{0}'", Utility.ToSqlValue(Enums.DataState.Deleted)))
+			whereSQL.Append(String.Format(" AND data_state <> '{0}'", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
 			Return GetByWhere(whereSQL.ToString())
 		End Function

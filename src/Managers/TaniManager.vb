@@ -181,7 +181,7 @@ Public NotInheritable Class TaniManager
 	Public Shared Sub Delete()
 
 		Dim sql As New StringBuilder
-		sql.Append("DELETE FROM tani WHERE ")
+		sql.Append("DELETE FROM tani")
 
 		DataHandler.Delete(sql.ToString())
 

@@ -192,7 +192,7 @@ Namespace Managers
         Public Shared Sub Delete()
 
             Dim sql As New StringBuilder
-            sql.Append("DELETE FROM TekioReceLinkLevel WHERE ")
+            sql.Append("DELETE FROM TekioReceLinkLevel")
 
 
             DataHandler.Delete(sql.ToString)

@@ -311,7 +311,7 @@ Namespace Managers
             End If
 
             If [date] <> Nothing Then
-                sb.Append(String.Format(" AND todo_date <= '{0}'", Utility.ToSqlValue([date])))
+                sb.Append(String.Format(" AND todo_date <= {0}", Utility.ToSqlValue([date])))
             End If
 
             sb.Append(String.Format(" AND completion_flag = '{0}'", Utility.ToSqlValue(False)))

@@ -205,7 +205,7 @@ Namespace Managers
         Public Shared Sub Delete()
             Dim sql As New StringBuilder
 
-            sql.Append("DELETE FROM Tool_ProfFoodMst WHERE ")
+            sql.Append("DELETE FROM Tool_ProfFoodMst")
 
             DataHandler.Delete(sql.ToString())
         End Sub

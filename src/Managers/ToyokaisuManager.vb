@@ -196,7 +196,7 @@ Namespace Managers
         Public Shared Sub Delete()
 
             Dim sql As New StringBuilder
-            sql.Append("DELETE FROM toyokaisu WHERE ")
+            sql.Append("DELETE FROM toyokaisu")
 
             DataHandler.Delete(sql.ToString)
 

@@ -202,7 +202,7 @@ Namespace Managers
         Public Shared Sub Delete()
 
             Dim sql As New StringBuilder
-            sql.Append("DELETE FROM toyokeiro WHERE ")
+            sql.Append("DELETE FROM toyokeiro")
 
             DataHandler.Delete(sql.ToString)
 

@@ -32,7 +32,7 @@ Namespace Managers
             sql.Append(String.Format("question_header_id = {0}", Utility.ToSqlValue(question_header_id)))
 
             'Adds Datastate validation
-            sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+            sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
             
             Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
             If dt.Rows.Count = 0 Then

@@ -154,7 +154,7 @@ Namespace Managers
 
     <DataObjectMethod(DataObjectMethodType.Delete, True)> Public Shared Sub Delete()
 		Dim sql As StringBuilder = New StringBuilder
-        sql.Append("DELETE FROM wrdtbl_j1_123 WHERE ")
+        sql.Append("DELETE FROM wrdtbl_j1_123")
 
         DataHandler.Delete(sql.ToString)
     End Sub

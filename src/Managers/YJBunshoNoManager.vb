@@ -200,7 +200,7 @@ Namespace Managers
 		Public Shared Sub Delete()
 
 			Dim sql As New StringBuilder
-			sql.Append("DELETE FROM YJBunshoNo WHERE ")
+			sql.Append("DELETE FROM YJBunshoNo")
 
 			DataHandler.Delete(sql.ToString())
 

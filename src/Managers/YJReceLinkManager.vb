@@ -227,7 +227,7 @@ Namespace Managers
 		Public Shared Sub Delete()
 
 			Dim sql As New StringBuilder
-			sql.Append("DELETE FROM YJReceLink WHERE ")
+			sql.Append("DELETE FROM YJReceLink")
 
 			DataHandler.Delete(sql.ToString())
 

@@ -170,7 +170,7 @@ Namespace Managers
         <DataObjectMethod(DataObjectMethodType.Delete, True)> _
         Public Shared Sub Delete()
             Dim sql As New StringBuilder()
-            sql.Append("DELETE FROM kwdidx_l1 WHERE ")
+            sql.Append("DELETE FROM kwdidx_l1")
 
             DataHandler.Delete(sql.ToString())
         End Sub
