@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Namespace Models
     ''' <summary>
     ''' 画像比較の項目

@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Namespace Models
     ''' <summary>
     ''' 問い合わせ・履歴

@@ -1,9 +1,3 @@
-#Region " Imports "
-Imports FENDAZA.Common
-
-Imports System.Collections.Generic
-#End Region
-
 Namespace Models
 
     ''' <summary>
@@ -11,7 +5,7 @@ Namespace Models
     ''' </summary>
     <Serializable()> _
     Public Class Group
-        Inherits Model
+        Inherits Common.Model
 
 #Region " Members "
 

@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports FENDAZA.Common
 
 Namespace Models

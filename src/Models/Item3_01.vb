@@ -1,6 +1,4 @@
 Imports FENDAZA.Common
-Imports System.ComponentModel
-Imports System.Text
 
 Namespace Models
 

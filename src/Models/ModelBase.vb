@@ -1,5 +1,3 @@
-Imports FENDAZA.Common.Enums
-
 Namespace Models
 ''' <summary>
 ''' 拠点ID・登録・更新・データ状態の共通項目を持つモデル
@@ -13,7 +11,7 @@ Public MustInherit Class ModelBase
     Public Property Create_user_id As Integer
     Public Property Update_date As Date
     Public Property Update_user_id As Integer
-    Public Property Data_state As DataState
+    Public Property Data_state As Common.Enums.DataState
 
     Public Overrides ReadOnly Property PrimaryID() As Integer
         Get
