@@ -23,7 +23,7 @@ Public Class DiseaseTests
         Dim p As New Business.Patient
         p.Patient_id = PatientManager.GetNewID()
         p.Medical_no = "T5" & p.Patient_id.ToString()
-        p.Last_name = lastName : p.First_name = "Hanako"
+        p.Last_name = lastName : p.First_name = "Hanako" : p.Birth_date = Today.AddYears(-30).AddDays(-1)
         PatientManager.Insert(p)
         Return p.Patient_id
     End Function
@@ -194,7 +194,7 @@ Public Class DiseaseTests
     End Sub
 
     <Fact>
-    Public Sub PatientDiseaseViewsJoinThePatient()
+    Public Sub PatientDiseaseViewsJoinThePatientAndExtractGivesTheAge()
         Dim patientId As Integer = NewPatient("DiseaseView")
         Dim d = NewPatientDisease(patientId, "T500040", #4/1/2021#, True)
 
@@ -204,7 +204,9 @@ Public Class DiseaseTests
         Dim s As Business.Patient_disease_search_view = Patient_disease_search_viewManager.GetByPrimaryKey(d.Patient_disease_id)
         Assert.Equal("T500040", s.Disease_code)
         Assert.Contains("DiseaseView", s.Patient_name)
-        Assert.Single(Patient_disease_search_viewManager.GetByWhere("patient_id = " & patientId))
+        Dim e As New DataExtractEventArgs
+        e.WhereSQL = "patient_id = " & patientId
+        Assert.Equal(30, DirectCast(Assert.Single(New Patient_disease_search_viewManager().Extract(e)), Business.Patient_disease_search_view).Age)
         Assert.Equal(1, Patient_disease_viewManager.CountByWhere("patient_id = " & patientId))
     End Sub
 
