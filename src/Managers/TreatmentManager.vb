@@ -650,6 +650,7 @@ Namespace Managers
 			sql.Append(",update_date")
 			sql.Append(",update_user_id")
 			sql.Append(",data_state")
+			sql.Append(",treatment_type")
 			sql.Append(")")
 			sql.Append(" VALUES (")
 			sql.Append(biz.Treatment_id.ToSqlValue())
@@ -683,6 +684,7 @@ Namespace Managers
 			sql.Append(", " & biz.Update_date.ToSqlValue())
 			sql.Append(", " & biz.Update_user_id.ToSqlValue())
 			sql.Append(", " & biz.Data_state.ToSqlValue())
+			sql.Append(", " & biz.Treatment_type.ToSqlValue())
 			sql.Append(")")
 
 			' A second statement in the same string renumbers every non-deleted sibling under the
