@@ -265,6 +265,31 @@ Public Class ContactMailTests
     End Sub
 
     <Fact>
+    Public Sub TodosOfTheDayShowOverdueOnesWithThePatientsLatestReservation()
+        Dim patientId As Integer = NewPatient()
+        Dim due As Business.Todo = NewTodo(patientId, #3/10/2026#, Enums.Priority.Normal, False)
+        Dim overdue As Business.Todo = NewTodo(patientId, #3/1/2026#, Enums.Priority.Normal, False)
+        Dim finished As Business.Todo = NewTodo(patientId, #3/1/2026#, Enums.Priority.Normal, True)
+        NewReservation(patientId, #3/12/2026#, "14:30")
+        NewReservation(patientId, #3/11/2026#, "09:00")
+
+        Dim ofDay = Patient_todoManager.GetByDate(#3/10/2026#).Where(Function(t) t.Patient_id = patientId).ToList()
+        Assert.Equal({overdue.Todo_id, due.Todo_id}, ofDay.Select(Function(t) t.Todo_id))
+        Assert.Equal("T7C" & patientId, ofDay(0).Medical_no)
+        Assert.Equal(#3/12/2026#, ofDay(0).Reservation_date)
+        Assert.Equal("14:30", ofDay(0).Reservation_time)
+
+        Dim reserved = Patient_todoManager.GetByReservationDate(#3/11/2026#).Where(Function(t) t.Patient_id = patientId).ToList()
+        Assert.Equal({overdue.Todo_id, due.Todo_id}, reserved.Select(Function(t) t.Todo_id))
+        Assert.Equal("09:00", reserved(0).Reservation_time)
+        Assert.Empty(Patient_todoManager.GetByReservationDate(#3/13/2026#).Where(Function(t) t.Patient_id = patientId))
+
+        Dim oneDay = Patient_todoManager.GetByDateSingleDay(#3/1/2026#).Where(Function(t) t.Patient_id = patientId)
+        Assert.Equal({overdue.Todo_id, finished.Todo_id}, oneDay.Select(Function(t) t.Todo_id))
+        Assert.Equal(#3/12/2026#, oneDay.First().Reservation_date)
+    End Sub
+
+    <Fact>
     Public Sub TodoSearchViewShowsPatientAndStaff()
         Dim patientId As Integer = NewPatient()
         Dim todo As Business.Todo = NewTodo(patientId, #3/10/2026#, Enums.Priority.High, False)
@@ -306,6 +331,13 @@ Public Class ContactMailTests
         TreatmentManager.Insert(treatment)
         Return treatment.Treatment_id
     End Function
+
+    Private Shared Sub NewReservation(ByVal patientId As Integer, ByVal day As Date, ByVal start As String)
+        Dim reservation As New Business.Reservation With {.Reservation_id = ReservationManager.GetNewID(), .Patient_id = patientId, .Reservation_date = day}
+        ReservationManager.Insert(reservation)
+        Dim line As New Business.Reservation_line With {.Reservation_line_id = Reservation_lineManager.GetNewID(), .Reservation_id = reservation.Reservation_id, .Reservation_date = day, .Start_time = start, .End_time = start}
+        Reservation_lineManager.Insert(line)
+    End Sub
 
     Private Shared Function NewMessage(ByVal start As Date) As Business.Pconnect_msg
         Dim msg As New Business.Pconnect_msg With {.Pconnect_msg_id = Pconnect_msgManager.GetNewID(), .Start_date = start, .End_date = start.AddDays(30), .Title = "お知らせ", .Message = "休診日のご案内"}
