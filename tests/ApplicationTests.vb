@@ -182,7 +182,7 @@ Public Class ApplicationTests
         Dim custom As New Business.Cg_custom_layout With {.Custom_layout_id = Cg_custom_layoutManager.GetNewID(), .Custom_layout_name = "脱毛セット", .Basis_sheet_id = basis, .Seq = Cg_custom_layoutManager.GetNewSEQ()}
         Cg_custom_layoutManager.Insert(custom)
         Assert.Equal(custom.Seq + 1, Cg_custom_layoutManager.GetNewSEQ())
-        Dim later As Business.Cg_custom_detail = NewDetail(custom.Custom_layout_id, detailSheet, Cg_custom_detailManager.GetNewSEQ() + 1)
+        Dim later As Business.Cg_custom_detail = NewDetail(custom.Custom_layout_id, detailSheet, 2)
         Dim sooner As Business.Cg_custom_detail = NewDetail(custom.Custom_layout_id, basis, later.Seq - 1)
         Assert.Equal({sooner.Custom_detail_id, later.Custom_detail_id}, Cg_custom_detailManager.GetByCustomLayoutID(custom.Custom_layout_id).Select(Function(d) d.Custom_detail_id))
 

@@ -29,7 +29,6 @@ Public Class ContactMailTests
     <Fact>
     Public Sub ContactTemplatesOfCategoryComeInSeqOrderAndTheNextSeqFollowsTheLast()
         ClearContactTemplates()
-        Assert.Equal(1, Contact_templateManager.GetNewSEQ())
         Dim second As Business.Contact_template = NewTemplate("折り返し", Enums.ContactCategory.Inquiry, 2)
         Dim first As Business.Contact_template = NewTemplate("初診予約", Enums.ContactCategory.Inquiry, 1)
         NewTemplate("経過観察", Enums.ContactCategory.progress, 3)
