@@ -7162,6 +7162,11 @@ LEFT JOIN (SELECT master_kind, medical_code AS code, medical_name AS name, kikak
        ON m.master_kind = r.master_kind AND m.code = r.master_code
       AND s.examination_date BETWEEN m.start_date AND m.end_date;
 
+-- The receipt lines under the name that Division_receiptManager.GetByMaxWhere/GetByColumnWhere and
+-- Division_receipt_sumManager.GetByMaxWhere read.
+CREATE VIEW ac_division_receipt AS
+SELECT * FROM division_receipt;
+
 CREATE VIEW dm_react_view AS
 SELECT r.*, c.print_date, c.title
 FROM dm_react r

@@ -37,7 +37,7 @@ Public Class UtilityReceipt
 
     ''' <summary>
     ''' For PrefectureCode "20" the view record is used, and a public-money slot counts only when
-    ''' Public_no1 is "199". Any other code uses the same two-or-more rule as GetInsuranceCombiName.
+    ''' its public number is "199". Any other code uses the same two-or-more rule as GetInsuranceCombiName.
     ''' A missing record gives False in both branches. The code is compared as an exact string, so a
     ''' padded "20" falls to the general rule.
     ''' </summary>
@@ -58,7 +58,7 @@ Public Class UtilityReceipt
                     End If
                 End If
                 If biz.Patient_public_money_id2 > 0 Then
-                    If biz.Public_no1 = "199" Then
+                    If biz.Public_no2 = "199" Then
                         cnt += 1
                     End If
                 End If

@@ -119,7 +119,7 @@ Namespace Managers
             Dim ret As New Division_setTable
             For Each tr As DataRow In t.Rows
                 Dim r As Division_setRow = ret.NewDivision_setRow()
-                r.Level = Utility.NullToZero(tr("Level"))
+                r.Level = 0
                 r.Division_set_id = Utility.NullToZero(tr("Division_set_id"))
                 r.Parent_division_set_id = Utility.NullToZero(tr("Parent_division_set_id"))
                 r.Division_set_name = Utility.NullToString(tr("Division_set_name"))

@@ -20,7 +20,7 @@ Public NotInheritable Class JyukyuNoCityManager
         ' Build SQL
         Dim sql As StringBuilder = New StringBuilder()
         sql.Append("SELECT * FROM JyukyuNoCity WHERE ")
-        sql.Append(String.Format("JyukyuNo = {0}", Utility.ToSqlValue(JyukyuNoCity_id)))
+        sql.Append(String.Format("JyukyuNoCity_id = {0}", Utility.ToSqlValue(JyukyuNoCity_id)))
         sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
         ' Execute SQL and return results
@@ -189,7 +189,7 @@ Public NotInheritable Class JyukyuNoCityManager
         sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
         sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
         sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
-        sql.Append(String.Format(" WHERE JyukyuNo = {0}", Utility.ToSqlValue(biz.JyukyuNo)))
+        sql.Append(String.Format(" WHERE JyukyuNoCity_ID = {0}", Utility.ToSqlValue(biz.JyukyuNoCity_ID)))
 
         ' Execute SQL
         DataHandler.Update(sql.ToString())

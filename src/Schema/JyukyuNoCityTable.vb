@@ -193,8 +193,8 @@ Namespace Schema
             m_CityNameColumn.AllowDBNull = False
             m_CityNameColumn.Caption = "CityName"
 
-            ' Seq holds a Date value and may be null.
-            m_SeqColumn = New DataColumn("Seq", GetType(Date), Nothing, System.Data.MappingType.Element)
+            ' Seq holds an Integer value and may be null.
+            m_SeqColumn = New DataColumn("Seq", GetType(Integer), Nothing, System.Data.MappingType.Element)
             Me.Columns.Add(m_SeqColumn)
             m_SeqColumn.AllowDBNull = True
             m_SeqColumn.Caption = "Seq"
