@@ -410,6 +410,7 @@ Namespace Managers
                 biz.File_id = Utility.NullToZero(row("File_id"))
                 biz.First_date = Utility.NullToDate(row("First_date"))
                 biz.Active_page = Utility.NullToZero(row("Active_page"))
+                biz.Extra_path = Utility.NullToString(row("Extra_path"))
                 biz.Base_id = Utility.NullToZero(row("Base_id"))
                 biz.Create_date = Utility.NullToDate(row("Create_date"))
                 biz.Create_user_id = Utility.NullToZero(row("Create_user_id"))

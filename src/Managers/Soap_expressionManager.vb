@@ -313,7 +313,7 @@ Public NotInheritable Class Soap_expressionManager
         Dim sb As New StringBuilder
         Dim newSEQ As Integer
 
-        sb.Append("SELECT MAX(seq) + 1 FROM soap_expression")
+        sb.Append("SELECT MAX(seq) FROM soap_expression")
         sb.AppendFormat(" WHERE data_state <> {0}", 9)
 
         newSEQ = Utility.NullToZero(DataHandler.GetScalar(sb.ToString))
