@@ -23,7 +23,7 @@ Public Class ChartTests
     <InlineData(GetType(Dental_formulaManager))>
     <InlineData(GetType(Tooth_stateManager))>
     Public Sub StoreReadListUpdateDelete(manager As Type)
-        ManagerRoundTrip.Run(manager)
+        Records.RoundTrip(manager)
     End Sub
 
     <Theory>
@@ -33,12 +33,8 @@ Public Class ChartTests
     <InlineData(GetType(Cg_custom_detailManager))>
     <InlineData(GetType(Tooth_stateManager))>
     Public Sub NextSeqIsOneAboveTheHighestLiveSeq(manager As Type)
-        ManagerRoundTrip.AssertNextSeq(manager, Function() CInt(manager.GetMethod("GetNewSEQ").Invoke(Nothing, Nothing)))
+        Records.AssertNextSeq(manager, Function() CInt(manager.GetMethod("GetNewSEQ").Invoke(Nothing, Nothing)))
     End Sub
-
-    Private Function Stored(manager As Type, change As Action(Of Object)) As Object
-        Return ManagerRoundTrip.Store(manager, 1, change)
-    End Function
 
     ''' <summary>
     ''' A custom chart: the live columns of a layout by seq, a patient's live values by layout and
@@ -47,67 +43,39 @@ Public Class ChartTests
     ''' </summary>
     <Fact>
     Public Sub CustomChartOfAPatient()
-        Dim layoutA As Business.Cg_layout = Stored(GetType(Cg_layoutManager), Nothing)
-        Dim layoutB As Business.Cg_layout = Stored(GetType(Cg_layoutManager), Nothing)
-        Dim column = Function(seq As Integer, state As Enums.DataState) Stored(GetType(Cg_columnManager), Sub(b)
-                                                                                                            b.Layout_id = layoutA.Layout_id
-                                                                                                            b.Seq = seq
-                                                                                                            b.Data_state = state
-                                                                                                        End Sub)
-        Dim second As Business.Cg_column = column(2, Enums.DataState.Fixed)
-        Dim first As Business.Cg_column = column(1, Enums.DataState.Unfixed)
-        column(0, Enums.DataState.Deleted)
-        Assert.Equal({first.Column_id, second.Column_id}, Cg_columnManager.GetByLayoutID(layoutA.Layout_id).Select(Function(c) c.Column_id))
+        Dim layouts = Records.Rows(GetType(Cg_layoutManager), Nothing, "Seq", {1}, {2})
+        Dim a As Integer = layouts(0).Layout_id, b As Integer = layouts(1).Layout_id
+        Dim columns = Records.Rows(GetType(Cg_columnManager), Nothing, "Layout_id Seq Data_state", {a, 2, Enums.DataState.Fixed}, {a, 1, Enums.DataState.Unfixed}, {a, 0, Enums.DataState.Deleted})
+        Assert.Equal(Records.Ids({columns(1), columns(0)}), Records.Ids(Cg_columnManager.GetByLayoutID(a)))
 
-        Dim value = Function(layout As Integer, row As Integer, state As Enums.DataState) Stored(GetType(Cg_valueManager), Sub(b)
-                                                                                                                             b.Patient_id = 420001
-                                                                                                                             b.Layout_id = layout
-                                                                                                                             b.Column_id = first.Column_id
-                                                                                                                             b.Row_no = row
-                                                                                                                             b.Data_state = state
-                                                                                                                         End Sub)
-        Dim b1 As Business.Cg_value = value(layoutB.Layout_id, 1, Enums.DataState.Fixed)
-        Dim a2 As Business.Cg_value = value(layoutA.Layout_id, 2, Enums.DataState.Fixed)
-        Dim a1 As Business.Cg_value = value(layoutA.Layout_id, 1, Enums.DataState.Fixed)
-        value(layoutA.Layout_id, 0, Enums.DataState.Deleted)
-        value(layoutA.Layout_id + layoutB.Layout_id, 0, Enums.DataState.Deleted)
+        Dim column As Integer = columns(1).Column_id
+        Dim values = Records.Rows(GetType(Cg_valueManager), "patient_id = 420001", "Patient_id Layout_id Column_id Row_no Data_state",
+                          {420001, b, column, 1, Enums.DataState.Fixed}, {420001, a, column, 2, Enums.DataState.Fixed}, {420001, a, column, 1, Enums.DataState.Fixed},
+                          {420001, a, column, 0, Enums.DataState.Deleted}, {420001, a + b, column, 0, Enums.DataState.Deleted})
+        Dim list = Cg_valueManager.GetByPatientID(420001)
+        Assert.Equal(Records.Ids({values(2), values(1), values(0)}), Records.Ids(list))
+        Records.AssertSameValues(values(2), list(0))
+        Dim used = Cg_valueManager.GetCgLayoutByPatientID(420001)
+        Assert.Equal(Records.Ids(layouts), Records.Ids(used))
+        Records.AssertSameValues(layouts(0), used(0))
+        Assert.Equal(3, Cg_valueManager.CountByColumnID(column))
 
-        Dim values = Cg_valueManager.GetByPatientID(420001)
-        Assert.Equal({a1.Value_id, a2.Value_id, b1.Value_id}, values.Select(Function(v) v.Value_id))
-        ManagerRoundTrip.AssertSameValues(a1, values(0))
-        Dim layouts = Cg_valueManager.GetCgLayoutByPatientID(420001)
-        Assert.Equal({layoutA.Layout_id, layoutB.Layout_id}, layouts.Select(Function(l) l.Layout_id))
-        ManagerRoundTrip.AssertSameValues(layoutA, layouts(0))
-        Assert.Equal(3, Cg_valueManager.CountByColumnID(first.Column_id))
-
-        Dim custom = Function(basis As Integer, seq As Integer) Stored(GetType(Cg_custom_layoutManager), Sub(b)
-                                                                                                            b.Basis_sheet_id = basis
-                                                                                                            b.Seq = seq
-                                                                                                        End Sub)
-        Dim onB As Business.Cg_custom_layout = custom(layoutB.Layout_id, 1)
-        Dim onA As Business.Cg_custom_layout = custom(layoutA.Layout_id, 2)
-        custom(layoutA.Layout_id + layoutB.Layout_id, 0)
-        Dim customs = Cg_custom_layoutManager.GetByPatientID(420001)
-        Assert.Equal({onB.Custom_layout_id, onA.Custom_layout_id}, customs.Select(Function(c) c.Custom_layout_id))
-        ManagerRoundTrip.AssertSameValues(onB, customs(0))
+        Dim customs = Records.Rows(GetType(Cg_custom_layoutManager), Nothing, "Basis_sheet_id Seq", {b, 1}, {a, 2}, {a + b, 0})
+        Dim based = Cg_custom_layoutManager.GetByPatientID(420001)
+        Assert.Equal(Records.Ids({customs(0), customs(1)}), Records.Ids(based))
+        Records.AssertSameValues(customs(0), based(0))
     End Sub
 
     <Fact>
     Public Sub CustomLayoutDetailsComeBySeqUntilSoftDeleted()
-        Dim detail = Function(layout As Integer, seq As Integer) Stored(GetType(Cg_custom_detailManager), Sub(b)
-                                                                                                             b.Custom_layout_id = layout
-                                                                                                             b.Seq = seq
-                                                                                                         End Sub)
-        Dim second As Business.Cg_custom_detail = detail(420011, 2)
-        Dim first As Business.Cg_custom_detail = detail(420011, 1)
-        Dim other As Business.Cg_custom_detail = detail(420012, 1)
+        Dim d = Records.Rows(GetType(Cg_custom_detailManager), "custom_layout_id IN (420011, 420012)", "Custom_layout_id Seq", {420011, 2}, {420011, 1}, {420012, 1})
         Dim details = Cg_custom_detailManager.GetByCustomLayoutID(420011)
-        Assert.Equal({first.Custom_detail_id, second.Custom_detail_id}, details.Select(Function(d) d.Custom_detail_id))
-        ManagerRoundTrip.AssertSameValues(first, details(0))
+        Assert.Equal(Records.Ids({d(1), d(0)}), Records.Ids(details))
+        Records.AssertSameValues(d(1), details(0))
 
         Cg_custom_detailManager.SoftDeleteByCgCustomLayoutID(420011)
         Assert.Empty(Cg_custom_detailManager.GetByCustomLayoutID(420011))
-        Assert.Equal(Enums.DataState.Deleted, Cg_custom_detailManager.GetByWhere("custom_detail_id = " & first.Custom_detail_id).Single().Data_state)
+        Assert.Equal(Enums.DataState.Deleted, Cg_custom_detailManager.GetByWhere("custom_detail_id = " & d(0).Custom_detail_id).Single().Data_state)
         Assert.Single(Cg_custom_detailManager.GetByCustomLayoutID(420012))
     End Sub
 
@@ -115,14 +83,14 @@ Public Class ChartTests
     Public Sub CustomChartValueSearchViewJoinsThePatient()
         Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Medical_no = "420021", .Last_name = "美容", .First_name = "花"}
         PatientManager.Insert(patient)
-        Dim value As Business.Cg_value = Stored(GetType(Cg_valueManager), Sub(b) b.Patient_id = patient.Patient_id)
+        Dim value As Business.Cg_value = Records.Rows(GetType(Cg_valueManager), Nothing, "Patient_id", {patient.Patient_id})(0)
         Dim where As String = "patient_id = " & patient.Patient_id
 
         Dim view = Cg_value_search_viewManager.GetByPrimaryKey(value.Value_id)
-        ManagerRoundTrip.AssertSameValues(value, view)
+        Records.AssertSameValues(value, view)
         Assert.Equal({"420021", "美容 花"}, {view.Medical_no, view.Patient_name})
-        ManagerRoundTrip.AssertSameValues(value, Cg_value_search_viewManager.GetByWhere(where).Single())
-        ManagerRoundTrip.AssertSameValues(value, Cg_value_search_viewManager.GetTableByWhere(where).Rows(0))
+        Records.AssertSameValues(value, Cg_value_search_viewManager.GetByWhere(where).Single())
+        Records.AssertSameValues(value, Cg_value_search_viewManager.GetTableByWhere(where).Rows(0))
         Assert.Equal(1, Cg_value_search_viewManager.CountByWhere(where))
     End Sub
 
@@ -134,65 +102,48 @@ Public Class ChartTests
     Public Sub DentalFormulaAndItsSearchView()
         Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Last_name = "歯科", .First_name = "一郎"}
         PatientManager.Insert(patient)
-        Dim doctor As Business.Staff = Stored(GetType(StaffManager), Nothing)
-        Dim hygienist As Business.Staff = Stored(GetType(StaffManager), Nothing)
-        Dim places = GetType(Models.Dental_formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(Integer) AndAlso (p.Name.StartsWith("Tooth_") OrElse p.Name.StartsWith("Gum_"))).ToList()
-        Dim states = places.ToDictionary(Function(p) p.Name, Function(p) DirectCast(Stored(GetType(Tooth_stateManager), Sub(b) b.Tooth_state_code = "歯" & p.Name), Business.Tooth_state).Tooth_state_id)
-        Dim formula = Function(examined As Date, state As Enums.DataState) DirectCast(Stored(GetType(Dental_formulaManager), Sub(b)
-                                                                                                                            b.Patient_id = patient.Patient_id
-                                                                                                                            b.Examination_date = examined
-                                                                                                                            b.Data_state = state
-                                                                                                                            b.Doctor_id = doctor.Staff_id
-                                                                                                                            b.Hygienist_id = hygienist.Staff_id
-                                                                                                                            places.ForEach(Sub(p) p.SetValue(b, states(p.Name)))
-                                                                                                                        End Sub), Business.Dental_formula)
-        Dim later = formula(#2026-03-02#, Enums.DataState.Fixed)
-        Dim earlier = formula(#2026-03-01#, Enums.DataState.Unfixed)
-        formula(#2026-03-03#, Enums.DataState.Deleted)
-        Assert.Equal({earlier.Dental_formula_id, later.Dental_formula_id}, Dental_formulaManager.GetByPatient(patient.Patient_id).Select(Function(d) d.Dental_formula_id))
+        Dim staff = Records.Rows(GetType(StaffManager), Nothing, "Staff_name", {"歯科医"}, {"衛生士"})
+        Dim f = Records.Rows(GetType(Dental_formulaManager), Nothing, "Patient_id Examination_date Doctor_id Hygienist_id Data_state",
+                     {patient.Patient_id, #2026-03-02#, staff(0).Staff_id, staff(1).Staff_id, Enums.DataState.Fixed},
+                     {patient.Patient_id, #2026-03-01#, staff(0).Staff_id, staff(1).Staff_id, Enums.DataState.Unfixed},
+                     {patient.Patient_id, #2026-03-03#, staff(0).Staff_id, staff(1).Staff_id, Enums.DataState.Deleted})
+        Assert.Equal(Records.Ids({f(1), f(0)}), Records.Ids(Dental_formulaManager.GetByPatient(patient.Patient_id)))
 
-        Dim view = Dental_formula_search_viewManager.GetByPrimaryKey(later.Dental_formula_id)
-        ManagerRoundTrip.AssertSameValues(later, view)
-        Assert.Equal({"歯科 一郎", doctor.Staff_name, hygienist.Staff_name}, {view.Patient_name, view.Doctor_name, view.Hygienist_name})
-        Dim wrong = places.Where(Function(p) Not Object.Equals("歯" & p.Name, view.GetType().GetProperty(p.Name & "_code").GetValue(view))).Select(Function(p) p.Name)
-        Assert.Empty(wrong)
-        Dim where As String = "dental_formula_id = " & later.Dental_formula_id
-        ManagerRoundTrip.AssertSameValues(later, Dental_formula_search_viewManager.GetByWhere(where).Single())
-        ManagerRoundTrip.AssertSameValues(later, Dental_formula_search_viewManager.GetTableByWhere(where).Rows(0))
+        ' Each tooth and gum place of the formula gets a tooth state of its own.
+        Dim formula As Business.Dental_formula = f(0)
+        Dim places = GetType(Models.Dental_formula).GetProperties().Where(Function(p) p.PropertyType Is GetType(Integer) AndAlso (p.Name.StartsWith("Tooth_") OrElse p.Name.StartsWith("Gum_"))).Select(Function(p) p.Name).ToList()
+        For Each place As String In places
+            CallByName(formula, place, CallType.Let, Records.Rows(GetType(Tooth_stateManager), Nothing, "Tooth_state_code", {"歯" & place})(0).Tooth_state_id)
+        Next
+        Dental_formulaManager.Update(formula)
+
+        Dim view = Dental_formula_search_viewManager.GetByPrimaryKey(formula.Dental_formula_id)
+        Records.AssertSameValues(formula, view)
+        Assert.Equal({"歯科 一郎", "歯科医", "衛生士"}, {view.Patient_name, view.Doctor_name, view.Hygienist_name})
+        Assert.Equal(places.Select(Function(p) "歯" & p), places.Select(Function(p) CStr(CallByName(view, p & "_code", CallType.Get))))
+        Dim where As String = "dental_formula_id = " & formula.Dental_formula_id
+        Records.AssertSameValues(formula, Dental_formula_search_viewManager.GetByWhere(where).Single())
+        Records.AssertSameValues(formula, Dental_formula_search_viewManager.GetTableByWhere(where).Rows(0))
         Assert.Equal(1, Dental_formula_search_viewManager.CountByWhere(where))
     End Sub
 
     <Fact>
     Public Sub ToothStatesOfAKindValidOnADayComeBySeq()
-        Dim state = Function(kind As Enums.ToothStateKbn, seq As Integer, expires As Date, data As Enums.DataState) Stored(GetType(Tooth_stateManager), Sub(b)
-                                                                                                                                                         b.Tooth_state_kbn = kind
-                                                                                                                                                         b.Tooth_state_name = "420031"
-                                                                                                                                                         b.Seq = seq
-                                                                                                                                                         b.Expire_date = expires
-                                                                                                                                                         b.Data_state = data
-                                                                                                                                                     End Sub)
-        Dim second As Business.Tooth_state = state(Enums.ToothStateKbn.Gum, 2, Nothing, Enums.DataState.Fixed)
-        Dim first As Business.Tooth_state = state(Enums.ToothStateKbn.Gum, 1, #2026-03-31#, Enums.DataState.Fixed)
-        state(Enums.ToothStateKbn.Gum, 0, #2026-03-30#, Enums.DataState.Fixed)
-        state(Enums.ToothStateKbn.Gum, 0, Nothing, Enums.DataState.Deleted)
-        state(Enums.ToothStateKbn.Tooth, 0, Nothing, Enums.DataState.Fixed)
+        Dim t = Records.Rows(GetType(Tooth_stateManager), "tooth_state_name = '420031'", "Tooth_state_name Tooth_state_kbn Seq Expire_date Data_state",
+                     {"420031", Enums.ToothStateKbn.Gum, 2, Nothing, Enums.DataState.Fixed}, {"420031", Enums.ToothStateKbn.Gum, 1, #2026-03-31#, Enums.DataState.Fixed},
+                     {"420031", Enums.ToothStateKbn.Gum, 0, #2026-03-30#, Enums.DataState.Fixed}, {"420031", Enums.ToothStateKbn.Gum, 0, Nothing, Enums.DataState.Deleted},
+                     {"420031", Enums.ToothStateKbn.Tooth, 0, Nothing, Enums.DataState.Fixed})
 
-        Dim mine = Tooth_stateManager.GetByValidToothStateKbn(#2026-03-31#, Enums.ToothStateKbn.Gum).Where(Function(t) t.Tooth_state_name = "420031")
-        Assert.Equal({first.Tooth_state_id, second.Tooth_state_id}, mine.Select(Function(t) t.Tooth_state_id))
+        Dim mine = Tooth_stateManager.GetByValidToothStateKbn(#2026-03-31#, Enums.ToothStateKbn.Gum).Where(Function(x) x.Tooth_state_name = "420031")
+        Assert.Equal(Records.Ids({t(1), t(0)}), Records.Ids(mine))
     End Sub
 
     <Fact>
     Public Sub GlassesSeqCountsPerPatientAndExaminationDate()
+        Prescription_glassesManager.DeleteByWhere("patient_id = 420041")
         Assert.Equal(1, Prescription_glassesManager.GetNewSeq(420041, #2026-03-05#))
-        For Each c As Object() In {New Object() {420041, #2026-03-05#, 3, Enums.DataState.Fixed}, New Object() {420041, #2026-03-05#, 9, Enums.DataState.Deleted},
-                                   New Object() {420041, #2026-03-06#, 7, Enums.DataState.Fixed}, New Object() {420042, #2026-03-05#, 8, Enums.DataState.Fixed}}
-            Stored(GetType(Prescription_glassesManager), Sub(b)
-                                                              b.Patient_id = c(0)
-                                                              b.Examination_date = c(1)
-                                                              b.Prescription_glasses_seq = c(2)
-                                                              b.Data_state = c(3)
-                                                          End Sub)
-        Next
+        Records.Rows(GetType(Prescription_glassesManager), Nothing, "Patient_id Examination_date Prescription_glasses_seq Data_state",
+             {420041, #2026-03-05#, 3, Enums.DataState.Fixed}, {420041, #2026-03-05#, 9, Enums.DataState.Deleted}, {420041, #2026-03-06#, 7, Enums.DataState.Fixed}, {420042, #2026-03-05#, 8, Enums.DataState.Fixed})
         Assert.Equal(4, Prescription_glassesManager.GetNewSeq(420041, #2026-03-05#))
     End Sub
 

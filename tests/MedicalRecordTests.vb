@@ -18,7 +18,7 @@ Public Class MedicalRecordTests
     <InlineData(GetType(Symptom_templateManager))>
     <InlineData(GetType(Diagnosis_templateManager))>
     Public Sub StoreReadListUpdateDelete(manager As Type)
-        ManagerRoundTrip.Run(manager)
+        Records.RoundTrip(manager)
     End Sub
 
     <Theory>
@@ -28,49 +28,30 @@ Public Class MedicalRecordTests
     <InlineData(GetType(Symptom_templateManager))>
     <InlineData(GetType(Diagnosis_templateManager))>
     Public Sub NextSeqIsOneAboveTheHighestLiveSeq(manager As Type)
-        ManagerRoundTrip.AssertNextSeq(manager, Function() CInt(manager.GetMethod("GetNewSEQ").Invoke(Nothing, Nothing)))
+        Records.AssertNextSeq(manager, Function() CInt(manager.GetMethod("GetNewSEQ").Invoke(Nothing, Nothing)))
     End Sub
-
-    Private Function Category(seed As Integer, Optional change As Action(Of Object) = Nothing) As Business.Medical_record_category
-        Return ManagerRoundTrip.Store(GetType(Medical_record_categoryManager), seed, change)
-    End Function
-
-    Private Function Record(patient As Integer, categoryId As Integer, seq As Integer, Optional state As Enums.DataState = Enums.DataState.Fixed) As Business.Medicalrecord
-        Return ManagerRoundTrip.Store(GetType(MedicalrecordManager), 1, Sub(b)
-                                                                             b.Patient_id = patient
-                                                                             b.Medicalrecord_category_id = categoryId
-                                                                             b.Seq = seq
-                                                                             b.Data_state = state
-                                                                         End Sub)
-    End Function
 
     <Fact>
     Public Sub RecordsOfAPatientComeByCategorySeqThenSeq()
-        Dim late As Integer = Category(1, Sub(b) b.Seq = 20).Medical_record_category_id
-        Dim early As Integer = Category(1, Sub(b) b.Seq = 10).Medical_record_category_id
-        Dim r1 = Record(410001, late, 1)
-        Dim r2 = Record(410001, early, 2)
-        Dim r3 = Record(410001, early, 1)
-        Dim r4 = Record(410001, 0, 0)
-        Record(410001, early, 3, Enums.DataState.Deleted)
-        Record(410002, early, 1)
+        Dim c = Records.Rows(GetType(Medical_record_categoryManager), Nothing, "Seq", {20}, {10})
+        Dim late As Integer = c(0).Medical_record_category_id, early As Integer = c(1).Medical_record_category_id
+        Dim r = Records.Rows(GetType(MedicalrecordManager), "patient_id = 410001", "Patient_id Medicalrecord_category_id Seq Data_state",
+                     {410001, late, 1, Enums.DataState.Fixed}, {410001, early, 2, Enums.DataState.Fixed}, {410001, early, 1, Enums.DataState.Fixed}, {410001, 0, 0, Enums.DataState.Fixed},
+                     {410001, early, 3, Enums.DataState.Deleted}, {410002, early, 1, Enums.DataState.Fixed})
 
         Dim list As List(Of Business.Medicalrecord) = MedicalrecordManager.GetByPatientID(410001)
-        Assert.Equal({r3.Medicalrecord_id, r2.Medicalrecord_id, r1.Medicalrecord_id, r4.Medicalrecord_id}, list.Select(Function(r) r.Medicalrecord_id))
-        ManagerRoundTrip.AssertSameValues(r3, list(0))
+        Assert.Equal(Records.Ids({r(2), r(1), r(0), r(3)}), Records.Ids(list))
+        Records.AssertSameValues(r(2), list(0))
     End Sub
 
     <Fact>
     Public Sub RecordsOfACategoryMatchTheFirstDateAndNextSeqIsAboveThePatientsHighest()
+        MedicalrecordManager.DeleteByWhere("patient_id = 410011")
         Assert.Equal(1, MedicalrecordManager.GetNewSEQByWhere("patient_id = 410011"))
-        Dim first = Record(410011, 7, 1)
-        Dim other = Record(410011, 7, 5)
-        other.First_date = first.First_date.AddDays(1)
-        MedicalrecordManager.Update(other)
-        Record(410011, 8, 2)
+        Dim r = Records.Rows(GetType(MedicalrecordManager), Nothing, "Patient_id Medicalrecord_category_id Seq First_date",
+                     {410011, 7, 1, #2026-03-05 09:30#}, {410011, 7, 5, #2026-03-06 09:30#}, {410011, 8, 2, #2026-03-05 09:30#})
 
-        Dim list As List(Of Business.Medicalrecord) = MedicalrecordManager.GetByCategory(410011, 7, first.First_date)
-        ManagerRoundTrip.AssertSameValues(first, list.Single())
+        Records.AssertSameValues(r(0), MedicalrecordManager.GetByCategory(410011, 7, #2026-03-05 09:30#).Single())
         Assert.Equal(6, MedicalrecordManager.GetNewSEQByWhere("patient_id = 410011"))
     End Sub
 
@@ -80,18 +61,12 @@ Public Class MedicalRecordTests
     ''' </summary>
     <Fact>
     Public Sub TodaysUpdatesAreCountedByInsuranceFlagOfTheCategory()
-        Dim insurance As Integer = Category(1, Sub(b) b.Insurance_flag = True).Medical_record_category_id
-        Dim own As Integer = Category(1, Sub(b) b.Insurance_flag = False).Medical_record_category_id
+        Dim c = Records.Rows(GetType(Medical_record_categoryManager), Nothing, "Insurance_flag", {True}, {False})
+        Dim insurance As Integer = c(0).Medical_record_category_id, own As Integer = c(1).Medical_record_category_id
         For Each manager As Type In {GetType(MedicalrecordManager), GetType(Medicalrecord72Manager)}
-            For Each c As Object() In {New Object() {insurance, Date.Now, Enums.DataState.Fixed}, New Object() {insurance, Date.Today.AddMinutes(-1), Enums.DataState.Fixed},
-                                       New Object() {insurance, Date.Now, Enums.DataState.Deleted}, New Object() {own, Date.Now, Enums.DataState.Unfixed}}
-                ManagerRoundTrip.Store(manager, 1, Sub(b)
-                                                       b.Patient_id = 410021
-                                                       b.Medicalrecord_category_id = c(0)
-                                                       b.Update_date = c(1)
-                                                       b.Data_state = c(2)
-                                                   End Sub)
-            Next
+            Records.Rows(manager, "patient_id = 410021", "Patient_id Medicalrecord_category_id Update_date Data_state",
+                 {410021, insurance, Date.Now, Enums.DataState.Fixed}, {410021, insurance, Date.Today.AddMinutes(-1), Enums.DataState.Fixed},
+                 {410021, insurance, Date.Now, Enums.DataState.Deleted}, {410021, own, Date.Now, Enums.DataState.Unfixed})
         Next
         Assert.Equal(1, MedicalrecordManager.CountByTodaysUpdate(410021, True))
         Assert.Equal(1, MedicalrecordManager.CountByTodaysUpdate(410021, False))
@@ -103,11 +78,11 @@ Public Class MedicalRecordTests
 
     <Fact>
     Public Sub Medicalrecord72ShortReadsCarryTheirColumns()
-        Dim biz As Business.Medicalrecord72 = ManagerRoundTrip.Store(GetType(Medicalrecord72Manager), 1, Nothing)
+        Dim biz As Business.Medicalrecord72 = Records.Store(GetType(Medicalrecord72Manager))
         Dim where As String = "medicalrecord72_id = " & biz.Medicalrecord72_id
         Dim v = Medicalrecord72Manager.GetByWhereV(where).Single()
-        Assert.Equal({biz.Medicalrecord72_id, biz.Medicalrecord_category_id, biz.Doctor}, {v.Medicalrecord72_id, v.Medicalrecord_category_id, v.Doctor})
-        Assert.Equal(biz.Examination_date, v.Examination_date)
+        Assert.Equal({CObj(biz.Medicalrecord72_id), biz.Medicalrecord_category_id, biz.Examination_date, biz.Doctor},
+                     {CObj(v.Medicalrecord72_id), v.Medicalrecord_category_id, v.Examination_date, v.Doctor})
         Dim v2 = Medicalrecord72Manager.GetByWhereV2(where).Single()
         Assert.Equal({biz.Medicalrecord_category_id, biz.Hide_flag}, {v2.Medicalrecord_category_id, v2.Hide_flag})
         Assert.Equal(1, Medicalrecord72Manager.CountByWhereV(where))
@@ -121,27 +96,24 @@ Public Class MedicalRecordTests
     Public Sub SearchViewsJoinPatientAndCategory()
         Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Last_name = "診療", .First_name = "録子"}
         PatientManager.Insert(patient)
-        Dim cat = Category(1)
-        Dim change As Action(Of Object) = Sub(b)
-                                              b.Patient_id = patient.Patient_id
-                                              b.Medicalrecord_category_id = cat.Medical_record_category_id
-                                          End Sub
-        Dim record As Business.Medicalrecord = ManagerRoundTrip.Store(GetType(MedicalrecordManager), 1, change)
-        Dim record72 As Business.Medicalrecord72 = ManagerRoundTrip.Store(GetType(Medicalrecord72Manager), 1, change)
+        Dim cat As Business.Medical_record_category = Records.Store(GetType(Medical_record_categoryManager))
+        Dim values As Object() = {patient.Patient_id, cat.Medical_record_category_id}
+        Dim record As Business.Medicalrecord = Records.Rows(GetType(MedicalrecordManager), Nothing, "Patient_id Medicalrecord_category_id", values)(0)
+        Dim record72 As Business.Medicalrecord72 = Records.Rows(GetType(Medicalrecord72Manager), Nothing, "Patient_id Medicalrecord_category_id", values)(0)
         Dim where As String = "patient_id = " & patient.Patient_id
 
         Dim view = Medicalrecord_search_viewManager.GetByPrimaryKey(record.Medicalrecord_id)
-        ManagerRoundTrip.AssertSameValues(record, view)
+        Records.AssertSameValues(record, view)
         Assert.Equal({"診療 録子", cat.Medical_record_category_name}, {view.Patient_name, view.Medicalrecord_category_name})
-        ManagerRoundTrip.AssertSameValues(record, Medicalrecord_search_viewManager.GetByWhere(where).Single())
-        ManagerRoundTrip.AssertSameValues(record, Medicalrecord_search_viewManager.GetTableByWhere(where).Rows(0))
+        Records.AssertSameValues(record, Medicalrecord_search_viewManager.GetByWhere(where).Single())
+        Records.AssertSameValues(record, Medicalrecord_search_viewManager.GetTableByWhere(where).Rows(0))
         Assert.Equal(1, Medicalrecord_search_viewManager.CountByWhere(where))
 
         Dim view72 = Medicalrecord72_search_viewManager.GetByPrimaryKey(record72.Medicalrecord72_id)
-        ManagerRoundTrip.AssertSameValues(record72, view72)
+        Records.AssertSameValues(record72, view72)
         Assert.Equal({"診療 録子", cat.Medical_record_category_name}, {view72.Patient_name, view72.Medicalrecord_category_name})
-        ManagerRoundTrip.AssertSameValues(record72, Medicalrecord72_search_viewManager.GetByWhere(where).Single())
-        ManagerRoundTrip.AssertSameValues(record72, Medicalrecord72_search_viewManager.GetTableByWhere(where).Rows(0))
+        Records.AssertSameValues(record72, Medicalrecord72_search_viewManager.GetByWhere(where).Single())
+        Records.AssertSameValues(record72, Medicalrecord72_search_viewManager.GetTableByWhere(where).Rows(0))
         Assert.Equal(1, Medicalrecord72_search_viewManager.CountByWhere(where))
 
         record.Data_state = Enums.DataState.Deleted
@@ -151,38 +123,22 @@ Public Class MedicalRecordTests
 
     <Fact>
     Public Sub HistoryComesOldestUpdateFirstAndByFileID()
-        Dim change = Function(updated As Date) New Action(Of Object)(Sub(b)
-                                                                         b.Patient_id = 410031
-                                                                         b.Medicalrecord_category_id = 3
-                                                                         b.Seq = 2
-                                                                         b.Update_date = updated
-                                                                     End Sub)
-        Dim newer As Business.Medicalrecord_history = ManagerRoundTrip.Store(GetType(Medicalrecord_historyManager), 1, change(#2025-02-01#))
-        Dim older As Business.Medicalrecord_history = ManagerRoundTrip.Store(GetType(Medicalrecord_historyManager), 2, change(#2025-01-01#))
-        ManagerRoundTrip.Store(GetType(Medicalrecord_historyManager), 1, Sub(b) b.Patient_id = 410031)
+        Dim h = Records.Rows(GetType(Medicalrecord_historyManager), "patient_id = 410031", "Patient_id Medicalrecord_category_id Seq Update_date File_id",
+                     {410031, 3, 2, #2025-02-01#, 0}, {410031, 3, 2, #2025-01-01#, 410032}, {410031, 3, 1, #2025-01-01#, 0})
 
-        Dim list = Medicalrecord_historyManager.GetByCategoryAndSEQ(410031, 3, 2)
-        Assert.Equal({older.Medicalrecord_history_id, newer.Medicalrecord_history_id}, list.Select(Function(h) h.Medicalrecord_history_id))
-        older.File_id = 410032
-        Medicalrecord_historyManager.Update(older)
-        ManagerRoundTrip.AssertSameValues(older, Medicalrecord_historyManager.GetByFileID(410032))
+        Assert.Equal(Records.Ids({h(1), h(0)}), Records.Ids(Medicalrecord_historyManager.GetByCategoryAndSEQ(410031, 3, 2)))
+        Records.AssertSameValues(h(1), Medicalrecord_historyManager.GetByFileID(410032))
         Assert.Equal(0, Medicalrecord_historyManager.GetByFileID(410033).Medicalrecord_history_id)
     End Sub
 
     <Fact>
     Public Sub LivePagesOfARecordComeInPageOrder()
-        Dim page = Function(number As Integer, state As Enums.DataState) ManagerRoundTrip.Store(GetType(Medicalrecord_pageManager), 1, Sub(b)
-                                                                                                                                      b.Medicalrecord_id = 410041
-                                                                                                                                      b.Page = number
-                                                                                                                                      b.Data_state = state
-                                                                                                                                  End Sub)
-        Dim second As Business.Medicalrecord_page = page(2, Enums.DataState.Fixed)
-        Dim first As Business.Medicalrecord_page = page(1, Enums.DataState.Unfixed)
-        page(3, Enums.DataState.Deleted)
+        Dim p = Records.Rows(GetType(Medicalrecord_pageManager), "medicalrecord_id = 410041", "Medicalrecord_id Page Data_state",
+                     {410041, 2, Enums.DataState.Fixed}, {410041, 1, Enums.DataState.Unfixed}, {410041, 3, Enums.DataState.Deleted})
 
         Dim list = Medicalrecord_pageManager.GetByValidData(410041)
-        Assert.Equal({first.Medicalrecord_page_id, second.Medicalrecord_page_id}, list.Select(Function(p) p.Medicalrecord_page_id))
-        ManagerRoundTrip.AssertSameValues(first, list(0))
+        Assert.Equal(Records.Ids({p(1), p(0)}), Records.Ids(list))
+        Records.AssertSameValues(p(1), list(0))
     End Sub
 
     ''' <summary>
@@ -190,26 +146,19 @@ Public Class MedicalRecordTests
     ''' </summary>
     <Fact>
     Public Sub FixedRemarksComeBySoapCodeThenSeq()
-        Dim remark = Function(soap As Integer, seq As Integer, state As Enums.DataState) ManagerRoundTrip.Store(GetType(Medicalrecord_remarkManager), 1, Sub(b)
-                                                                                                                                                  b.Medicalrecord_id = 410051
-                                                                                                                                                  b.Soap_code = soap
-                                                                                                                                                  b.Seq = seq
-                                                                                                                                                  b.Data_state = state
-                                                                                                                                              End Sub)
-        Dim b2 As Business.Medicalrecord_remark = remark(2, 1, Enums.DataState.Fixed)
-        Dim a2 As Business.Medicalrecord_remark = remark(1, 2, Enums.DataState.Fixed)
-        Dim a1 As Business.Medicalrecord_remark = remark(1, 1, Enums.DataState.Fixed)
-        remark(1, 0, Enums.DataState.Unfixed)
+        Dim r = Records.Rows(GetType(Medicalrecord_remarkManager), "medicalrecord_id = 410051", "Medicalrecord_id Soap_code Seq Data_state",
+                     {410051, 2, 1, Enums.DataState.Fixed}, {410051, 1, 2, Enums.DataState.Fixed}, {410051, 1, 1, Enums.DataState.Fixed}, {410051, 1, 0, Enums.DataState.Unfixed})
 
         Dim list = Medicalrecord_remarkManager.GetByMedicalRecordID(410051)
-        Assert.Equal({a1.Medicalrecord_remark_id, a2.Medicalrecord_remark_id, b2.Medicalrecord_remark_id}, list.Select(Function(r) r.Medicalrecord_remark_id))
-        ManagerRoundTrip.AssertSameValues(a1, list(0))
+        Assert.Equal(Records.Ids({r(2), r(1), r(0)}), Records.Ids(list))
+        Records.AssertSameValues(r(2), list(0))
 
-        Dim where As String = "medicalrecord_remark_id = " & a1.Medicalrecord_remark_id
+        Dim a As Business.Medicalrecord_remark = r(2)
+        Dim where As String = "medicalrecord_remark_id = " & a.Medicalrecord_remark_id
         Dim v = Medicalrecord_remarkManager.GetByWhereV(where).Single()
-        Assert.Equal({CObj(a1.Medicalrecord_id), a1.Plain_text}, {CObj(v.Medicalrecord_id), v.Plain_text})
+        Assert.Equal({CObj(a.Medicalrecord_id), a.Plain_text}, {CObj(v.Medicalrecord_id), v.Plain_text})
         Dim v2 = Medicalrecord_remarkManager.GetByWhereV2(where).Single()
-        Assert.Equal({CObj(a1.Medicalrecord_id), a1.Soap_code, a1.Rtf, a1.File_id, a1.Image_id, a1.Image_width, a1.Image_height, a1.Extra_path},
+        Assert.Equal({CObj(a.Medicalrecord_id), a.Soap_code, a.Rtf, a.File_id, a.Image_id, a.Image_width, a.Image_height, a.Extra_path},
                      {CObj(v2.Medicalrecord_id), v2.Soap_code, v2.Rtf, v2.File_id, v2.Image_id, v2.Image_width, v2.Image_height, v2.Extra_path})
     End Sub
 
@@ -218,21 +167,15 @@ Public Class MedicalRecordTests
     ''' </summary>
     <Fact>
     Public Sub TemplatesOfACategoryAndTheirCachedNames()
-        Dim template = Function(category As Enums.TemplateEnum, seq As Integer, state As Enums.DataState) ManagerRoundTrip.Store(GetType(Medicalrecord_templateManager), 1, Sub(b)
-                                                                                                                                                                  b.Parent_template_id = 410061
-                                                                                                                                                                  b.Category = category
-                                                                                                                                                                  b.Seq = seq
-                                                                                                                                                                  b.Data_state = state
-                                                                                                                                                              End Sub)
-        Dim second As Business.Medicalrecord_template = template(Enums.TemplateEnum.Agreement, 2, Enums.DataState.Fixed)
-        Dim first As Business.Medicalrecord_template = template(Enums.TemplateEnum.Agreement, 1, Enums.DataState.Fixed)
-        Dim other As Business.Medicalrecord_template = template(Enums.TemplateEnum.Other, 0, Enums.DataState.Fixed)
-        template(Enums.TemplateEnum.Agreement, 0, Enums.DataState.Deleted)
+        Dim t = Records.Rows(GetType(Medicalrecord_templateManager), "parent_template_id = 410061", "Parent_template_id Category Seq Data_state",
+                     {410061, Enums.TemplateEnum.Agreement, 2, Enums.DataState.Fixed}, {410061, Enums.TemplateEnum.Agreement, 1, Enums.DataState.Fixed},
+                     {410061, Enums.TemplateEnum.Other, 0, Enums.DataState.Fixed}, {410061, Enums.TemplateEnum.Agreement, 0, Enums.DataState.Deleted})
 
-        Dim mine = Medicalrecord_templateManager.GetByCategory(Enums.TemplateEnum.Agreement).Where(Function(t) t.Parent_template_id = 410061)
-        Assert.Equal({first.Template_id, second.Template_id}, mine.Select(Function(t) t.Template_id))
-        ManagerRoundTrip.AssertSameValues(first, mine.First())
+        Dim mine = Medicalrecord_templateManager.GetByCategory(Enums.TemplateEnum.Agreement).Where(Function(x) x.Parent_template_id = 410061)
+        Assert.Equal(Records.Ids({t(1), t(0)}), Records.Ids(mine))
+        Records.AssertSameValues(t(1), mine.First())
 
+        Dim other As Business.Medicalrecord_template = t(2)
         Assert.Equal(other.Template_name, Cache.GetMedicalrecord_templateName(other.Template_id))
         other.Template_name = "同意書 改"
         Medicalrecord_templateManager.Update(other)
@@ -248,22 +191,15 @@ Public Class MedicalRecordTests
     <Fact>
     Public Sub CategoriesValidOnADaySameNameCheckAndCachedNames()
         Dim name As String = "カルテ区分 410071"
-        Dim open = Category(1, Sub(b)
-                                   b.Expire_date = Nothing
-                                   b.Medical_record_category_name = name
-                               End Sub)
-        Dim until = Category(1, Sub(b) b.Expire_date = #2026-03-31#)
-        Dim gone = Category(1, Sub(b) b.Expire_date = #2026-03-30#)
-        Dim deleted = Category(1, Sub(b) b.Data_state = Enums.DataState.Deleted)
+        Dim c = Records.Rows(GetType(Medical_record_categoryManager), "medical_record_category_name LIKE 'カルテ区分 410071%'", "Medical_record_category_name Expire_date Data_state",
+                     {name, Nothing, Enums.DataState.Fixed}, {name & " 2", #2026-03-31#, Enums.DataState.Fixed}, {name & " 3", #2026-03-30#, Enums.DataState.Fixed}, {name & " 4", Nothing, Enums.DataState.Deleted})
 
-        Dim valid = Medical_record_categoryManager.GetValidAll(#2026-03-31#).Select(Function(c) c.Medical_record_category_id).ToList()
-        Assert.Contains(open.Medical_record_category_id, valid)
-        Assert.Contains(until.Medical_record_category_id, valid)
-        Assert.DoesNotContain(gone.Medical_record_category_id, valid)
-        Assert.DoesNotContain(deleted.Medical_record_category_id, valid)
+        Dim valid = Records.Ids(Medical_record_categoryManager.GetValidAll(#2026-03-31#))
+        Assert.Equal({True, True, False, False}, Records.Ids(c).Select(Function(id) valid.Contains(id)))
 
+        Dim open As Business.Medical_record_category = c(0)
         Assert.Empty(Medical_record_categoryManager.GetByName(open.Medical_record_category_id, name))
-        Assert.Equal(open.Medical_record_category_id, Medical_record_categoryManager.GetByName(0, " " & name & " ").Single().Medical_record_category_id)
+        Assert.Equal(Records.Ids({open}), Records.Ids(Medical_record_categoryManager.GetByName(0, " " & name & " ")))
 
         Assert.Equal(name, Cache.GetMedical_record_categoryName(open.Medical_record_category_id))
         open.Medical_record_category_name = name & " 改"
@@ -273,47 +209,38 @@ Public Class MedicalRecordTests
 
     <Fact>
     Public Sub SoapExpressionsOfAKindComeInSeqOrder()
-        Dim expression = Function(kind As Enums.SoapExpression, seq As Integer) ManagerRoundTrip.Store(GetType(Soap_expressionManager), 1, Sub(b)
-                                                                                                                                       b.Soap_kbn = kind
-                                                                                                                                       b.Seq = seq
-                                                                                                                                       b.Expression = "410081"
-                                                                                                                                   End Sub)
-        Dim second As Business.Soap_expression = expression(Enums.SoapExpression.Impression, 2)
-        Dim first As Business.Soap_expression = expression(Enums.SoapExpression.Impression, 1)
-        expression(Enums.SoapExpression.Diagnostic, 0)
+        Dim e = Records.Rows(GetType(Soap_expressionManager), "expression = '410081'", "Expression Soap_kbn Seq",
+                     {"410081", Enums.SoapExpression.Impression, 2}, {"410081", Enums.SoapExpression.Impression, 1}, {"410081", Enums.SoapExpression.Diagnostic, 0})
 
-        Dim mine = Soap_expressionManager.GetBySoapExpression(Enums.SoapExpression.Impression).Where(Function(e) e.Expression = "410081")
-        Assert.Equal({first.Expression_id, second.Expression_id}, mine.Select(Function(e) e.Expression_id))
+        Dim mine = Soap_expressionManager.GetBySoapExpression(Enums.SoapExpression.Impression).Where(Function(x) x.Expression = "410081")
+        Assert.Equal(Records.Ids({e(1), e(0)}), Records.Ids(mine))
     End Sub
 
     <Fact>
     Public Sub SymptomTemplateLinesComeInSeqOrder()
-        Dim line = Function(seq As Integer, state As Enums.DataState) ManagerRoundTrip.Store(GetType(Symptom_templateManager), 1, Sub(b)
-                                                                                                                               b.Symptom_template_name = "410091"
-                                                                                                                               b.Seq = seq
-                                                                                                                               b.Data_state = state
-                                                                                                                           End Sub)
-        Dim second As Business.Symptom_template = line(2, Enums.DataState.Fixed)
-        Dim first As Business.Symptom_template = line(1, Enums.DataState.Unfixed)
-        line(0, Enums.DataState.Deleted)
+        Dim l = Records.Rows(GetType(Symptom_templateManager), "symptom_template_name = '410091'", "Symptom_template_name Seq Data_state",
+                     {"410091", 2, Enums.DataState.Fixed}, {"410091", 1, Enums.DataState.Unfixed}, {"410091", 0, Enums.DataState.Deleted})
 
-        Dim mine = Symptom_templateManager.GetAll_Line().Where(Function(t) t.Symptom_template_name = "410091")
-        Assert.Equal({first.Symptom_template_id, second.Symptom_template_id}, mine.Select(Function(t) t.Symptom_template_id))
+        Dim mine = Symptom_templateManager.GetAll_Line().Where(Function(x) x.Symptom_template_name = "410091")
+        Assert.Equal(Records.Ids({l(1), l(0)}), Records.Ids(mine))
     End Sub
 
 End Class
 
 ''' <summary>
-''' One record through a Manager's own Insert, GetByPrimaryKey, GetByWhere, GetTableByWhere,
-''' CountByWhere, Update and Delete, as a caller runs them. Every property of the model holds its
-''' own value, and all of them are compared after each write, so a column stored or read under
-''' another name shows.
+''' Records stored and read through the Managers' own Shared methods, for the tests of medical
+''' records, charts and documents. Every property of a stored record holds a value of its own, so
+''' a column stored or read under another name shows when the values are compared.
 ''' </summary>
-Friend Module ManagerRoundTrip
+Friend Module Records
 
-    Public Sub Run(manager As Type)
+    ''' <summary>
+    ''' One record through a Manager's Insert, GetByPrimaryKey, GetByWhere, GetTableByWhere,
+    ''' CountByWhere, Update and Delete, as a caller runs them, all values compared after each write.
+    ''' </summary>
+    Public Sub RoundTrip(manager As Type)
         Dim read As MethodInfo = manager.GetMethod("GetByPrimaryKey")
-        Dim biz As Object = Store(manager, 1, Nothing)
+        Dim biz As Object = Store(manager)
         Dim key As Object() = Keys(read).Select(Function(p) p.GetValue(biz)).ToArray()
         Dim where As Object() = {Keys(read)(0).Name.ToLower() & " = " & Utility.ToSqlValue(key(0))}
         AssertSameValues(biz, read.Invoke(Nothing, key))
@@ -330,12 +257,12 @@ Friend Module ManagerRoundTrip
     End Sub
 
     ''' <summary>
-    ''' Stores, through the Manager's Insert, a record filled from seed and then set by change. The
-    ''' first key comes from the Manager's GetNewID; a table without one gets 499999, cleared first.
+    ''' Stores, through the Manager's Insert, a record filled with values and then set by change.
+    ''' The first key comes from the Manager's GetNewID; a table without one gets 499999, cleared first.
     ''' </summary>
-    Public Function Store(manager As Type, seed As Integer, change As Action(Of Object)) As Object
+    Public Function Store(manager As Type, Optional change As Action(Of Object) = Nothing) As Object
         Dim read As MethodInfo = manager.GetMethod("GetByPrimaryKey")
-        Dim biz As Object = Fill(Activator.CreateInstance(read.ReturnType), seed, Keys(read))
+        Dim biz As Object = Fill(Activator.CreateInstance(read.ReturnType), 1, Keys(read))
         Dim newId As MethodInfo = manager.GetMethod("GetNewID", Type.EmptyTypes)
         If newId Is Nothing Then
             Keys(read)(0).SetValue(biz, 499999)
@@ -349,21 +276,35 @@ Friend Module ManagerRoundTrip
     End Function
 
     ''' <summary>
+    ''' Clears the Manager's rows that meet clear (unless Nothing), then stores one row for each set
+    ''' of values, given to the properties that columns names (separated by spaces).
+    ''' </summary>
+    Public Function Rows(manager As Type, clear As String, columns As String, ParamArray values As Object()()) As Object()
+        If clear IsNot Nothing Then manager.GetMethod("DeleteByWhere").Invoke(Nothing, {clear})
+        Dim names As String() = columns.Split(" "c)
+        Return values.Select(Function(v) Store(manager, Sub(b)
+                                                            For k As Integer = 0 To names.Length - 1
+                                                                CallByName(b, names(k), CallType.Let, v(k))
+                                                            Next
+                                                        End Sub)).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' The ids (PrimaryID) of records, in their order.
+    ''' </summary>
+    Public Function Ids(records As IEnumerable) As Object()
+        Return records.Cast(Of Model).Select(Function(b) CObj(b.PrimaryID)).ToArray()
+    End Function
+
+    ''' <summary>
     ''' The next seq a Manager hands out is one above the highest seq of its live rows: a deleted
     ''' row with a higher seq does not count. (A live row is stored first: several of these
     ''' queries fail on a table without one.)
     ''' </summary>
     Public Sub AssertNextSeq(manager As Type, nextSeq As Func(Of Integer))
-        Store(manager, 1, Sub(b) b.Data_state = Enums.DataState.Fixed)
+        Rows(manager, Nothing, "Data_state", {Enums.DataState.Fixed})
         Dim seq As Integer = nextSeq() + 10
-        Store(manager, 1, Sub(b)
-                              b.Seq = seq
-                              b.Data_state = Enums.DataState.Fixed
-                          End Sub)
-        Store(manager, 1, Sub(b)
-                              b.Seq = seq + 10
-                              b.Data_state = Enums.DataState.Deleted
-                          End Sub)
+        Rows(manager, Nothing, "Seq Data_state", {seq, Enums.DataState.Fixed}, {seq + 10, Enums.DataState.Deleted})
         Assert.Equal(seq + 1, nextSeq())
     End Sub
 
