@@ -297,12 +297,12 @@ Public NotInheritable Class Patient_numbering_commonManager
 			'カルテNo採番：Detaベースではない場合の採番例（920400000001）
 			Dim curentDate As String = Common.Cache.CurrentTimeStamp.ToString("yyMMdd")
 			sql.Append("SELECT COALESCE(MAX(medical_no), '0')")
-			sql.Append(" FROM patient")
+			sql.Append(" FROM patient_numbering_common")
 			sql.Append(" WHERE medical_no IS NOT NULL AND medical_no <> ''")
 			sql.Append(String.Format(" AND left(medical_no,6) = {0}",FENDAZA.Common.Utility.ToSqlValue(curentDate)))
 			sql.Append(String.Format(" AND data_state <> '{0}'", FENDAZA.Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
 
-			nextNO = CDec(FENDAZA.Common.DataHandler.GetScalar(sql.ToString))
+			nextNO = CDec(FENDAZA.Common.DataHandlerCommon.GetScalar(sql.ToString))
 
 			Dim maxValue As String = String.Concat(curentDate, String.Empty.PadLeft(FENDAZA.Common.Cache.Clinic.Medical_no_digits - 6, "9"))
 			If nextNO >= maxValue Then
