@@ -84,6 +84,8 @@ Public Class CommonDbTests
         Assert.Equal("00000501", Patient_numbering_commonManager.GetNewMedicalNo())
         Number("00000123")
         Number("00000900", Enums.DataState.Deleted)
+        Number("")
+        Assert.Equal(1, Patient_numbering_commonManager.CountByMedicalNo())
         Assert.Equal("00000124", Patient_numbering_commonManager.GetNewMedicalNo())
         Number("99999999")
         Assert.Throws(Of ApplicationException)(Function() Patient_numbering_commonManager.GetNewMedicalNo())

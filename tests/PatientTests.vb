@@ -114,12 +114,17 @@ Public Class PatientTests
 
     <Fact>
     Public Sub NewMedicalNoIsTheHighestLiveNumberPlusOnePaddedToTheClinicDigits()
+        ClinicManager.DeleteByWhere("base_id = " & Cache.CurrentBaseID())
+        Cache.Invalidate(Domains.Clinic)
+        Assert.Throws(Of Exception)(Function() PatientManager.GetNewMedicalNo())
         UseClinic(6, 501)
         ClearMedicalNos()
         Assert.Equal("000501", PatientManager.GetNewMedicalNo())
         NewPatient("000123")
         NewPatient("000100")
         NewPatient("000900", Enums.DataState.Deleted)
+        NewPatient("")
+        Assert.Equal(2, PatientManager.CountByMedicalNo())
         Assert.Equal("000124", PatientManager.GetNewMedicalNo())
         NewPatient("999999")
         Assert.Throws(Of ApplicationException)(Function() PatientManager.GetNewMedicalNo())
