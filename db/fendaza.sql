@@ -7245,45 +7245,21 @@ LEFT JOIN staff_job j2 ON j2.staff_job_id = s2.position_id;
 -- Inspection data with the patient columns and names of patient_search_view.
 CREATE VIEW inspection_data_search_view AS
 SELECT i.*,
-       p.medical_no, (p.last_name || ' '::text) || p.first_name AS patient_name,
-       (p.last_name_kana || ' '::text) || p.first_name_kana AS patient_name_kana,
-       p.marriage_flag, p.birth_name, p.receipt_name, p.sex_kbn, p.birth_date, p.age,
+       p.medical_no, p.patient_name, p.patient_name_kana, p.marriage_flag, p.birth_name, p.receipt_name, p.sex_kbn, p.birth_date, p.age,
        p.home_phone, p.contactable_home_phone_flag, p.mobile_phone, p.contactable_mobile_phone_flag,
        p.fax, p.contactable_fax_flag, p.call_by_kbn, p.call_by_memo,
        p.mail_personal, p.mail_personal_allowed_flag, p.mail_mobile, p.mail_mobile_allowed_flag,
        p.zip_code_home, p.address_home1, p.address_home2, p.dm_home_flag,
        p.other_name, p.zip_code_other, p.address_other1, p.address_other2, p.dm_other_flag,
-       p.first_visit_date, p.precautions, gp.gpcode_name AS occupation_name,
-       p.death_flag, p.death_date, p.point_member_flag,
-       (pi.last_name || ' '::text) || pi.first_name AS introduce_name,
-       sp1.special_note_name AS special_name1, sp2.special_note_name AS special_name2, sp3.special_note_name AS special_name3,
-       p.height, p.weight, p.blood_rhway_kbn, p.blood_abway_kbn,
-       p.smoking_flag, p.smoking_detail, p.drinking_flag, p.drinking_detail,
-       it1.infection_name AS infection_name1, it2.infection_name AS infection_name2, it3.infection_name AS infection_name3,
-       al1.infection_name AS allergy_name1, al2.infection_name AS allergy_name2, al3.infection_name AS allergy_name3,
-       p.infection_remarks, p.medical_history,
-       p.other_clinic_time_1, p.other_clinic_content_1, p.other_clinic_time_2, p.other_clinic_content_2,
-       sj1.staff_job_name AS staff_job_name1, st1.staff_name AS staff_name1,
-       sj2.staff_job_name AS staff_job_name2, st2.staff_name AS staff_name2,
-       p.reception_date, COALESCE(pc.member_id, 0) AS patient_pconnect_id, pc.create_date AS patient_pconnect_create_date
+       p.first_visit_date, p.precautions, p.occupation_name, p.death_flag, p.death_date, p.point_member_flag,
+       p.introduce_name, p.special_name1, p.special_name2, p.special_name3,
+       p.height, p.weight, p.blood_rhway_kbn, p.blood_abway_kbn, p.smoking_flag, p.smoking_detail, p.drinking_flag, p.drinking_detail,
+       p.infection_name1, p.infection_name2, p.infection_name3, p.allergy_name1, p.allergy_name2, p.allergy_name3,
+       p.infection_remarks, p.medical_history, p.other_clinic_time_1, p.other_clinic_content_1, p.other_clinic_time_2, p.other_clinic_content_2,
+       p.staff_job_name1, p.staff_name1, p.staff_job_name2, p.staff_name2,
+       p.reception_date, p.patient_pconnect_id, p.patient_pconnect_create_date
 FROM inspection_data i
-LEFT JOIN patient p ON p.patient_id = i.patient_id
-LEFT JOIN gpcode gp ON gp.gpcode_id = p.occupation_id
-LEFT JOIN patient pi ON pi.patient_id = p.introduce_id
-LEFT JOIN special_note sp1 ON sp1.special_note_id = p.special_id1
-LEFT JOIN special_note sp2 ON sp2.special_note_id = p.special_id2
-LEFT JOIN special_note sp3 ON sp3.special_note_id = p.special_id3
-LEFT JOIN infection it1 ON it1.infection_id = p.infection_id1
-LEFT JOIN infection it2 ON it2.infection_id = p.infection_id2
-LEFT JOIN infection it3 ON it3.infection_id = p.infection_id3
-LEFT JOIN infection al1 ON al1.infection_id = p.allergy_id1
-LEFT JOIN infection al2 ON al2.infection_id = p.allergy_id2
-LEFT JOIN infection al3 ON al3.infection_id = p.allergy_id3
-LEFT JOIN staff_job sj1 ON sj1.staff_job_id = p.staff_job_1
-LEFT JOIN staff st1 ON st1.staff_id = p.staff_id1
-LEFT JOIN staff_job sj2 ON sj2.staff_job_id = p.staff_job_2
-LEFT JOIN staff st2 ON st2.staff_id = p.staff_id2
-LEFT JOIN patient_pconnect pc ON pc.patient_id = p.patient_id AND pc.data_state <> 9;
+LEFT JOIN patient_search_view p ON p.patient_id = i.patient_id;
 
 -- Display order of each inspection name ('' where none is set).
 CREATE VIEW inspection_data_seq_view AS
@@ -7294,7 +7270,7 @@ FROM inspection_data;
 -- system names come from insurance_info by insurance number.
 CREATE VIEW insurance_combi_search_view AS
 SELECT ic.*,
-       p.medical_no, (p.last_name || ' '::text) || p.first_name AS patient_name,
+       p.medical_no, p.patient_name,
        pi.insurance_no,
        (SELECT ii.system_name FROM insurance_info ii WHERE ii.insurance_no = pi.insurance_no AND ii.data_state <> 9
         ORDER BY ii.application_start_date DESC LIMIT 1) AS system_name,
@@ -7315,49 +7291,26 @@ SELECT ic.*,
        (SELECT ii.system_name FROM insurance_info ii WHERE ii.insurance_no = pm4.public_no AND ii.data_state <> 9
         ORDER BY ii.application_start_date DESC LIMIT 1) AS system_name4,
        pm4.burden_no AS burden_no4, pm4.recipient_no AS recipient_no4,
-       (p.last_name_kana || ' '::text) || p.first_name_kana AS patient_name_kana,
-       p.marriage_flag, p.birth_name, p.receipt_name, p.sex_kbn, p.birth_date, p.age,
+       p.patient_name_kana, p.marriage_flag, p.birth_name, p.receipt_name, p.sex_kbn, p.birth_date, p.age,
        p.home_phone, p.contactable_home_phone_flag, p.mobile_phone, p.contactable_mobile_phone_flag,
        p.fax, p.contactable_fax_flag, p.call_by_kbn, p.call_by_memo,
        p.mail_personal, p.mail_personal_allowed_flag, p.mail_mobile, p.mail_mobile_allowed_flag,
        p.zip_code_home, p.address_home1, p.address_home2, p.dm_home_flag,
        p.other_name, p.zip_code_other, p.address_other1, p.address_other2, p.dm_other_flag,
-       p.first_visit_date, p.precautions, gp.gpcode_name AS occupation_name,
-       p.death_flag, p.death_date, p.point_member_flag,
-       (pt.last_name || ' '::text) || pt.first_name AS introduce_name,
-       sp1.special_note_name AS special_name1, sp2.special_note_name AS special_name2, sp3.special_note_name AS special_name3,
-       p.height, p.weight, p.blood_rhway_kbn, p.blood_abway_kbn,
-       p.smoking_flag, p.smoking_detail, p.drinking_flag, p.drinking_detail,
-       it1.infection_name AS infection_name1, it2.infection_name AS infection_name2, it3.infection_name AS infection_name3,
-       al1.infection_name AS allergy_name1, al2.infection_name AS allergy_name2, al3.infection_name AS allergy_name3,
-       p.infection_remarks, p.medical_history,
-       p.other_clinic_time_1, p.other_clinic_content_1, p.other_clinic_time_2, p.other_clinic_content_2,
-       sj1.staff_job_name AS staff_job_name1, st1.staff_name AS staff_name1,
-       sj2.staff_job_name AS staff_job_name2, st2.staff_name AS staff_name2,
-       p.reception_date, COALESCE(pc.member_id, 0) AS patient_pconnect_id, pc.create_date AS patient_pconnect_create_date
+       p.first_visit_date, p.precautions, p.occupation_name, p.death_flag, p.death_date, p.point_member_flag,
+       p.introduce_name, p.special_name1, p.special_name2, p.special_name3,
+       p.height, p.weight, p.blood_rhway_kbn, p.blood_abway_kbn, p.smoking_flag, p.smoking_detail, p.drinking_flag, p.drinking_detail,
+       p.infection_name1, p.infection_name2, p.infection_name3, p.allergy_name1, p.allergy_name2, p.allergy_name3,
+       p.infection_remarks, p.medical_history, p.other_clinic_time_1, p.other_clinic_content_1, p.other_clinic_time_2, p.other_clinic_content_2,
+       p.staff_job_name1, p.staff_name1, p.staff_job_name2, p.staff_name2,
+       p.reception_date, p.patient_pconnect_id, p.patient_pconnect_create_date
 FROM insurance_combi ic
-LEFT JOIN patient p ON p.patient_id = ic.patient_id
+LEFT JOIN patient_search_view p ON p.patient_id = ic.patient_id
 LEFT JOIN patient_insurance pi ON pi.patient_insurance_id = ic.primary_patient_insurance_id
 LEFT JOIN patient_public_money pm1 ON pm1.patient_public_money_id = ic.patient_public_money_id1
 LEFT JOIN patient_public_money pm2 ON pm2.patient_public_money_id = ic.patient_public_money_id2
 LEFT JOIN patient_public_money pm3 ON pm3.patient_public_money_id = ic.patient_public_money_id3
-LEFT JOIN patient_public_money pm4 ON pm4.patient_public_money_id = ic.patient_public_money_id4
-LEFT JOIN gpcode gp ON gp.gpcode_id = p.occupation_id
-LEFT JOIN patient pt ON pt.patient_id = p.introduce_id
-LEFT JOIN special_note sp1 ON sp1.special_note_id = p.special_id1
-LEFT JOIN special_note sp2 ON sp2.special_note_id = p.special_id2
-LEFT JOIN special_note sp3 ON sp3.special_note_id = p.special_id3
-LEFT JOIN infection it1 ON it1.infection_id = p.infection_id1
-LEFT JOIN infection it2 ON it2.infection_id = p.infection_id2
-LEFT JOIN infection it3 ON it3.infection_id = p.infection_id3
-LEFT JOIN infection al1 ON al1.infection_id = p.allergy_id1
-LEFT JOIN infection al2 ON al2.infection_id = p.allergy_id2
-LEFT JOIN infection al3 ON al3.infection_id = p.allergy_id3
-LEFT JOIN staff_job sj1 ON sj1.staff_job_id = p.staff_job_1
-LEFT JOIN staff st1 ON st1.staff_id = p.staff_id1
-LEFT JOIN staff_job sj2 ON sj2.staff_job_id = p.staff_job_2
-LEFT JOIN staff st2 ON st2.staff_id = p.staff_id2
-LEFT JOIN patient_pconnect pc ON pc.patient_id = p.patient_id AND pc.data_state <> 9;
+LEFT JOIN patient_public_money pm4 ON pm4.patient_public_money_id = ic.patient_public_money_id4;
 
 CREATE VIEW insurance_combi_view AS
 SELECT ic.*,

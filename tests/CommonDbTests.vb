@@ -46,7 +46,7 @@ Public Class CommonDbTests
     End Function
 
     Private Shared Function NewPatientId() As Integer
-        Return Patient_numbering_commonManager.GetNewID()
+        Return PatientManager.GetNewID()
     End Function
 
     Private Shared Function Visit(ByVal patientId As Integer, ByVal day As Date, ByVal time As String, ByVal accountId As Integer) As Business.Visit_history_common
