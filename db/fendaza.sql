@@ -414,7 +414,7 @@ CREATE TABLE accountdayly (
     create_date timestamp,
     create_user_id integer,
     update_user_id integer,
-    data_state integer,
+    data_state integer DEFAULT 0,
     seq integer
 );
 
@@ -4821,8 +4821,7 @@ CREATE TABLE reservation_layout_item (
     create_user_id integer,
     update_date timestamp,
     update_user_id integer,
-    data_state integer,
-    room_id integer
+    data_state integer
 );
 
 CREATE TABLE reservation_line (
