@@ -334,4 +334,31 @@ Public Class AccountingTests
         Assert.Null(AccountDaylyManager.GetByPrimaryKey(sheet.Patient_no))
     End Sub
 
+    <Fact>
+    Public Sub InsuranceAccountViewTotalsUpToADay()
+        Dim p As Integer = 230008
+        Account_insuranceManager.DeleteByWhere("patient_id = 230008")
+        Dim rows = {New With {.Day = New Date(2232, 11, 1), .NoDemand = 1000D, .Recovery = 300D, .Outstanding = 500D, .OutRecovery = 200D, .Burden = 700D, .State = Enums.DataState.Fixed},
+                    New With {.Day = New Date(2232, 11, 5), .NoDemand = 400D, .Recovery = 0D, .Outstanding = 100D, .OutRecovery = 0D, .Burden = 300D, .State = Enums.DataState.Fixed},
+                    New With {.Day = New Date(2232, 11, 2), .NoDemand = 9999D, .Recovery = 0D, .Outstanding = 9999D, .OutRecovery = 0D, .Burden = 9999D, .State = Enums.DataState.Deleted}}
+        Dim ids As New List(Of Integer)
+        For Each r In rows
+            Dim ai As New Business.Account_insurance With {.Account_insurance_id = Account_insuranceManager.GetNewID(), .Patient_id = p, .Examination_date = r.Day,
+                .No_demand_amount = r.NoDemand, .No_demand_recovery = r.Recovery, .Outstanding_amount = r.Outstanding, .Outstanding_recovery = r.OutRecovery,
+                .Burden_amount = r.Burden, .Division_receipt_sum_id = 230500 + ids.Count, .Data_state = r.State}
+            Account_insuranceManager.Insert(ai)
+            ids.Add(ai.Account_insurance_id)
+        Next
+
+        Assert.Equal(1, Account_insurance_viewManager.CountByPreviousDate(p, New Date(2232, 11, 5)))
+        Assert.Equal(2, Account_insurance_viewManager.CountByPreviousDate(p, New Date(2232, 11, 6)))
+        Assert.Equal(1100D, Account_insurance_viewManager.GetByTotalDifferenceAmount(p, New Date(2232, 11, 5)))
+        Assert.Equal(700D, Account_insurance_viewManager.GetByTotalDifferenceAmount(p, New Date(2232, 11, 5), ids(1)))
+        Assert.Equal(700D, Account_insurance_viewManager.GetByTotalDifferenceAmount(p, New Date(2232, 11, 4)))
+        Assert.Equal(400D, Account_insurance_viewManager.GetByTotalOutstandingAmount(p, New Date(2232, 11, 5)))
+        Assert.Equal(ids(1), Account_insurance_viewManager.GetByReceiptSumID(230501).Account_insurance_id)
+        Assert.Null(Account_insurance_viewManager.GetByReceiptSumID(230502))
+        Assert.Equal({700D, 300D}, Account_insurance_viewManager.GetBurderAmount("patient_id = 230008 AND data_state <> 9 ORDER BY examination_date").Select(Function(x) x.Burden_amount).ToArray())
+    End Sub
+
 End Class

@@ -263,6 +263,13 @@ Public Class ReceptionTests
     End Sub
 
     <Fact>
+    Public Sub CalendarViewReadsHandTheirConnectionBack()
+        For i As Integer = 1 To 120
+            Assert.Null(Reservation_calendar_viewManager.GetByReservationLineId(-1))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ReservationSearchJoinsPatientAndTreatmentHierarchy()
         Dim day As New Date(2231, 8, 2)
         Dim patient As Integer = NewPatient("Search")
@@ -365,6 +372,30 @@ Public Class ReceptionTests
         Assert.True(items(1).Item_show_flag2)
         Assert.Equal(0, items(0).Reservation_layout_item_id)
         Cache.Invalidate(Domains.Gpcode)
+    End Sub
+
+    <Fact>
+    Public Sub StaffLayoutListsEveryShownStaffWithItsSavedItem()
+        Dim job As New Business.Staff_job With {.Staff_job_id = Staff_jobManager.GetNewID(), .Staff_job_name = "nurse", .Display_flag2 = True}
+        Staff_jobManager.Insert(job)
+        Dim rooms As New List(Of Integer)
+        For i As Integer = 0 To 1
+            Dim st As New Business.Staff With {.Staff_id = StaffManager.GetNewID(), .Staff_name = "staff" & i, .Position_id = job.Staff_job_id, .Seq = 200200 + i}
+            StaffManager.Insert(st)
+            rooms.Add(900000000 + st.Staff_id)
+        Next
+        Dim layout As Integer = Reservation_layoutManager.GetNewID()
+        Dim item As New Business.Reservation_layout_item With {.Reservation_layout_item_id = Reservation_layout_itemManager.GetNewID(), .Reservation_layout_id = layout,
+            .Exam_room_id = rooms(1), .Item_show_flag1 = True, .View_mode = Enums.CalendarViewMode.Week, .Item_seq1 = 2}
+        Reservation_layout_itemManager.Insert(item)
+
+        Dim items = Reservation_layout_itemManager.GetByStaffReservationLayout(layout, Enums.CalendarViewMode.Week).Where(Function(x) rooms.Contains(x.Exam_room_id)).ToList()
+        Assert.Equal(rooms.ToArray(), items.Select(Function(x) x.Exam_room_id).ToArray())
+        Assert.Equal(item.Reservation_layout_item_id, items(1).Reservation_layout_item_id)
+        Assert.True(items(1).Item_show_flag1)
+        Assert.Equal(0, Reservation_layout_itemManager.GetByStaffReservationLayout(layout).Single(Function(x) x.Exam_room_id = rooms(1)).Reservation_layout_item_id)
+        Cache.Invalidate(Domains.Staff)
+        Cache.Invalidate(Domains.Staff_job)
     End Sub
 
 End Class

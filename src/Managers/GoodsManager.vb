@@ -507,7 +507,7 @@ Namespace Managers
                                            accounting_unit_id As Integer)
             DataHandler.Update(CreateSqlForUpdateAccounting(tid,
                                                             accounting_unit_id))
-            Cache.Invalidate(Domains.Treatment)
+            Cache.Invalidate(Domains.Goods)
         End Sub
 
         Public Shared Function CreateSqlForUpdateAccounting(tid As Integer,

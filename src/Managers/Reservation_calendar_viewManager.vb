@@ -330,6 +330,7 @@ Namespace Managers
                     col.Add(d)
                 End While
             End If
+            dr.Close()
 
             Return col
         End Function

@@ -612,6 +612,7 @@ Namespace Managers
         retList.Add(r)
 
       Loop
+      dr.Close()
 
       Return retList
 
