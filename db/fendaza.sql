@@ -338,7 +338,7 @@ CREATE TABLE account_list (
     amount_true integer,
     no_tax text,
     insurance_kbn text,
-    data_state integer
+    data_state integer DEFAULT 0
 );
 
 CREATE TABLE accountdayly (

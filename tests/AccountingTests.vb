@@ -361,4 +361,18 @@ Public Class AccountingTests
         Assert.Equal({700D, 300D}, Account_insurance_viewManager.GetBurderAmount("patient_id = 230008 AND data_state <> 9 ORDER BY examination_date").Select(Function(x) x.Burden_amount).ToArray())
     End Sub
 
+    <Fact>
+    Public Sub AccountListRowsAreWrittenAndListed()
+        Account_listManager.DeleteByWhere("patient_no = 230009")
+        For seq As Integer = 2 To 1 Step -1
+            Account_listManager.Insert(New Business.Account_list With {.Patient_no = 230009, .Examination_date = New Date(2232, 12, 1), .Seq = seq,
+                .Item_name = "item" & seq, .Amount = 1000 * seq})
+        Next
+        Dim listed = Account_listManager.GetAll().Where(Function(x) x.Patient_no = 230009).ToList()
+        Assert.Equal({"item1", "item2"}, listed.Select(Function(x) x.Item_name).ToArray())
+        Assert.Equal(2000, listed(1).Amount)
+        Account_listManager.DeleteByWhere("patient_no = 230009 AND seq = 1")
+        Assert.Equal(1, Account_listManager.CountByWhere("patient_no = 230009"))
+    End Sub
+
 End Class

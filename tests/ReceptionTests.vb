@@ -134,6 +134,9 @@ Public Class ReceptionTests
         Dim early As Business.Reservation_line = NewLine(r, 200101, "09:00", "09:30")
         Dim lines = Reservation_lineManager.GetByReservationId(r.Reservation_id)
         Assert.Equal({early.Reservation_line_id, late.Reservation_line_id}, lines.Select(Function(x) x.Reservation_line_id).ToArray())
+        Dim cancelled As Business.Reservation_line = NewLine(r, 200101, "12:00", "12:30", cancel:=True)
+        Assert.Equal(3, Reservation_lineManager.GetByReservationId(r.Reservation_id).Count)
+        Assert.Equal(2, Reservation_lineManager.GetByReservationIdExceptCancel(r.Reservation_id).Count)
         Assert.Equal(0, Reservation_lineManager.CountByInTreatmentSts(r.Reservation_id))
         early.Current_status_id = Enums.ReservationStatus.InTreatment
         Reservation_lineManager.Update(early)
@@ -396,6 +399,60 @@ Public Class ReceptionTests
         Assert.Equal(0, Reservation_layout_itemManager.GetByStaffReservationLayout(layout).Single(Function(x) x.Exam_room_id = rooms(1)).Reservation_layout_item_id)
         Cache.Invalidate(Domains.Staff)
         Cache.Invalidate(Domains.Staff_job)
+    End Sub
+
+    <Fact>
+    Public Sub CourseBookingsBeforeADayOrAnEarlierTimeOfTheSameBooking()
+        Dim course As Integer = 200210
+        Reservation_lineManager.DeleteByWhere("course_id = 200210")
+        Dim earlier As Business.Reservation = NewReservation(200009, New Date(2231, 10, 1))
+        Dim billed As Business.Reservation = NewReservation(200009, New Date(2231, 10, 2))
+        Dim today As Business.Reservation = NewReservation(200009, New Date(2231, 10, 5))
+        Dim lines As New List(Of Business.Reservation_line)
+        For Each r In {earlier, billed, today, today, today}
+            Dim l As Business.Reservation_line = NewLine(r, 200210, If(lines.Count = 4, "09:00", "10:00"), "11:00")
+            l.Course_id = course
+            l.Course_account_kbn = Enums.CourseAccountKbn.Treatment
+            Reservation_lineManager.Update(l)
+            lines.Add(l)
+        Next
+        Account_lineManager.Insert(New Business.Account_line With {.Account_line_id = Account_lineManager.GetNewID(), .Account_id = 200210, .Reservation_line_id = lines(1).Reservation_line_id})
+
+        Assert.Equal(1, Reservation_lineManager.CountByCourseReservationOfPreDate(course, today.Reservation_id, New Date(2231, 10, 5)))
+        Assert.Equal(0, Reservation_lineManager.CountByCourseReservationOfPreDate(course, today.Reservation_id, New Date(2231, 10, 1)))
+        Assert.Equal(3, Reservation_lineManager.CountByCourseReservationOfPreDate(course, earlier.Reservation_id, Nothing))
+        Assert.Equal(2, Reservation_lineManager.CountByCourseReservationOfPreDateTime(course, today.Reservation_id, "10:00", lines(3).Reservation_line_id))
+        Assert.Equal(3, Reservation_lineManager.CountByCourseReservationOfPreDateTime(course, today.Reservation_id, "10:00", lines(3).Reservation_line_id + 1))
+        Assert.Equal(0, Reservation_lineManager.CountByCourseReservationOfPreDateTime(course, today.Reservation_id, "09:00", lines(4).Reservation_line_id))
+    End Sub
+
+    <Fact>
+    Public Sub VideoChatBookingsAreCounted()
+        ActionsManager.DeleteByWhere("actions_name = 'video t2'")
+        Dim video As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"}
+        ActionsManager.Insert(video)
+        DataHandler.Update("UPDATE actions SET video_chat_flag = 1 WHERE actions_id = " & video.Actions_id)
+        Dim patient As Integer = NewPatient("Video")
+        Dim r As Business.Reservation = NewReservation(patient, Date.Today)
+        NewLine(r, 200220, "10:00", "10:30")
+        Assert.Equal(0, Reservation_lineManager.CountVideoChat(r.Reservation_id))
+        Assert.Equal(0, Reservation_lineManager.CountVideoChatToday(patient))
+        Dim l As Business.Reservation_line = NewLine(r, 200220, "11:00", "11:30")
+        l.Actions_id = video.Actions_id
+        Reservation_lineManager.Update(l)
+        Assert.Equal(1, Reservation_lineManager.CountVideoChat(r.Reservation_id))
+        Assert.Equal(1, Reservation_lineManager.CountVideoChatToday(patient))
+        ActionsManager.Delete(video.Actions_id)
+        Cache.Invalidate(Domains.Actions)
+    End Sub
+
+    <Fact>
+    Public Sub StartViewAddsTheStartTimeToTheDay()
+        Dim r As Business.Reservation = NewReservation(200011, New Date(2231, 10, 20))
+        NewLine(r, 200230, "13:45", "14:00")
+        NewLine(r, 200230, "", "")
+        Dim starts = Reservation_start_viewManager.GetByWhere("reservation_id = " & r.Reservation_id & " ORDER BY reservation_start_date").Select(Function(x) x.Reservation_start_date).ToArray()
+        Assert.Equal({New Date(2231, 10, 20), New Date(2231, 10, 20, 13, 45, 0)}, starts)
     End Sub
 
 End Class
