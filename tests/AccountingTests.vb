@@ -224,17 +224,32 @@ Public Class AccountingTests
     Public Sub AccountSearchViewsJoinPatientAccountAndLine()
         Dim patient As Integer = NewPatient("Search")
         Dim a As Business.Account = NewAccount(patient, New Date(2232, 7, 1), "10:00")
+        Dim body As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Treatment_name = "body"}
+        TreatmentManager.Insert(body)
+        Dim massage As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Parent_treatment_id = body.Treatment_id, .Treatment_name = "massage"}
+        TreatmentManager.Insert(massage)
+        Dim care As New Business.Goods With {.Goods_id = GoodsManager.GetNewID(), .Goods_name = "care"}
+        GoodsManager.Insert(care)
+        Dim oil As New Business.Goods With {.Goods_id = GoodsManager.GetNewID(), .Parent_goods_id = care.Goods_id, .Goods_name = "oil"}
+        GoodsManager.Insert(oil)
         Dim l As Business.Account_line = NewLine(a, Enums.AccountItemKbn.Treatment)
+        l.Treatment_id = massage.Treatment_id
+        l.Goods_id = oil.Goods_id
+        Account_lineManager.Update(l)
 
         Dim found = Account_search_and_Account_line_search_viewManager.GetByWhere("al.account_line_id = " & l.Account_line_id).Single()
         Assert.Equal(patient, found.Patient_id)
         Assert.Equal("Search Taro", found.Patient_name)
         Assert.Equal("10:00", found.Pay_time)
-        Assert.Equal(a.Account_id, Account_search_and_Account_line_search_viewManager.GetBySearchDataByTreatmentHierarchy("al.account_line_id = " & l.Account_line_id).Single().Account_id)
+        Assert.Equal("body massage", found.Treatment_name)
+        Dim tree = Account_search_and_Account_line_search_viewManager.GetBySearchDataByTreatmentHierarchy("al.account_line_id = " & l.Account_line_id).Single()
+        Assert.Equal({"body", "massage", "care", "oil"}, {tree.Treatment_p1_name, tree.Treatment_p2_name, tree.Goods_p1_name, tree.Goods_p2_name})
 
         Assert.Equal("Search Taro", Account_search_viewManager.GetByPrimaryKey(a.Account_id).Patient_name)
-        Assert.Equal(patient, Account_line_search_viewManager.GetByWhere("account_line_id = " & l.Account_line_id).Single().Patient_id)
-        Assert.Equal(a.Account_id, Account_line_search_viewManager.GetBySearchDataByTreatmentHierarchy("c.account_line_id = " & l.Account_line_id).Single().Account_id)
+        Assert.Equal("care oil", Account_line_search_viewManager.GetByWhere("account_line_id = " & l.Account_line_id).Single().Goods_name)
+        Dim line = Account_line_search_viewManager.GetBySearchDataByTreatmentHierarchy("c.account_line_id = " & l.Account_line_id).Single()
+        Assert.Equal({"body", "massage", "care", "oil"}, {line.Treatment_p1_name, line.Treatment_p2_name, line.Goods_p1_name, line.Goods_p2_name})
+        Cache.Invalidate(Domains.Treatment)
     End Sub
 
     <Fact>

@@ -231,13 +231,21 @@ Public Class PointsAndStockTests
         Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Last_name = "Course", .First_name = "Jiro"}
         PatientManager.Insert(patient)
         Dim c As Business.Course = NewCourse(patient.Patient_id, 5)
+        Dim skin As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Treatment_name = "skin"}
+        TreatmentManager.Insert(skin)
+        Dim laser As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Parent_treatment_id = skin.Treatment_id, .Treatment_name = "laser"}
+        TreatmentManager.Insert(laser)
         Dim read As Business.Course = CourseManager.GetByPrimaryKey(c.Course_id)
         Assert.Equal(5D, read.All_count)
         read.Remarks = "5 sessions"
+        read.Treatment_id = laser.Treatment_id
         CourseManager.Update(read)
-        Assert.Equal("5 sessions", Course_search_viewManager.GetByWhere("course_id = " & c.Course_id).Single().Remarks)
-        Assert.Equal("Course Jiro", Course_search_viewManager.GetByWhere("course_id = " & c.Course_id).Single().Patient_name)
-        Assert.Contains(CourseManager.GetByAccountingUnitTreatment(260301, 260300), Function(x) x.Course_id = c.Course_id)
+        Dim found = Course_search_viewManager.GetByWhere("course_id = " & c.Course_id).Single()
+        Assert.Equal({"5 sessions", "Course Jiro", "laser"}, {found.Remarks, found.Patient_name, found.Treatment_name})
+        Dim tree = Course_search_viewManager.GetBySearchDataByTreatmentHierarchy("c.course_id = " & c.Course_id).Single()
+        Assert.Equal({"skin", "laser"}, {tree.Treatment_p1_name, tree.Treatment_p2_name})
+        Assert.Contains(CourseManager.GetByAccountingUnitTreatment(260301, laser.Treatment_id), Function(x) x.Course_id = c.Course_id)
+        Cache.Invalidate(Domains.Treatment)
 
         Assert.Equal(Date.MinValue, CourseManager.GetMaxDate(c.Course_id))
         NewCourseBooking(patient.Patient_id, c.Course_id, New Date(2233, 4, 10))

@@ -277,14 +277,22 @@ Public Class ReceptionTests
         Dim day As New Date(2231, 8, 2)
         Dim patient As Integer = NewPatient("Search")
         Dim r As Business.Reservation = NewReservation(patient, day)
+        Dim face As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Treatment_name = "face"}
+        TreatmentManager.Insert(face)
+        Dim peel As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Parent_treatment_id = face.Treatment_id, .Treatment_name = "peel"}
+        TreatmentManager.Insert(peel)
         Dim l As Business.Reservation_line = NewLine(r, 200160, "10:00", "10:30")
+        l.Treatment_id = peel.Treatment_id
+        Reservation_lineManager.Update(l)
         Dim where As String = "rl.reservation_line_id = " & l.Reservation_line_id
 
         Dim found = Reservation_search_view_and_Reservation_line_search_viewManager.GetByWhere(where).Single()
         Assert.Equal(patient, found.Patient_id)
         Assert.Equal("Search Hanako", found.Patient_name)
+        Assert.Equal("face peel", found.Treatment_name)
         Dim tree = Reservation_search_view_and_Reservation_line_search_viewManager.GetBySearchDataByTreatmentHierarchy(where).Single()
-        Assert.Equal(r.Reservation_id, tree.Reservation_id)
+        Assert.Equal({"face", "peel", ""}, {tree.Treatment_p1_name, tree.Treatment_p2_name, tree.Treatment_p3_name})
+        Cache.Invalidate(Domains.Treatment)
 
         Assert.Equal("Search Hanako", Reservation_search_viewManager.GetByPrimaryKey(r.Reservation_id).Patient_name)
         Assert.Equal(patient, Reservation_line_search_viewManager.GetByWhere("reservation_line_id = " & l.Reservation_line_id).Single().Patient_id)
