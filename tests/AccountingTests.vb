@@ -35,16 +35,6 @@ Public Class AccountingTests
         Return l
     End Function
 
-    Private Shared Function NewPatient(ByVal last_name As String) As Integer
-        Dim p As New Business.Patient
-        p.Patient_id = PatientManager.GetNewID()
-        p.Medical_no = "A" & p.Patient_id
-        p.Last_name = last_name
-        p.First_name = "Taro"
-        PatientManager.Insert(p)
-        Return p.Patient_id
-    End Function
-
     <Fact>
     Public Sub AccountIsStoredReadListedUpdatedAndDeleted()
         AccountManager.DeleteByWhere("patient_id = 230001")
@@ -139,7 +129,7 @@ Public Class AccountingTests
 
     <Fact>
     Public Sub AccountLinesAreStoredListedAndFoundByReservationLine()
-        Dim patient As Integer = NewPatient("Ledger")
+        Dim patient As Integer = NewPatient("Ledger", "Taro")
         Dim a As Business.Account = NewAccount(patient, New Date(2232, 4, 1), "10:00")
         Dim goods As Business.Account_line = NewLine(a, Enums.AccountItemKbn.Goods)
         Dim treat As Business.Account_line = NewLine(a, Enums.AccountItemKbn.Treatment)
@@ -222,7 +212,7 @@ Public Class AccountingTests
 
     <Fact>
     Public Sub AccountSearchViewsJoinPatientAccountAndLine()
-        Dim patient As Integer = NewPatient("Search")
+        Dim patient As Integer = NewPatient("Search", "Taro")
         Dim a As Business.Account = NewAccount(patient, New Date(2232, 7, 1), "10:00")
         Dim body As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Treatment_name = "body"}
         TreatmentManager.Insert(body)

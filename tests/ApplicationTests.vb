@@ -63,7 +63,7 @@ Public Class ApplicationTests
         App_logManager.Insert(log)
         Assert.Equal("治療マスタ削除", App_logManager.GetByPrimaryKey(log.App_log_id).Detailes)
 
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "次郎", #10/10/1990#)
         Dim check As New Business.App_log2 With {.App_log_id = App_log2Manager.GetNewID(), .App_kbn = Enums.AppKbn.Master, .App_function_kbn = Enums.AppFunctionKbn.Update, .Patient_id = patientId, .Check_1 = True, .Check_3 = True, .Update_user_id = 710001}
         App_log2Manager.Insert_log2(check)
         Dim fresh As Business.App_log2 = App_log2Manager.GetByPrimaryKey(check.App_log_id)
@@ -158,7 +158,7 @@ Public Class ApplicationTests
 
     <Fact>
     Public Sub GridValuesOfPatientAreListedBySheetAndDroppedPerSheet()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "次郎", #10/10/1990#)
         Dim sheetA As Integer = NewSheet("A")
         Dim sheetB As Integer = NewSheet("B")
         Dim b1 As Integer = NewValue(patientId, sheetB, 700721, 1)
@@ -176,7 +176,7 @@ Public Class ApplicationTests
 
     <Fact>
     Public Sub CustomSheetsOfPatientListTheirDetailSheetsAndDropTogether()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "次郎", #10/10/1990#)
         Dim basis As Integer = NewSheet("基本")
         Dim detailSheet As Integer = NewSheet("詳細")
         Dim custom As New Business.Cg_custom_layout With {.Custom_layout_id = Cg_custom_layoutManager.GetNewID(), .Custom_layout_name = "脱毛セット", .Basis_sheet_id = basis, .Seq = Cg_custom_layoutManager.GetNewSEQ()}
@@ -207,7 +207,7 @@ Public Class ApplicationTests
         Exinfo_optionManager.Insert(choice)
         Assert.Equal(choice.Seq + 1, Exinfo_optionManager.GetNewSEQ())
 
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "次郎", #10/10/1990#)
         Dim value As New Business.Exinfo_value With {.Value_id = Exinfo_valueManager.GetNewID(), .Item_id = item.Item_id, .Option_id = choice.Option_id, .Checked = 1, .Text_value = "山田様", .Patient_id = patientId}
         Exinfo_valueManager.Insert(value)
         Assert.Equal("山田様", Exinfo_valueManager.GetByPatientID(patientId).Single().Text_value)
@@ -219,17 +219,6 @@ Public Class ApplicationTests
         Assert.Equal(0, Exinfo_valueManager.CountByItemId(item.Item_id))
         Assert.Empty(Exinfo_valueManager.GetByPatientID(patientId))
     End Sub
-
-    Private Shared Function NewPatient() As Integer
-        Dim patient As New Business.Patient
-        patient.Patient_id = PatientManager.GetNewID()
-        patient.Medical_no = "T7A" & patient.Patient_id
-        patient.Last_name = "連絡"
-        patient.First_name = "次郎"
-        patient.Birth_date = #10/10/1990#
-        PatientManager.Insert(patient)
-        Return patient.Patient_id
-    End Function
 
     Private Shared Function NewAppControl(ByVal power As Integer, ByVal app As Enums.AppKbn, ByVal detail As Enums.AppDetailesKbn, ByVal use As Boolean, Optional ByVal state As Enums.DataState = Enums.DataState.Fixed) As Integer
         Dim control As New Business.App_control With {.App_control_id = App_controlManager.GetNewID(), .App_category_kbn = Enums.AppCategoryKbn.Settings, .App_kbn = app, .App_detailes_kbn = detail, .Power_id = power, .Use_flag = use, .Data_state = state}

@@ -7,7 +7,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub ContactsOfPatientComeInDateAndTimeOrderWithoutDeleted()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim late As Business.Contact = NewContact(patientId, #3/5/2026#, "15:00", 0)
         Dim early As Business.Contact = NewContact(patientId, #3/5/2026#, "09:30", 0)
         Dim gone As Business.Contact = NewContact(patientId, #3/1/2026#, "10:00", 0)
@@ -39,7 +39,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub ContactSearchViewShowsPatientTreatmentAndTreatmentHierarchy()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim parentId As Integer = NewTreatment(0, "脱毛")
         Dim childId As Integer = NewTreatment(parentId, "全身")
         Dim contact As Business.Contact = NewContact(patientId, #3/5/2026#, "11:00", childId)
@@ -59,7 +59,7 @@ Public Class ContactMailTests
     Public Sub MailReactionsAreCountedByKindAndDroppedWithTheirMail()
         Dim mail As New Business.Mail_control With {.Mail_control_id = Mail_controlManager.GetNewID(), .From_address = "info@clinic.example", .Subject = "春のご案内", .Body = "本文", .Send_date = #4/1/2026#}
         Mail_controlManager.Insert(mail)
-        Dim patients As Integer() = {NewPatient(), NewPatient(), NewPatient()}
+        Dim patients As Integer() = {NewPatient("連絡", "花子", #4/1/1980#), NewPatient("連絡", "花子", #4/1/1980#), NewPatient("連絡", "花子", #4/1/1980#)}
         Dim kinds As Enums.MailReactKbn() = {Enums.MailReactKbn.Contact, Enums.MailReactKbn.Visit, Enums.MailReactKbn.Nothing}
         Dim reacts As New List(Of Integer)
         For i As Integer = 0 To 2
@@ -86,7 +86,7 @@ Public Class ContactMailTests
     Public Sub DmReactionsAreCountedByKindAndDroppedWithTheirDm()
         Dim dm As New Business.Dm_control With {.Dm_control_id = Dm_controlManager.GetNewID(), .Print_date = #5/10/2026#, .Title = "夏季休診のお知らせ"}
         Dm_controlManager.Insert(dm)
-        Dim patients As Integer() = {NewPatient(), NewPatient()}
+        Dim patients As Integer() = {NewPatient("連絡", "花子", #4/1/1980#), NewPatient("連絡", "花子", #4/1/1980#)}
         Dim kinds As Enums.DmReactKbn() = {Enums.DmReactKbn.undelivered, Enums.DmReactKbn.Visit}
         Dim reacts As New List(Of Integer)
         For i As Integer = 0 To 1
@@ -138,7 +138,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub SentMailsAndMailLogsAreWrittenAndReadByPatient()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim sent As New Business.Sentmail With {.Sentmail_id = SentmailManager.GetNewID(), .Patient_id = patientId, .Reservation_date = #6/1/2026#, .Subject = "明日のご予約", .To_address = "hanako@example.jp", .Scheduled_date = #5/31/2026 9:00:00 AM#}
         SentmailManager.Insert(sent)
         sent.Sent_date = #5/31/2026 9:00:05 AM#
@@ -165,7 +165,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub PatientMailTextAndAppMembershipAreFoundByPatient()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim text As New Business.Patient_mail_text With {.Patient_mail_text_id = Patient_mail_textManager.GetNewID(), .Patient_id = patientId, .Reservation_flag = True, .Reservation_mail_text = "駐車場は裏手です", .Announce_flag = False}
         Patient_mail_textManager.Insert(text)
         Dim textBack As Business.Patient_mail_text = Patient_mail_textManager.GetByPatientId(patientId)
@@ -179,7 +179,7 @@ Public Class ContactMailTests
         member.Data_state = Enums.DataState.Deleted
         Patient_pconnectManager.Update(member)
         Assert.Null(Patient_pconnectManager.GetByPatient(patientId))
-        Assert.Null(Patient_mail_textManager.GetByPatientId(NewPatient()))
+        Assert.Null(Patient_mail_textManager.GetByPatientId(NewPatient("連絡", "花子", #4/1/1980#)))
     End Sub
 
     <Fact>
@@ -206,7 +206,7 @@ Public Class ContactMailTests
         Dim ours As Integer() = {later.Pconnect_msg_id, sooner.Pconnect_msg_id}
         Assert.Equal({sooner.Pconnect_msg_id, later.Pconnect_msg_id}, Pconnect_msgManager.GetAllOrderByDate().Select(Function(m) m.Pconnect_msg_id).Where(Function(id) ours.Contains(id)))
 
-        Dim patients As Integer() = {NewPatient(), NewPatient()}
+        Dim patients As Integer() = {NewPatient("連絡", "花子", #4/1/1980#), NewPatient("連絡", "花子", #4/1/1980#)}
         Dim shown As New Business.Pconnect_msg_disp With {.Pconnect_msg_disp_id = Pconnect_msg_dispManager.GetNewID(), .Pconnect_msg_id = sooner.Pconnect_msg_id, .Patient_id = patients(0)}
         Pconnect_msg_dispManager.Insert(shown)
         Assert.Equal(patients(0), Pconnect_msg_dispManager.GetByPrimaryKey(shown.Pconnect_msg_disp_id).Patient_id)
@@ -227,7 +227,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub AutomaticAppMessagesAndPushesAreWritten()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim msg As New Business.Pconnect_msg_auto With {.Pconnect_msg_auto_id = Pconnect_msg_autoManager.GetNewID(), .Start_date = #7/1/2026#, .End_date = #7/2/2026#, .Mail_kbn = 3, .Patient_id = patientId, .Reservation_id = 700301}
         Pconnect_msg_autoManager.Insert(msg)
         msg.End_date = #7/3/2026#
@@ -245,7 +245,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub TodosOfPatientAreOrderedAndOpenOnesCounted()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim before As Integer = TodoManager.CountByDate(#3/10/2026#)
         Dim normal As Business.Todo = NewTodo(patientId, #3/10/2026#, Enums.Priority.Normal, False)
         Dim high As Business.Todo = NewTodo(patientId, #3/12/2026#, Enums.Priority.High, False)
@@ -265,7 +265,7 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub TodosOfTheDayShowOverdueOnesWithThePatientsLatestReservation()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim due As Business.Todo = NewTodo(patientId, #3/10/2026#, Enums.Priority.Normal, False)
         Dim overdue As Business.Todo = NewTodo(patientId, #3/1/2026#, Enums.Priority.Normal, False)
         Dim finished As Business.Todo = NewTodo(patientId, #3/1/2026#, Enums.Priority.Normal, True)
@@ -274,7 +274,7 @@ Public Class ContactMailTests
 
         Dim ofDay = Patient_todoManager.GetByDate(#3/10/2026#).Where(Function(t) t.Patient_id = patientId).ToList()
         Assert.Equal({overdue.Todo_id, due.Todo_id}, ofDay.Select(Function(t) t.Todo_id))
-        Assert.Equal("T7C" & patientId, ofDay(0).Medical_no)
+        Assert.Equal("T" & patientId, ofDay(0).Medical_no)
         Assert.Equal(#3/12/2026#, ofDay(0).Reservation_date)
         Assert.Equal("14:30", ofDay(0).Reservation_time)
 
@@ -290,24 +290,13 @@ Public Class ContactMailTests
 
     <Fact>
     Public Sub TodoSearchViewShowsPatientAndStaff()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("連絡", "花子", #4/1/1980#)
         Dim todo As Business.Todo = NewTodo(patientId, #3/10/2026#, Enums.Priority.High, False)
         Dim view As Business.Todo_search_view = Todo_search_viewManager.GetByPrimaryKey(todo.Todo_id)
         Assert.Equal({"連絡 花子", "電話で確認"}, {view.Patient_name, view.Content})
         Assert.Equal(Enums.Priority.High, view.Priority_kbn)
         Assert.Equal(1, Todo_search_viewManager.CountByWhere(String.Format("patient_id = {0}", patientId)))
     End Sub
-
-    Private Shared Function NewPatient() As Integer
-        Dim patient As New Business.Patient
-        patient.Patient_id = PatientManager.GetNewID()
-        patient.Medical_no = "T7C" & patient.Patient_id
-        patient.Last_name = "連絡"
-        patient.First_name = "花子"
-        patient.Birth_date = #4/1/1980#
-        PatientManager.Insert(patient)
-        Return patient.Patient_id
-    End Function
 
     Private Shared Function NewContact(ByVal patientId As Integer, ByVal day As Date, ByVal time As String, ByVal treatmentId As Integer) As Business.Contact
         Dim contact As New Business.Contact(ContactManager.GetNewID(), patientId, day, time, Enums.ContactCategory.Inquiry, treatmentId, 0, Enums.ContactMedia.Phone, "問合せ", "問合せ", 45, 1, Now, 710001, Now, 710001, Enums.DataState.Fixed)

@@ -9,4 +9,19 @@ Public MustInherit Class DbTest
         PgDataLayer.AttachAll()
     End Sub
 
+    ''' <summary>
+    ''' Registers a patient through PatientManager, as the program does, with the chart number "T"
+    ''' and its id, and returns the id.
+    ''' </summary>
+    Protected Shared Function NewPatient(ByVal lastName As String, ByVal firstName As String, Optional ByVal birthDate As Date = Nothing) As Integer
+        Dim patient As New Business.Patient
+        patient.Patient_id = PatientManager.GetNewID()
+        patient.Medical_no = "T" & patient.Patient_id
+        patient.Last_name = lastName
+        patient.First_name = firstName
+        patient.Birth_date = birthDate
+        PatientManager.Insert(patient)
+        Return patient.Patient_id
+    End Function
+
 End Class

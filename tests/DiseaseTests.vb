@@ -19,15 +19,6 @@ Public Class DiseaseTests
         Return m
     End Function
 
-    Private Shared Function NewPatient(lastName As String) As Integer
-        Dim p As New Business.Patient
-        p.Patient_id = PatientManager.GetNewID()
-        p.Medical_no = "T5" & p.Patient_id.ToString()
-        p.Last_name = lastName : p.First_name = "Hanako" : p.Birth_date = Today.AddYears(-30).AddDays(-1)
-        PatientManager.Insert(p)
-        Return p.Patient_id
-    End Function
-
     Private Shared Function NewPatientDisease(patientId As Integer, code As String, startDate As Date, syu As Boolean) As Business.Patient_disease
         Dim d As New Business.Patient_disease
         d.Patient_disease_id = patient_diseaseManager.GetNewID()
@@ -118,7 +109,7 @@ Public Class DiseaseTests
 
     <Fact>
     Public Sub PatientDiseaseStoreListUpdateDelete()
-        Dim patientId As Integer = NewPatient("DiseaseList")
+        Dim patientId As Integer = NewPatient("DiseaseList", "Hanako", Today.AddYears(-30).AddDays(-1))
         Dim later = NewPatientDisease(patientId, "T500010", #5/1/2021#, False)
         Dim main = NewPatientDisease(patientId, "T500011", #5/1/2022#, True)
         NewPatientDisease(patientId, "T500012", #5/1/2020#, False)
@@ -141,7 +132,7 @@ Public Class DiseaseTests
 
     <Fact>
     Public Sub PatientDiseaseModifiersAreListedInOrderAndDeletedWithTheirDisease()
-        Dim patientId As Integer = NewPatient("DiseaseModifier")
+        Dim patientId As Integer = NewPatient("DiseaseModifier", "Hanako", Today.AddYears(-30).AddDays(-1))
         Dim disease = NewPatientDisease(patientId, "T500020", #5/1/2021#, True)
         Dim m As Business.Patient_disease_modifier = Nothing
         For Each pair In {Tuple.Create(Enums.DiseaseCodeKbn.suffix, "T5S1"), Tuple.Create(Enums.DiseaseCodeKbn.prefix, "T5P1")}
@@ -167,7 +158,7 @@ Public Class DiseaseTests
 
     <Fact>
     Public Sub PatientDiseasesOnADateCarryTheUserFlagAndModifierCodes()
-        Dim patientId As Integer = NewPatient("DiseaseUserFlg")
+        Dim patientId As Integer = NewPatient("DiseaseUserFlg", "Hanako", Today.AddYears(-30).AddDays(-1))
         DiseaseManager.DeleteByWhere("disease_code IN ('T500030', 'T500031')")
         DiseaseManager.Insert(NewDisease("T500030", "user disease", #1/1/2000#, #12/31/2099#))
         Dim system As Business.Disease = NewDisease("T500031", "system disease", #1/1/2000#, #12/31/2099#)
@@ -195,12 +186,12 @@ Public Class DiseaseTests
 
     <Fact>
     Public Sub PatientDiseaseViewsJoinThePatientAndExtractGivesTheAge()
-        Dim patientId As Integer = NewPatient("DiseaseView")
+        Dim patientId As Integer = NewPatient("DiseaseView", "Hanako", Today.AddYears(-30).AddDays(-1))
         Dim d = NewPatientDisease(patientId, "T500040", #4/1/2021#, True)
 
         Dim v As Business.Patient_disease_view = Patient_disease_viewManager.GetByPrimaryKey(d.Patient_disease_id)
         Assert.Equal("DiseaseView", v.Last_name)
-        Assert.Equal("T5" & patientId, v.Medical_no)
+        Assert.Equal("T" & patientId, v.Medical_no)
         Dim s As Business.Patient_disease_search_view = Patient_disease_search_viewManager.GetByPrimaryKey(d.Patient_disease_id)
         Assert.Equal("T500040", s.Disease_code)
         Assert.Contains("DiseaseView", s.Patient_name)

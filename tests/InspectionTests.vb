@@ -6,15 +6,6 @@
 Public Class InspectionTests
     Inherits DbTest
 
-    Private Shared Function NewPatient(lastName As String) As Integer
-        Dim p As New Business.Patient
-        p.Patient_id = PatientManager.GetNewID()
-        p.Medical_no = "T5" & p.Patient_id.ToString()
-        p.Last_name = lastName : p.First_name = "Taro" : p.Birth_date = Today.AddYears(-40).AddDays(-1)
-        PatientManager.Insert(p)
-        Return p.Patient_id
-    End Function
-
     Private Shared Sub BmlItem(code As String, category As String, startDate As Date, endDate As Date)
         Dim b As New Business.Bml_inspection_item
         b.Bml_inspection_item_id = Bml_inspection_itemManager.GetNewID()
@@ -177,11 +168,11 @@ Public Class InspectionTests
 
     <Fact>
     Public Sub InspectionResultSearchJoinsThePatientAndExtractGivesTheAge()
-        Dim patientId As Integer = NewPatient("InspectionData")
+        Dim patientId As Integer = NewPatient("InspectionData", "Taro", Today.AddYears(-40).AddDays(-1))
         Dim d = NewData(patientId, 1, #6/1/2021#, "T5 iron", "80")
 
         Dim v As Business.Inspection_data_search_view = Inspection_data_search_viewManager.GetByPrimaryKey(d.Inspection_data_id)
-        Assert.Equal("T5" & patientId, v.Medical_no)
+        Assert.Equal("T" & patientId, v.Medical_no)
         Assert.Contains("InspectionData", v.Patient_name)
         Assert.Equal(1, Inspection_data_search_viewManager.CountByWhere("patient_id = " & patientId))
         Dim e As New DataExtractEventArgs
@@ -193,7 +184,7 @@ Public Class InspectionTests
 
     <Fact>
     Public Sub InspectionsOfAPatientAreListedByRecordAndDueDate()
-        Dim patientId As Integer = NewPatient("Inspection")
+        Dim patientId As Integer = NewPatient("Inspection", "Taro", Today.AddYears(-40).AddDays(-1))
         Dim g As New Business.Gpcode
         g.Gpcode_id = GpcodeManager.GetNewID()
         g.Gpcode_name = "T5 eye pressure"

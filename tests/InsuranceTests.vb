@@ -5,12 +5,6 @@
 Public Class InsuranceTests
     Inherits DbTest
 
-    Private Shared Function NewPatient() As Integer
-        Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Medical_no = "T6", .First_name = "Taro", .Last_name = "Yamada"}
-        PatientManager.Insert(patient)
-        Return patient.Patient_id
-    End Function
-
     Private Shared Function NewInsurance(ByVal patientId As Integer, ByVal insuranceNo As String) As Business.Patient_insurance
         Dim insurance As New Business.Patient_insurance With {.Patient_insurance_id = Patient_insuranceManager.GetNewID(), .Patient_id = patientId,
             .Insurance_seq = Patient_insuranceManager.GetNewInsuraneSeq(patientId), .Insurance_no = insuranceNo, .Insurer_no = "600", .Rate = 30,
@@ -45,7 +39,7 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub PatientInsuranceIsKeptAndNumberedPerPatient()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Assert.Equal(1, Patient_insuranceManager.GetNewInsuraneSeq(patientId))
         Dim insurance As Business.Patient_insurance = NewInsurance(patientId, "06600001")
         Assert.Equal(2, Patient_insuranceManager.GetNewInsuraneSeq(patientId))
@@ -66,7 +60,7 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub PublicMoneyIsKeptAndNumberedPerPatient()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Assert.Equal(1, Patient_public_moneyManager.GetNewPublicMoneySeq(patientId))
         Dim money As Business.Patient_public_money = NewPublicMoney(patientId, "54600001")
         Assert.Equal(2, Patient_public_moneyManager.GetNewPublicMoneySeq(patientId))
@@ -85,7 +79,7 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub PublicMoneyOfAReceiptPeriodIsFoundThroughItsCombination()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Dim money1 As Business.Patient_public_money = NewPublicMoney(patientId, "54600001")
         Dim money2 As Business.Patient_public_money = NewPublicMoney(patientId, "12600001")
         NewPublicMoney(patientId, "21600001")
@@ -109,7 +103,7 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub CombinationsAreNumberedAndListedWithPublicMoneyFirst()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Assert.Equal(1, Insurance_combiManager.GetNewSeq(patientId))
         Dim plain As Business.Insurance_combi = NewCombination(patientId, 600001, 0, 0)
         Dim withMoney As Business.Insurance_combi = NewCombination(patientId, 600001, 600002, 0)
@@ -138,13 +132,13 @@ Public Class InsuranceTests
         Insurance_infoManager.DeleteByWhere("insurance_no IN ('06600011', '54600011')")
         NewInfo("06600011", "1", 0)
         NewInfo("54600011", "2", 0)
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Dim insurance As Business.Patient_insurance = NewInsurance(patientId, "06600011")
         Dim money As Business.Patient_public_money = NewPublicMoney(patientId, "54600011")
         Dim combi As Business.Insurance_combi = NewCombination(patientId, insurance.Patient_insurance_id, money.Patient_public_money_id, 0)
 
         Dim view As Business.Insurance_combi_view = Insurance_combi_viewManager.GetByPrimaryKey(combi.Insurance_combi_id)
-        Assert.Equal("T6", view.Medical_no)
+        Assert.Equal("T" & patientId, view.Medical_no)
         Assert.Equal("06600011", view.Primary_insurance_no)
         Assert.Equal(30, view.Primary_rate)
         Assert.Equal("54600011", view.Public_no1)
@@ -205,7 +199,7 @@ Public Class InsuranceTests
         NewInfo("06600031", "1", 0)
         NewInfo("54600031", "2", 20)
         NewInfo("12600031", "2", 13)
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Yamada", "Taro")
         Dim insurance As Business.Patient_insurance = NewInsurance(patientId, "06600031")
         Dim money As Business.Patient_public_money = NewPublicMoney(patientId, "54600031")
         Dim otherPrefecture As Business.Patient_public_money = NewPublicMoney(patientId, "12600031")

@@ -28,7 +28,7 @@ Public Class InterviewTests
 
     <Fact>
     Public Sub SheetAndAnswersOfPatientAreReadBackAndCountedForLivePatients()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("問診", "太郎", #7/7/1975#)
         Dim countBefore As Integer = Interview_answerManager.GetCount()
         Dim sheet As New Business.Interview_sheet With {.Interview_sheet_id = Interview_sheetManager.GetNewID(), .Patient_no = patientId, .Recording_date = #3/5/2026#, .Memo = "初診"}
         Interview_sheetManager.Insert(sheet)
@@ -51,11 +51,11 @@ Public Class InterviewTests
 
     <Fact>
     Public Sub SheetSearchViewShowsThePatient()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("問診", "太郎", #7/7/1975#)
         Dim sheet As New Business.Interview_sheet With {.Interview_sheet_id = Interview_sheetManager.GetNewID(), .Patient_no = patientId, .Recording_date = #3/6/2026#}
         Interview_sheetManager.Insert(sheet)
         Dim view As Business.Interview_sheet_search_view = Interview_sheet_search_viewManager.GetByPrimaryKey(sheet.Interview_sheet_id)
-        Assert.Equal({"T7I" & patientId, "問診 太郎"}, {view.Medical_no, view.Patient_name})
+        Assert.Equal({"T" & patientId, "問診 太郎"}, {view.Medical_no, view.Patient_name})
         Assert.Equal(patientId, view.Patient_id)
     End Sub
 
@@ -95,7 +95,7 @@ Public Class InterviewTests
     Public Sub WebAnswersOfPatientAreStoredUnderTheirHeader()
         Web_interview_answer_headerManager.DeleteByWhere("answer_header_id = 700601")
         Web_interview_answer_lineManager.DeleteByWhere("answer_header_id = 700601")
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("問診", "太郎", #7/7/1975#)
         Dim header As New Business.Web_interview_answer_header With {.Answer_header_id = 700601, .Question_header_id = 700503, .Version_id = 2, .Patient_id = patientId}
         Web_interview_answer_headerManager.Insert(header)
         For Each content As String In {"女性", "なし"}
@@ -112,17 +112,6 @@ Public Class InterviewTests
         Web_interview_answer_lineManager.Delete(700603)
         Assert.Equal(1, Web_interview_answer_lineManager.CountByWhere("answer_header_id = 700601"))
     End Sub
-
-    Private Shared Function NewPatient() As Integer
-        Dim patient As New Business.Patient
-        patient.Patient_id = PatientManager.GetNewID()
-        patient.Medical_no = "T7I" & patient.Patient_id
-        patient.Last_name = "問診"
-        patient.First_name = "太郎"
-        patient.Birth_date = #7/7/1975#
-        PatientManager.Insert(patient)
-        Return patient.Patient_id
-    End Function
 
     Private Shared Function NewChoice(ByVal questionId As Integer, ByVal text As String, ByVal seq As Integer) As Business.Interview_choice
         Dim choice As New Business.Interview_choice With {.Interview_choice_id = Interview_choiceManager.GetNewID(), .Interview_choice_text = text, .Interview_choice_seq = seq, .With_memo = 1, .Interview_question_id = questionId}

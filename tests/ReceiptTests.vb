@@ -5,12 +5,6 @@
 Public Class ReceiptTests
     Inherits DbTest
 
-    Private Shared Function NewPatient() As Integer
-        Dim patient As New Business.Patient With {.Patient_id = PatientManager.GetNewID(), .Medical_no = "T6R", .First_name = "Hanako", .Last_name = "Sato"}
-        PatientManager.Insert(patient)
-        Return patient.Patient_id
-    End Function
-
     Private Shared Sub NewTreatmentUser()
         DataHandler.Delete("DELETE FROM treatment_user WHERE treatment_user_id = 600301")
         DataHandler.Insert("INSERT INTO treatment_user (treatment_user_id, treatment_user_name, data_state) VALUES (600301, 'Dr T6', 0)")
@@ -41,7 +35,7 @@ Public Class ReceiptTests
 
     <Fact>
     Public Sub DivisionWorkIsKeptSplitAndSoftDeletedBySum()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim sum As New Business.Division_work_sum With {.Division_work_sum_id = Division_work_sumManager.GetNewID(), .Patient_id = patientId,
             .Examination_date = #1/10/2024#, .Division_category = 1, .Receipt_created_flag = False}
         Division_work_sumManager.Insert(sum)
@@ -82,7 +76,7 @@ Public Class ReceiptTests
 
     <Fact>
     Public Sub DivisionWorkIsFoundByItsMedicalRecord()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim record As New Business.Medicalrecord With {.Medicalrecord_id = MedicalrecordManager.GetNewID(), .Patient_id = patientId, .Medicalrecord_category_id = 600321}
         MedicalrecordManager.Insert(record)
         Medicalrecord72Manager.Delete(600321)
@@ -112,7 +106,7 @@ Public Class ReceiptTests
     <Fact>
     Public Sub ReceiptSumsAndLinesAreKeptAndFoundByPatient()
         NewTreatmentUser()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim early As Business.Division_receipt_sum = NewSum(patientId, #1/10/2024#, 0, EnumsReceipt.FaultKbn.Default, 120)
         Dim late As Business.Division_receipt_sum = NewSum(patientId, #1/20/2024#, 0, EnumsReceipt.FaultKbn.Default, 80)
         NewLine(early.Division_receipt_sum_id, 2, 1, "20", "113002310")
@@ -147,7 +141,7 @@ Public Class ReceiptTests
 
     <Fact>
     Public Sub NextNumbersAndColumnsAreReadFromTheReceiptLines()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim sum As Business.Division_receipt_sum = NewSum(patientId, #1/10/2024#, 0, EnumsReceipt.FaultKbn.Default, 0)
         NewLine(sum.Division_receipt_sum_id, 3, 1, "11", "600341")
         NewLine(sum.Division_receipt_sum_id, 7, 1, "11", "600342")
@@ -162,7 +156,7 @@ Public Class ReceiptTests
     <Fact>
     Public Sub ReceiptSumViewIsFilteredByInsuranceAndClaimKind()
         NewTreatmentUser()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim insurance As New Business.Patient_insurance With {.Patient_insurance_id = Patient_insuranceManager.GetNewID(), .Patient_id = patientId, .Insurer_no = "600351"}
         Patient_insuranceManager.Insert(insurance)
         Dim combi As New Business.Insurance_combi With {.Insurance_combi_id = Insurance_combiManager.GetNewID(), .Patient_id = patientId,
@@ -175,7 +169,7 @@ Public Class ReceiptTests
 
         Dim view As Business.Division_receipt_sum_view = Division_receipt_sum_viewManager.GetByPrimaryKey(normal.Division_receipt_sum_id)
         Assert.Equal("Dr T6", view.Treatment_user_name)
-        Assert.Equal("T6R", view.Medical_no)
+        Assert.Equal("T" & patientId, view.Medical_no)
         Assert.Equal(normal.Division_receipt_sum_id, Division_receipt_sum_viewManager.GetByPatientInsurance(patientId, #1/1/2024#, #1/31/2024#, insurance.Patient_insurance_id).Single().Division_receipt_sum_id)
         Assert.Equal(claim.Division_receipt_sum_id, Division_receipt_sum_viewManager.GetByPatientInsurance(patientId, #1/1/2024#, #1/31/2024#, insurance.Patient_insurance_id, True).Single().Division_receipt_sum_id)
         Assert.Empty(Division_receipt_sum_viewManager.GetByPatientInsurance(patientId, #1/1/2024#, #1/31/2024#, 0))
@@ -193,13 +187,13 @@ Public Class ReceiptTests
             .Start_date = #1/1/2020#, .End_date = #12/31/2023#})
         Medical_examManager.Insert(New Business.Medical_exam With {.Medical_code = "600361", .Master_kind = "S", .Medical_name = "exam 2024",
             .Start_date = #1/1/2024#, .End_date = #12/31/2099#})
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim sum As Business.Division_receipt_sum = NewSum(patientId, #1/10/2024#, 0, EnumsReceipt.FaultKbn.Default, 120)
         Dim line As Business.Division_receipt = NewLine(sum.Division_receipt_sum_id, 1, 1, "11", "600361")
 
         Dim view As Business.Division_receipt_View = Division_receipt_ViewManager.GetByPrimaryKey(line.Division_receipt_id)
         Assert.Equal("Dr T6", view.Treatment_user_name)
-        Assert.Equal("T6R", view.Medical_no)
+        Assert.Equal("T" & patientId, view.Medical_no)
         Assert.Equal("exam 2024", view.Medical_name)
         Dim search As Business.Division_receipt_search_view = Division_receipt_search_viewManager.GetByPrimaryKey(line.Division_receipt_id)
         Assert.Equal("Dr T6", search.Treatment_user_name)
@@ -217,7 +211,7 @@ Public Class ReceiptTests
     <Fact>
     Public Sub ReceiptOutputViewsSummariseTheMonthPerInsurance()
         NewTreatmentUser()
-        Dim patientId As Integer = NewPatient()
+        Dim patientId As Integer = NewPatient("Sato", "Hanako")
         Dim insurance As New Business.Patient_insurance With {.Patient_insurance_id = Patient_insuranceManager.GetNewID(), .Patient_id = patientId,
             .Insurer_no = "60037101", .Insurer_first_name = "Hanako", .Insurer_last_name = "Sato", .Rate = 30}
         Patient_insuranceManager.Insert(insurance)
@@ -248,7 +242,7 @@ Public Class ReceiptTests
         Assert.Equal({"20", "99"}, detail.Select(Function(d) d.Division_code))
         Assert.True(detail.All(Function(d) d.Primary_Patient_Insurance_ID = insurance.Patient_insurance_id))
         Dim again As Business.Receipt_re_output = Receipt_re_outputManager.GetByWhere("dr.patient_id = " & patientId & " ORDER BY dr.examination_date").First()
-        Assert.Equal("T6R", again.Medical_no)
+        Assert.Equal("T" & patientId, again.Medical_no)
         Assert.Equal("Dr T6", again.Treatment_user_name)
         DeletePatientReceipts(patientId)
     End Sub

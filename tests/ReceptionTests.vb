@@ -31,16 +31,6 @@ Public Class ReceptionTests
         Return l
     End Function
 
-    Private Shared Function NewPatient(ByVal last_name As String) As Integer
-        Dim p As New Business.Patient
-        p.Patient_id = PatientManager.GetNewID()
-        p.Medical_no = "M" & p.Patient_id
-        p.Last_name = last_name
-        p.First_name = "Hanako"
-        PatientManager.Insert(p)
-        Return p.Patient_id
-    End Function
-
     <Fact>
     Public Sub AcceptIsStoredReadListedUpdatedAndDeleted()
         AcceptManager.DeleteByWhere("patient_id = 200001")
@@ -206,7 +196,7 @@ Public Class ReceptionTests
     Public Sub ReservationViewListsLinesWithCancelAndAccountBranches()
         Dim day As New Date(2231, 7, 1)
         Reservation_lineManager.DeleteByWhere("room_id IN (200130, 200131)")
-        Dim patient As Integer = NewPatient("Reserve")
+        Dim patient As Integer = NewPatient("Reserve", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, day)
         Dim live As Business.Reservation_line = NewLine(r, 200130, "10:00", "10:30")
         Dim cancelled As Business.Reservation_line = NewLine(r, 200130, "11:00", "11:30", cancel:=True)
@@ -252,14 +242,14 @@ Public Class ReceptionTests
     <Fact>
     Public Sub CalendarViewIsReadThroughADataReader()
         Dim day As New Date(2231, 8, 1)
-        Dim patient As Integer = NewPatient("Calendar")
+        Dim patient As Integer = NewPatient("Calendar", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, day)
         Dim live As Business.Reservation_line = NewLine(r, 200150, "10:00", "10:30")
         NewLine(r, 200150, "11:00", "11:30", cancel:=True)
 
         Dim lines = Reservation_calendar_viewManager.GetByPatientDate(patient, day)
         Assert.Equal(live.Reservation_line_id, lines.Single().Reservation_line_id)
-        Assert.Equal("M" & patient, lines.Single().Medical_no)
+        Assert.Equal("T" & patient, lines.Single().Medical_no)
         Assert.Equal(2, Reservation_calendar_viewManager.GetByDateRange(day, day, True).Where(Function(x) x.Patient_id = patient).Count())
         Assert.Equal("Calendar", Reservation_calendar_viewManager.GetByReservationLineId(live.Reservation_line_id).Last_name)
         Assert.Null(Reservation_calendar_viewManager.GetByReservationLineId(-1))
@@ -275,7 +265,7 @@ Public Class ReceptionTests
     <Fact>
     Public Sub ReservationSearchJoinsPatientAndTreatmentHierarchy()
         Dim day As New Date(2231, 8, 2)
-        Dim patient As Integer = NewPatient("Search")
+        Dim patient As Integer = NewPatient("Search", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, day)
         Dim face As New Business.Treatment With {.Treatment_id = TreatmentManager.GetNewID(), .Treatment_name = "face"}
         TreatmentManager.Insert(face)
@@ -440,7 +430,7 @@ Public Class ReceptionTests
         Dim video As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"}
         ActionsManager.Insert(video)
         DataHandler.Update("UPDATE actions SET video_chat_flag = 1 WHERE actions_id = " & video.Actions_id)
-        Dim patient As Integer = NewPatient("Video")
+        Dim patient As Integer = NewPatient("Video", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, Date.Today)
         NewLine(r, 200220, "10:00", "10:30")
         Assert.Equal(0, Reservation_lineManager.CountVideoChat(r.Reservation_id))
