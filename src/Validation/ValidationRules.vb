@@ -5,11 +5,10 @@ Namespace Validation
     ''' <remarks>No model registers a rule, so BrokenRules stays empty and every model is valid.</remarks>
     Friend Class ValidationRules
 
-        Private m_Target As Object
         Private m_BrokenRules As New BrokenRulesList
 
+        ''' <param name="target">The model the rules are for.</param>
         Public Sub New(ByVal target As Object)
-            m_Target = target
         End Sub
 
         Public ReadOnly Property IsValid() As Boolean
