@@ -51,7 +51,7 @@ Public Class ChartTests
         Dim column As Integer = columns(1).Column_id
         Dim values = Records.Rows(GetType(Cg_valueManager), "patient_id = 420001", "Patient_id Layout_id Column_id Row_no Data_state",
                           {420001, b, column, 1, Enums.DataState.Fixed}, {420001, a, column, 2, Enums.DataState.Fixed}, {420001, a, column, 1, Enums.DataState.Fixed},
-                          {420001, a, column, 0, Enums.DataState.Deleted}, {420001, a + b, column, 0, Enums.DataState.Deleted})
+                          {420001, a, column, 0, Enums.DataState.Deleted}, {420001, 420099, column, 0, Enums.DataState.Deleted})
         Dim list = Cg_valueManager.GetByPatientID(420001)
         Assert.Equal(Records.Ids({values(2), values(1), values(0)}), Records.Ids(list))
         Records.AssertSameValues(values(2), list(0))
@@ -60,7 +60,7 @@ Public Class ChartTests
         Records.AssertSameValues(layouts(0), used(0))
         Assert.Equal(3, Cg_valueManager.CountByColumnID(column))
 
-        Dim customs = Records.Rows(GetType(Cg_custom_layoutManager), Nothing, "Basis_sheet_id Seq", {b, 1}, {a, 2}, {a + b, 0})
+        Dim customs = Records.Rows(GetType(Cg_custom_layoutManager), Nothing, "Basis_sheet_id Seq", {b, 1}, {a, 2}, {420099, 0})
         Dim based = Cg_custom_layoutManager.GetByPatientID(420001)
         Assert.Equal(Records.Ids({customs(0), customs(1)}), Records.Ids(based))
         Records.AssertSameValues(customs(0), based(0))
