@@ -1823,6 +1823,14 @@ CREATE TABLE division_receipt_sum (
     data_state integer,
     burden_amount integer,
     insurance_combi text,
+    medical_examination_score integer,
+    medicine_score integer,
+    injection_score integer,
+    esthesia_score integer,
+    pathology_examination_score integer,
+    burden_rate integer,
+    division_work_flag integer,
+    division_receipt_flag integer,
     PRIMARY KEY (division_receipt_sum_id)
 );
 
@@ -2863,7 +2871,7 @@ CREATE TABLE insurance_info (
 );
 
 CREATE TABLE insurer_info (
-    insurer_no text,
+    insurer_no character(8),
     insurer_name text,
     insurer_name_short1 text,
     insurer_name_short2 text,

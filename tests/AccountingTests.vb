@@ -222,10 +222,15 @@ Public Class AccountingTests
         GoodsManager.Insert(care)
         Dim oil As New Business.Goods With {.Goods_id = GoodsManager.GetNewID(), .Parent_goods_id = care.Goods_id, .Goods_name = "oil"}
         GoodsManager.Insert(oil)
+        Dim second As New Business.Staff With {.Staff_id = StaffManager.GetNewID(), .Staff_name = "second", .Position_id = 2}
+        StaffManager.Insert(second)
         Dim l As Business.Account_line = NewLine(a, Enums.AccountItemKbn.Treatment)
         l.Treatment_id = massage.Treatment_id
         l.Goods_id = oil.Goods_id
+        l.Staff2_id = second.Staff_id
         Account_lineManager.Update(l)
+        Dim analysis As Schema.Account_analysis_viewTable = Account_analysis_viewManager.GetTableByWhere("account_line_id = " & l.Account_line_id)
+        Assert.Equal(2, New Business.Account_analysis_view(analysis.Rows.Cast(Of Schema.Account_analysis_viewRow).Single()).Position2_id)
 
         Dim found = Account_search_and_Account_line_search_viewManager.GetByWhere("al.account_line_id = " & l.Account_line_id).Single()
         Assert.Equal(patient, found.Patient_id)

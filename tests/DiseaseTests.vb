@@ -216,9 +216,10 @@ Public Class DiseaseTests
             Disease_modifier_setManager.Insert(m)
         Next
 
-        s.Disease_set_name = "set T5 renamed"
+        s.Disease_set_name = "set T5 renamed" : s.Seq = 2
         Disease_setManager.Update(s)
         Assert.Equal("set T5 renamed", Disease_setManager.GetByPrimaryKey(s.Disease_set_id).Disease_set_name)
+        Assert.Equal(2, Disease_setManager.GetByPrimaryKey(s.Disease_set_id).Seq)
         Dim list = Disease_modifier_setManager.GetByDiseaseSetId(s.Disease_set_id)
         Assert.Equal({"T5S2", "T5S3"}, list.Select(Function(x) x.Disease_code))
         Assert.Equal(m.Seq + 1, Disease_modifier_setManager.GetNewSEQ())

@@ -221,6 +221,7 @@ Public Class InspectionTests
     Public Sub BloodInspectionResultsAreNumberedPerPatient()
         Const patientId As Integer = 500060
         Bloodinspection_tManager.DeleteByWhere("patient_id = " & patientId)
+        Assert.Equal(0, Bloodinspection_tManager.GetMaxSeq(patientId))
         Dim results As New List(Of Business.Bloodinspection_t)
         For Each entry In {Tuple.Create(1, "T5HB", "14.2"), Tuple.Create(2, "T5WBC", "6500"), Tuple.Create(3, "T5HB", "13.9")}
             Dim b As New Business.Bloodinspection_t

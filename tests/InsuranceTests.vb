@@ -218,11 +218,13 @@ Public Class InsuranceTests
 
     <Fact>
     Public Sub InsurersAreFoundByNumberAndDate()
-        Insurer_infoManager.DeleteByWhere("insurer_no LIKE '600041%'")
-        Dim insurer As New Business.Insurer_info With {.Insurer_no = "600041  ", .Insurer_name = "insurer", .Insurance_no = "06600041",
+        Insurer_infoManager.DeleteByWhere("insurer_no IN ('600041', '06600043')")
+        Dim insurer As New Business.Insurer_info With {.Insurer_no = "600041", .Insurer_name = "insurer", .Insurance_no = "06600041",
             .Outpatient_rate = 30, .Start_date = #1/1/2024#, .End_date = #12/31/2024#}
         Insurer_infoManager.Insert(insurer)
+        Insurer_infoManager.Insert(New Business.Insurer_info With {.Insurer_no = "06600043", .Insurance_no = "01600043", .Start_date = #1/1/2024#})
         Assert.Equal("06600041", Insurer_infoManager.GetInsuranceNo("600041"))
+        Assert.Equal("01600043", Insurer_infoManager.GetInsuranceNo("06600043"))
         Assert.Equal("", Insurer_infoManager.GetInsuranceNo("600042"))
         Assert.Equal("insurer", Insurer_infoManager.GetInsurerName("600041  ", #6/1/2024#).Single().Insurer_name)
         Assert.Empty(Insurer_infoManager.GetInsurerName("600041  ", #1/1/2025#))
@@ -235,6 +237,22 @@ Public Class InsuranceTests
         Assert.Equal(20, read.Hosp_rate)
         Insurer_infoManager.Delete("600041  ", #1/1/2024#)
         Assert.Null(Insurer_infoManager.GetByPrimaryKey("600041  ", #1/1/2024#))
+        Insurer_infoManager.Delete("06600043", #1/1/2024#)
+    End Sub
+
+    <Fact>
+    Public Sub InsuranceCategoryListsOnlyThePatientsLiveInsurances()
+        Dim patientId As Integer = NewPatient("Kato", "Ken")
+        Dim other As Integer = NewPatient("Kato", "Mai")
+        Dim kept As Business.Patient_insurance = NewInsurance(patientId, "06600045")
+        Dim gone As Business.Patient_insurance = NewInsurance(patientId, "06600046")
+        NewInsurance(other, "06600047")
+        gone.Data_state = Enums.DataState.Deleted
+        Patient_insuranceManager.Update(gone)
+        Assert.Equal({kept.Patient_insurance_id}, Patient_insuranceManager.GetPatientInsuranceCategory(patientId).Select(Function(x) x.Patient_insurance_id))
+        Patient_insuranceManager.DeleteByWhere("patient_id IN (" & patientId & ", " & other & ")")
+        PatientManager.Delete(patientId)
+        PatientManager.Delete(other)
     End Sub
 
     <Fact>

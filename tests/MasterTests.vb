@@ -127,6 +127,12 @@ Public Class MasterTests
     End Sub
 
     <Fact>
+    Public Sub TheFirstEntryOfAMasterWithNoLiveRowsIsNumberedOne()
+        SalerManager.DeleteByWhere("data_state <> 9")
+        Assert.Equal(1, SalerManager.GetNewSEQ())
+    End Sub
+
+    <Fact>
     Public Sub TreatmentRoomsListJoinGpcodeNamesAndAreDroppedTogether()
         Dim treatment = AddTreatment(0, "T3 rooms", 1)
         Dim names As New List(Of String)

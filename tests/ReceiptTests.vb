@@ -180,6 +180,26 @@ Public Class ReceiptTests
     End Sub
 
     <Fact>
+    Public Sub ReceiptFileOutputReadsTheStoredSumWithItsNames()
+        NewTreatmentUser()
+        Dim patientId As Integer = NewPatient("Ito", "Jiro")
+        Dim insurance As New Business.Patient_insurance With {.Patient_insurance_id = Patient_insuranceManager.GetNewID(), .Patient_id = patientId, .Insurer_first_name = "Jiro", .Insurer_last_name = "Ito"}
+        Patient_insuranceManager.Insert(insurance)
+        Dim combi As New Business.Insurance_combi With {.Insurance_combi_id = Insurance_combiManager.GetNewID(), .Patient_id = patientId, .Primary_patient_insurance_id = insurance.Patient_insurance_id}
+        Insurance_combiManager.Insert(combi)
+        Dim sum As Business.Division_receipt_sum = NewSum(patientId, #2/1/2024#, combi.Insurance_combi_id, EnumsReceipt.FaultKbn.Default, 350)
+        sum.Treatment_score = 120
+        Division_receipt_sumManager.Update(sum)
+        DataHandler.Update("UPDATE division_receipt_sum SET medical_examination_score = 230, burden_rate = 30 WHERE division_receipt_sum_id = " & sum.Division_receipt_sum_id)
+
+        Dim read As Business.Receipt_file_output = Receipt_file_outputManager.GetByWhere("drs.division_receipt_sum_id = " & sum.Division_receipt_sum_id).Single()
+        Assert.Equal({230, 120, 30}, {read.Medical_examination_score, read.Treatment_score, read.Burden_rate})
+        Assert.Equal(350D, read.Total_score)
+        Assert.Equal({"Jiro", "Ito", "T" & patientId, "Dr T6"}, {read.Insurer_First_Name, read.Insurer_Last_Name, read.Medical_No, read.Treatment_User_Name})
+        DeletePatientReceipts(patientId)
+    End Sub
+
+    <Fact>
     Public Sub ReceiptLineViewsNameTheMasterUserAndPatient()
         NewTreatmentUser()
         Medical_examManager.DeleteByWhere("medical_code = '600361'")

@@ -490,7 +490,7 @@ Public NotInheritable Class Accept_layoutManager
 
         Dim sb As New StringBuilder
 
-        sb.Append("SELECT MAX(seq) + 1 FROM accept_layout")
+        sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accept_layout")
         sb.AppendFormat(" WHERE data_state <> {0}", 9)
 
         Return CType(DataHandler.GetScalar(sb.ToString()), Integer)

@@ -274,7 +274,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim sql As New StringBuilder
 
-            sql.Append("SELECT MAX(seq) + 1 FROM accept_status")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accept_status")
             sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
             Return DataHandler.GetScalar(sql.ToString())

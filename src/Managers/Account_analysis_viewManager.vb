@@ -88,6 +88,7 @@ Public NotInheritable Class Account_analysis_viewManager
 			obj.Course_id = Utility.NullToZero(row.Item("Course_id"))
 			obj.Goods_id = Utility.NullToZero(row.Item("Goods_id"))
 			obj.Position_id = Utility.NullToZero(row.Item("Position_id"))
+			obj.Position2_id = Utility.NullToZero(row.Item("Position2_id"))
 			obj.Staff_id = Utility.NullToZero(row.Item("Staff_id"))
 			obj.Staff2_id = Utility.NullToZero(row.Item("Staff2_id"))
 			obj.Amount = Utility.NullToZeroD(row.Item("Amount"))

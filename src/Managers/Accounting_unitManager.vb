@@ -353,7 +353,7 @@ Namespace Managers
             ' be written before another caller asks. Gaps are not filled: with seq values 1, 3 and
             ' 7 this returns 8. Rows excluded by the data_state filter do not count toward the
             ' maximum.
-            sb.Append("SELECT MAX(seq) + 1 FROM accounting_unit")
+            sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accounting_unit")
             sb.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CType(DataHandler.GetScalar(sb.ToString), Integer)
         End Function
@@ -388,7 +388,7 @@ Namespace Managers
         ''' </summary>
         Public Shared Function GetSumSalesTarget(reference_date As Date) As Long
             Dim sb As New StringBuilder
-            sb.Append("SELECT SUM(sales_target) FROM accounting_unit")
+            sb.Append("SELECT COALESCE(SUM(sales_target), 0) FROM accounting_unit")
             sb.AppendFormat(" WHERE data_state <> {0}", 9)
             sb.Append(String.Format(" AND (expire_date IS NULL OR expire_date >= {0})", Utility.ToSqlValue(reference_date)))
             Return CType(DataHandler.GetScalar(sb.ToString), Integer)

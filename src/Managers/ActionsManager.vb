@@ -206,7 +206,7 @@ Public NotInheritable Class ActionsManager
     ''' </summary>
     Public Shared Function GetNewSEQ() As Integer
         Dim strSQL As StringBuilder = New StringBuilder
-        strSQL.Append("SELECT MAX(seq) + 1 FROM actions")
+        strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM actions")
         strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
         Return CInt(DataHandler.GetScalar(strSQL.ToString()))
     End Function

@@ -291,7 +291,7 @@ Namespace Managers
             selectSQL.Append(String.Format(" WHERE patient_id = {0}", Utility.ToSqlValue(patient_id)))
             selectSQL.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
-            Return CType(DataHandler.GetScalar(selectSQL.ToString()), Integer)
+            Return Utility.NullToZero(DataHandler.GetScalar(selectSQL.ToString()))
 
         End Function
 

@@ -251,7 +251,7 @@ Namespace Managers
 		Public Overloads Shared Function GetNewSEQ() As Integer
 
 			Dim sql As New StringBuilder
-			sql.Append("SELECT MAX(seq) + 1 FROM cg_option")
+			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM cg_option")
 			sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
 			Return CInt(DataHandler.GetScalar(sql.ToString))

@@ -827,7 +827,7 @@ Namespace Managers
             ' reserved. The value changes only once a row carrying it is stored, so two callers
             ' that ask before either inserts get the same number. Example: counted rows with seq
             ' 1, 2 and 5, plus a data_state 9 row with seq 7, give 6.
-            sql.Append("SELECT MAX(seq) + 1 FROM clinic")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM clinic")
             ' Rows with data_state 9 take no part in the maximum, so their seq values can be
             ' handed out again.
             sql.AppendFormat(" WHERE data_state <> {0}", 9)

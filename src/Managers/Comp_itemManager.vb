@@ -264,7 +264,7 @@ Public NotInheritable Class Comp_itemManager
 		Dim strSQL As New StringBuilder
 		' The maximum is taken over the whole table, not over one composition, so with seq values
 		' 1, 2 and 5 spread across any compositions the result is 6.
-		strSQL.Append("SELECT MAX(seq) + 1 FROM comp_item")
+		strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM comp_item")
 		' This filter is a literal and does not follow Enums.DataState, so changing that enum
 		' leaves it as it is.
 		strSQL.AppendFormat(" WHERE data_state <> {0}", 9)

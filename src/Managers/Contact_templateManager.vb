@@ -257,7 +257,7 @@ Public NotInheritable Class Contact_templateManager
     Public Shared Function GetNewSEQ() As Integer
 
         Dim sbSQL As New StringBuilder
-        sbSQL.Append("SELECT MAX(seq) + 1 FROM contact_template")
+        sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM contact_template")
         sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
 
         Return CType(DataHandler.GetScalar(sbSQL.ToString()), Integer)

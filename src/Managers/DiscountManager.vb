@@ -337,7 +337,7 @@ Namespace Managers
             ' seqs 1, 3 and 7 give 8. Seqs held only by soft-deleted rows are ignored and may be
             ' handed out again.
             Dim sql As New StringBuilder
-            sql.Append("SELECT MAX(seq) + 1 FROM discount")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM discount")
             sql.AppendFormat(" WHERE data_state <> {0}", CInt(Enums.DataState.Deleted))
 
             Return CType(DataHandler.GetScalar(sql.ToString()), Integer)

@@ -270,7 +270,7 @@ Namespace Managers
         ''' </summary>
         Public Shared Function GetNewSEQ() As Integer
             Dim _sql As New StringBuilder
-            _sql.Append("SELECT MAX(seq) + 1 FROM disease_modifier_set")
+            _sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM disease_modifier_set")
             _sql.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CInt(DataHandler.GetScalar(_sql.ToString))
         End Function

@@ -38,6 +38,7 @@ Public NotInheritable Class Disease_setManager
     biz.Update_date = Utility.NullToDate(dr("Update_date"))
     biz.Update_user_id = Utility.NullToZero(dr("Update_user_id"))
     biz.Data_state = CType(Utility.NullToZero(dr("Data_state")), Enums.DataState)
+    biz.Seq = Utility.NullToZero(dr("SEQ"))
 
     Return biz
   End Function

@@ -292,7 +292,7 @@ Namespace Managers
 
         Public Shared Function GetNewSEQ() As Integer
             Dim strSQL As New StringBuilder()
-            strSQL.Append("SELECT MAX(seq) + 1 FROM division_set")
+            strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM division_set")
             strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
 
             Return CInt(DataHandler.GetScalar(strSQL.ToString()))

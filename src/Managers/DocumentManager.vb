@@ -342,10 +342,9 @@ Public NotInheritable Class DocumentManager
     Public Shared Function GetNewSEQ() As Integer
 
         Dim query As New StringBuilder
-        ' MAX spans every patient's rows, not just one patient's. When no row qualifies, MAX
-        ' yields NULL rather than 1. The number is not reserved, so it holds only until the next
-        ' seq is inserted.
-        query.Append("SELECT MAX(seq) + 1 FROM document")
+        ' MAX spans every patient's rows, not just one patient's. The number is not reserved, so
+        ' it holds only until the next seq is inserted.
+        query.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM document")
         query.AppendFormat(" WHERE data_state <> {0}", 9)
 
         Return DataHandler.GetScalar(query.ToString)

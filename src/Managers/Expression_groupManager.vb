@@ -234,9 +234,9 @@ Public NotInheritable Class Expression_groupManager
 
     Public Shared Function GetNewSEQ() As Integer
         Dim sql As StringBuilder = New StringBuilder
-        sql.Append("SELECT MAX(seq) + 1 FROM expression_group")
+        sql.Append("SELECT MAX(seq) FROM expression_group")
         sql.AppendFormat(" WHERE data_state <> {0}", 9)
-        Return Utility.NullToZero(DataHandler.GetScalar(sql.ToString))
+        Return Utility.NullToZero(DataHandler.GetScalar(sql.ToString)) + 1
     End Function
 #End Region
 

@@ -181,7 +181,7 @@ Namespace Managers
 
         Public Shared Function GetNewSEQ() As Integer
             Dim sb As New StringBuilder()
-            sb.Append("SELECT MAX(seq) + 1 FROM goods")
+            sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM goods")
             sb.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CInt(DataHandler.GetScalar(sb.ToString()))
         End Function

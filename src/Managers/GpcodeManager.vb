@@ -205,7 +205,7 @@ Public NotInheritable Class GpcodeManager
 	''' </summary>
 	Public Shared Function GetNewSEQ() As Integer
 		Dim sql As New StringBuilder()
-		sql.Append("SELECT MAX(seq) + 1 FROM gpcode")
+		sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM gpcode")
 		sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
 		Return CInt(DataHandler.GetScalar(sql.ToString()))

@@ -230,7 +230,7 @@ Public NotInheritable Class InfectionManager
         Dim sql As New StringBuilder
         ' The new value is one past the highest seq among rows with data_state other than 9. For
         ' example, seqs 1, 2 and 5 give 6.
-        sql.Append("SELECT MAX(seq) + 1 FROM infection")
+        sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM infection")
         sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
         Return CInt(DataHandler.GetScalar(sql.ToString))

@@ -274,7 +274,7 @@ Namespace Managers
 		Public Shared Function GetNewSEQ() as Integer
 
 			Dim sql As StringBuilder = new StringBuilder()
-			sql.Append("SELECT MAX(seq) + 1 FROM institution")
+			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM institution")
 			sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
     		Return CType(DataHandler.GetScalar(sql.ToString()), Integer)

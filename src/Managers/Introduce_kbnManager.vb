@@ -266,7 +266,7 @@ Public NotInheritable Class Introduce_kbnManager
     Public Shared Function GetNewSEQ() As Integer
 
         Dim sb As New StringBuilder()
-        sb.Append("SELECT MAX(seq) + 1 FROM introduce_kbn")
+        sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM introduce_kbn")
         sb.AppendFormat(" WHERE data_state <> {0}", 9)
         Return CInt(DataHandler.GetScalar(sb.ToString()))
 

@@ -344,7 +344,7 @@ Namespace Managers
             Dim strSQL As New StringBuilder
 
             ' SEQ取得SQL
-            strSQL.Append("SELECT MAX(seq) + 1 FROM introduction_template")
+            strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM introduction_template")
 
             ' データ削除フラグSQL追加
             strSQL.AppendFormat(" WHERE data_state <> {0}", 9)

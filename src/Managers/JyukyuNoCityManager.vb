@@ -258,7 +258,7 @@ Public NotInheritable Class JyukyuNoCityManager
 
         ' Build SQL
         Dim sql As StringBuilder = New StringBuilder
-        sql.Append("SELECT MAX(seq) + 1 FROM JyukyuNoCity")
+        sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM JyukyuNoCity")
         sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
         ' Execute SQL and return results

@@ -239,7 +239,7 @@ Namespace Managers
 		
 		Public Shared Function GetNewSEQ() As Integer
 			Dim query As New StringBuilder()
-			query.Append("SELECT MAX(seq) + 1 FROM medicalrecord_template")
+			query.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM medicalrecord_template")
 			query.AppendFormat(" WHERE data_state <> {0}", 9)
 			
 			Return CInt(DataHandler.GetScalar(query.ToString()))

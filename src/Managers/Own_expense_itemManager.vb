@@ -337,7 +337,7 @@ Namespace Managers
 			Dim sbSQL As New StringBuilder
 			' Only rows that are not deleted count. For live seq values 1, 2 and 5 this returns 6,
 			' even if a deleted row already holds 6.
-			sbSQL.Append("SELECT MAX(seq) + 1 FROM own_expense_item")
+			sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM own_expense_item")
 			sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
 			Return CInt(DataHandler.GetScalar(sbSQL.ToString()))
 		End Function

@@ -381,7 +381,7 @@ Namespace Managers
 
             ' SQL作成
             Dim sql As New StringBuilder()
-            sql.Append("SELECT MAX(seq) + 1 FROM patient_disease_modifier")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM patient_disease_modifier")
             sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
             ' 新しい値の取得

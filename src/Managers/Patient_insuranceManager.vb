@@ -401,6 +401,8 @@ Public NotInheritable Class Patient_insuranceManager
     <System.ComponentModel.DataObjectMethodAttribute(System.ComponentModel.DataObjectMethodType.Select, False)> _
     Public Shared Function GetPatientInsuranceCategory(ByVal patient_id As Integer) As List(Of Business.Patient_insurance)
         Dim sql As New StringBuilder()
+        sql.AppendFormat("data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
+        sql.AppendFormat(" AND patient_id = {0}", patient_id)
         Return GetByWhere(sql.ToString())
     End Function
 

@@ -371,7 +371,7 @@ Public NotInheritable Class Report_templateManager
     ''' <returns>SEQ</returns>
     Public Shared Function GetNewSEQ() As Integer
         Dim sql As StringBuilder = New StringBuilder
-        sql.Append("SELECT MAX(seq) + 1 FROM report_template")
+        sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM report_template")
         sql.AppendFormat(" WHERE data_state <> {0}", 9)
         Return CType(DataHandler.GetScalar(sql.ToString), Integer)
     End Function

@@ -325,7 +325,7 @@ Namespace Managers
         ''' </summary>
         Public Shared Function GetNewSEQ() As Integer
             Dim sql As New StringBuilder
-            sql.Append("SELECT MAX(seq) + 1 FROM reservation_layout")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM reservation_layout")
             sql.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CInt(DataHandler.GetScalar(sql.ToString))
         End Function

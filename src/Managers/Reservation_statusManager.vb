@@ -258,7 +258,7 @@ Namespace Managers
 		''' </summary>
 		Public Shared Function GetNewSEQ() As Integer
 			Dim sbSQL As New StringBuilder
-			sbSQL.Append("SELECT MAX(seq) + 1 FROM reservation_status")
+			sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM reservation_status")
 			sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
 
 			Return CInt(DataHandler.GetScalar(sbSQL.ToString()))

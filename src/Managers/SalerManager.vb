@@ -246,7 +246,7 @@ Namespace Managers
         ''' </summary>
         Public Shared Function GetNewSEQ() As Integer
             Dim builder As StringBuilder = New StringBuilder
-            builder.Append("SELECT MAX(seq) + 1 FROM saler")
+            builder.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM saler")
             builder.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CInt(DataHandler.GetScalar(builder.ToString()))
         End Function

@@ -295,7 +295,7 @@ Namespace Managers
         End Function
         Public Shared Function GetNewSEQ() As Integer
             Dim sql As New StringBuilder()
-            sql.Append("SELECT MAX(seq) + 1 FROM server_info")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM server_info")
             sql.AppendFormat(" WHERE data_state <> {0}", 9)
             Return CInt(DataHandler.GetScalar(sql.ToString()))
         End Function

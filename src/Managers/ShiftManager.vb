@@ -199,7 +199,7 @@ Namespace Managers
     Public Shared Function GetNewSEQ() As Integer
       Dim SQL As New StringBuilder
 
-      SQL.Append("SELECT MAX(seq) + 1 FROM shift")
+      SQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM shift")
       SQL.AppendFormat(" WHERE data_state <> {0}", 9)
       Return CInt(DataHandler.GetScalar(SQL.ToString))
     End Function

@@ -160,7 +160,7 @@ Namespace Managers
 #Region " GetNewSEQ "
     Public Shared Function GetNewSEQ() As Integer
       Dim sql As New StringBuilder
-      sql.Append("SELECT MAX(seq) + 1 FROM special_note")
+      sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM special_note")
       sql.AppendFormat(" WHERE data_state <> {0}", 9)
       Return CType(Common.DataHandler.GetScalar(sql.ToString), Integer)
     End Function

@@ -246,7 +246,7 @@ Namespace Managers
 		Public Shared Function GetNewSEQ() As Integer
 			Dim sb As New StringBuilder
 
-			sb.Append("SELECT MAX(seq) + 1 FROM staff")
+			sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM staff")
 			sb.AppendFormat(" WHERE data_state <> {0}", 9)
 
 			Return CInt(DataHandler.GetScalar(sb.ToString))

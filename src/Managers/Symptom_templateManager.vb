@@ -290,7 +290,7 @@ Public NotInheritable Class Symptom_templateManager
 
     Dim sb As New StringBuilder()
 
-    sb.Append("SELECT MAX(seq) + 1 FROM symptom_template")
+    sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM symptom_template")
     sb.AppendFormat(" WHERE data_state <> {0}", 9)
     Return CInt(DataHandler.GetScalar(sb.ToString()))
 

@@ -333,7 +333,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim sql As New StringBuilder
 
-            sql.Append("SELECT MAX(seq) + 1 FROM tooth_state")
+            sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM tooth_state")
             sql.AppendFormat(" WHERE data_state <> {0}", 9)
 
             Return CType(DataHandler.GetScalar(sql.ToString()), Integer)

@@ -282,7 +282,7 @@ Namespace Managers
 			Dim sql As New StringBuilder
 			' MAX runs over every non-deleted treatment in the table, not only the siblings under
 			' one parent.
-			sql.Append("SELECT MAX(seq) + 1 FROM treatment")
+			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM treatment")
 			sql.AppendFormat(" WHERE data_state <> {0}", 9)
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 		End Function
