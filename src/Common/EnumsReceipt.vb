@@ -281,6 +281,7 @@ Public Module EnumsReceipt
         HoukatutaisyoKensa02 = 2
         <System.ComponentModel.Description("肝炎ウイルス関連検査の包括項目")>
         HoukatutaisyoKensa03 = 3
+        <System.ComponentModel.Description("腫瘍マーカーの包括項目")>
         HoukatutaisyoKensa04 = 4
         <System.ComponentModel.Description("上記以外の腫瘍マーカー")>
         HoukatutaisyoKensa05 = 5
