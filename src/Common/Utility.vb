@@ -29,7 +29,7 @@ Public Class Utility
         If flag Then
             Return 0
         Else
-            Return Convert.ToInt32(o)
+            Return CInt(o)
         End If
 
     End Function
@@ -175,7 +175,7 @@ Public Class Utility
                 ' A single apostrophe becomes a quoted, doubled apostrophe: ''''.
                 Return "''''"
             Else
-                Return "'" & charValue & "'"
+                Return "'" & charValue.ToString.Replace("\", "\\") & "'"
             End If
 
         ElseIf TypeOf objValue Is Date Then
