@@ -567,7 +567,7 @@ Public Class CodesReceipt
     ''' <remarks></remarks>
     Public Class Keibu
         <Description("なし")> Public Const [Nothing] As String = "0"
-        <Description("脊髄誘発電位測定等加算")> Public Const Keibu1 As String = "1"
+        <Description("頸部郭清術併施加算")> Public Const Keibu1 As String = "1"
     End Class
     Public Class Zidouhougou
         <Description("なし")> Public Const [Nothing] As String = "0"
