@@ -307,10 +307,10 @@ Public Class Receipt
         <Description("E000:画像診断管理加算１（核医学診断）")> Public Const E_170025410 As String = "170025410"
         ''' <summary>E000:画像診断管理加算１（コンピューター断層診断）</summary>
         <Description("E000:画像診断管理加算１（コンピューター断層診断）")> Public Const E_170025510 As String = "170025510"
-        ''' <summary>E000:画像診断管理加算１（核医学診断）</summary>
-        <Description("E000:画像診断管理加算１（核医学診断）")> Public Const E_170025610 As String = "170025610"
-        ''' <summary>E000:画像診断管理加算１（コンピューター断層診断）</summary>
-        <Description("E000:画像診断管理加算１（コンピューター断層診断）")> Public Const E_170025710 As String = "170025710"
+        ''' <summary>E000:画像診断管理加算２（核医学診断）</summary>
+        <Description("E000:画像診断管理加算２（核医学診断）")> Public Const E_170025610 As String = "170025610"
+        ''' <summary>E000:画像診断管理加算２（コンピューター断層診断）</summary>
+        <Description("E000:画像診断管理加算２（コンピューター断層診断）")> Public Const E_170025710 As String = "170025710"
 
         ''' <summary>E002:脳脊髄腔造影剤使用撮影加算</summary>
         <Description("E002:脳脊髄腔造影剤使用撮影加算")> Public Const E_170002270 As String = "170002270"
