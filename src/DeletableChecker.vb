@@ -776,7 +776,7 @@ Public Class DeletableChecker
         '' 診療行為／オーダー者
         '' カルテ種類
         If [date] <> DateTime.MinValue Then
-            sql.Append(String.Format(" AND expire_date > {0}", FENDAZA.Common.Utility.ToSqlValue([date])))
+            sql.Append(String.Format(" AND (expire_date IS NULL OR expire_date > {0})", FENDAZA.Common.Utility.ToSqlValue([date])))
         End If
         sql.Append(String.Format(" AND data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted)))
 
@@ -816,7 +816,7 @@ Public Class DeletableChecker
         sql.Append(String.Format(" AND data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted)))
 
         If FENDAZA.Managers.Account_insuranceManager.CountByWhere(String.Format("treatment_user_id = {0} {1}", FENDAZA.Common.Utility.ToSqlValue(treatment_user_id), sql.ToString())) > 0 Then
-            item = "症状詳記"
+            item = "保険売上"
             Return False
         End If
 
