@@ -92,10 +92,10 @@ Public Class DrugInformationTests
         k.Kwd_wrd_code = "T5W2001"
         kwdidx_l1Manager.Update(k)
         Assert.Equal(2, kwdidx_l1Manager.CountByWhere("kwd_wrd_code = 'T5W2001'"))
-        Dim a2 As Business.Agetbl = AgetblManager.GetAll()(0)
+        Dim a2 As Business.Agetbl = AgetblManager.GetByWhere("wrd_code = 'T5W2001'")(0)
         a2.Age_max = "64"
         AgetblManager.Update(a2)
-        Assert.All(AgetblManager.GetAll(), Sub(x) Assert.Equal("64", x.Age_max))
+        Assert.Equal({"64", ""}, AgetblManager.GetByWhere("wrd_code IN ('T5W2001', 'T5W2002') ORDER BY wrd_code").Select(Function(x) x.Age_max).ToArray())
     End Sub
 
     <Fact>

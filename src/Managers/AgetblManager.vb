@@ -225,6 +225,7 @@ Public NotInheritable Class AgetblManager
 		sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
 		sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
 		sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+		sql.Append(String.Format(" WHERE wrd_code = {0}", Utility.ToSqlValue(biz.Wrd_code)))
 
 		DataHandler.Update(sql.ToString())
 
