@@ -252,7 +252,7 @@ Public Class DrugInformationTests
         m.A_NAME = "egg"
         Tool_ProfFoodMstManager.Update(m)
         Assert.Equal("egg", Assert.Single(Patient_food_allergy_viewManager.GetByWhere("patient_id = " & patientId)).FoodName)
-        a.Code = "T5W8002"
+        a.FoodCode = "T5F9"
         ArerugiManager.Update(a)
         Assert.Empty(Food_allergy_viewManager.GetByWhere("patient_id = " & patientId))
         f.Food_code = "T5F2"

@@ -163,6 +163,7 @@ Public Shared Function GetAll() As List(Of Business.Arerugi)
             sql.AppendLine(String.Format(", update_date = {0}", ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format(" WHERE code = {0}", ToSqlValue(biz.Code)))
 
             DataHandler.Update(sql.ToString())
         End Sub
