@@ -321,7 +321,7 @@ Namespace Managers
 			sb.Append(" WHERE basis_sheet_id IN (")
 			sb.Append(String.Format(" SELECT layout_id FROM cg_value WHERE patient_id = {0} AND data_state <> {1} GROUP BY layout_id", patient_id, Utility.ToSqlValue(DataState.Deleted)))
 		
-			sb.Append(") ORDER BY seq")
+			sb.Append(String.Format(") AND data_state <> {0} ORDER BY seq", Utility.ToSqlValue(DataState.Deleted)))
 			
 			Dim dt As DataTable = DataHandler.GetDataTable(sb.ToString())
 			Dim list As New List(Of Business.Cg_custom_layout)()
