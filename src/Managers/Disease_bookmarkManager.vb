@@ -353,6 +353,7 @@ Namespace Managers
             sql.Append("select distinct DB.seq,DB.disease_code_kbn,DB.disease_code,d.disease_name,d.tokuteitaisyo_kbn from disease_bookmark DB,disease d")
             sql.Append(String.Format(" WHERE staff_id = {0}", Utility.ToSqlValue(staff_id)))
             sql.Append(String.Format(" AND db.disease_code=d.disease_code"))
+            sql.Append(String.Format(" AND db.disease_code_kbn = 2"))
             sql.Append(String.Format(" AND d.start_date <= {0}", Utility.ToSqlValue(reference_date)))
             sql.Append(String.Format(" AND d.end_date >= {0}", Utility.ToSqlValue(reference_date)))
             sql.Append(String.Format(" AND db.data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
