@@ -343,7 +343,7 @@ Public NotInheritable Class Division_disease_set_lineManager
          ' 取得用SQL文字列の作成。
          Dim sql As New System.Text.StringBuilder
          sql.Append("SELECT dsl.* FROM division_disease_set ds ")
-         sql.Append(" LEFT JOIN division_disease_set_line dsl ON ")
+         sql.Append(" INNER JOIN division_disease_set_line dsl ON ")
          sql.Append(" dsl.division_disease_set_id = ds.division_disease_set_id ")
          sql.Append(" AND ")
          sql.Append(String.Format(" dsl.data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
