@@ -200,7 +200,7 @@ Public Class DrugTests
         free.Medical_code = "500000040" : free.Name = "free dosage" : free.Count = 500041
         Dosage_freeManager.Insert(free)
 
-        Assert.Equal(500041, Dosage_freeManager.GetByValidCode(free.Dosage_free_id.ToString()).Count)
+        Assert.Equal(500041, Dosage_freeManager.GetByValidCode(free.Medical_code).Count)
         Dim kaisu As Business.Dosage_kaisu_view = Dosage_kaisu_viewManager.GetByPrimaryKey(500000040)
         Assert.Equal(500041, kaisu.Kaisu)
         Dim view As Business.Dosage_view = Dosage_viewManager.GetByPrimaryKey("500000040", #1/1/2020#)

@@ -302,7 +302,7 @@ Public NotInheritable Class Dosage_freeManager
     Public Shared Function GetByValidCode(ByVal code As String) As FENDAZA.Business.Dosage_free
         Dim sql As New StringBuilder
 
-        sql.Append(String.Format("Dosage_free_id = {0}", ToSqlValue(code)))
+        sql.Append(String.Format("Medical_code = {0}", ToSqlValue(code)))
         sql.Append(String.Format(" AND data_state <> '{0}'", ToSqlValue(DataState.Deleted)))
         Dim vec As List(Of FENDAZA.Business.Dosage_free) = Dosage_freeManager.GetByWhere(sql.ToString)
         If (vec.Count > 0) Then
