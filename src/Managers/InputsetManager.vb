@@ -19,7 +19,7 @@ Public NotInheritable Class InputsetManager
         sql.Append(String.Format("set_code = {0}", ToSqlValue(set_code)))
         sql.Append(String.Format(" AND set_id = {0}", ToSqlValue(set_id)))
         sql.Append(String.Format(" AND input_code = {0}", ToSqlValue(input_code)))
-        sql.Append(String.Format("AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
 
         Dim dt As DataTable = FENDAZA.Common.DataHandler.GetDataTable(sql.ToString())
 
