@@ -849,9 +849,10 @@ Public NotInheritable Class Insurance_infoManager
 
 		Dim sqlBuilder As New StringBuilder
 		sqlBuilder.Append("SELECT insurance_no FROM insurance_info")
+		sqlBuilder.Append(String.Format(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+		sqlBuilder.Append(String.Format(" AND (prefectures_kbn = {0} OR prefectures_kbn = 0)", Utility.ToSqlValue(prefectures_code)))
 		If (law_no.Length > 0) Then
-			sqlBuilder.Append(" WHERE ")
-			sqlBuilder.Append(String.Format("law_no = {0}", Utility.ToSqlValue(law_no)))
+			sqlBuilder.Append(String.Format(" AND law_no = {0}", Utility.ToSqlValue(law_no)))
 		End If
 		Dim dt As DataTable = DataHandler.GetDataTable(sqlBuilder.ToString)
 
@@ -985,8 +986,11 @@ Public NotInheritable Class Insurance_infoManager
             .Low_pensions_hosp_eat = Utility.NullToString(dr("Low_pensions_hosp_eat"))
             .Low_pensions_hosp_eat_subsidy = Utility.NullToZero(dr("Low_pensions_hosp_eat_subsidy"))
             .Prefectures_kbn = Utility.NullToZero(dr("Prefectures_kbn"))
+            .Public_money_area_kbn = Utility.NullToZero(dr("Public_money_area_kbn"))
+            .Hidden_flag = Utility.NullToBool(dr("Hidden_flag"))
             .Start_date = Utility.NullToDate(dr("Start_date"))
             .End_date = Utility.NullToDate(dr("End_date"))
+            .User_flg = Utility.NullToBool(dr("User_flg"))
             .Create_date = Utility.NullToDate(dr("Create_date"))
             .Create_user_id = Utility.NullToZero(dr("Create_user_id"))
             .Update_date = Utility.NullToDate(dr("Update_date"))
@@ -1118,8 +1122,11 @@ Public NotInheritable Class Insurance_infoManager
             .Low_pensions_hosp_eat = Utility.NullToString(dr("Low_pensions_hosp_eat"))
             .Low_pensions_hosp_eat_subsidy = Utility.NullToZero(dr("Low_pensions_hosp_eat_subsidy"))
             .Prefectures_kbn = Utility.NullToZero(dr("Prefectures_kbn"))
+            .Public_money_area_kbn = Utility.NullToZero(dr("Public_money_area_kbn"))
+            .Hidden_flag = Utility.NullToBool(dr("Hidden_flag"))
             .Start_date = Utility.NullToDate(dr("Start_date"))
             .End_date = Utility.NullToDate(dr("End_date"))
+            .User_flg = Utility.NullToBool(dr("User_flg"))
             .Create_date = Utility.NullToDate(dr("Create_date"))
             .Create_user_id = Utility.NullToZero(dr("Create_user_id"))
             .Update_date = Utility.NullToDate(dr("Update_date"))
@@ -1253,8 +1260,11 @@ Public NotInheritable Class Insurance_infoManager
             .Low_pensions_hosp_eat = Utility.NullToString(dr("Low_pensions_hosp_eat"))
             .Low_pensions_hosp_eat_subsidy = Utility.NullToZero(dr("Low_pensions_hosp_eat_subsidy"))
             .Prefectures_kbn = Utility.NullToZero(dr("Prefectures_kbn"))
+            .Public_money_area_kbn = Utility.NullToZero(dr("Public_money_area_kbn"))
+            .Hidden_flag = Utility.NullToBool(dr("Hidden_flag"))
             .Start_date = Utility.NullToDate(dr("Start_date"))
             .End_date = Utility.NullToDate(dr("End_date"))
+            .User_flg = Utility.NullToBool(dr("User_flg"))
             .Create_date = Utility.NullToDate(dr("Create_date"))
             .Create_user_id = Utility.NullToZero(dr("Create_user_id"))
             .Update_date = Utility.NullToDate(dr("Update_date"))
