@@ -338,6 +338,7 @@ Public NotInheritable Class Insurer_infoManager
         Dim drwResult As DataRow
 
         sbSQL.Append("SELECT insurance_no FROM insurer_info")
+        sbSQL.Append(String.Format(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
         'WHERE句追記
         If InsurerNo.Length > 0 Then
@@ -345,8 +346,10 @@ Public NotInheritable Class Insurer_infoManager
             '最大桁数(8) に満たない場合、空白文字で 右パディング
             InsurerNo = InsurerNo.PadRight(8)
 
-            sbSQL.Append(" WHERE ")
+            sbSQL.Append(" AND ")
             sbSQL.Append(String.Format("insurer_no = {0}", Utility.ToSqlValue(InsurerNo)))
+        Else
+            Return String.Empty
         End If
 
         'データ取得
