@@ -117,8 +117,9 @@ Public Class DrugInformationTests
         Dim both As Business.Tekio_rece_link_level_view = Assert.Single(Tekio_rece_link_level_viewManager.GetByWhere("drug_code = 'T5YJ3001'"))
         Assert.Equal({"8830001", "8830002", "1"}, {both.Wrd_rece_code_shu, both.Wrd_rece_code_jyu, both.Wrd_rece_matching_shu})
 
+        Kwdidx_j1_123Manager.DeleteByWhere("bun_no = 'T5B3001'")
         kj.Kwd_wrd_code = "T5W3002"
-        Kwdidx_j1_123Manager.Update(kj)
+        Kwdidx_j1_123Manager.Insert(kj)
         Assert.Empty(Tekio_rece_shu_viewManager.GetByWhere("drug_code = 'T5YJ3001'"))
         TekioReceLinkLevelManager.DeleteByWhere("link_level = '2'")
         Dim t2 As Business.TekioReceLinkLevel = Assert.Single(TekioReceLinkLevelManager.GetAll())
