@@ -277,6 +277,8 @@ Namespace Managers
 
 			DataHandler.Delete(sql.ToString())
 
+			Cache.Invalidate(Domains.Mask)
+
 		End Sub
 
 		Public Shared Function CountAll() As Integer
