@@ -459,12 +459,11 @@ Namespace Managers
                 sql.Append(String.Format(" OR (point_date = {0}", Utility.ToSqlValue(rec.Point_date)))
                 sql.Append(String.Format(" AND point_time > {0}))", Utility.ToSqlValue(rec.Point_time)))
                 sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+                If CountByWhere(sql.ToString) > 0 Then Return True
 
             Next
 
-            Dim cnt As Integer = CountByWhere(sql.ToString)
-
-            Return cnt > 0
+            Return False
 
         End Function
 
