@@ -673,11 +673,15 @@ Namespace Managers
 				sql.Append(String.Format(" OR (point_date = {0}", Utility.ToSqlValue(pointHistory.Point_date)))
 				sql.Append(String.Format(" AND point_time > {0}))", Utility.ToSqlValue(pointHistory.Point_time)))
 				sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+
+				' ステップ３ 取得した件数 > 0 なら紹介ポイントが消化されている。
+				Dim value As Integer = CountByWhere(sql.ToString())
+				If value > 0 Then
+					Return True
+				End If
 			Next
 
-			' ステップ３ 取得した件数 > 0 なら紹介ポイントが消化されている。
-			Dim value As Integer = CountByWhere(sql.ToString())
-			Return value > 0
+			Return False
 		End Function
 
 #End Region
