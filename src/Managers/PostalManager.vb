@@ -231,7 +231,7 @@ Namespace Managers
 
     Public Shared Function GetNewSEQ() As Integer
       Dim sql As New StringBuilder
-      sql.Append("SELECT MAX(pref_kana) + 1 FROM postal")
+      sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM postal")
       sql.AppendFormat(" WHERE data_state <> {0}", 9)
       Return DataHandler.GetScalar(sql.ToString)
     End Function
