@@ -647,7 +647,7 @@ Public NotInheritable Class Reservation_lineManager
         Dim sql As New StringBuilder
         sql.Append(String.Format(" reservation_id = {0}", Utility.ToSqlValue(reservation_id)))
         sql.Append(String.Format(" AND data_state <> '{0}'", Utility.ToSqlValue(DataState.Deleted)))
-        sql.Append(" AND actions_id = (select actions_id from actions where video_chat_flag = 1 and data_state <> 9) ")
+        sql.Append(" AND actions_id IN (select actions_id from actions where video_chat_flag = 1 and data_state <> 9) ")
 
         Return CountByWhere(sql.ToString)
     End Function
