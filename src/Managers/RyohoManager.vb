@@ -136,6 +136,7 @@ Namespace Managers
             sql.AppendLine(String.Format(", update_date = {0}", ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format(" WHERE ryoho_code = {0}", ToSqlValue(biz.Ryoho_code)))
 
             DataHandler.Update(sql.ToString)
         End Sub
