@@ -574,7 +574,7 @@ Public NotInheritable Class Sales_targetManager
         Dim dr As DataRow = dt.Rows(0)
         Dim result As New Sales_target
 
-        result.Sales_target_amount = Utility.NullToZero(dr("sales_target_amount"))
+        result.Sales_target_amount = Utility.NullToZeroD(dr("sales_target_amount"))
 
         Return result.Sales_target_amount
 
