@@ -117,6 +117,7 @@ Namespace Managers
       whereSQL.Append(String.Format("data_id = {0}", Utility.ToSqlValue(staff_id)))
       whereSQL.Append(String.Format(" AND start_date <= {0}", Utility.ToSqlValue(start_date)))
       whereSQL.Append(String.Format(" AND end_date >= {0}", Utility.ToSqlValue(end_date)))
+      whereSQL.Append(String.Format(" AND data_state <> '{0}'", Utility.ToSqlValue(DataState.Deleted)))
 
       Dim cnt = CountByWhere(whereSQL.ToString)
       If cnt = 0 Then
