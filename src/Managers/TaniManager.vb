@@ -168,6 +168,7 @@ Public NotInheritable Class TaniManager
 		sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
 		sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
 		sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+		sql.AppendLine(String.Format(" WHERE tani_code = {0}", Utility.ToSqlValue(biz.Tani_code)))
 
 		FENDAZA.Common.DataHandler.Update(sql.ToString)
 
