@@ -124,6 +124,7 @@ Public NotInheritable Class Treatment_categoryManager
 		sql.Append("DELETE FROM treatment_category WHERE ")
 		sql.Append(String.Format("treatment_category_id = {0}", Utility.ToSqlValue(treatment_category_id)))
 		DataHandler.Delete(sql.ToString())
+		Cache.Invalidate(Common.Domains.Treatment_category)
 	End Sub
 	
 	'-------------------------------------------------------------------------
@@ -135,6 +136,7 @@ Public NotInheritable Class Treatment_categoryManager
 		sql.Append("DELETE FROM treatment_category")
 		sql.Append(String.Format(" WHERE {0}", whereSQL))
 		DataHandler.Delete(sql.ToString())
+		Cache.Invalidate(Common.Domains.Treatment_category)
 	End Sub
 	
 	'-------------------------------------------------------------------------
