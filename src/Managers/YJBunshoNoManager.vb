@@ -189,6 +189,7 @@ Namespace Managers
 			sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.update_user_id)))
 
 			sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.data_state)))
+			sql.AppendLine(String.Format(" WHERE yb_toroku_code = {0}", Utility.ToSqlValue(biz.yb_toroku_code)))
 
 			DataHandler.Update(sql.ToString())
 
