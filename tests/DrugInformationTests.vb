@@ -62,7 +62,7 @@ Public Class DrugInformationTests
         Dim l As Business.YJReceLink = YJReceLinkManager.GetByWhere("yrl_toroku_code = 'T5YJ1001'")(0)
         l.Yrl_shohin = "same name"
         YJReceLinkManager.Update(l)
-        Assert.All(YJReceLinkManager.GetAll(), Sub(x) Assert.Equal("same name", x.Yrl_shohin))
+        Assert.Equal({"same name", "aspirin"}, {YJReceLinkManager.GetByWhere("yrl_toroku_code = 'T5YJ1001'")(0).Yrl_shohin, YJReceLinkManager.GetByWhere("yrl_toroku_code = 'T5YJ1002'")(0).Yrl_shohin})
     End Sub
 
     <Fact>

@@ -217,6 +217,8 @@ Namespace Managers
 
 			sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.data_state)))
 
+			sql.AppendLine(String.Format(" WHERE yrl_toroku_code = {0}", Utility.ToSqlValue(biz.yrl_toroku_code)))
+
 			DataHandler.Update(sql.ToString())
 
 		End Sub
