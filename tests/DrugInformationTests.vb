@@ -54,8 +54,9 @@ Public Class DrugInformationTests
 
         r.Ri_prm_code = "T5P2"
         RcpidxManager.Update(r)
+        YakgrpManager.DeleteByWhere("yak_grp_code = 'T5G1'")
         g.Yak_toroku_code = "T5YJ1003"
-        YakgrpManager.Update(g)
+        YakgrpManager.Insert(g)
         Assert.Equal("T5P2", Assert.Single(RcpidxManager.GetAll()).Ri_prm_code)
         Assert.Equal("T5YJ1003", Assert.Single(YakgrpManager.GetAll()).Yak_toroku_code)
         Assert.Equal(1, Sougo_sayou_check_viewManager.CountByWhere("yrl_toroku_code_ko = 'T5YJ1003'"))

@@ -195,6 +195,8 @@ Namespace Managers
             sql.AppendLine(String.Format(", update_date = {0}", Common.Utility.ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", Common.Utility.ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", Common.Utility.ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format("WHERE yak_grp_code = {0}", Common.Utility.ToSqlValue(biz.Yak_grp_code)))
+            sql.AppendLine(String.Format(" AND yak_toroku_code = {0}", Common.Utility.ToSqlValue(biz.Yak_toroku_code)))
             Common.DataHandler.Update(sql.ToString)
 
         End Sub
