@@ -29,7 +29,7 @@ Public Class DrugInformationTests
 
     Private Shared Sub Keyword(bunshoNo As String, prmCode As String, wrdCode As String)
         Dim k As New Business.Kwdidx_l1
-        k.Kwd_bunsho_no = bunshoNo : k.Kwd_prm_code = prmCode : k.Kwd_wrd_code = wrdCode
+        k.Kwd_bunsho_no = bunshoNo : k.Kwd_kubun_code = "1" : k.Kwd_bunsetu_no = "1" : k.Kwd_occurs_no = "1" : k.Kwd_prm_code = prmCode : k.Kwd_wrd_code = wrdCode
         kwdidx_l1Manager.Insert(k)
     End Sub
 
@@ -89,7 +89,7 @@ Public Class DrugInformationTests
         b.Yb_bunsho_no = "T5B2002"
         YJBunshoNoManager.Update(b)
         Assert.Equal(2, YJBunshoNoManager.CountByWhere("yb_bunsho_no = 'T5B2002'"))
-        Dim k As Business.Kwdidx_l1 = kwdidx_l1Manager.GetAll()(0)
+        Dim k As Business.Kwdidx_l1 = kwdidx_l1Manager.GetByWhere("kwd_bunsho_no = 'T5B2002'")(0)
         k.Kwd_wrd_code = "T5W2001"
         kwdidx_l1Manager.Update(k)
         Assert.Equal(2, kwdidx_l1Manager.CountByWhere("kwd_wrd_code = 'T5W2001'"))

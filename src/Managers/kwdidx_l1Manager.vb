@@ -160,6 +160,10 @@ Namespace Managers
             sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format("WHERE kwd_bunsho_no = {0}", Utility.ToSqlValue(biz.Kwd_bunsho_no)))
+            sql.AppendLine(String.Format("AND kwd_kubun_code = {0}", Utility.ToSqlValue(biz.Kwd_kubun_code)))
+            sql.AppendLine(String.Format("AND kwd_bunsetu_no = {0}", Utility.ToSqlValue(biz.Kwd_bunsetu_no)))
+            sql.AppendLine(String.Format("AND kwd_occurs_no = {0}", Utility.ToSqlValue(biz.Kwd_occurs_no)))
 
             DataHandler.Update(sql.ToString())
         End Sub
