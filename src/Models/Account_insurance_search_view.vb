@@ -631,7 +631,7 @@ Public Class Account_insurance_search_view
         End Set
     End Property
 
-    <BusinessObjectProperty(35, "未収金回収額", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
+    <BusinessObjectProperty(32, "未収金回収額", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
     Public Property Outstanding_recovery() As Decimal
         Get
             Return m_Outstanding_recovery
