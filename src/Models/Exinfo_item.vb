@@ -40,7 +40,7 @@ Public Class Exinfo_item
     End Sub
 
     Public Sub New(ByVal item_id As System.Int32, _
-                       ByVal caption As System.Int32, _
+                       ByVal caption As System.String, _
                        ByVal itemtype As FENDAZA.Common.Enums.ItemTypeEnum, _
                        ByVal expire_date As System.DateTime, _
                        ByVal seq As System.Int32, _
