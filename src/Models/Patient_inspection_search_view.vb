@@ -126,7 +126,7 @@ Public Class Patient_inspection_search_view
     ''' Inspection_date.
     ''' </summary>
     Private m_Inspection_date As Date
-    <BusinessObjectProperty(3, "検査日", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
+    <BusinessObjectProperty(8, "検査日", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
     Public Property Inspection_date() As Date
         Get
             Return m_Inspection_date
@@ -136,7 +136,7 @@ Public Class Patient_inspection_search_view
         End Set
     End Property
     Private m_Completion_flag As Boolean
-    <BusinessObjectProperty(4, "完了", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
+    <BusinessObjectProperty(9, "完了", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
     Public Property Completion_flag() As Boolean
         Get
             Return m_Completion_flag
