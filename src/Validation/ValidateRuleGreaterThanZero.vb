@@ -29,10 +29,10 @@ Namespace Validation
         ''' <param name="value">対象となる値</param>
         ''' <returns>結果</returns>
         Friend Overrides Function Validate(ByVal value As Object) As Boolean
-            ' Convert.ToInt32 turns Nothing into 0, which fails here. DBNull throws
-            ' InvalidCastException, and non-numeric text throws FormatException. Fractions round
-            ' to the nearest even integer, so 0.5 fails and 0.6 passes.
-            If Convert.ToInt32(value) <= 0 Then
+            ' Convert.ToDecimal turns Nothing into 0, which fails here. DBNull throws
+            ' InvalidCastException, and non-numeric text throws FormatException. Fractions are
+            ' kept as they are, so 0.5 and 0.6 both pass.
+            If Convert.ToDecimal(value) <= 0 Then
                 Description = String.Format("{0} は ゼロより大きくなければなりません。", Me.FriendlyName)
                 Return False
             End If
