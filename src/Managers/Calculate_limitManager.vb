@@ -16,7 +16,7 @@ Namespace Managers
             sb.Append(String.Format("master_code = {0}", Utility.ToSqlValue(master_code)))
             sb.Append(String.Format(" AND calculate_code = {0}", Utility.ToSqlValue(calculate_code)))
             sb.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-            sb.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+            sb.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
             Dim dt As DataTable = DataHandler.GetDataTable(sb.ToString())
 

@@ -21,7 +21,7 @@ Public NotInheritable Class Calculate_mstManager
         sql.Append("SELECT * FROM calculate_mst WHERE ")
         sql.Append(String.Format("calculate_id = {0}", ToSqlValue(calculate_id)))
         sql.Append(String.Format(" AND start_date = {0}", ToSqlValue(start_date)))
-        sql.Append(String.Format("AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 

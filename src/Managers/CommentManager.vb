@@ -12,7 +12,7 @@ Public NotInheritable Class CommentManager
 		sb.Append("SELECT * FROM comment WHERE ")
 		sb.Append(String.Format("comment_code = {0}", FENDAZA.Common.Utility.ToSqlValue(comment_code)))
 		sb.Append(String.Format(" AND start_date = {0}", FENDAZA.Common.Utility.ToSqlValue(start_date)))
-		sb.Append(String.Format("AND data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted)))
+		sb.Append(String.Format(" AND data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted)))
 
 		Dim dt As DataTable = FENDAZA.Common.DataHandler.GetDataTable(sb.ToString())
 		If dt.Rows.Count = 0 Then

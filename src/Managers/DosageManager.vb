@@ -23,7 +23,7 @@ Namespace Managers
 			sql.Append("SELECT * FROM dosage WHERE ")
 			sql.Append(String.Format("medical_code = {0}", Utility.ToSqlValue(medical_code)))
 			sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-			sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+			sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
 			Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 			If dt.Rows.Count = 0 Then Return Nothing

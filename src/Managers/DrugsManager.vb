@@ -27,7 +27,7 @@ Namespace Managers
             sql.Append("SELECT * FROM drugs WHERE ")
             sql.Append(String.Format("drug_code = {0}", Utility.ToSqlValue(drug_code)))
             sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-            sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+            sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
             ' テーブルを取得
             Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
             ' Nothing is returned both when the key does not exist and when its only row is in

@@ -30,7 +30,7 @@ Public NotInheritable Class EquipmentManager
         sqlSB.Append("SELECT * FROM equipment WHERE ")
         sqlSB.Append(String.Format("equipment_code = {0}", Utility.ToSqlValue(equipment_code)))
         sqlSB.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-        sqlSB.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+        sqlSB.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
 
         Dim dt As DataTable = DataHandler.GetDataTable(sqlSB.ToString)

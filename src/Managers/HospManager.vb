@@ -29,7 +29,7 @@ Namespace Managers
 			sql.Append(String.Format("group_no = {0}", ToSqlValue(group_no)))
 			sql.Append(String.Format(" AND master_code = {0}", ToSqlValue(master_code)))
 			sql.Append(String.Format(" AND start_date = {0}", ToSqlValue(start_date)))
-            sql.Append(String.Format("AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
+            sql.Append(String.Format(" AND data_state <> {0}", ToSqlValue(Enums.DataState.Deleted)))
 
 			Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())
 

@@ -26,7 +26,7 @@ Namespace Managers
 			sql.Append(String.Format(" AND master_code = {0}", utility.ToSqlValue(master_code)))
 			sql.Append(String.Format(" AND start_date = {0}", utility.ToSqlValue(start_date)))
 
-			sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+			sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
 			Dim data As DataTable = DataHandler.GetDataTable(sql.ToString)
 			If data.Rows.Count = 0 Then

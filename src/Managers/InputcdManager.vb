@@ -31,7 +31,7 @@ Namespace Managers
 			sql.Append("SELECT * FROM inputcd WHERE ")
 			sql.Append(String.Format("code_category = {0}", Utility.ToSqlValue(code_category)))
 			sql.Append(String.Format(" AND set_code = {0}", Utility.ToSqlValue(set_code)))
-			sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+			sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
 			Dim dt As System.Data.DataTable = DataHandler.GetDataTable(sql.ToString)
 

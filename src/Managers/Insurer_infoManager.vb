@@ -20,7 +20,7 @@ Public NotInheritable Class Insurer_infoManager
         sb.Append("SELECT * FROM insurer_info WHERE ")
         sb.Append(String.Format("insurer_no = {0}", Utility.ToSqlValue(insurer_no)))
         sb.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-        sb.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+        sb.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
         Dim dt As DataTable = DataHandler.GetDataTable(sb.ToString())
 
         If (dt.Rows.Count = 0) Then Return Nothing
@@ -376,7 +376,7 @@ Public NotInheritable Class Insurer_infoManager
         sb.Append(String.Format("insurer_no = {0}", Utility.ToSqlValue(insurer_no)))
         sb.Append(String.Format(" AND start_date <= {0}", Utility.ToSqlValue(Exdate)))
         sb.Append(String.Format(" AND end_date >= {0}", Utility.ToSqlValue(Exdate)))
-        sb.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+        sb.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
         '保険者マスタから任意の有効期間に該当する保険者名を選択する
         Dim Insurer_infoList As New List(Of Insurer_info)

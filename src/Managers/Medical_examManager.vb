@@ -34,7 +34,7 @@ Public NotInheritable Class Medical_examManager
 		sql.Append(String.Format("medical_code = {0}", Utility.ToSqlValue(medical_code)))
 		sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
 
-		sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+		sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
 		Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())
 		If dt.Rows.Count = 0 Then

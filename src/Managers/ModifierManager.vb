@@ -20,7 +20,7 @@ Public NotInheritable Class ModifierManager
 		sql.Append("SELECT * FROM modifier WHERE ")
 		sql.Append(String.Format("modifier_code = {0}", Utility.ToSqlValue(modifier_code)))
 		sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-		sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+		sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
 		Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 

@@ -26,7 +26,7 @@ Namespace Managers
             where.Append(String.Format(" AND insurance_combi_id = {0}", Utility.ToSqlValue(insurance_combi_id)))
             where.Append(String.Format(" AND examination_month = {0}", Utility.ToSqlValue(examination_month)))
 
-            where.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+            where.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
             Dim dtResult As DataTable = DataHandler.GetDataTable(where.ToString)
 

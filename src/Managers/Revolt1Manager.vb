@@ -21,7 +21,7 @@ Namespace Managers
 			sql.Append(String.Format("master_code1 = {0}", Utility.ToSqlValue(master_code1)))
 			sql.Append(String.Format(" AND master_code2 = {0}", Utility.ToSqlValue(master_code2)))
 			sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-			sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+			sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
 			Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 

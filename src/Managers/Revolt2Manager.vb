@@ -18,7 +18,7 @@ Namespace Managers
 			sql.Append(String.Format("master_code1 = {0}", Common.Utility.ToSqlValue(master_code1)))
 			sql.Append(String.Format(" AND master_code2 = {0}", Common.Utility.ToSqlValue(master_code2)))
 			sql.Append(String.Format(" AND start_date = {0}", Common.Utility.ToSqlValue(start_date)))
-			sql.Append(String.Format("AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
+			sql.Append(String.Format(" AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
 			Dim dt As DataTable = Common.DataHandler.GetDataTable(sql.ToString)
 			If dt.Rows.Count = 0 Then
 				Return Nothing

@@ -23,7 +23,7 @@ Public NotInheritable Class Revolt3Manager
         sql.Append(String.Format("master_code1 = {0}", master_code1.ToSqlValue))
         sql.Append(String.Format(" AND master_code2 = {0}", master_code2.ToSqlValue))
         sql.Append(String.Format(" AND start_date = {0}", start_date.ToSqlValue))
-        sql.Append(String.Format("AND data_state <> {0}", Enums.DataState.Deleted.ToSqlValue))
+        sql.Append(String.Format(" AND data_state <> {0}", Enums.DataState.Deleted.ToSqlValue))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
 

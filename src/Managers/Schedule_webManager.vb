@@ -18,7 +18,7 @@ Public NotInheritable Class Schedule_webManager
         sql.Append("SELECT * FROM schedule_web WHERE ")
         sql.Append(String.Format("staff_id = {0}", Utility.ToSqlValue(staff_id)))
         sql.Append(String.Format(" AND schedule_date = {0}", Utility.ToSqlValue(schedule_date)))
-        sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
         ' Return Nothing if no record found
         If dt.Rows.Count = 0 Then Return Nothing

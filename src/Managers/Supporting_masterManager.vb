@@ -24,7 +24,7 @@ Public NotInheritable Class Supporting_masterManager
         sql.Append("SELECT * FROM supporting_master WHERE ")
         sql.Append(String.Format("master_code = {0}", Utility.ToSqlValue(master_code)))
         sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-        sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted)))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString)
         If dt.Rows.Count = 0 Then Return Nothing

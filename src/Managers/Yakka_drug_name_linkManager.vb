@@ -35,7 +35,7 @@ Namespace Managers
             sql.Append("SELECT * FROM yakka_drug_name_link WHERE ")
             sql.Append(String.Format("yakkakizyun_code = {0}", Common.Utility.ToSqlValue(yakkakizyun_code)))
             sql.Append(String.Format(" AND start_date = {0}", Common.Utility.ToSqlValue(start_date)))
-            sql.Append(String.Format("AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
+            sql.Append(String.Format(" AND data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted)))
             Dim dt As System.Data.DataTable = Common.DataHandler.GetDataTable(sql.ToString)
             ' Returns Nothing when no row matches. If several match, only the first is mapped.
             If dt.Rows.Count = 0 Then Return Nothing

@@ -16,7 +16,7 @@ Public NotInheritable Class Drug_nameManager
         sql.Append("SELECT * FROM drug_name WHERE ")
         sql.Append(String.Format("drug_name_code = {0}", Utility.ToSqlValue(drug_name_code)))
         sql.Append(String.Format(" AND start_date = {0}", Utility.ToSqlValue(start_date)))
-        sql.Append(String.Format("AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
+        sql.Append(String.Format(" AND data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted)))
 
         Dim dt As DataTable = DataHandler.GetDataTable(sql.ToString())
         If dt.Rows.Count = 0 Then
