@@ -391,7 +391,7 @@ Namespace Managers
             sb.Append("SELECT COALESCE(SUM(sales_target), 0) FROM accounting_unit")
             sb.AppendFormat(" WHERE data_state <> {0}", 9)
             sb.Append(String.Format(" AND (expire_date IS NULL OR expire_date >= {0})", Utility.ToSqlValue(reference_date)))
-            Return CType(DataHandler.GetScalar(sb.ToString), Integer)
+            Return CType(DataHandler.GetScalar(sb.ToString), Long)
         End Function
     End Class
 End Namespace
