@@ -153,6 +153,7 @@ Public NotInheritable Class ActionsManager
         strSQL.Append("DELETE FROM actions WHERE ")
         strSQL.Append(String.Format("actions_id = {0}", Utility.ToSqlValue(actions_id)))
         DataHandler.Delete(strSQL.ToString())
+        Common.Cache.Invalidate(Common.Domains.Actions)
     End Sub
 
     ''' <summary>
@@ -166,6 +167,7 @@ Public NotInheritable Class ActionsManager
         strSQL.Append("DELETE FROM actions")
         strSQL.Append(String.Format(" WHERE {0}", whereSQL))
         DataHandler.Delete(strSQL.ToString())
+        Common.Cache.Invalidate(Common.Domains.Actions)
     End Sub
 
 #End Region

@@ -219,6 +219,7 @@ Namespace Managers
 			' hide rows whose data_state is Deleted.
 			sql.Append(String.Format("treatment_id = {0}", treatment_id.ToSqlValue()))
 			DataHandler.Delete(sql.ToString())
+			Cache.Invalidate(Domains.Treatment)
 		End Sub
 
 		'-------------------------------------------------------------------
@@ -234,6 +235,7 @@ Namespace Managers
 			' parameters, it is inserted into the statement verbatim.
 			sql.Append(String.Format(" WHERE {0}", whereSQL))
 			DataHandler.Delete(sql.ToString())
+			Cache.Invalidate(Domains.Treatment)
 		End Sub
 
 #End Region
