@@ -6262,11 +6262,11 @@ FROM   patient p
        left join infection al3
               ON al3.infection_id = p.allergy_id3
        left join staff_job sj1
-              ON sj1.staff_job_id = 0
+              ON sj1.staff_job_id = p.staff_job_1
        left join staff st1
               ON st1.staff_id = p.staff_id1
        left join staff_job sj2
-              ON sj2.staff_job_id = 0
+              ON sj2.staff_job_id = p.staff_job_2
        left join staff st2
               ON st2.staff_id = p.staff_id2
        left join patient_pconnect pc
