@@ -260,7 +260,7 @@ Public Class Inspection_data_search_view
     ''' <summary>
     ''' 受付番号
     ''' </summary>
-    <BusinessObjectProperty(2, "受付番号",
+    <BusinessObjectProperty(4, "受付番号",
             BusinessObjectPropertyAttribute.VisibleEnum.Show)>
     Public Property Accept_no() As Integer
         Get

@@ -370,7 +370,7 @@ Namespace Models
         ''' </summary>
         ''' <value>連番をを設定します。</value>
         ''' <returns>連番を返します。</returns>
-        <BusinessObjectProperty(5, "連番", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
+        <BusinessObjectProperty(6, "連番", BusinessObjectPropertyAttribute.VisibleEnum.Show)> _
         Public Property Seq() As Integer
             Get
                 ' Seq is an Integer tagged Show. It is stored as given, with no check that it is
