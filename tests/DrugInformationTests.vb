@@ -125,7 +125,7 @@ Public Class DrugInformationTests
         TekioReceLinkLevelManager.DeleteByWhere("link_level = '2'")
         Dim t2 As Business.TekioReceLinkLevel = Assert.Single(TekioReceLinkLevelManager.GetAll())
         t2.Wrd_wrd_code = "T5W3002"
-        TekioReceLinkLevelManager.Update(t2)
+        TekioReceLinkLevelManager.Insert(t2)
         both = Assert.Single(Tekio_rece_link_level_viewManager.GetByWhere("drug_code = 'T5YJ3001'"))
         Assert.Equal({"8830001", ""}, {both.Wrd_rece_code_shu, both.Wrd_rece_code_jyu})
     End Sub
@@ -149,8 +149,9 @@ Public Class DrugInformationTests
         w.Wrd_name = "narrow angle glaucoma"
         KinkiReceLinkManager.Update(w)
         Assert.Equal("narrow angle glaucoma", Assert.Single(KinkiReceLinkManager.GetAll()).Wrd_name)
+        Kwdidx_l1_17Manager.Delete()
         k.Kwd_wrd_code = "T5W4002"
-        Kwdidx_l1_17Manager.Update(k)
+        Kwdidx_l1_17Manager.Insert(k)
         Assert.Empty(KinkiReceLink_viewManager.GetByWhere("drug_code = '500004001'"))
         Assert.Equal(1, Kwdidx_l1_17Manager.CountByWhere("kwd_wrd_code = 'T5W4002'"))
     End Sub
@@ -176,8 +177,9 @@ Public Class DrugInformationTests
         j.Jokenflag = 2
         Kwdidx_l1_27_jokenManager.Update(j)
         Assert.Equal(2, Assert.Single(Kwdidx_l1_27_jokenManager.GetAll()).Jokenflag)
+        Kwdidx_l1_27Manager.Delete()
         c.Kwd_bunsho_no = "T5B5002"
-        Kwdidx_l1_27Manager.Update(c)
+        Kwdidx_l1_27Manager.Insert(c)
         Assert.Equal(1, Kwdidx_l1_27Manager.CountByWhere("kwd_bunsho_no = 'T5B5002'"))
     End Sub
 
@@ -215,8 +217,9 @@ Public Class DrugInformationTests
         s.Allergy_name = "beta-lactams"
         Drugallergy_smstManager.Update(s)
         Assert.Equal("beta-lactams", Assert.Single(Drugallergy_yakutbl_viewManager.GetByWhere("drug_code = '500007001'")).Allergy_name)
+        Drugallergy_yakutblManager.Delete()
         y.Allergy_num = 500008
-        Drugallergy_yakutblManager.Update(y)
+        Drugallergy_yakutblManager.Insert(y)
         Assert.Equal("", Assert.Single(Drugallergy_yakutbl_viewManager.GetByWhere("drug_code = '500007001'")).Allergy_name)
     End Sub
 

@@ -153,6 +153,8 @@ Public NotInheritable Class Drugallergy_yakutblManager
         sb.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
         sb.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
         sb.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+        sb.AppendLine(String.Format(" WHERE allergy_num = {0}", Utility.ToSqlValue(biz.Allergy_num)))
+        sb.AppendLine(String.Format(" AND toroku_code = {0}", Utility.ToSqlValue(biz.Toroku_code)))
 
 
         ' Update 

@@ -164,6 +164,9 @@ Namespace Managers
 			sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
 			sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
 			sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+			sql.AppendLine(String.Format(" WHERE kwd_wrd_code = {0}", Utility.ToSqlValue(biz.Kwd_wrd_code)))
+			sql.AppendLine(String.Format(" AND kwd_prm_code = {0}", Utility.ToSqlValue(biz.Kwd_prm_code)))
+			sql.AppendLine(String.Format(" AND kwd_bunsho_no = {0}", Utility.ToSqlValue(biz.Kwd_bunsho_no)))
 
 
 			DataHandler.Update(sql.ToString())

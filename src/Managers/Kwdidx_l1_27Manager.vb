@@ -149,6 +149,9 @@ Public Shared Sub Update(ByVal biz As Models.Kwdidx_l1_27)
         sb.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
         sb.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
         sb.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+        sb.AppendLine(String.Format(" WHERE kwd_prm_code1 = {0}", Utility.ToSqlValue(biz.Kwd_prm_code1)))
+        sb.AppendLine(String.Format(" AND kwd_prm_code2 = {0}", Utility.ToSqlValue(biz.Kwd_prm_code2)))
+        sb.AppendLine(String.Format(" AND kwd_bunsho_no = {0}", Utility.ToSqlValue(biz.Kwd_bunsho_no)))
 
         DataHandler.Update(sb.ToString)
 

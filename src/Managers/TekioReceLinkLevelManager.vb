@@ -180,6 +180,8 @@ Namespace Managers
             sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format(" WHERE wrd_wrd_code = {0}", Utility.ToSqlValue(biz.Wrd_wrd_code)))
+            sql.AppendLine(String.Format(" AND link_level = {0}", Utility.ToSqlValue(biz.Link_level)))
 
             DataHandler.Update(sql.ToString)
 
