@@ -385,4 +385,25 @@ Public Class AccountingTests
         Assert.Equal(1, Account_listManager.CountByWhere("patient_no = 230009"))
     End Sub
 
+    <Fact>
+    Public Sub InsuranceAccountByReceiptSumKeepsFractionalAmounts()
+        Account_insuranceManager.DeleteByWhere("patient_id = 230009")
+        Dim ai As New Business.Account_insurance With {.Account_insurance_id = Account_insuranceManager.GetNewID(), .Patient_id = 230009,
+            .Examination_date = New Date(2232, 11, 7), .Burden_amount = 700.5D, .Cash_amount = 0.4D, .Division_receipt_sum_id = 230510}
+        Account_insuranceManager.Insert(ai)
+        Dim read As Business.Account_insurance = Account_insuranceManager.GetByReceiptSumID(230510)
+        Assert.Equal(700.5D, read.Burden_amount)
+        Assert.Equal(0.4D, read.Cash_amount)
+        Assert.Equal(700.5D, Account_insurance_viewManager.GetByReceiptSumID(230510).Burden_amount)
+    End Sub
+
+    <Fact>
+    Public Sub SalesTargetsSumPastTheIntegerRange()
+        Sales_targetManager.DeleteByWhere("month = '2232/11'")
+        For Each amount As Decimal In {2000000000D, 500000000D}
+            Sales_targetManager.Insert(New Business.Sales_target With {.Sales_target_id = Sales_targetManager.GetNewID(), .Month = "2232/11", .Sales_target_amount = amount})
+        Next
+        Assert.Equal(2500000000L, Sales_targetManager.GetSumSalesTarget("2232/11"))
+    End Sub
+
 End Class

@@ -123,4 +123,21 @@ Public Class CacheTests
         Assert.Equal("T3 renamed", Cache.GetStaffName(staff.Staff_id))
     End Sub
 
+    <Fact>
+    Public Sub DeletedCategoriesActionsAndTreatmentsLeaveTheCache()
+        Dim category As New Business.Treatment_category With {.Treatment_category_id = Treatment_categoryManager.GetNewID(), .Treatment_category_name = "T3 gone category"}
+        Treatment_categoryManager.Insert(category)
+        Dim action As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "T3 gone action"}
+        ActionsManager.Insert(action)
+        Dim t = AddTreatment(0, "T3 gone menu")
+        Assert.Equal({"T3 gone category", "T3 gone action", "T3 gone menu"},
+                     {Cache.GetTreatment_categoryName(category.Treatment_category_id), Cache.GetActionsName(action.Actions_id), Cache.GetTreatmentName(t.Treatment_id)})
+
+        Treatment_categoryManager.Delete(category.Treatment_category_id)
+        ActionsManager.Delete(action.Actions_id)
+        TreatmentManager.Delete(t.Treatment_id)
+        Assert.Equal({"", "", ""},
+                     {Cache.GetTreatment_categoryName(category.Treatment_category_id), Cache.GetActionsName(action.Actions_id), Cache.GetTreatmentName(t.Treatment_id)})
+    End Sub
+
 End Class

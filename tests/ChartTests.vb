@@ -147,4 +147,13 @@ Public Class ChartTests
         Assert.Equal(4, Prescription_glassesManager.GetNewSeq(420041, #2026-03-05#))
     End Sub
 
+    <Fact>
+    Public Sub ADeletedCustomLayoutIsNotListedForThePatient()
+        Dim layouts = Records.Rows(GetType(Cg_layoutManager), Nothing, "Seq", {1})
+        Dim a As Integer = layouts(0).Layout_id
+        Records.Rows(GetType(Cg_valueManager), "patient_id = 420002", "Patient_id Layout_id Data_state", {420002, a, Enums.DataState.Fixed})
+        Dim customs = Records.Rows(GetType(Cg_custom_layoutManager), Nothing, "Basis_sheet_id Data_state", {a, Enums.DataState.Fixed}, {a, Enums.DataState.Deleted})
+        Assert.Equal(Records.Ids({customs(0)}), Records.Ids(Cg_custom_layoutManager.GetByPatientID(420002)))
+    End Sub
+
 End Class

@@ -251,4 +251,15 @@ Public Class CommonDbTests
         Assert.Equal(Date.MinValue, Visit_history_commonManager.GetMaxDateByPatientId(id, Date.MinValue))
     End Sub
 
+    <Fact>
+    Public Sub IntroducePointIsUsedWhenAnyOfTheSalesReferralsHasALaterRow()
+        Dim used As Integer = NewPatientId()
+        Dim unused As Integer = NewPatientId()
+        Dim sale As Integer = AccountManager.GetNewID()
+        Store(New Business.Point_history With {.Patient_id = used, .Point_kbn = Enums.PointKbn.Introduce, .Point_date = #7/1/2024#, .Point_time = "10:00", .Point_introduce = 300, .Account_id = sale})
+        Store(New Business.Point_history With {.Patient_id = unused, .Point_kbn = Enums.PointKbn.Introduce, .Point_date = #7/1/2024#, .Point_time = "10:00", .Point_introduce = 300, .Account_id = sale})
+        Store(New Business.Point_history With {.Patient_id = used, .Point_kbn = Enums.PointKbn.Account, .Point_date = #7/2/2024#, .Point_time = "10:00", .Point_appropriation = 100})
+        Assert.True(Point_history_commonManager.IsIntroducePointUse(Base, sale))
+    End Sub
+
 End Class

@@ -183,9 +183,13 @@ Public Class DeletableCheckerTests
         Medical_record_categoryManager.Insert(recordKind)
         Assert.False(DeletableChecker.CheckTreatment_user(user, Date.MinValue, item))
         Assert.Equal("カルテ種類", item)
+        Assert.False(DeletableChecker.CheckTreatment_user(user, New Date(2030, 1, 1), item))
         recordKind.Data_state = Enums.DataState.Deleted
         Medical_record_categoryManager.Update(recordKind)
         Assert.True(DeletableChecker.CheckTreatment_user(user, Date.MinValue, item))
+        Account_insuranceManager.Insert(New Business.Account_insurance With {.Account_insurance_id = Account_insuranceManager.GetNewID(), .Treatment_user_id = user, .Examination_date = New Date(2030, 6, 1)})
+        Assert.False(DeletableChecker.CheckTreatment_user(user, Date.MinValue, item))
+        Assert.Equal("保険売上", item)
     End Sub
 
 End Class

@@ -371,4 +371,30 @@ Public Class DiseaseTests
         Assert.Empty(Division_disease_set_lineManager.GetByDivision_work(work))
     End Sub
 
+    <Fact>
+    Public Sub APrefixBookmarkIsNotListedAsADiseaseName()
+        Const staffId As Integer = 500061
+        Disease_bookmarkManager.DeleteByWhere("staff_id = " & staffId)
+        DiseaseManager.DeleteByWhere("disease_code = 'T500061'")
+        DiseaseManager.Insert(NewDisease("T500061", "bookmarked disease", #1/1/2020#, #12/31/2099#))
+        Dim b As New Business.Disease_bookmark
+        b.Disease_bookmark_id = Disease_bookmarkManager.GetNewID()
+        b.Staff_id = staffId : b.Disease_code_kbn = Enums.DiseaseCodeKbn.prefix : b.Disease_code = "T500061"
+        Disease_bookmarkManager.Insert(b)
+        Assert.Empty(Disease_bookmarkManager.GetDisease_Kbn2(staffId, #6/1/2021#))
+    End Sub
+
+    <Fact>
+    Public Sub ADivisionDiseaseSetWithoutLinesGivesNoLines()
+        Division_disease_setManager.DeleteByWhere("master_code = 'T500110'")
+        Dim setRow As New Business.Division_disease_set
+        setRow.Division_disease_set_id = Division_disease_setManager.GetNewID()
+        setRow.Master_kind = "5" : setRow.Master_code = "T500110" : setRow.Division_code = "1"
+        Division_disease_setManager.Insert(setRow)
+        Dim work As New Business.Division_work
+        work.Master_kind = "5" : work.Master_code = "T500110"
+        Assert.Empty(Division_disease_set_lineManager.GetByDivision_work(work))
+        Division_disease_setManager.Delete(setRow.Division_disease_set_id)
+    End Sub
+
 End Class

@@ -320,4 +320,44 @@ Public Class DrugInformationTests
         Assert.Null(ContraindicationManager.GetByPrimaryKey(c.Contraindication_id))
     End Sub
 
+    ''' <summary>
+    ''' Stores two rows of a code or link table, whose key columns (separated by spaces) hold 5001
+    ''' in the first and 5002 in the second, and marks the first deleted through Update.
+    ''' </summary>
+    Private Shared Sub AssertUpdateKeepsTheOtherRow(manager As Type, keyColumns As String)
+        manager.GetMethod("Delete", Type.EmptyTypes).Invoke(Nothing, Nothing)
+        Dim insert As MethodInfo = manager.GetMethod("Insert")
+        Dim rows As Object() = {"5001", "5002"}.Select(Function(code)
+                                                          Dim biz As Object = Activator.CreateInstance(insert.GetParameters()(0).ParameterType)
+                                                          For Each column As String In keyColumns.Split(" "c)
+                                                              CallByName(biz, column, CallType.Let, code)
+                                                          Next
+                                                          insert.Invoke(Nothing, {biz})
+                                                          Return biz
+                                                      End Function).ToArray()
+        rows(0).Data_state = Enums.DataState.Deleted
+        manager.GetMethod("Update").Invoke(Nothing, {rows(0)})
+        Assert.Equal(1, CInt(manager.GetMethod("CountByWhere").Invoke(Nothing, {"data_state = 9"})))
+    End Sub
+
+    <Fact>
+    Public Sub UpdatingOneRowOfACodeOrLinkTableLeavesTheOthers()
+        AssertUpdateKeepsTheOtherRow(GetType(YJReceLinkManager), "Yrl_toroku_code")
+        AssertUpdateKeepsTheOtherRow(GetType(YJBunshoNoManager), "Yb_toroku_code")
+        AssertUpdateKeepsTheOtherRow(GetType(YakgrpManager), "Yak_grp_code Yak_toroku_code")
+        AssertUpdateKeepsTheOtherRow(GetType(Wrdtbl_j1_123Manager), "Wrd_wrd_code")
+        AssertUpdateKeepsTheOtherRow(GetType(Tool_ProfFoodMstManager), "CODE")
+        AssertUpdateKeepsTheOtherRow(GetType(Drugallergy_smstManager), "Allergy_num")
+        AssertUpdateKeepsTheOtherRow(GetType(Drugallergy_yakutblManager), "Allergy_num Toroku_code")
+        AssertUpdateKeepsTheOtherRow(GetType(KinkiReceLinkManager), "Wrd_wrd_code")
+        AssertUpdateKeepsTheOtherRow(GetType(AgetblManager), "Wrd_code")
+        AssertUpdateKeepsTheOtherRow(GetType(ArerugiManager), "Code")
+        AssertUpdateKeepsTheOtherRow(GetType(kwdidx_l1Manager), "Kwd_bunsho_no Kwd_kubun_code Kwd_bunsetu_no Kwd_occurs_no")
+        AssertUpdateKeepsTheOtherRow(GetType(Kwdidx_j1_123Manager), "Kwd_wrd_code Bun_no")
+        AssertUpdateKeepsTheOtherRow(GetType(TekioReceLinkLevelManager), "Wrd_wrd_code Link_level")
+        AssertUpdateKeepsTheOtherRow(GetType(Kwdidx_l1_17Manager), "Kwd_wrd_code Kwd_prm_code Kwd_bunsho_no")
+        AssertUpdateKeepsTheOtherRow(GetType(Kwdidx_l1_27Manager), "Kwd_prm_code1 Kwd_prm_code2 Kwd_bunsho_no")
+        AssertUpdateKeepsTheOtherRow(GetType(Kwdidx_l1_27_jokenManager), "Kwd_prm_code1 Kwd_prm_code2 Kwd_bunsho_no")
+    End Sub
+
 End Class

@@ -330,6 +330,7 @@ Public Class DrugTests
         line.Amount1 = 2.25D
         InputsetManager.Update(line)
         Assert.Equal(2.25D, InputsetManager.GetByPrimaryKey("T5SET", 1, "500000001").Amount1)
+        Assert.Null(InputsetManager.GetByPrimaryKey("T5SET", 1, Nothing))
 
         InputsetManager.Delete("T5SET", 1, "500000001")
         InputcdManager.Delete("T5", "T5SET")

@@ -277,4 +277,17 @@ Public Class ExtractionTests
         Return line.Reservation_line_id
     End Function
 
+    <Fact>
+    Public Sub PatientSearchNamesThePatientsStaffJobs()
+        Dim job As New Business.Staff_job With {.Staff_job_id = Staff_jobManager.GetNewID(), .Staff_job_name = "T7 nurse"}
+        Staff_jobManager.Insert(job)
+        Dim patientId As Integer = NewPatient()
+        Dim patient As Business.Patient = PatientManager.GetByPrimaryKey(patientId)
+        patient.Staff_job_1 = job.Staff_job_id
+        PatientManager.Update(patient)
+        Dim row As Business.Patient_search_view = Patient_search_viewManager.GetByWhere(String.Format("patient_id = {0}", patientId)).Single()
+        Assert.Equal({"T7 nurse", ""}, {row.Staff_job_name1, row.Staff_job_name2})
+        Assert.Equal("T7 nurse", Patient_search_viewManager.GetByPrimaryKey(patientId).Staff_job_name1)
+    End Sub
+
 End Class

@@ -342,4 +342,29 @@ Public Class FeeMasterTests
                      NenreikubunManager.CountByWhere("nenrei_kubun_code = '6001'"))
     End Sub
 
+    <Fact>
+    Public Sub UpdatingOneCodeOfADosageCodeTableLeavesTheOthers()
+        For Each code As String In {"6002", "6003"}
+            RyohoManager.DeleteByWhere("ryoho_code = '" & code & "'")
+            NenreikubunManager.DeleteByWhere("nenrei_kubun_code = '" & code & "'")
+            TaniManager.DeleteByWhere("tani_code = '" & code & "'")
+            ToyokaisuManager.DeleteByWhere("toyokaisu_code = '" & code & "'")
+            ToyokeiroManager.DeleteByWhere("toyokeiro_code = '" & code & "'")
+            RyohoManager.Insert(New Business.Ryoho With {.Ryoho_code = code, .Ryoho_mei = code})
+            NenreikubunManager.Insert(New Business.Nenreikubun With {.Nenrei_kubun_code = code, .Nenrei_kubun_mei = code})
+            TaniManager.Insert(New Business.Tani With {.Tani_code = code, .Tani_mei = code})
+            ToyokaisuManager.Insert(New Business.Toyokaisu With {.Toyokaisu_code = code, .Toyokaisu_mei = code})
+            ToyokeiroManager.Insert(New Business.Toyokeiro With {.Toyokeiro_code = code, .Toyokeiro_mei = code})
+        Next
+        RyohoManager.Update(New Business.Ryoho With {.Ryoho_code = "6002", .Ryoho_mei = "changed"})
+        NenreikubunManager.Update(New Business.Nenreikubun With {.Nenrei_kubun_code = "6002", .Nenrei_kubun_mei = "changed"})
+        TaniManager.Update(New Business.Tani With {.Tani_code = "6002", .Tani_mei = "changed"})
+        ToyokaisuManager.Update(New Business.Toyokaisu With {.Toyokaisu_code = "6002", .Toyokaisu_mei = "changed"})
+        ToyokeiroManager.Update(New Business.Toyokeiro With {.Toyokeiro_code = "6002", .Toyokeiro_mei = "changed"})
+        Assert.Equal({"6003", "6003", "6003", "6003", "6003"}, {RyohoManager.GetByWhere("ryoho_code = '6003'").Single().Ryoho_mei,
+            NenreikubunManager.GetByWhere("nenrei_kubun_code = '6003'").Single().Nenrei_kubun_mei, TaniManager.GetByWhere("tani_code = '6003'").Single().Tani_mei,
+            ToyokaisuManager.GetByWhere("toyokaisu_code = '6003'").Single().Toyokaisu_mei, ToyokeiroManager.GetByWhere("toyokeiro_code = '6003'").Single().Toyokeiro_mei})
+        Assert.Equal("changed", RyohoManager.GetByWhere("ryoho_code = '6002'").Single().Ryoho_mei)
+    End Sub
+
 End Class

@@ -203,9 +203,12 @@ Public Class InsuranceTests
         Dim insurance As Business.Patient_insurance = NewInsurance(patientId, "06600031")
         Dim money As Business.Patient_public_money = NewPublicMoney(patientId, "54600031")
         Dim otherPrefecture As Business.Patient_public_money = NewPublicMoney(patientId, "12600031")
+        DataHandler.Update("UPDATE insurance_info SET public_money_area_kbn = 3, hidden_flag = 1 WHERE insurance_no = '54600031'")
 
         Assert.Equal("system 06600031", Insurance_infoManager.GetByPatientInsurance(insurance.Patient_insurance_id, 20).System_name)
-        Assert.Equal("654", Insurance_infoManager.GetByPatientPublicMoney(money.Patient_public_money_id, 20).Law_no)
+        Dim publicInfo As Business.Insurance_info = Insurance_infoManager.GetByPatientPublicMoney(money.Patient_public_money_id, 20)
+        Assert.Equal("654", publicInfo.Law_no)
+        Assert.True(publicInfo.Hidden_flag AndAlso publicInfo.Public_money_area_kbn = 3)
         Assert.Null(Insurance_infoManager.GetByPatientPublicMoney(otherPrefecture.Patient_public_money_id, 20))
         Assert.Equal("54600031", Insurance_infoManager.GetByPatientPublicMoney2(money.Patient_public_money_id, 20, "2024/06/01").Insurance_no)
         Assert.Null(Insurance_infoManager.GetByPatientPublicMoney2(money.Patient_public_money_id, 20, "2025/01/02"))
@@ -226,6 +229,7 @@ Public Class InsuranceTests
         Assert.Equal("06600041", Insurer_infoManager.GetInsuranceNo("600041"))
         Assert.Equal("01600043", Insurer_infoManager.GetInsuranceNo("06600043"))
         Assert.Equal("", Insurer_infoManager.GetInsuranceNo("600042"))
+        Assert.Equal("", Insurer_infoManager.GetInsuranceNo(""))
         Assert.Equal("insurer", Insurer_infoManager.GetInsurerName("600041  ", #6/1/2024#).Single().Insurer_name)
         Assert.Empty(Insurer_infoManager.GetInsurerName("600041  ", #1/1/2025#))
 
@@ -307,6 +311,18 @@ Public Class InsuranceTests
         InstitutionManager.Delete(closed.Institution_id)
         Assert.Null(InstitutionManager.GetByPrimaryKey(institution.Institution_id))
         Assert.Equal("", Cache.GetInstitutionName(institution.Institution_id))
+    End Sub
+
+    <Fact>
+    Public Sub InsuranceNoOfAnotherPrefectureOrDeletedIsNotGiven()
+        Insurance_infoManager.DeleteByWhere("insurance_no = '87600051'")
+        Dim info As Business.Insurance_info = NewInfo("87600051", "2", 13)
+        Assert.Equal("87600051", Insurance_infoManager.GetInsuranceNo("687", 13))
+        Assert.Equal("", Insurance_infoManager.GetInsuranceNo("687", 20))
+        info.Data_state = Enums.DataState.Deleted
+        Insurance_infoManager.Update(info)
+        Assert.Equal("", Insurance_infoManager.GetInsuranceNo("687", 13))
+        Insurance_infoManager.DeleteByWhere("insurance_no = '87600051'")
     End Sub
 
 End Class

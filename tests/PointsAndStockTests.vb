@@ -356,4 +356,15 @@ Public Class PointsAndStockTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub IntroducePointIsUsedWhenAnyOfTheSalesReferralsHasALaterRow()
+        Point_historyManager.DeleteByWhere("patient_id IN (260016, 260017) OR account_id = 260063")
+        For Each p As Integer In {260016, 260017}
+            Point_historyManager.Insert(New Business.Point_history With {.Point_history_id = Point_historyManager.GetNewID(), .Patient_id = p, .Point_kbn = Enums.PointKbn.Introduce,
+                .Point_date = New Date(2233, 4, 1), .Point_time = "10:00", .Account_id = 260063, .Point_introduce = 100, .Point_all = 100})
+        Next
+        NewPoint(260016, Enums.PointKbn.Account, New Date(2233, 4, 2), "10:00", -20)
+        Assert.True(Point_historyManager.IsIntroducePointUse(260063))
+    End Sub
+
 End Class

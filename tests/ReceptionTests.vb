@@ -429,7 +429,8 @@ Public Class ReceptionTests
         ActionsManager.DeleteByWhere("actions_name = 'video t2'")
         Dim video As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"}
         ActionsManager.Insert(video)
-        DataHandler.Update("UPDATE actions SET video_chat_flag = 1 WHERE actions_id = " & video.Actions_id)
+        ActionsManager.Insert(New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"})
+        DataHandler.Update("UPDATE actions SET video_chat_flag = 1 WHERE actions_name = 'video t2'")
         Dim patient As Integer = NewPatient("Video", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, Date.Today)
         NewLine(r, 200220, "10:00", "10:30")

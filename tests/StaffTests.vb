@@ -195,4 +195,17 @@ Public Class StaffTests
         Assert.Equal({3}, day(Clinic_shiftManager.GetDrOffDaysByBetweenDate(clinic, from, [to])))
     End Sub
 
+    <Fact>
+    Public Sub DeletedMonthIsNoShift()
+        Dim shift As New Business.Shift With {.Shift_id = ShiftManager.GetNewID(), .Shift_name = "T3 late", .Start_time = "13:00"}
+        ShiftManager.Insert(shift)
+        Dim staff = AddStaff("T3 gone")
+        Dim row As New Business.Staff_shift With {.Month = "203002", .Data_id = staff.Staff_id, .Shift_id_5 = shift.Shift_id}
+        Staff_shiftManager.Insert(row)
+        Assert.True(Shift_viewManager.IsStaffShift(staff.Staff_id, New Date(2030, 2, 5), New Date(2030, 2, 5)))
+        row.Data_state = Enums.DataState.Deleted
+        Staff_shiftManager.Update(row)
+        Assert.False(Shift_viewManager.IsStaffShift(staff.Staff_id, New Date(2030, 2, 5), New Date(2030, 2, 5)))
+    End Sub
+
 End Class

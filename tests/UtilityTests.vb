@@ -147,4 +147,12 @@ Public Class UtilityTests
         Assert.Null(Utility.ManagerType("NoSuchTable"))
     End Sub
 
+    <Fact>
+    Public Sub NumericTextAndABackslashCharConvert()
+        Assert.Equal({2, 1000}, {Utility.NullToZero("1.5"), Utility.NullToZero("1,000")})
+        Dim row As DataRow = DataHandler.GetDataTable("SELECT " & Utility.ToSqlValue("\"c) & "::text AS ch").Rows(0)
+        Assert.Equal("\", Utility.NullToString(row("ch")))
+        Assert.Equal("腫瘍マーカーの包括項目", Utility.GetEnumDescription(HoukatutaisyoKensa.HoukatutaisyoKensa04))
+    End Sub
+
 End Class
