@@ -491,7 +491,7 @@ Public NotInheritable Class Accept_layoutManager
         Dim sb As New StringBuilder
 
         sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accept_layout")
-        sb.AppendFormat(" WHERE data_state <> {0}", 9)
+        sb.AppendFormat(" WHERE data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(Enums.DataState.Deleted))
 
         Return CType(DataHandler.GetScalar(sb.ToString()), Integer)
 

@@ -275,7 +275,7 @@ Namespace Managers
             Dim sql As New StringBuilder
 
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accept_status")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
             Return DataHandler.GetScalar(sql.ToString())
         End Function

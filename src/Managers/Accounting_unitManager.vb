@@ -354,7 +354,7 @@ Namespace Managers
             ' 7 this returns 8. Rows excluded by the data_state filter do not count toward the
             ' maximum.
             sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM accounting_unit")
-            sb.AppendFormat(" WHERE data_state <> {0}", 9)
+            sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
             Return CType(DataHandler.GetScalar(sb.ToString), Integer)
         End Function
 
@@ -389,7 +389,7 @@ Namespace Managers
         Public Shared Function GetSumSalesTarget(reference_date As Date) As Long
             Dim sb As New StringBuilder
             sb.Append("SELECT COALESCE(SUM(sales_target), 0) FROM accounting_unit")
-            sb.AppendFormat(" WHERE data_state <> {0}", 9)
+            sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
             sb.Append(String.Format(" AND (expire_date IS NULL OR expire_date >= {0})", Utility.ToSqlValue(reference_date)))
             Return CType(DataHandler.GetScalar(sb.ToString), Long)
         End Function

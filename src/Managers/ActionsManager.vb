@@ -209,7 +209,7 @@ Public NotInheritable Class ActionsManager
     Public Shared Function GetNewSEQ() As Integer
         Dim strSQL As StringBuilder = New StringBuilder
         strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM actions")
-        strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+        strSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
         Return CInt(DataHandler.GetScalar(strSQL.ToString()))
     End Function
 

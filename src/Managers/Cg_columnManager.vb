@@ -257,7 +257,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim sql As StringBuilder = New StringBuilder
             sql.Append("SELECT MAX(seq) FROM cg_column")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", FENDAZA.Common.Utility.ToSqlValue(FENDAZA.Common.Enums.DataState.Deleted))
 
             Return FENDAZA.Common.Utility.NullToZero(FENDAZA.Common.DataHandler.GetScalar(sql.ToString)) + 1
         End Function

@@ -255,7 +255,7 @@ Namespace Managers
       ' The next seq is one past the highest seq over every layout's rows whose data_state is not
       ' 9, so a highest of 4 gives 5. Rows in that state do not count toward the highest value.
       sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM cg_custom_detail")
-      sql.AppendFormat(" WHERE data_state <> {0}", 9)
+      sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 		End Function
 #End Region

@@ -303,7 +303,7 @@ Namespace Managers
 		
 			Dim sb As New StringBuilder()
 			sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM cg_custom_layout")
-			sb.AppendFormat(" WHERE data_state <> {0}", 9)
+			sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 			
 			Return CInt(DataHandler.GetScalar(sb.ToString()))
 		End Function

@@ -225,7 +225,7 @@ Public NotInheritable Class Cg_layoutManager
     Public Shared Function GetNewSEQ() As Integer
         Dim sb As New StringBuilder
         sb.Append("SELECT MAX(seq) FROM cg_layout")
-        sb.AppendFormat(" WHERE data_state <> {0}", 9)
+        sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
         Dim result As Integer = Utility.NullToZero(DataHandler.GetScalar(sb.ToString)) + 1
 
         Return result

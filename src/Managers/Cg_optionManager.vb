@@ -252,7 +252,7 @@ Namespace Managers
 
 			Dim sql As New StringBuilder
 			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM cg_option")
-			sql.AppendFormat(" WHERE data_state <> {0}", 9)
+			sql.AppendFormat(" WHERE data_state <> {0}", ToSqlValue(Common.Enums.DataState.Deleted))
 
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 

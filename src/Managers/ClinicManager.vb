@@ -830,7 +830,7 @@ Namespace Managers
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM clinic")
             ' Rows with data_state 9 take no part in the maximum, so their seq values can be
             ' handed out again.
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
             Return CInt(DataHandler.GetScalar(sql.ToString()))
         End Function
 

@@ -267,7 +267,7 @@ Public NotInheritable Class Comp_itemManager
 		strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM comp_item")
 		' This filter is a literal and does not follow Enums.DataState, so changing that enum
 		' leaves it as it is.
-		strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+		strSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 		
 		'Execute Query
 		Return CInt(DataHandler.GetScalar(strSQL.ToString()))

@@ -258,7 +258,7 @@ Public NotInheritable Class Contact_templateManager
 
         Dim sbSQL As New StringBuilder
         sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM contact_template")
-        sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+        sbSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 
         Return CType(DataHandler.GetScalar(sbSQL.ToString()), Integer)
 

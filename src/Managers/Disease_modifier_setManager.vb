@@ -271,7 +271,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim _sql As New StringBuilder
             _sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM disease_modifier_set")
-            _sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            _sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
             Return CInt(DataHandler.GetScalar(_sql.ToString))
         End Function
 

@@ -293,7 +293,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim strSQL As New StringBuilder()
             strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM division_set")
-            strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+            strSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 
             Return CInt(DataHandler.GetScalar(strSQL.ToString()))
         End Function

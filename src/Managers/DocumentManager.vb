@@ -345,7 +345,7 @@ Public NotInheritable Class DocumentManager
         ' MAX spans every patient's rows, not just one patient's. The number is not reserved, so
         ' it holds only until the next seq is inserted.
         query.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM document")
-        query.AppendFormat(" WHERE data_state <> {0}", 9)
+        query.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 
         Return DataHandler.GetScalar(query.ToString)
     End Function

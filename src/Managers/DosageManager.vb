@@ -248,7 +248,7 @@ Namespace Managers
 		Public Shared Function GetNewSEQ() As Integer
 			Dim sql As New StringBuilder
 			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM dosage")
-			sql.AppendFormat(" WHERE data_state <> {0}", 9)
+			sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 		End Function
 
@@ -291,7 +291,7 @@ Namespace Managers
 			Dim sql As New StringBuilder
 			sql.Append("SELECT Dosage_flag FROM dosage")
 			sql.Append(String.Format(" WHERE medical_code = {0}", Utility.ToSqlValue(code)))
-			sql.AppendFormat(" AND data_state <> {0}", 9)
+			sql.AppendFormat(" AND data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 		End Function
 

@@ -250,7 +250,7 @@ Public NotInheritable Class ExpressionManager
     Public Shared Function GetNewSEQ() As Integer
         Dim sql As StringBuilder = New StringBuilder
         sql.Append("SELECT MAX(seq) FROM expression")
-        sql.AppendFormat(" WHERE data_state <> {0}", 9)
+        sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
         Return Utility.NullToZero(DataHandler.GetScalar(sql.ToString)) + 1
     End Function
 #End Region

@@ -235,7 +235,7 @@ Public NotInheritable Class Expression_groupManager
     Public Shared Function GetNewSEQ() As Integer
         Dim sql As StringBuilder = New StringBuilder
         sql.Append("SELECT MAX(seq) FROM expression_group")
-        sql.AppendFormat(" WHERE data_state <> {0}", 9)
+        sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
         Return Utility.NullToZero(DataHandler.GetScalar(sql.ToString)) + 1
     End Function
 #End Region

@@ -182,7 +182,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim sb As New StringBuilder()
             sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM goods")
-            sb.AppendFormat(" WHERE data_state <> {0}", 9)
+            sb.AppendFormat(" WHERE data_state <> {0}", ToSqlValue(DataState.Deleted))
             Return CInt(DataHandler.GetScalar(sb.ToString()))
         End Function
 

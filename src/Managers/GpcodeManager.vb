@@ -206,7 +206,7 @@ Public NotInheritable Class GpcodeManager
 	Public Shared Function GetNewSEQ() As Integer
 		Dim sql As New StringBuilder()
 		sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM gpcode")
-		sql.AppendFormat(" WHERE data_state <> {0}", 9)
+		sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
 		Return CInt(DataHandler.GetScalar(sql.ToString()))
 	End Function

@@ -231,7 +231,7 @@ Public NotInheritable Class InfectionManager
         ' The new value is one past the highest seq among rows with data_state other than 9. For
         ' example, seqs 1, 2 and 5 give 6.
         sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM infection")
-        sql.AppendFormat(" WHERE data_state <> {0}", 9)
+        sql.AppendFormat(" WHERE data_state <> {0}", ToSqlValue(Enums.DataState.Deleted))
 
         Return CInt(DataHandler.GetScalar(sql.ToString))
     End Function

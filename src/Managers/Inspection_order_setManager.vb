@@ -298,7 +298,7 @@ Namespace Managers
             Dim sql As New StringBuilder
 
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM inspection_order_set")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Common.Enums.DataState.Deleted))
 
             Return CInt(DataHandler.GetScalar(sql.ToString()))
         End Function

@@ -275,7 +275,7 @@ Namespace Managers
 
 			Dim sql As StringBuilder = new StringBuilder()
 			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM institution")
-			sql.AppendFormat(" WHERE data_state <> {0}", 9)
+			sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
     		Return CType(DataHandler.GetScalar(sql.ToString()), Integer)
 

@@ -267,7 +267,7 @@ Public NotInheritable Class Introduce_kbnManager
 
         Dim sb As New StringBuilder()
         sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM introduce_kbn")
-        sb.AppendFormat(" WHERE data_state <> {0}", 9)
+        sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
         Return CInt(DataHandler.GetScalar(sb.ToString()))
 
     End Function

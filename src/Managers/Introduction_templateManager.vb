@@ -347,7 +347,7 @@ Namespace Managers
             strSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM introduction_template")
 
             ' データ削除フラグSQL追加
-            strSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+            strSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
             Return DataHandler.GetScalar(strSQL.ToString)
 

@@ -259,7 +259,7 @@ Public NotInheritable Class JyukyuNoCityManager
         ' Build SQL
         Dim sql As StringBuilder = New StringBuilder
         sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM JyukyuNoCity")
-        sql.AppendFormat(" WHERE data_state <> {0}", 9)
+        sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 
         ' Execute SQL and return results
         Return CInt(DataHandler.GetScalar(sql.ToString))

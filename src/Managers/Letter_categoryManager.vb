@@ -306,7 +306,7 @@ Namespace Managers
         Public Shared Function GetNextSEQ() As Integer
             Dim sql As New StringBuilder
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM Letter_category")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
             Return CInt(FENDAZA.Common.DataHandler.GetScalar(sql.ToString))
         End Function
 

@@ -240,7 +240,7 @@ Namespace Managers
 		Public Shared Function GetNewSEQ() As Integer
 			Dim query As New StringBuilder()
 			query.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM medicalrecord_template")
-			query.AppendFormat(" WHERE data_state <> {0}", 9)
+			query.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 			
 			Return CInt(DataHandler.GetScalar(query.ToString()))
 		End Function

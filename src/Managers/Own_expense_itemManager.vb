@@ -338,7 +338,7 @@ Namespace Managers
 			' Only rows that are not deleted count. For live seq values 1, 2 and 5 this returns 6,
 			' even if a deleted row already holds 6.
 			sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM own_expense_item")
-			sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+			sbSQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 			Return CInt(DataHandler.GetScalar(sbSQL.ToString()))
 		End Function
 		

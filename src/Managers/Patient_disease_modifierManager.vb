@@ -382,7 +382,7 @@ Namespace Managers
             ' SQL作成
             Dim sql As New StringBuilder()
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM patient_disease_modifier")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", ToSqlValue(Enums.DataState.Deleted))
 
             ' 新しい値の取得
             Return CType(DataHandler.GetScalar(sql.ToString()), Integer)

@@ -372,7 +372,7 @@ Public NotInheritable Class Report_templateManager
     Public Shared Function GetNewSEQ() As Integer
         Dim sql As StringBuilder = New StringBuilder
         sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM report_template")
-        sql.AppendFormat(" WHERE data_state <> {0}", 9)
+        sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
         Return CType(DataHandler.GetScalar(sql.ToString), Integer)
     End Function
 

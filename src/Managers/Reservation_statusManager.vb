@@ -259,7 +259,7 @@ Namespace Managers
 		Public Shared Function GetNewSEQ() As Integer
 			Dim sbSQL As New StringBuilder
 			sbSQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM reservation_status")
-			sbSQL.AppendFormat(" WHERE data_state <> {0}", 9)
+			sbSQL.AppendFormat(" WHERE data_state <> {0}", ToSqlValue(Enums.DataState.Deleted))
 
 			Return CInt(DataHandler.GetScalar(sbSQL.ToString()))
 		End Function

@@ -247,7 +247,7 @@ Namespace Managers
         Public Shared Function GetNewSEQ() As Integer
             Dim builder As StringBuilder = New StringBuilder
             builder.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM saler")
-            builder.AppendFormat(" WHERE data_state <> {0}", 9)
+            builder.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
             Return CInt(DataHandler.GetScalar(builder.ToString()))
         End Function
 

@@ -562,7 +562,7 @@ Public NotInheritable Class Sales_targetManager
 
         Dim sqlBuilder As New StringBuilder
         sqlBuilder.Append("SELECT SUM(sales_target_amount) sales_target_amount FROM sales_target")
-        sqlBuilder.AppendFormat(" WHERE data_state <> {0}", 9)
+        sqlBuilder.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
         sqlBuilder.Append(String.Format(" AND month = {0}", Utility.ToSqlValue(Month)))
         If AccountingUnitId IsNot Nothing Then
             sqlBuilder.Append(String.Format(" AND accounting_unit_id = {0}", Utility.ToSqlValue(AccountingUnitId)))

@@ -200,7 +200,7 @@ Namespace Managers
       Dim SQL As New StringBuilder
 
       SQL.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM shift")
-      SQL.AppendFormat(" WHERE data_state <> {0}", 9)
+      SQL.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
       Return CInt(DataHandler.GetScalar(SQL.ToString))
     End Function
 

@@ -314,7 +314,7 @@ Public NotInheritable Class Soap_expressionManager
         Dim newSEQ As Integer
 
         sb.Append("SELECT MAX(seq) FROM soap_expression")
-        sb.AppendFormat(" WHERE data_state <> {0}", 9)
+        sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
         newSEQ = Utility.NullToZero(DataHandler.GetScalar(sb.ToString))
 

@@ -161,7 +161,7 @@ Namespace Managers
     Public Shared Function GetNewSEQ() As Integer
       Dim sql As New StringBuilder
       sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM special_note")
-      sql.AppendFormat(" WHERE data_state <> {0}", 9)
+      sql.AppendFormat(" WHERE data_state <> {0}", Common.Utility.ToSqlValue(Common.Enums.DataState.Deleted))
       Return CType(Common.DataHandler.GetScalar(sql.ToString), Integer)
     End Function
 #End Region

@@ -247,7 +247,7 @@ Namespace Managers
 			Dim sb As New StringBuilder
 
 			sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM staff")
-			sb.AppendFormat(" WHERE data_state <> {0}", 9)
+			sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
 			Return CInt(DataHandler.GetScalar(sb.ToString))
 		End Function

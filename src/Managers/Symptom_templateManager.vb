@@ -291,7 +291,7 @@ Public NotInheritable Class Symptom_templateManager
     Dim sb As New StringBuilder()
 
     sb.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM symptom_template")
-    sb.AppendFormat(" WHERE data_state <> {0}", 9)
+    sb.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
     Return CInt(DataHandler.GetScalar(sb.ToString()))
 
   End Function

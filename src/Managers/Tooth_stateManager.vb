@@ -334,7 +334,7 @@ Namespace Managers
             Dim sql As New StringBuilder
 
             sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM tooth_state")
-            sql.AppendFormat(" WHERE data_state <> {0}", 9)
+            sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(DataState.Deleted))
 
             Return CType(DataHandler.GetScalar(sql.ToString()), Integer)
         End Function

@@ -285,7 +285,7 @@ Namespace Managers
 			' MAX runs over every non-deleted treatment in the table, not only the siblings under
 			' one parent.
 			sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM treatment")
-			sql.AppendFormat(" WHERE data_state <> {0}", 9)
+			sql.AppendFormat(" WHERE data_state <> {0}", Enums.DataState.Deleted.ToSqlValue())
 			Return CInt(DataHandler.GetScalar(sql.ToString))
 		End Function
 

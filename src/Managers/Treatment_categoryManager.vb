@@ -171,7 +171,7 @@ Public NotInheritable Class Treatment_categoryManager
 	Public Shared Function GetNewSEQ() As Integer
 		Dim sql As StringBuilder = New StringBuilder
 		sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM treatment_category")
-		sql.AppendFormat(" WHERE data_state <> {0}", 9)
+		sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 		Return CInt(DataHandler.GetScalar(sql.ToString()))
 	End Function
 

@@ -305,7 +305,7 @@ Namespace Managers
 
       Dim sql As New StringBuilder
       sql.Append("SELECT COALESCE(MAX(seq), 0) + 1 FROM staff_job")
-      sql.AppendFormat(" WHERE data_state <> {0}", 9)
+      sql.AppendFormat(" WHERE data_state <> {0}", Utility.ToSqlValue(Enums.DataState.Deleted))
 
       Return CInt(DataHandler.GetScalar(sql.ToString))
 
