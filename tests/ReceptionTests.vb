@@ -442,7 +442,6 @@ Public Class ReceptionTests
         Assert.Equal(1, Reservation_lineManager.CountVideoChat(r.Reservation_id))
         Assert.Equal(1, Reservation_lineManager.CountVideoChatToday(patient))
         ActionsManager.Delete(video.Actions_id)
-        Cache.Invalidate(Domains.Actions)
     End Sub
 
     <Fact>
