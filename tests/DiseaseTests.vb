@@ -367,6 +367,7 @@ Public Class DiseaseTests
 
         Division_disease_set_lineManager.Delete(lines(0).Division_disease_set_line_id)
         Division_disease_set_lineManager.Delete(lines(1).Division_disease_set_line_id)
+        Assert.Empty(Division_disease_set_lineManager.GetByDivision_work(work))
         Division_disease_setManager.Delete(setRow.Division_disease_set_id)
         Assert.Empty(Division_disease_set_lineManager.GetByDivision_work(work))
     End Sub
@@ -382,19 +383,6 @@ Public Class DiseaseTests
         b.Staff_id = staffId : b.Disease_code_kbn = Enums.DiseaseCodeKbn.prefix : b.Disease_code = "T500061"
         Disease_bookmarkManager.Insert(b)
         Assert.Empty(Disease_bookmarkManager.GetDisease_Kbn2(staffId, #6/1/2021#))
-    End Sub
-
-    <Fact>
-    Public Sub ADivisionDiseaseSetWithoutLinesGivesNoLines()
-        Division_disease_setManager.DeleteByWhere("master_code = 'T500110'")
-        Dim setRow As New Business.Division_disease_set
-        setRow.Division_disease_set_id = Division_disease_setManager.GetNewID()
-        setRow.Master_kind = "5" : setRow.Master_code = "T500110" : setRow.Division_code = "1"
-        Division_disease_setManager.Insert(setRow)
-        Dim work As New Business.Division_work
-        work.Master_kind = "5" : work.Master_code = "T500110"
-        Assert.Empty(Division_disease_set_lineManager.GetByDivision_work(work))
-        Division_disease_setManager.Delete(setRow.Division_disease_set_id)
     End Sub
 
 End Class
