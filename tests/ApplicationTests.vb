@@ -266,7 +266,6 @@ Public Class ApplicationTests
     Public Sub MaskDeletedByConditionLeavesTheCache()
         MaskManager.DeleteByWhere(String.Format("base_id = {0}", Cache.CurrentBaseID()))
         MaskManager.Insert(New Business.Mask With {.Clinic_id = MaskManager.GetNewID(), .Base_id = Cache.CurrentBaseID(), .Birthday_flag = True})
-        Cache.Invalidate(Domains.Mask)
         Assert.True(Cache.Mask.Birthday_flag)
         MaskManager.DeleteByWhere(String.Format("base_id = {0}", Cache.CurrentBaseID()))
         Assert.False(Cache.Mask.Birthday_flag)
