@@ -333,10 +333,11 @@ Namespace Common
 
         ''' <summary>
         ''' Inherits Cancel from CancelEventArgs, which a handler sets to refuse the request.
-        ''' RequestIndentity is not stored.
+        ''' RequestIdentity asks the handler to hand back the new row's identity in Data.
         ''' </summary>
         Public Sub New(ByVal sql As String, Optional ByVal RequestIndentity As Boolean = False)
             m_Request = sql
+            m_RequestIdentity = RequestIndentity
             m_Result = Enums.DataLayerResult.None
         End Sub
 
@@ -351,6 +352,13 @@ Namespace Common
         Public ReadOnly Property Request() As String
             Get
                 Return m_Request
+            End Get
+        End Property
+
+        Private m_RequestIdentity As Boolean = False
+        Public ReadOnly Property RequestIdentity() As Boolean
+            Get
+                Return m_RequestIdentity
             End Get
         End Property
 
