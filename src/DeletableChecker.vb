@@ -7,8 +7,7 @@
 Public Class DeletableChecker
     '' 施術
     Public Shared Function CheckTreatment(ByVal treatment_id As Integer, ByVal [date] As DateTime, ByRef item As String) As Boolean
-        ' item is not reset on entry here, unlike the other checks. It keeps the caller's value
-        ' until a check hits or the final assignment clears it.
+        item = ""
         Dim sql As New System.Text.StringBuilder()
         '' 施術
         '' 問い合わせ
@@ -53,9 +52,8 @@ Public Class DeletableChecker
             item = "売上明細"
             Return False
         End If
-        ' This course check runs only if item is still empty here. Each earlier hit has already
-        ' returned, so at this point item holds whatever the caller passed in. A non-empty value
-        ' skips courses, and item must not be Nothing because its Length is read.
+        ' Each earlier hit has already returned, so item is still empty here and courses are
+        ' always checked.
         If item.Length <= 0 Then
             'コース
             sql = New Text.StringBuilder

@@ -105,6 +105,14 @@ Public Class DeletableCheckerTests
         Assert.True(DeletableChecker.CheckTreatment(treatment.Treatment_id, Date.MinValue, item))
         Assert.True(DeletableChecker.CheckActions(action.Actions_id, Date.MinValue, item))
         Assert.True(DeletableChecker.CheckStaff(staff.Staff_id, Date.MinValue, item))
+
+        ' A course still blocks, whatever item held from an earlier check.
+        CourseManager.Insert(New Business.Course With {.Course_id = CourseManager.GetNewID(), .Treatment_id = treatment.Treatment_id})
+        item = "予約明細"
+        Assert.False(DeletableChecker.CheckTreatment(treatment.Treatment_id, Date.MinValue, item))
+        Assert.Equal("コース", item)
+        item = Nothing
+        Assert.False(DeletableChecker.CheckTreatment(treatment.Treatment_id, Date.MinValue, item))
     End Sub
 
     <Fact>
