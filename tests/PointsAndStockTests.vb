@@ -367,4 +367,18 @@ Public Class PointsAndStockTests
         Assert.True(Point_historyManager.IsIntroducePointUse(260063))
     End Sub
 
+    <Fact>
+    Public Sub BalanceListsKeepTheirOwnBalanceType()
+        Dim p As Integer = NewPatient("T26", "Balance")
+        Dim paid As Business.Account = NewAccount(p, New Date(2233, 8, 1))
+        paid.Amount_deposit = 2000 : AccountManager.Update(paid)
+        NewPoint(p, Enums.PointKbn.Regulation, New Date(2233, 8, 1), "10:00", 70)
+
+        Dim points As New BalancelistManager
+        points.Balance = BalancelistManager.BalanceType.Point
+        Dim deposits As New BalancelistManager
+        Assert.Equal(70, points.GetByWhere(New Date(2233, 8, 1), 0).Single(Function(b) b.PatientNo = p).Balance)
+        Assert.Equal(2000, deposits.GetByWhere(New Date(2233, 8, 1), 0).Single(Function(b) b.PatientNo = p).Balance)
+    End Sub
+
 End Class

@@ -22,7 +22,7 @@ Namespace Managers
         End Sub
 
         <DataObjectMethod(DataObjectMethodType.Select, False)> _
-        Public Shared Function GetByWhere(ByVal examinationDate As Date, ByVal accounting_unit_id As Integer) As List(Of Balancelist)
+        Public Function GetByWhere(ByVal examinationDate As Date, ByVal accounting_unit_id As Integer) As List(Of Balancelist)
 
             Dim sql As New StringBuilder
 
@@ -108,7 +108,7 @@ Namespace Managers
             PointCommon = 3
         End Enum
 
-        Private Shared _balance As BalanceType = BalanceType.Deposit
+        Private _balance As BalanceType = BalanceType.Deposit
     End Class
 
 End Namespace
