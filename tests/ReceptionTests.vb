@@ -427,10 +427,13 @@ Public Class ReceptionTests
     <Fact>
     Public Sub VideoChatBookingsAreCounted()
         ActionsManager.DeleteByWhere("actions_name = 'video t2'")
-        Dim video As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"}
+        Dim video As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2", .Video_chat_flag = True}
         ActionsManager.Insert(video)
-        ActionsManager.Insert(New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"})
-        DataHandler.Update("UPDATE actions SET video_chat_flag = 1 WHERE actions_name = 'video t2'")
+        Dim other As New Business.Actions With {.Actions_id = ActionsManager.GetNewID(), .Actions_name = "video t2"}
+        ActionsManager.Insert(other)
+        other.Video_chat_flag = True
+        ActionsManager.Update(other)
+        Assert.Equal({video.Actions_id, other.Actions_id}, ActionsManager.GetVideoChatActionID().Where(Function(a) a.Actions_name = "video t2").Select(Function(a) a.Actions_id).OrderBy(Function(i) i))
         Dim patient As Integer = NewPatient("Video", "Hanako")
         Dim r As Business.Reservation = NewReservation(patient, Date.Today)
         NewLine(r, 200220, "10:00", "10:30")
