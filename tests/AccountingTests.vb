@@ -381,6 +381,9 @@ Public Class AccountingTests
         Dim listed = Account_listManager.GetAll().Where(Function(x) x.Patient_no = 230009).ToList()
         Assert.Equal({"item1", "item2"}, listed.Select(Function(x) x.Item_name).ToArray())
         Assert.Equal(2000, listed(1).Amount)
+        listed(0).Item_name = "item1b"
+        Account_listManager.Update(listed(0))
+        Assert.Equal({"item1b", "item2"}, Account_listManager.GetByWhere("patient_no = 230009 ORDER BY seq").Select(Function(x) x.Item_name).ToArray())
         Account_listManager.DeleteByWhere("patient_no = 230009 AND seq = 1")
         Assert.Equal(1, Account_listManager.CountByWhere("patient_no = 230009"))
     End Sub

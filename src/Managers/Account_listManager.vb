@@ -217,6 +217,9 @@ Public NotInheritable Class Account_listManager
 					sql.AppendLine(String.Format(", amount_true = {0}", ToSqlValue(biz.Amount_true)))
 					sql.AppendLine(String.Format(", no_tax = {0}", ToSqlValue(biz.No_tax)))
 					sql.AppendLine(String.Format(", insurance_kbn = {0}", ToSqlValue(biz.Insurance_kbn)))
+					sql.AppendLine(String.Format(" WHERE patient_no = {0}", ToSqlValue(biz.Patient_no)))
+					sql.AppendLine(String.Format(" AND examination_date = {0}", ToSqlValue(biz.Examination_date)))
+					sql.AppendLine(String.Format(" AND seq = {0}", ToSqlValue(biz.Seq)))
 				DataHandler.Update(sql.ToString)
 	
 			End Sub
