@@ -52,12 +52,15 @@ Public Class DrugInformationTests
         Assert.Equal({"warfarin", "T5YJ1002", "aspirin", "T5P1"}, {hit.Yrl_shohin_oya, hit.Yrl_toroku_code_ko, hit.Yrl_shohin_ko, hit.Ri_prm_code})
         Assert.Empty(Sougo_sayou_check_viewManager.GetByWhere("yrl_toroku_code_oya = 'T5YJ1002'"))
 
+        Dim r2 As New Business.Rcpidx
+        r2.Ri_own_bunsho = "T5B1001" : r2.Ri_grp_code = "T5G2" : r2.Ri_prm_code = "T5P3"
+        RcpidxManager.Insert(r2)
         r.Ri_prm_code = "T5P2"
         RcpidxManager.Update(r)
         YakgrpManager.DeleteByWhere("yak_grp_code = 'T5G1'")
         g.Yak_toroku_code = "T5YJ1003"
         YakgrpManager.Insert(g)
-        Assert.Equal("T5P2", Assert.Single(RcpidxManager.GetAll()).Ri_prm_code)
+        Assert.Equal({"T5P2", "T5P3"}, RcpidxManager.GetByWhere("ri_own_bunsho = 'T5B1001' ORDER BY ri_grp_code").Select(Function(x) x.Ri_prm_code).ToArray())
         Assert.Equal("T5YJ1003", Assert.Single(YakgrpManager.GetAll()).Yak_toroku_code)
         Assert.Equal(1, Sougo_sayou_check_viewManager.CountByWhere("yrl_toroku_code_ko = 'T5YJ1003'"))
         Dim l As Business.YJReceLink = YJReceLinkManager.GetByWhere("yrl_toroku_code = 'T5YJ1001'")(0)

@@ -228,6 +228,8 @@ Public NotInheritable Class RcpidxManager
     buf.AppendLine(String.Format(", update_date = {0}", Common.Utility.ToSqlValue(biz.Update_date)))
     buf.AppendLine(String.Format(", update_user_id = {0}", Common.Utility.ToSqlValue(biz.Update_user_id)))
     buf.AppendLine(String.Format(", data_state = {0}", Common.Utility.ToSqlValue(biz.Data_state)))
+    buf.AppendLine(String.Format(" WHERE ri_own_bunsho = {0}", Common.Utility.ToSqlValue(biz.Ri_own_bunsho)))
+    buf.AppendLine(String.Format(" AND ri_grp_code = {0}", Common.Utility.ToSqlValue(biz.Ri_grp_code)))
     '--SQL発行
     Common.DataHandler.Update(buf.ToString)
 
