@@ -367,9 +367,12 @@ Public Class DrugTests
         Dim v As Business.Yohoyoryo_all_view = Assert.Single(Yohoyoryo_all_viewManager.GetAll())
         Assert.Equal({"T5YJ0001", "limited drug", "adult", "three a day", "mg", "tablet", "3"},
                      {v.Drug_code, v.Drug_name, v.Nenrei_kubun_mei, v.Toyokaisu_mei, v.Tani_mei, v.Tani_mei_sz, v.Yoho_toyosaidaiyoryo_sz})
+        Dim other As New Business.Yohoyoryo_all
+        other.Yoho_YJcode = "T5YJ0003" : other.Yoho_toyosaidaiyoryo_sz = "1"
+        Yohoyoryo_allManager.Insert(other)
         y.Yoho_toyosaidaiyoryo_sz = "6"
         Yohoyoryo_allManager.Update(y)
-        Assert.Equal("6", Assert.Single(Yohoyoryo_allManager.GetAll()).Yoho_toyosaidaiyoryo_sz)
+        Assert.Equal({"6", "1"}, Yohoyoryo_allManager.GetByWhere("yoho_yjcode IN ('T5YJ0001', 'T5YJ0003') ORDER BY yoho_yjcode").Select(Function(x) x.Yoho_toyosaidaiyoryo_sz).ToArray())
         Assert.Equal(1, Yohoyoryo_all_viewManager.CountByWhere("drug_code = 'T5YJ0001'"))
     End Sub
 

@@ -474,6 +474,7 @@ Namespace Managers
             sql.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
             sql.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
             sql.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+            sql.AppendLine(String.Format(" WHERE yoho_YJcode = {0}", Utility.ToSqlValue(biz.Yoho_YJcode)))
 
             Common.DataHandler.Update(sql.ToString)
         End Sub
