@@ -393,9 +393,12 @@ Public Class DrugTests
 
         Dim v As Business.Yohoyoryo_stage2_view = Assert.Single(Yohoyoryo_stage2_viewManager.GetAll())
         Assert.Equal({"T5YJ0002", "staged drug", "15", "capsule", "2"}, {v.Drug_code, v.Drug_name, v.Nenrei_saisho, v.Tani_mei_sz, v.Toyosaidaiyoryo_sz})
+        Dim other As New Business.Yohoyoryo_stage2
+        other.YJcode = "T5YJ0004" : other.Toyosaidaiyoryo_sz = "1"
+        Yohoyoryo_stage2Manager.Insert(other)
         s.Toyosaidaiyoryo_sz = "4"
         Yohoyoryo_stage2Manager.Update(s)
-        Assert.Equal("4", Assert.Single(Yohoyoryo_stage2Manager.GetAll()).Toyosaidaiyoryo_sz)
+        Assert.Equal({"4", "1"}, Yohoyoryo_stage2Manager.GetByWhere("yjcode IN ('T5YJ0002', 'T5YJ0004') ORDER BY yjcode").Select(Function(x) x.Toyosaidaiyoryo_sz).ToArray())
         Assert.Single(Yohoyoryo_stage2_viewManager.GetTableByWhere("drug_code = 'T5YJ0002'").Rows)
     End Sub
 

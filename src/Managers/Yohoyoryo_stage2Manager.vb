@@ -274,6 +274,7 @@ Namespace Managers
 			sqlQuery.AppendLine(String.Format(", update_date = {0}", Utility.ToSqlValue(biz.Update_date)))
 			sqlQuery.AppendLine(String.Format(", update_user_id = {0}", Utility.ToSqlValue(biz.Update_user_id)))
 			sqlQuery.AppendLine(String.Format(", data_state = {0}", Utility.ToSqlValue(biz.Data_state)))
+			sqlQuery.AppendLine(String.Format(" WHERE YJcode = {0}", Utility.ToSqlValue(biz.YJcode)))
 
 			DataHandler.Update(sqlQuery.ToString())
 		End Sub
